@@ -1,0 +1,403 @@
+Option Strict Off
+Option Explicit On
+
+Imports SmartIMSClient.DataModel
+Namespace Global.QuaveRex.DataModel
+Partial Public Class ims20641AcPromotionAdhStockWizardDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcPromotionPlanAdhPromoMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcPromotionPlanAdhPromoMRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent AcPromotionPlanAdhPromoMRowChanging(Me, New AcPromotionPlanAdhPromoMRowChangeEvent(CType(e.Row,AcPromotionPlanAdhPromoMRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent AcPromotionPlanAdhPromoMRowDeleted(Me, New AcPromotionPlanAdhPromoMRowChangeEvent(CType(e.Row,AcPromotionPlanAdhPromoMRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent AcPromotionPlanAdhPromoMRowDeleting(Me, New AcPromotionPlanAdhPromoMRowChangeEvent(CType(e.Row,AcPromotionPlanAdhPromoMRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcPromotionPlanAdhPromoMRow(ByVal row As AcPromotionPlanAdhPromoMRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims20641AcPromotionAdhStockWizardDM = New ims20641AcPromotionAdhStockWizardDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcPromotionPlanAdhPromoMDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcPromotionPlanAdhPromoMBatchDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcPromotionPlanAdhPromoMBatchRow)
+        
+        Private columnAcPromotionPlanAdhPromoMBatchID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanAdhPromoMBatchRefNo As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanAdhPromoMBatchDesc As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanAdhPromoMID As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnBatchIsConfirmed As Global.System.Data.DataColumn
+        
+        Private columnBatchConfirmDate As Global.System.Data.DataColumn
+        
+        Private columnBatchConfirmBy As Global.System.Data.DataColumn
+        
+        Private columnBatchIsCanceled As Global.System.Data.DataColumn
+        
+        Private columnBatchCancelDate As Global.System.Data.DataColumn
+        
+        Private columnBatchCancelBy As Global.System.Data.DataColumn
+        
+        Private columnIsEnableLimitedQty As Global.System.Data.DataColumn
+        
+        Private columnLimitedQtyForMemberOnly As Global.System.Data.DataColumn
+        
+        Private columnLimitedQtyForPromotionPeriodOnly As Global.System.Data.DataColumn
+        
+        Private columnLimitedQty As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcPromotionPlanAdhPromoMBatch"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPlanAdhPromoMBatchIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPlanAdhPromoMBatchID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPlanAdhPromoMBatchRefNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPlanAdhPromoMBatchRefNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPlanAdhPromoMBatchDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPlanAdhPromoMBatchDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPlanIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPlanID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPlanAdhPromoMIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPlanAdhPromoMID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchIsConfirmedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchIsConfirmed
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchConfirmDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchConfirmDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchConfirmByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchConfirmBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchIsCanceledColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchIsCanceled
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchCancelDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchCancelDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchCancelByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchCancelBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsEnableLimitedQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsEnableLimitedQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LimitedQtyForMemberOnlyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLimitedQtyForMemberOnly
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LimitedQtyForPromotionPeriodOnlyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLimitedQtyForPromotionPeriodOnly
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LimitedQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLimitedQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AcPromotionPlanAdhPromoMBatchRow
+            Get
+                Return CType(Me.Rows(index),AcPromotionPlanAdhPromoMBatchRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionPlanAdhPromoMBatchRowChanging As AcPromotionPlanAdhPromoMBatchRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionPlanAdhPromoMBatchRowChanged As AcPromotionPlanAdhPromoMBatchRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionPlanAdhPromoMBatchRowDeleting As AcPromotionPlanAdhPromoMBatchRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionPlanAdhPromoMBatchRowDeleted As AcPromotionPlanAdhPromoMBatchRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcPromotionPlanAdhPromoMBatchRow(ByVal row As AcPromotionPlanAdhPromoMBatchRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcPromotionPlanAdhPromoMBatchRow(ByVal AcPromotionPlanAdhPromoMBatchID As String, ByVal AcPromotionPlanAdhPromoMBatchRefNo As String, ByVal AcPromotionPlanAdhPromoMBatchDesc As String, ByVal AcPromotionPlanID As String, ByVal AcPromotionPlanAdhPromoMID As String, ByVal CreateBy As String, ByVal CreateDate As Date, ByVal EditBy As String, ByVal EditDate As Date, ByVal Stamp As Integer, ByVal BatchIsConfirmed As String, ByVal BatchConfirmDate As Date, ByVal BatchConfirmBy As String, ByVal BatchIsCanceled As String, ByVal BatchCancelDate As Date, ByVal BatchCancelBy As String, ByVal IsEnableLimitedQty As String, ByVal LimitedQtyForMemberOnly As String, ByVal LimitedQtyForPromotionPeriodOnly As String, ByVal LimitedQty As Integer) As AcPromotionPlanAdhPromoMBatchRow
+            Dim rowAcPromotionPlanAdhPromoMBatchRow As AcPromotionPlanAdhPromoMBatchRow = CType(Me.NewRow,AcPromotionPlanAdhPromoMBatchRow)
+            Dim columnValuesArray() As Object = New Object() {AcPromotionPlanAdhPromoMBatchID, AcPromotionPlanAdhPromoMBatchRefNo, AcPromotionPlanAdhPromoMBatchDesc, AcPromotionPlanID, AcPromotionPlanAdhPromoMID, CreateBy, CreateDate, EditBy, EditDate, Stamp, BatchIsConfirmed, BatchConfirmDate, BatchConfirmBy, BatchIsCanceled, BatchCancelDate, BatchCancelBy, IsEnableLimitedQty, LimitedQtyForMemberOnly, LimitedQtyForPromotionPeriodOnly, LimitedQty}
+            rowAcPromotionPlanAdhPromoMBatchRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcPromotionPlanAdhPromoMBatchRow)
+            Return rowAcPromotionPlanAdhPromoMBatchRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcPromotionPlanAdhPromoMBatchID(ByVal AcPromotionPlanAdhPromoMBatchID As String) As AcPromotionPlanAdhPromoMBatchRow
+            Return CType(Me.Rows.Find(New Object() {AcPromotionPlanAdhPromoMBatchID}),AcPromotionPlanAdhPromoMBatchRow)
+        End Function
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,542 @@
+Option Strict Off
+Option Explicit On
+
+Imports SmartIMSClient.DataModel
+Namespace Global.QuaveRex.DataModel
+Partial Public Class ims20771AcPromotionPwpSchStockWizardDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcPromotionPwpPlanSchPromoMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcPromotionPwpPlanSchPromoMRow)
+        
+        Private columnAcPromotionPwpPlanSchPromoMID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPwpPlanSchPromoMDesc As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPwpPlanID As Global.System.Data.DataColumn
+        
+        Private columnSchPromoStartDate As Global.System.Data.DataColumn
+        
+        Private columnSchPromoEndDate As Global.System.Data.DataColumn
+        
+        Private columnSchPromoDiscountType As Global.System.Data.DataColumn
+        
+        Private columnSchPromoDiscountValue As Global.System.Data.DataColumn
+        
+        Private columnSchPromoIsAllDayEvent As Global.System.Data.DataColumn
+        
+        Private columnSchPromoDiscountRoundingMethod As Global.System.Data.DataColumn
+        
+        Private columnSchPromoPwpValidAmount As Global.System.Data.DataColumn
+        
+        Private columnSchPromoPwpQtyForDifferentItem As Global.System.Data.DataColumn
+        
+        Private columnSchPromoPwpQtyForSameItem As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnSchIsConfirmed As Global.System.Data.DataColumn
+        
+        Private columnSchConfirmDate As Global.System.Data.DataColumn
+        
+        Private columnSchConfirmBy As Global.System.Data.DataColumn
+        
+        Private columnSchIsCanceled As Global.System.Data.DataColumn
+        
+        Private columnSchCancelDate As Global.System.Data.DataColumn
+        
+        Private columnSchCancelBy As Global.System.Data.DataColumn
+        
+        Public Event AcPromotionPwpPlanSchPromoMRowChanging As AcPromotionPwpPlanSchPromoMRowChangeEventHandler
+        
+        Public Event AcPromotionPwpPlanSchPromoMRowChanged As AcPromotionPwpPlanSchPromoMRowChangeEventHandler
+        
+        Public Event AcPromotionPwpPlanSchPromoMRowDeleting As AcPromotionPwpPlanSchPromoMRowChangeEventHandler
+        
+        Public Event AcPromotionPwpPlanSchPromoMRowDeleted As AcPromotionPwpPlanSchPromoMRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Overloads Sub InitVars()
+            Me.columnAcPromotionPwpPlanSchPromoMID = MyBase.Columns("AcPromotionPwpPlanSchPromoMID")
+            Me.columnAcPromotionPwpPlanSchPromoMDesc = MyBase.Columns("AcPromotionPwpPlanSchPromoMDesc")
+            Me.columnAcPromotionPwpPlanID = MyBase.Columns("AcPromotionPwpPlanID")
+            Me.columnSchPromoStartDate = MyBase.Columns("SchPromoStartDate")
+            Me.columnSchPromoEndDate = MyBase.Columns("SchPromoEndDate")
+            Me.columnSchPromoDiscountType = MyBase.Columns("SchPromoDiscountType")
+            Me.columnSchPromoDiscountValue = MyBase.Columns("SchPromoDiscountValue")
+            Me.columnSchPromoIsAllDayEvent = MyBase.Columns("SchPromoIsAllDayEvent")
+            Me.columnSchPromoDiscountRoundingMethod = MyBase.Columns("SchPromoDiscountRoundingMethod")
+            Me.columnSchPromoPwpValidAmount = MyBase.Columns("SchPromoPwpValidAmount")
+            Me.columnSchPromoPwpQtyForDifferentItem = MyBase.Columns("SchPromoPwpQtyForDifferentItem")
+            Me.columnSchPromoPwpQtyForSameItem = MyBase.Columns("SchPromoPwpQtyForSameItem")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+            Me.columnSchIsConfirmed = MyBase.Columns("SchIsConfirmed")
+            Me.columnSchConfirmDate = MyBase.Columns("SchConfirmDate")
+            Me.columnSchConfirmBy = MyBase.Columns("SchConfirmBy")
+            Me.columnSchIsCanceled = MyBase.Columns("SchIsCanceled")
+            Me.columnSchCancelDate = MyBase.Columns("SchCancelDate")
+            Me.columnSchCancelBy = MyBase.Columns("SchCancelBy")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcPromotionPwpPlanSchPromoMID = New Global.System.Data.DataColumn("AcPromotionPwpPlanSchPromoMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcPromotionPwpPlanSchPromoMID)
+            Me.columnAcPromotionPwpPlanSchPromoMDesc = New Global.System.Data.DataColumn("AcPromotionPwpPlanSchPromoMDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcPromotionPwpPlanSchPromoMDesc)
+            Me.columnAcPromotionPwpPlanID = New Global.System.Data.DataColumn("AcPromotionPwpPlanID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcPromotionPwpPlanID)
+            Me.columnSchPromoStartDate = New Global.System.Data.DataColumn("SchPromoStartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoStartDate)
+            Me.columnSchPromoEndDate = New Global.System.Data.DataColumn("SchPromoEndDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoEndDate)
+            Me.columnSchPromoDiscountType = New Global.System.Data.DataColumn("SchPromoDiscountType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoDiscountType)
+            Me.columnSchPromoDiscountValue = New Global.System.Data.DataColumn("SchPromoDiscountValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoDiscountValue)
+            Me.columnSchPromoIsAllDayEvent = New Global.System.Data.DataColumn("SchPromoIsAllDayEvent", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoIsAllDayEvent)
+            Me.columnSchPromoDiscountRoundingMethod = New Global.System.Data.DataColumn("SchPromoDiscountRoundingMethod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoDiscountRoundingMethod)
+            Me.columnSchPromoPwpValidAmount = New Global.System.Data.DataColumn("SchPromoPwpValidAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoPwpValidAmount)
+            Me.columnSchPromoPwpQtyForDifferentItem = New Global.System.Data.DataColumn("SchPromoPwpQtyForDifferentItem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoPwpQtyForDifferentItem)
+            Me.columnSchPromoPwpQtyForSameItem = New Global.System.Data.DataColumn("SchPromoPwpQtyForSameItem", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoPwpQtyForSameItem)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnSchIsConfirmed = New Global.System.Data.DataColumn("SchIsConfirmed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchIsConfirmed)
+            Me.columnSchConfirmDate = New Global.System.Data.DataColumn("SchConfirmDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchConfirmDate)
+            Me.columnSchConfirmBy = New Global.System.Data.DataColumn("SchConfirmBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchConfirmBy)
+            Me.columnSchIsCanceled = New Global.System.Data.DataColumn("SchIsCanceled", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchIsCanceled)
+            Me.columnSchCancelDate = New Global.System.Data.DataColumn("SchCancelDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchCancelDate)
+            Me.columnSchCancelBy = New Global.System.Data.DataColumn("SchCancelBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchCancelBy)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcPromotionPwpPlanSchPromoM", New Global.System.Data.DataColumn() {Me.columnAcPromotionPwpPlanSchPromoMID}, true))
+            Me.columnAcPromotionPwpPlanSchPromoMID.AllowDBNull = false
+            Me.columnAcPromotionPwpPlanSchPromoMID.Unique = true
+            Me.columnAcPromotionPwpPlanSchPromoMID.MaxLength = 40
+            Me.columnAcPromotionPwpPlanSchPromoMDesc.AllowDBNull = false
+            Me.columnAcPromotionPwpPlanSchPromoMDesc.MaxLength = 100
+            Me.columnAcPromotionPwpPlanID.AllowDBNull = false
+            Me.columnAcPromotionPwpPlanID.MaxLength = 40
+            Me.columnSchPromoStartDate.AllowDBNull = false
+            Me.columnSchPromoEndDate.AllowDBNull = false
+            Me.columnSchPromoDiscountType.AllowDBNull = false
+            Me.columnSchPromoDiscountType.MaxLength = 1
+            Me.columnSchPromoDiscountValue.AllowDBNull = false
+            Me.columnSchPromoIsAllDayEvent.AllowDBNull = false
+            Me.columnSchPromoIsAllDayEvent.MaxLength = 1
+            Me.columnSchPromoDiscountRoundingMethod.AllowDBNull = false
+            Me.columnSchPromoDiscountRoundingMethod.MaxLength = 20
+            Me.columnSchPromoPwpValidAmount.AllowDBNull = false
+            Me.columnSchPromoPwpQtyForDifferentItem.AllowDBNull = false
+            Me.columnSchPromoPwpQtyForSameItem.AllowDBNull = false
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+            Me.columnSchIsConfirmed.AllowDBNull = false
+            Me.columnSchIsConfirmed.MaxLength = 1
+            Me.columnSchConfirmBy.MaxLength = 20
+            Me.columnSchIsCanceled.AllowDBNull = false
+            Me.columnSchIsCanceled.MaxLength = 1
+            Me.columnSchCancelBy.MaxLength = 20
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewAcPromotionPwpPlanSchPromoMRow() As AcPromotionPwpPlanSchPromoMRow
+            Return CType(Me.NewRow,AcPromotionPwpPlanSchPromoMRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AcPromotionPwpPlanSchPromoMRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AcPromotionPwpPlanSchPromoMRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.AcPromotionPwpPlanSchPromoMRowChangedEvent) Is Nothing) Then
+                RaiseEvent AcPromotionPwpPlanSchPromoMRowChanged(Me, New AcPromotionPwpPlanSchPromoMRowChangeEvent(CType(e.Row,AcPromotionPwpPlanSchPromoMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.AcPromotionPwpPlanSchPromoMRowChangingEvent) Is Nothing) Then
+                RaiseEvent AcPromotionPwpPlanSchPromoMRowChanging(Me, New AcPromotionPwpPlanSchPromoMRowChangeEvent(CType(e.Row,AcPromotionPwpPlanSchPromoMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.AcPromotionPwpPlanSchPromoMRowDeletedEvent) Is Nothing) Then
+                RaiseEvent AcPromotionPwpPlanSchPromoMRowDeleted(Me, New AcPromotionPwpPlanSchPromoMRowChangeEvent(CType(e.Row,AcPromotionPwpPlanSchPromoMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.AcPromotionPwpPlanSchPromoMRowDeletingEvent) Is Nothing) Then
+                RaiseEvent AcPromotionPwpPlanSchPromoMRowDeleting(Me, New AcPromotionPwpPlanSchPromoMRowChangeEvent(CType(e.Row,AcPromotionPwpPlanSchPromoMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcPromotionPwpPlanSchPromoMRow(ByVal row As AcPromotionPwpPlanSchPromoMRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims20771AcPromotionPwpSchStockWizardDM = New ims20771AcPromotionPwpSchStockWizardDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcPromotionPwpPlanSchPromoMDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcPromotionPwpPlanSchPromoMBatchDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcPromotionPwpPlanSchPromoMBatchRow)
+        
+        Private columnAcPromotionPwpPlanSchPromoMBatchID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPwpPlanSchPromoMBatchRefNo As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPwpPlanSchPromoMBatchDesc As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPwpPlanID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPwpPlanSchPromoMID As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnBatchIsConfirmed As Global.System.Data.DataColumn
+        
+        Private columnBatchConfirmDate As Global.System.Data.DataColumn
+        
+        Private columnBatchConfirmBy As Global.System.Data.DataColumn
+        
+        Private columnBatchIsCanceled As Global.System.Data.DataColumn
+        
+        Private columnBatchCancelDate As Global.System.Data.DataColumn
+        
+        Private columnBatchCancelBy As Global.System.Data.DataColumn
+        
+        Private columnIsApplyToAllMemberGroup As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcPromotionPwpPlanSchPromoMBatch"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPwpPlanSchPromoMBatchIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPwpPlanSchPromoMBatchID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPwpPlanSchPromoMBatchRefNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPwpPlanSchPromoMBatchRefNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPwpPlanSchPromoMBatchDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPwpPlanSchPromoMBatchDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPwpPlanIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPwpPlanID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPwpPlanSchPromoMIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPwpPlanSchPromoMID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchIsConfirmedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchIsConfirmed
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchConfirmDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchConfirmDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchConfirmByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchConfirmBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchIsCanceledColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchIsCanceled
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchCancelDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchCancelDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchCancelByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchCancelBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsApplyToAllMemberGroupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsApplyToAllMemberGroup
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AcPromotionPwpPlanSchPromoMBatchRow
+            Get
+                Return CType(Me.Rows(index),AcPromotionPwpPlanSchPromoMBatchRow)
+            End Get
+        End Property
+        
+        Public Event AcPromotionPwpPlanSchPromoMBatchRowChanging As AcPromotionPwpPlanSchPromoMBatchRowChangeEventHandler
+        
+        Public Event AcPromotionPwpPlanSchPromoMBatchRowChanged As AcPromotionPwpPlanSchPromoMBatchRowChangeEventHandler
+        
+        Public Event AcPromotionPwpPlanSchPromoMBatchRowDeleting As AcPromotionPwpPlanSchPromoMBatchRowChangeEventHandler
+        
+        Public Event AcPromotionPwpPlanSchPromoMBatchRowDeleted As AcPromotionPwpPlanSchPromoMBatchRowChangeEventHandler
+        
+    End Class
+    
+End Class
+End Namespace

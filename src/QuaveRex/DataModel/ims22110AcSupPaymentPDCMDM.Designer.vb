@@ -1,0 +1,540 @@
+Option Strict Off
+Option Explicit On
+
+Imports SmartIMSClient.DataModel
+Namespace Global.QuaveRex.DataModel
+Partial Public Class ims22110AcSupPaymentPDCMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcSupPaymentPDCDDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcSupPaymentPDCDRow)
+        
+        Private columnItemDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotalWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotalWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmountWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnAccountNoItem As Global.System.Data.DataColumn
+        
+        Private columnAccountNoGST As Global.System.Data.DataColumn
+        
+        Private columnAccountDescItem As Global.System.Data.DataColumn
+        
+        Private columnAccountDescGST As Global.System.Data.DataColumn
+        
+        Private columnAcLocationID As Global.System.Data.DataColumn
+        
+        Private columnAcLocationDesc As Global.System.Data.DataColumn
+        
+        Private columnAcAccountJobID As Global.System.Data.DataColumn
+        
+        Private columnAcAccountDepartmentID As Global.System.Data.DataColumn
+        
+        Private columnAcAccountJobDesc As Global.System.Data.DataColumn
+        
+        Private columnAcAccountDepartmentDesc As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyName As Global.System.Data.DataColumn
+        
+        Private columnIsBadDebtRelief As Global.System.Data.DataColumn
+        
+        Private columnIsSelfRecipient As Global.System.Data.DataColumn
+        
+        Private columnAcTaxIDSelfRecipient As Global.System.Data.DataColumn
+        
+        Private columnAccountNoSelfRecipientGST As Global.System.Data.DataColumn
+        
+        Private columnAccountDescSelfRecipientGST As Global.System.Data.DataColumn
+        
+        Private columnPDCAmount As Global.System.Data.DataColumn
+        
+        Private columnMatchReferenceNumber As Global.System.Data.DataColumn
+        
+        Private columnGSTBusinessName As Global.System.Data.DataColumn
+        
+        Private columnGSTBusinessRegistrationNo As Global.System.Data.DataColumn
+        
+        Private columnGSTBussinessGSTRegistrationNo As Global.System.Data.DataColumn
+        
+        Private columnGSTImportDeclarationNo As Global.System.Data.DataColumn
+        
+        Private columnGSTCountry As Global.System.Data.DataColumn
+        
+        Private columnGSTBillNumber As Global.System.Data.DataColumn
+        
+        Private columnGSTBillDate As Global.System.Data.DataColumn
+        
+        Private columnItemCurrencyAmount As Global.System.Data.DataColumn
+        
+        Private columnItemCurrencyAppliedDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnItemCurrencyAppliedAmount As Global.System.Data.DataColumn
+        
+        Private columnItemCurrencyBalanceAmount As Global.System.Data.DataColumn
+        
+        Private columnItemExchangeGainAmount As Global.System.Data.DataColumn
+        
+        Private columnItemExchangeLossAmount As Global.System.Data.DataColumn
+        
+        Private columnItemExchangeGainLossAmount As Global.System.Data.DataColumn
+        
+        Private columnPDCCurrencyAmount As Global.System.Data.DataColumn
+        
+        Private columnMatchDocumentCurrencyRate As Global.System.Data.DataColumn
+        
+        Private columnAcTariffID As Global.System.Data.DataColumn
+        
+        Private columnTaxType As Global.System.Data.DataColumn
+        
+        Private columnMatchDocumentAcLocationID As Global.System.Data.DataColumn
+        
+        Private columnOverdue As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemDiscountAmountWithoutGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemDiscountAmountWithoutGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemTotalPriceWithGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemTotalPriceWithGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemTotalPriceWithoutGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemTotalPriceWithoutGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemGSTAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemGSTAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalGSTAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalGSTAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalGrossTotalWithGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalGrossTotalWithGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalGrossTotalWithoutGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalGrossTotalWithoutGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalDiscountAmountWithGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalDiscountAmountWithGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalDiscountAmountWithoutGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalDiscountAmountWithoutGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalTotalPriceWithGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalTotalPriceWithGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalTotalPriceWithoutGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalTotalPriceWithoutGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AccountNoItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccountNoItem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AccountNoGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccountNoGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AccountDescItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccountDescItem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AccountDescGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccountDescGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcLocationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcLocationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcLocationDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcLocationDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcAccountJobIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcAccountJobID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcAccountDepartmentIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcAccountDepartmentID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcAccountJobDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcAccountJobDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcAccountDepartmentDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcAccountDepartmentDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCompanyNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCompanyName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsBadDebtReliefColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsBadDebtRelief
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsSelfRecipientColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsSelfRecipient
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcTaxIDSelfRecipientColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcTaxIDSelfRecipient
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AccountNoSelfRecipientGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccountNoSelfRecipientGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AccountDescSelfRecipientGSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccountDescSelfRecipientGST
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PDCAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPDCAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MatchReferenceNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMatchReferenceNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GSTBusinessNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGSTBusinessName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GSTBusinessRegistrationNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGSTBusinessRegistrationNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GSTBussinessGSTRegistrationNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGSTBussinessGSTRegistrationNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GSTImportDeclarationNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGSTImportDeclarationNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GSTCountryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGSTCountry
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GSTBillNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGSTBillNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GSTBillDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGSTBillDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemCurrencyAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemCurrencyAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemCurrencyAppliedDiscountAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemCurrencyAppliedDiscountAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemCurrencyAppliedAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemCurrencyAppliedAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemCurrencyBalanceAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemCurrencyBalanceAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemExchangeGainAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemExchangeGainAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemExchangeLossAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemExchangeLossAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemExchangeGainLossAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemExchangeGainLossAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PDCCurrencyAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPDCCurrencyAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MatchDocumentCurrencyRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMatchDocumentCurrencyRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcTariffIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcTariffID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TaxTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaxType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MatchDocumentAcLocationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMatchDocumentAcLocationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property OverdueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOverdue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AcSupPaymentPDCDRow
+            Get
+                Return CType(Me.Rows(index),AcSupPaymentPDCDRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcSupPaymentPDCDRowChanging As AcSupPaymentPDCDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcSupPaymentPDCDRowChanged As AcSupPaymentPDCDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcSupPaymentPDCDRowDeleting As AcSupPaymentPDCDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcSupPaymentPDCDRowDeleted As AcSupPaymentPDCDRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcSupPaymentPDCDRow(ByVal row As AcSupPaymentPDCDRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,462 @@
+Imports SmartIMSClient.DataModel
+Namespace Global.QuaveRex.DataModel
+Partial Public Class ims30910PopAcStockTransitMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class Acvw_popAcStockTransitDDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Acvw_popAcStockTransitDRow)
+        
+        Private columnSelected As Global.System.Data.DataColumn
+        
+        Private columnMatchQuantity As Global.System.Data.DataColumn
+        
+        Private columnAcStockTransitDID As Global.System.Data.DataColumn
+        
+        Private columnAcStockTransitMID As Global.System.Data.DataColumn
+        
+        Private columnItemNo As Global.System.Data.DataColumn
+        
+        Private columnItemDisplaySeq As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnAcStockID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMID As Global.System.Data.DataColumn
+        
+        Private columnItemUnitCost As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPrice As Global.System.Data.DataColumn
+        
+        Private columnItemQuantity As Global.System.Data.DataColumn
+        
+        Private columnItemTotalCost As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnItemRemark1 As Global.System.Data.DataColumn
+        
+        Private columnItemRemark2 As Global.System.Data.DataColumn
+        
+        Private columnStockDescription1 As Global.System.Data.DataColumn
+        
+        Private columnStockDescription2 As Global.System.Data.DataColumn
+        
+        Private columnStockUOMRate As Global.System.Data.DataColumn
+        
+        Private columnStockBarcode As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandID As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryID As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupID As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorID As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3ID As Global.System.Data.DataColumn
+        
+        Private columnStockArticleNo As Global.System.Data.DataColumn
+        
+        Private columnStockISBN As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMIDBaseID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDescBase As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3Desc As Global.System.Data.DataColumn
+        
+        Private columnStockIsSerialNumber As Global.System.Data.DataColumn
+        
+        Private columnStockIsBatchControl As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockDescription2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockDescription2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockUOMRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockUOMRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockBarcodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockBarcode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockBrandIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockBrandID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockCategoryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockCategoryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockGroupIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockGroupID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockColorIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockColorID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockSizeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockSizeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup1IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup1ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup2IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup2ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup3IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup3ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockArticleNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockArticleNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockISBNColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockISBN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMIDBaseIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMIDBaseID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMDescBaseColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMDescBase
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockBrandDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockBrandDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockCategoryDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockCategoryDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockGroupDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockGroupDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockColorDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockColorDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockSizeDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockSizeDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup1DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup1Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup2DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup2Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup3DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup3Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockIsSerialNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockIsSerialNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockIsBatchControlColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockIsBatchControl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Acvw_popAcStockTransitDRow
+            Get
+                Return CType(Me.Rows(index),Acvw_popAcStockTransitDRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Acvw_popAcStockTransitDRowChanging As Acvw_popAcStockTransitDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Acvw_popAcStockTransitDRowChanged As Acvw_popAcStockTransitDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Acvw_popAcStockTransitDRowDeleting As Acvw_popAcStockTransitDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Acvw_popAcStockTransitDRowDeleted As Acvw_popAcStockTransitDRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcvw_popAcStockTransitDRow(ByVal row As Acvw_popAcStockTransitDRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcvw_popAcStockTransitDRow( _
+                    ByVal Selected As String,  _
+                    ByVal MatchQuantity As Decimal,  _
+                    ByVal AcStockTransitDID As String,  _
+                    ByVal AcStockTransitMID As String,  _
+                    ByVal ItemNo As Integer,  _
+                    ByVal ItemDisplaySeq As Decimal,  _
+                    ByVal AcCompanyID As String,  _
+                    ByVal AcStockID As String,  _
+                    ByVal AcStockUOMID As String,  _
+                    ByVal ItemUnitCost As Decimal,  _
+                    ByVal ItemUnitPrice As Decimal,  _
+                    ByVal ItemQuantity As Decimal,  _
+                    ByVal ItemTotalCost As Decimal,  _
+                    ByVal ItemTotalPrice As Decimal,  _
+                    ByVal ItemRemark1 As String,  _
+                    ByVal ItemRemark2 As String,  _
+                    ByVal StockDescription1 As String,  _
+                    ByVal StockDescription2 As String,  _
+                    ByVal StockUOMRate As Decimal,  _
+                    ByVal StockBarcode As String,  _
+                    ByVal AcStockBrandID As String,  _
+                    ByVal AcStockCategoryID As String,  _
+                    ByVal AcStockGroupID As String,  _
+                    ByVal AcStockColorID As String,  _
+                    ByVal AcStockSizeID As String,  _
+                    ByVal AcStockUDGroup1ID As String,  _
+                    ByVal AcStockUDGroup2ID As String,  _
+                    ByVal AcStockUDGroup3ID As String,  _
+                    ByVal StockArticleNo As String,  _
+                    ByVal StockISBN As String,  _
+                    ByVal AcStockUOMIDBaseID As String,  _
+                    ByVal AcStockUOMDesc As String,  _
+                    ByVal AcStockUOMDescBase As String,  _
+                    ByVal AcStockBrandDesc As String,  _
+                    ByVal AcStockCategoryDesc As String,  _
+                    ByVal AcStockGroupDesc As String,  _
+                    ByVal AcStockColorDesc As String,  _
+                    ByVal AcStockSizeDesc As String,  _
+                    ByVal AcStockUDGroup1Desc As String,  _
+                    ByVal AcStockUDGroup2Desc As String,  _
+                    ByVal AcStockUDGroup3Desc As String,  _
+                    ByVal StockIsSerialNumber As String,  _
+                    ByVal StockIsBatchControl As String) As Acvw_popAcStockTransitDRow
+            Dim rowAcvw_popAcStockTransitDRow As Acvw_popAcStockTransitDRow = CType(Me.NewRow,Acvw_popAcStockTransitDRow)
+            Dim columnValuesArray() As Object = New Object() {Selected, MatchQuantity, AcStockTransitDID, AcStockTransitMID, ItemNo, ItemDisplaySeq, AcCompanyID, AcStockID, AcStockUOMID, ItemUnitCost, ItemUnitPrice, ItemQuantity, ItemTotalCost, ItemTotalPrice, ItemRemark1, ItemRemark2, StockDescription1, StockDescription2, StockUOMRate, StockBarcode, AcStockBrandID, AcStockCategoryID, AcStockGroupID, AcStockColorID, AcStockSizeID, AcStockUDGroup1ID, AcStockUDGroup2ID, AcStockUDGroup3ID, StockArticleNo, StockISBN, AcStockUOMIDBaseID, AcStockUOMDesc, AcStockUOMDescBase, AcStockBrandDesc, AcStockCategoryDesc, AcStockGroupDesc, AcStockColorDesc, AcStockSizeDesc, AcStockUDGroup1Desc, AcStockUDGroup2Desc, AcStockUDGroup3Desc, StockIsSerialNumber, StockIsBatchControl}
+            rowAcvw_popAcStockTransitDRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcvw_popAcStockTransitDRow)
+            Return rowAcvw_popAcStockTransitDRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcStockTransitDID(ByVal AcStockTransitDID As String) As Acvw_popAcStockTransitDRow
+            Return CType(Me.Rows.Find(New Object() {AcStockTransitDID}),Acvw_popAcStockTransitDRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Acvw_popAcStockTransitDDataTable = CType(MyBase.Clone,Acvw_popAcStockTransitDDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Acvw_popAcStockTransitDDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnSelected = MyBase.Columns("Selected")
+            Me.columnMatchQuantity = MyBase.Columns("MatchQuantity")
+            Me.columnAcStockTransitDID = MyBase.Columns("AcStockTransitDID")
+            Me.columnAcStockTransitMID = MyBase.Columns("AcStockTransitMID")
+            Me.columnItemNo = MyBase.Columns("ItemNo")
+            Me.columnItemDisplaySeq = MyBase.Columns("ItemDisplaySeq")
+            Me.columnAcCompanyID = MyBase.Columns("AcCompanyID")
+            Me.columnAcStockID = MyBase.Columns("AcStockID")
+            Me.columnAcStockUOMID = MyBase.Columns("AcStockUOMID")
+            Me.columnItemUnitCost = MyBase.Columns("ItemUnitCost")
+            Me.columnItemUnitPrice = MyBase.Columns("ItemUnitPrice")
+            Me.columnItemQuantity = MyBase.Columns("ItemQuantity")
+            Me.columnItemTotalCost = MyBase.Columns("ItemTotalCost")
+            Me.columnItemTotalPrice = MyBase.Columns("ItemTotalPrice")
+            Me.columnItemRemark1 = MyBase.Columns("ItemRemark1")
+            Me.columnItemRemark2 = MyBase.Columns("ItemRemark2")
+            Me.columnStockDescription1 = MyBase.Columns("StockDescription1")
+            Me.columnStockDescription2 = MyBase.Columns("StockDescription2")
+            Me.columnStockUOMRate = MyBase.Columns("StockUOMRate")
+            Me.columnStockBarcode = MyBase.Columns("StockBarcode")
+            Me.columnAcStockBrandID = MyBase.Columns("AcStockBrandID")
+            Me.columnAcStockCategoryID = MyBase.Columns("AcStockCategoryID")
+            Me.columnAcStockGroupID = MyBase.Columns("AcStockGroupID")
+            Me.columnAcStockColorID = MyBase.Columns("AcStockColorID")
+            Me.columnAcStockSizeID = MyBase.Columns("AcStockSizeID")
+            Me.columnAcStockUDGroup1ID = MyBase.Columns("AcStockUDGroup1ID")
+            Me.columnAcStockUDGroup2ID = MyBase.Columns("AcStockUDGroup2ID")
+            Me.columnAcStockUDGroup3ID = MyBase.Columns("AcStockUDGroup3ID")
+            Me.columnStockArticleNo = MyBase.Columns("StockArticleNo")
+            Me.columnStockISBN = MyBase.Columns("StockISBN")
+            Me.columnAcStockUOMIDBaseID = MyBase.Columns("AcStockUOMIDBaseID")
+            Me.columnAcStockUOMDesc = MyBase.Columns("AcStockUOMDesc")
+            Me.columnAcStockUOMDescBase = MyBase.Columns("AcStockUOMDescBase")
+            Me.columnAcStockBrandDesc = MyBase.Columns("AcStockBrandDesc")
+            Me.columnAcStockCategoryDesc = MyBase.Columns("AcStockCategoryDesc")
+            Me.columnAcStockGroupDesc = MyBase.Columns("AcStockGroupDesc")
+            Me.columnAcStockColorDesc = MyBase.Columns("AcStockColorDesc")
+            Me.columnAcStockSizeDesc = MyBase.Columns("AcStockSizeDesc")
+            Me.columnAcStockUDGroup1Desc = MyBase.Columns("AcStockUDGroup1Desc")
+            Me.columnAcStockUDGroup2Desc = MyBase.Columns("AcStockUDGroup2Desc")
+            Me.columnAcStockUDGroup3Desc = MyBase.Columns("AcStockUDGroup3Desc")
+            Me.columnStockIsSerialNumber = MyBase.Columns("StockIsSerialNumber")
+            Me.columnStockIsBatchControl = MyBase.Columns("StockIsBatchControl")
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

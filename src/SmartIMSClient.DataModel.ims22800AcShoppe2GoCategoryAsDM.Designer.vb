@@ -1,0 +1,470 @@
+Partial Public Class ims22800AcShoppe2GoCategoryAsDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcShoppe2GoStoreDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcShoppe2GoStoreRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcShoppe2GoStoreID = New Global.System.Data.DataColumn("AcShoppe2GoStoreID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShoppe2GoStoreID)
+            Me.columnAcShoppe2GoStoreDesc = New Global.System.Data.DataColumn("AcShoppe2GoStoreDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShoppe2GoStoreDesc)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcLocationID = New Global.System.Data.DataColumn("AcLocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationID)
+            Me.columnIsActive = New Global.System.Data.DataColumn("IsActive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsActive)
+            Me.columnShoppe2GoLicenseID = New Global.System.Data.DataColumn("Shoppe2GoLicenseID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShoppe2GoLicenseID)
+            Me.columnShoppe2GoIdentity = New Global.System.Data.DataColumn("Shoppe2GoIdentity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShoppe2GoIdentity)
+            Me.columnShoppe2GoUserID = New Global.System.Data.DataColumn("Shoppe2GoUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShoppe2GoUserID)
+            Me.columnShoppe2GoPassword = New Global.System.Data.DataColumn("Shoppe2GoPassword", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShoppe2GoPassword)
+            Me.columnShopName = New Global.System.Data.DataColumn("ShopName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopName)
+            Me.columnCompanyName = New Global.System.Data.DataColumn("CompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompanyName)
+            Me.columnCompanyIsEnableGst = New Global.System.Data.DataColumn("CompanyIsEnableGst", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompanyIsEnableGst)
+            Me.columnCompanyRegNumber = New Global.System.Data.DataColumn("CompanyRegNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompanyRegNumber)
+            Me.columnCompanyGstEffectiveDate = New Global.System.Data.DataColumn("CompanyGstEffectiveDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompanyGstEffectiveDate)
+            Me.columnShoppe2GoHostName = New Global.System.Data.DataColumn("Shoppe2GoHostName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShoppe2GoHostName)
+            Me.columnShoppe2GoAPIUrl = New Global.System.Data.DataColumn("Shoppe2GoAPIUrl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShoppe2GoAPIUrl)
+            Me.columnShopLogo = New Global.System.Data.DataColumn("ShopLogo", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopLogo)
+            Me.columnShopGSTNumber = New Global.System.Data.DataColumn("ShopGSTNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopGSTNumber)
+            Me.columnShopAddress1 = New Global.System.Data.DataColumn("ShopAddress1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopAddress1)
+            Me.columnShopAddress2 = New Global.System.Data.DataColumn("ShopAddress2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopAddress2)
+            Me.columnShopCity = New Global.System.Data.DataColumn("ShopCity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopCity)
+            Me.columnShopPostCode = New Global.System.Data.DataColumn("ShopPostCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopPostCode)
+            Me.columnShopState = New Global.System.Data.DataColumn("ShopState", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopState)
+            Me.columnShopStateName = New Global.System.Data.DataColumn("ShopStateName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopStateName)
+            Me.columnShopArea = New Global.System.Data.DataColumn("ShopArea", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopArea)
+            Me.columnShopCountry = New Global.System.Data.DataColumn("ShopCountry", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopCountry)
+            Me.columnShopPhoneNumber = New Global.System.Data.DataColumn("ShopPhoneNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopPhoneNumber)
+            Me.columnShopFaxNumber = New Global.System.Data.DataColumn("ShopFaxNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopFaxNumber)
+            Me.columnShopContactName = New Global.System.Data.DataColumn("ShopContactName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopContactName)
+            Me.columnShopMobileNumber = New Global.System.Data.DataColumn("ShopMobileNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopMobileNumber)
+            Me.columnShopEmail = New Global.System.Data.DataColumn("ShopEmail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopEmail)
+            Me.columnShopLongitude = New Global.System.Data.DataColumn("ShopLongitude", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopLongitude)
+            Me.columnShopLatitude = New Global.System.Data.DataColumn("ShopLatitude", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopLatitude)
+            Me.columnShopPosURL = New Global.System.Data.DataColumn("ShopPosURL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopPosURL)
+            Me.columnShopBrandType = New Global.System.Data.DataColumn("ShopBrandType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopBrandType)
+            Me.columnShopKeyword = New Global.System.Data.DataColumn("ShopKeyword", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopKeyword)
+            Me.columnShopDealerEmail = New Global.System.Data.DataColumn("ShopDealerEmail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopDealerEmail)
+            Me.columnShopDealerName = New Global.System.Data.DataColumn("ShopDealerName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopDealerName)
+            Me.columnShopDelivery = New Global.System.Data.DataColumn("ShopDelivery", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopDelivery)
+            Me.columnShopDeliveryArea = New Global.System.Data.DataColumn("ShopDeliveryArea", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopDeliveryArea)
+            Me.columnShopSector = New Global.System.Data.DataColumn("ShopSector", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopSector)
+            Me.columnShopBusinessType = New Global.System.Data.DataColumn("ShopBusinessType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopBusinessType)
+            Me.columnShopIndustry = New Global.System.Data.DataColumn("ShopIndustry", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopIndustry)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnIsProcessError = New Global.System.Data.DataColumn("IsProcessError", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsProcessError)
+            Me.columnProcessLog = New Global.System.Data.DataColumn("ProcessLog", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProcessLog)
+            Me.columnShopOpenTime = New Global.System.Data.DataColumn("ShopOpenTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopOpenTime)
+            Me.columnShopCloseTime = New Global.System.Data.DataColumn("ShopCloseTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShopCloseTime)
+            Me.columnAcLocationDesc = New Global.System.Data.DataColumn("AcLocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationDesc)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcShoppe2GoStore", New Global.System.Data.DataColumn() {Me.columnAcShoppe2GoStoreID}, true))
+            Me.columnAcShoppe2GoStoreID.AllowDBNull = false
+            Me.columnAcShoppe2GoStoreID.Unique = true
+            Me.columnAcShoppe2GoStoreID.MaxLength = 20
+            Me.columnAcShoppe2GoStoreDesc.AllowDBNull = false
+            Me.columnAcShoppe2GoStoreDesc.MaxLength = 100
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcLocationID.AllowDBNull = false
+            Me.columnAcLocationID.MaxLength = 20
+            Me.columnIsActive.AllowDBNull = false
+            Me.columnIsActive.MaxLength = 1
+            Me.columnShoppe2GoLicenseID.MaxLength = 100
+            Me.columnShoppe2GoIdentity.MaxLength = 100
+            Me.columnShoppe2GoUserID.MaxLength = 100
+            Me.columnShoppe2GoPassword.MaxLength = 100
+            Me.columnShopName.MaxLength = 100
+            Me.columnCompanyName.MaxLength = 100
+            Me.columnCompanyIsEnableGst.AllowDBNull = false
+            Me.columnCompanyIsEnableGst.MaxLength = 1
+            Me.columnCompanyRegNumber.MaxLength = 50
+            Me.columnCompanyGstEffectiveDate.AllowDBNull = false
+            Me.columnShoppe2GoHostName.MaxLength = 100
+            Me.columnShoppe2GoAPIUrl.MaxLength = 300
+            Me.columnShopGSTNumber.MaxLength = 50
+            Me.columnShopAddress1.MaxLength = 100
+            Me.columnShopAddress2.MaxLength = 100
+            Me.columnShopCity.MaxLength = 100
+            Me.columnShopPostCode.MaxLength = 10
+            Me.columnShopState.MaxLength = 50
+            Me.columnShopStateName.MaxLength = 100
+            Me.columnShopArea.MaxLength = 100
+            Me.columnShopCountry.MaxLength = 50
+            Me.columnShopPhoneNumber.MaxLength = 100
+            Me.columnShopFaxNumber.MaxLength = 100
+            Me.columnShopContactName.MaxLength = 100
+            Me.columnShopMobileNumber.MaxLength = 100
+            Me.columnShopEmail.MaxLength = 100
+            Me.columnShopLongitude.MaxLength = 20
+            Me.columnShopLatitude.MaxLength = 20
+            Me.columnShopPosURL.MaxLength = 300
+            Me.columnShopBrandType.MaxLength = 20
+            Me.columnShopKeyword.MaxLength = 100
+            Me.columnShopDealerEmail.MaxLength = 100
+            Me.columnShopDealerName.MaxLength = 100
+            Me.columnShopDelivery.MaxLength = 1
+            Me.columnShopDeliveryArea.MaxLength = 512
+            Me.columnShopSector.MaxLength = 100
+            Me.columnShopBusinessType.MaxLength = 100
+            Me.columnShopIndustry.MaxLength = 100
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+            Me.columnIsProcessError.AllowDBNull = false
+            Me.columnIsProcessError.MaxLength = 1
+            Me.columnShopOpenTime.AllowDBNull = false
+            Me.columnShopCloseTime.AllowDBNull = false
+            Me.columnAcLocationDesc.AllowDBNull = false
+            Me.columnAcLocationDesc.ReadOnly = true
+            Me.columnAcLocationDesc.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function NewAcShoppe2GoStoreRow() As AcShoppe2GoStoreRow
+            Return CType(Me.NewRow,AcShoppe2GoStoreRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AcShoppe2GoStoreRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AcShoppe2GoStoreRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent AcShoppe2GoStoreRowChanged(Me, New AcShoppe2GoStoreRowChangeEvent(CType(e.Row,AcShoppe2GoStoreRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent AcShoppe2GoStoreRowChanging(Me, New AcShoppe2GoStoreRowChangeEvent(CType(e.Row,AcShoppe2GoStoreRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent AcShoppe2GoStoreRowDeleted(Me, New AcShoppe2GoStoreRowChangeEvent(CType(e.Row,AcShoppe2GoStoreRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent AcShoppe2GoStoreRowDeleting(Me, New AcShoppe2GoStoreRowChangeEvent(CType(e.Row,AcShoppe2GoStoreRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub RemoveAcShoppe2GoStoreRow(ByVal row As AcShoppe2GoStoreRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims22800AcShoppe2GoCategoryAsDM = New ims22800AcShoppe2GoCategoryAsDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcShoppe2GoStoreDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcShoppe2GoCategoryAsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcShoppe2GoCategoryAsRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcShoppe2GoCategoryAs"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoCategoryAsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoCategoryAsID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoStoreIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoStoreID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoCategoryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoCategoryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup1IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup1ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup2IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup2ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup3IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup3ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IsMappingCompleteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsMappingComplete
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ParentCategoryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParentCategoryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property CreateByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property CreateDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property EditByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property EditDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property StampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoCategoryNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoCategoryName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup1DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup1Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup2DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup2Desc
+            End Get
+        End Property
+        
+    End Class
+    
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims20070AcModuleHDM
+End Class

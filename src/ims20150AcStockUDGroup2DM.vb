@@ -1,0 +1,2 @@
+Partial Class ims20150AcStockUDGroup2DM
+End Class

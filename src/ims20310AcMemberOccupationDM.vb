@@ -1,0 +1,2 @@
+Partial Class ims20310AcMemberOccupationDM
+End Class

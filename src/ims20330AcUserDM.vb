@@ -1,0 +1,2 @@
+Partial Class ims20330AcUserDM
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims20440AcDiscountDM
+End Class

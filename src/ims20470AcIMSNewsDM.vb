@@ -1,0 +1,2 @@
+Partial Class ims20470AcIMSNewsDM
+End Class

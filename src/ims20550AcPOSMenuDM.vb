@@ -1,0 +1,2 @@
+Partial Class ims20550AcPOSMenuDM
+End Class

@@ -1,0 +1,473 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims20630AcPromotionPlanDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcPromotionPlanLocationAsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcPromotionPlanLocationAsRow)
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionPlanLocationAsRowChanged As AcPromotionPlanLocationAsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionPlanLocationAsRowDeleting As AcPromotionPlanLocationAsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionPlanLocationAsRowDeleted As AcPromotionPlanLocationAsRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcPromotionPlanLocationAsRow(ByVal row As AcPromotionPlanLocationAsRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcPromotionPlanLocationAsRow(ByVal AcPromotionPlanLocationAsID As String, ByVal AcPromotionPlanID As String, ByVal AcCompanyID As String, ByVal AcLocationID As String, ByVal IsPlanActive As String, ByVal CreateBy As String, ByVal CreateDate As Date, ByVal EditBy As String, ByVal EditDate As Date, ByVal Stamp As Integer, ByVal AcLocationDesc As String) As AcPromotionPlanLocationAsRow
+            Dim rowAcPromotionPlanLocationAsRow As AcPromotionPlanLocationAsRow = CType(Me.NewRow,AcPromotionPlanLocationAsRow)
+            Dim columnValuesArray() As Object = New Object() {AcPromotionPlanLocationAsID, AcPromotionPlanID, AcCompanyID, AcLocationID, IsPlanActive, CreateBy, CreateDate, EditBy, EditDate, Stamp, AcLocationDesc}
+            rowAcPromotionPlanLocationAsRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcPromotionPlanLocationAsRow)
+            Return rowAcPromotionPlanLocationAsRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcPromotionPlanLocationAsID(ByVal AcPromotionPlanLocationAsID As String) As AcPromotionPlanLocationAsRow
+            Return CType(Me.Rows.Find(New Object() {AcPromotionPlanLocationAsID}),AcPromotionPlanLocationAsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcPromotionPlanLocationAsDataTable = CType(MyBase.Clone,AcPromotionPlanLocationAsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcPromotionPlanLocationAsDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnAcPromotionPlanLocationAsID = Me.Columns("AcPromotionPlanLocationAsID")
+            Me.columnAcPromotionPlanID = Me.Columns("AcPromotionPlanID")
+            Me.columnAcCompanyID = Me.Columns("AcCompanyID")
+            Me.columnAcLocationID = Me.Columns("AcLocationID")
+            Me.columnIsPlanActive = Me.Columns("IsPlanActive")
+            Me.columnCreateBy = Me.Columns("CreateBy")
+            Me.columnCreateDate = Me.Columns("CreateDate")
+            Me.columnEditBy = Me.Columns("EditBy")
+            Me.columnEditDate = Me.Columns("EditDate")
+            Me.columnStamp = Me.Columns("Stamp")
+            Me.columnAcLocationDesc = Me.Columns("AcLocationDesc")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcPromotionPlanLocationAsID = New Global.System.Data.DataColumn("AcPromotionPlanLocationAsID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnAcPromotionPlanLocationAsID)
+            Me.columnAcPromotionPlanID = New Global.System.Data.DataColumn("AcPromotionPlanID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnAcPromotionPlanID)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcLocationID = New Global.System.Data.DataColumn("AcLocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnAcLocationID)
+            Me.columnIsPlanActive = New Global.System.Data.DataColumn("IsPlanActive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnIsPlanActive)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnStamp)
+            Me.columnAcLocationDesc = New Global.System.Data.DataColumn("AcLocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnAcLocationDesc)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcPromotionPlanLocationAs", New Global.System.Data.DataColumn() {Me.columnAcPromotionPlanLocationAsID}, true))
+            Me.columnAcPromotionPlanLocationAsID.AllowDBNull = false
+            Me.columnAcPromotionPlanLocationAsID.Unique = true
+            Me.columnAcPromotionPlanLocationAsID.MaxLength = 40
+            Me.columnAcPromotionPlanID.AllowDBNull = false
+            Me.columnAcPromotionPlanID.MaxLength = 40
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcLocationID.AllowDBNull = false
+            Me.columnAcLocationID.MaxLength = 20
+            Me.columnIsPlanActive.AllowDBNull = false
+            Me.columnIsPlanActive.MaxLength = 1
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+            Me.columnAcLocationDesc.AllowDBNull = false
+            Me.columnAcLocationDesc.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewAcPromotionPlanLocationAsRow() As AcPromotionPlanLocationAsRow
+            Return CType(Me.NewRow,AcPromotionPlanLocationAsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AcPromotionPlanLocationAsRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AcPromotionPlanLocationAsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.AcPromotionPlanLocationAsRowChangedEvent) Is Nothing) Then
+                RaiseEvent AcPromotionPlanLocationAsRowChanged(Me, New AcPromotionPlanLocationAsRowChangeEvent(CType(e.Row,AcPromotionPlanLocationAsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.AcPromotionPlanLocationAsRowChangingEvent) Is Nothing) Then
+                RaiseEvent AcPromotionPlanLocationAsRowChanging(Me, New AcPromotionPlanLocationAsRowChangeEvent(CType(e.Row,AcPromotionPlanLocationAsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.AcPromotionPlanLocationAsRowDeletedEvent) Is Nothing) Then
+                RaiseEvent AcPromotionPlanLocationAsRowDeleted(Me, New AcPromotionPlanLocationAsRowChangeEvent(CType(e.Row,AcPromotionPlanLocationAsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.AcPromotionPlanLocationAsRowDeletingEvent) Is Nothing) Then
+                RaiseEvent AcPromotionPlanLocationAsRowDeleting(Me, New AcPromotionPlanLocationAsRowChangeEvent(CType(e.Row,AcPromotionPlanLocationAsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcPromotionPlanLocationAsRow(ByVal row As AcPromotionPlanLocationAsRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims20630AcPromotionPlanDM = New ims20630AcPromotionPlanDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcPromotionPlanLocationAsDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class Acvw_AcPromotionPlanAdhStockExDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Acvw_AcPromotionPlanAdhStockExRow)
+        
+        Private columnAcPromotionPlanAdhStockID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanAdhPromoMBatchID As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnStockBarcode As Global.System.Data.DataColumn
+        
+        Private columnPOSPrice As Global.System.Data.DataColumn
+        
+        Private columnDiscountType As Global.System.Data.DataColumn
+        
+        Private columnDiscountValue As Global.System.Data.DataColumn
+        
+        Private columnDiscountRoundingMethod As Global.System.Data.DataColumn
+        
+        Private columnDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnPOSPromoPrice As Global.System.Data.DataColumn
+        
+        Private columnDiscountTypeForMember As Global.System.Data.DataColumn
+        
+        Private columnDiscountValueForMember As Global.System.Data.DataColumn
+        
+        Private columnDiscountAmountForMember As Global.System.Data.DataColumn
+        
+        Private columnDiscountRoundingMethodForMember As Global.System.Data.DataColumn
+        
+        Private columnPosPromoMemberPrice As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanAdhPromoMID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanAdhPromoMBatchRefNo As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanAdhPromoMBatchDesc As Global.System.Data.DataColumn
+        
+        Private columnBatchIsConfirmed As Global.System.Data.DataColumn
+        
+        Private columnBatchConfirmBy As Global.System.Data.DataColumn
+        
+        Private columnBatchConfirmDate As Global.System.Data.DataColumn
+        
+        Private columnBatchIsCanceled As Global.System.Data.DataColumn
+        
+        Private columnBatchCancelBy As Global.System.Data.DataColumn
+        
+        Private columnBatchCancelDate As Global.System.Data.DataColumn
+        
+        Private columnSchBatchCreateBy As Global.System.Data.DataColumn
+        
+        Private columnSchBatchCreateDate As Global.System.Data.DataColumn
+        
+        Private columnSchBatchEditBy As Global.System.Data.DataColumn
+        
+        Private columnSchBatchEditDate As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionPlanAdhPromoMDesc As Global.System.Data.DataColumn
+        
+        Private columnSchPromoStartDate As Global.System.Data.DataColumn
+        
+        Private columnSchPromoEndDate As Global.System.Data.DataColumn
+        
+        Private columnSchPromoDiscountType As Global.System.Data.DataColumn
+        
+        Private columnSchPromoDiscountValue As Global.System.Data.DataColumn
+        
+        Private columnSchPromoDiscountRoundingMethod As Global.System.Data.DataColumn
+        
+        Private columnSchPromoIsAllDayEvent As Global.System.Data.DataColumn
+        
+        Private columnSchIsConfirmed As Global.System.Data.DataColumn
+        
+        Private columnSchConfirmBy As Global.System.Data.DataColumn
+        
+        Private columnSchConfirmDate As Global.System.Data.DataColumn
+        
+        Private columnSchIsCanceled As Global.System.Data.DataColumn
+        
+        Private columnSchCancelBy As Global.System.Data.DataColumn
+        
+        Private columnSchCancelDate As Global.System.Data.DataColumn
+        
+        Private columnSchPromoCreateBy As Global.System.Data.DataColumn
+        
+        Private columnSchPromoCreateDate As Global.System.Data.DataColumn
+        
+        Private columnSchPromoEditBy As Global.System.Data.DataColumn
+        
+        Private columnSchPromoEditDate As Global.System.Data.DataColumn
+        
+        Private columnAcStockID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMID As Global.System.Data.DataColumn
+        
+        Private columnStockDescription1 As Global.System.Data.DataColumn
+        
+        Private columnStockDescription2 As Global.System.Data.DataColumn
+        
+        Private columnStockUOMRate As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandID As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryID As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupID As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorID As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3Desc As Global.System.Data.DataColumn
+        
+        Private columnStockArticleNo As Global.System.Data.DataColumn
+        
+        Private columnStockCost As Global.System.Data.DataColumn
+        
+        Private columnSupplierPrice As Global.System.Data.DataColumn
+        
+        Private columnSupplierRemark As Global.System.Data.DataColumn
+        
+        Private columnIsEnableLimitedQty As Global.System.Data.DataColumn
+        
+        Private columnLimitedQtyForMemberOnly As Global.System.Data.DataColumn
+        
+        Private columnLimitedQtyForPromotionPeriodOnly As Global.System.Data.DataColumn
+        
+        Private columnLimitedQty As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Acvw_AcPromotionPlanAdhStockEx"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPlanAdhStockIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPlanAdhStockID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPlanIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPlanID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionPlanAdhPromoMBatchIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionPlanAdhPromoMBatchID
+            End Get
+        End Property
+        
+    End Class
+    
+End Class

@@ -1,0 +1,4 @@
+Partial Class ims20650AcUserAlertDM
+
+
+End Class

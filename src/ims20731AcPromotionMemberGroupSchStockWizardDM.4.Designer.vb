@@ -1,0 +1,602 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims20731AcPromotionMemberGroupSchStockWizardDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcPromotionMemberGroupPlanSchPromoMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcPromotionMemberGroupPlanSchPromoMRow)
+        
+        Private columnAcPromotionMemberGroupPlanSchPromoMID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionMemberGroupPlanSchPromoMDesc As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionMemberGroupPlanID As Global.System.Data.DataColumn
+        
+        Private columnSchPromoStartDate As Global.System.Data.DataColumn
+        
+        Private columnSchPromoEndDate As Global.System.Data.DataColumn
+        
+        Private columnSchPromoIsAllDayEvent As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnSchIsConfirmed As Global.System.Data.DataColumn
+        
+        Private columnSchConfirmDate As Global.System.Data.DataColumn
+        
+        Private columnSchConfirmBy As Global.System.Data.DataColumn
+        
+        Private columnSchIsCanceled As Global.System.Data.DataColumn
+        
+        Private columnSchCancelDate As Global.System.Data.DataColumn
+        
+        Private columnSchCancelBy As Global.System.Data.DataColumn
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionMemberGroupPlanSchPromoMRowChanging As AcPromotionMemberGroupPlanSchPromoMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionMemberGroupPlanSchPromoMRowChanged As AcPromotionMemberGroupPlanSchPromoMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionMemberGroupPlanSchPromoMRowDeleting As AcPromotionMemberGroupPlanSchPromoMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionMemberGroupPlanSchPromoMRowDeleted As AcPromotionMemberGroupPlanSchPromoMRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcPromotionMemberGroupPlanSchPromoMDataTable = CType(MyBase.Clone,AcPromotionMemberGroupPlanSchPromoMDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcPromotionMemberGroupPlanSchPromoMDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnAcPromotionMemberGroupPlanSchPromoMID = MyBase.Columns("AcPromotionMemberGroupPlanSchPromoMID")
+            Me.columnAcPromotionMemberGroupPlanSchPromoMDesc = MyBase.Columns("AcPromotionMemberGroupPlanSchPromoMDesc")
+            Me.columnAcPromotionMemberGroupPlanID = MyBase.Columns("AcPromotionMemberGroupPlanID")
+            Me.columnSchPromoStartDate = MyBase.Columns("SchPromoStartDate")
+            Me.columnSchPromoEndDate = MyBase.Columns("SchPromoEndDate")
+            Me.columnSchPromoIsAllDayEvent = MyBase.Columns("SchPromoIsAllDayEvent")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+            Me.columnSchIsConfirmed = MyBase.Columns("SchIsConfirmed")
+            Me.columnSchConfirmDate = MyBase.Columns("SchConfirmDate")
+            Me.columnSchConfirmBy = MyBase.Columns("SchConfirmBy")
+            Me.columnSchIsCanceled = MyBase.Columns("SchIsCanceled")
+            Me.columnSchCancelDate = MyBase.Columns("SchCancelDate")
+            Me.columnSchCancelBy = MyBase.Columns("SchCancelBy")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcPromotionMemberGroupPlanSchPromoMID = New Global.System.Data.DataColumn("AcPromotionMemberGroupPlanSchPromoMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcPromotionMemberGroupPlanSchPromoMID)
+            Me.columnAcPromotionMemberGroupPlanSchPromoMDesc = New Global.System.Data.DataColumn("AcPromotionMemberGroupPlanSchPromoMDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcPromotionMemberGroupPlanSchPromoMDesc)
+            Me.columnAcPromotionMemberGroupPlanID = New Global.System.Data.DataColumn("AcPromotionMemberGroupPlanID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcPromotionMemberGroupPlanID)
+            Me.columnSchPromoStartDate = New Global.System.Data.DataColumn("SchPromoStartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoStartDate)
+            Me.columnSchPromoEndDate = New Global.System.Data.DataColumn("SchPromoEndDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoEndDate)
+            Me.columnSchPromoIsAllDayEvent = New Global.System.Data.DataColumn("SchPromoIsAllDayEvent", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchPromoIsAllDayEvent)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnSchIsConfirmed = New Global.System.Data.DataColumn("SchIsConfirmed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchIsConfirmed)
+            Me.columnSchConfirmDate = New Global.System.Data.DataColumn("SchConfirmDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchConfirmDate)
+            Me.columnSchConfirmBy = New Global.System.Data.DataColumn("SchConfirmBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchConfirmBy)
+            Me.columnSchIsCanceled = New Global.System.Data.DataColumn("SchIsCanceled", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchIsCanceled)
+            Me.columnSchCancelDate = New Global.System.Data.DataColumn("SchCancelDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchCancelDate)
+            Me.columnSchCancelBy = New Global.System.Data.DataColumn("SchCancelBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSchCancelBy)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcPromotionMemberGroupPlanSchPromoM", New Global.System.Data.DataColumn() {Me.columnAcPromotionMemberGroupPlanSchPromoMID}, true))
+            Me.columnAcPromotionMemberGroupPlanSchPromoMID.AllowDBNull = false
+            Me.columnAcPromotionMemberGroupPlanSchPromoMID.Unique = true
+            Me.columnAcPromotionMemberGroupPlanSchPromoMID.MaxLength = 40
+            Me.columnAcPromotionMemberGroupPlanSchPromoMDesc.AllowDBNull = false
+            Me.columnAcPromotionMemberGroupPlanSchPromoMDesc.MaxLength = 100
+            Me.columnAcPromotionMemberGroupPlanID.AllowDBNull = false
+            Me.columnAcPromotionMemberGroupPlanID.MaxLength = 40
+            Me.columnSchPromoStartDate.AllowDBNull = false
+            Me.columnSchPromoEndDate.AllowDBNull = false
+            Me.columnSchPromoIsAllDayEvent.AllowDBNull = false
+            Me.columnSchPromoIsAllDayEvent.MaxLength = 1
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+            Me.columnSchIsConfirmed.AllowDBNull = false
+            Me.columnSchIsConfirmed.MaxLength = 1
+            Me.columnSchConfirmBy.MaxLength = 20
+            Me.columnSchIsCanceled.AllowDBNull = false
+            Me.columnSchIsCanceled.MaxLength = 1
+            Me.columnSchCancelBy.MaxLength = 20
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewAcPromotionMemberGroupPlanSchPromoMRow() As AcPromotionMemberGroupPlanSchPromoMRow
+            Return CType(Me.NewRow,AcPromotionMemberGroupPlanSchPromoMRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AcPromotionMemberGroupPlanSchPromoMRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AcPromotionMemberGroupPlanSchPromoMRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.AcPromotionMemberGroupPlanSchPromoMRowChangedEvent) Is Nothing) Then
+                RaiseEvent AcPromotionMemberGroupPlanSchPromoMRowChanged(Me, New AcPromotionMemberGroupPlanSchPromoMRowChangeEvent(CType(e.Row,AcPromotionMemberGroupPlanSchPromoMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.AcPromotionMemberGroupPlanSchPromoMRowChangingEvent) Is Nothing) Then
+                RaiseEvent AcPromotionMemberGroupPlanSchPromoMRowChanging(Me, New AcPromotionMemberGroupPlanSchPromoMRowChangeEvent(CType(e.Row,AcPromotionMemberGroupPlanSchPromoMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.AcPromotionMemberGroupPlanSchPromoMRowDeletedEvent) Is Nothing) Then
+                RaiseEvent AcPromotionMemberGroupPlanSchPromoMRowDeleted(Me, New AcPromotionMemberGroupPlanSchPromoMRowChangeEvent(CType(e.Row,AcPromotionMemberGroupPlanSchPromoMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.AcPromotionMemberGroupPlanSchPromoMRowDeletingEvent) Is Nothing) Then
+                RaiseEvent AcPromotionMemberGroupPlanSchPromoMRowDeleting(Me, New AcPromotionMemberGroupPlanSchPromoMRowChangeEvent(CType(e.Row,AcPromotionMemberGroupPlanSchPromoMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcPromotionMemberGroupPlanSchPromoMRow(ByVal row As AcPromotionMemberGroupPlanSchPromoMRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims20731AcPromotionMemberGroupSchStockWizardDM = New ims20731AcPromotionMemberGroupSchStockWizardDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcPromotionMemberGroupPlanSchPromoMDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcPromotionMemberGroupPlanSchPromoMBatchDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcPromotionMemberGroupPlanSchPromoMBatchRow)
+        
+        Private columnAcPromotionMemberGroupPlanSchPromoMBatchID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionMemberGroupPlanSchPromoMBatchRefNo As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionMemberGroupPlanSchPromoMBatchDesc As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionMemberGroupPlanID As Global.System.Data.DataColumn
+        
+        Private columnAcPromotionMemberGroupPlanSchPromoMID As Global.System.Data.DataColumn
+        
+        Private columnIsApplyToAllMemberGroup As Global.System.Data.DataColumn
+        
+        Private columnIsApplyToAllItem As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupDiscountType As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupDiscountValueLevel1 As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupDiscountValueLevel2 As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupDiscountValueLevel3 As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupDiscountValueLevel4 As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnBatchIsConfirmed As Global.System.Data.DataColumn
+        
+        Private columnBatchConfirmDate As Global.System.Data.DataColumn
+        
+        Private columnBatchConfirmBy As Global.System.Data.DataColumn
+        
+        Private columnBatchIsCanceled As Global.System.Data.DataColumn
+        
+        Private columnBatchCancelDate As Global.System.Data.DataColumn
+        
+        Private columnBatchCancelBy As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupLimitedQtyByLocation As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupStockPromoType As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupLimitedQtyByMember As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupResetQtyByLocation As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupResetQtyByMember As Global.System.Data.DataColumn
+        
+        Private columnMemberGroupIsEnableLimitedQty As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcPromotionMemberGroupPlanSchPromoMBatch"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionMemberGroupPlanSchPromoMBatchIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionMemberGroupPlanSchPromoMBatchID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionMemberGroupPlanSchPromoMBatchRefNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionMemberGroupPlanSchPromoMBatchRefNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionMemberGroupPlanSchPromoMBatchDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionMemberGroupPlanSchPromoMBatchDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionMemberGroupPlanIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionMemberGroupPlanID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcPromotionMemberGroupPlanSchPromoMIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcPromotionMemberGroupPlanSchPromoMID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsApplyToAllMemberGroupColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsApplyToAllMemberGroup
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsApplyToAllItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsApplyToAllItem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MemberGroupDiscountTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMemberGroupDiscountType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MemberGroupDiscountValueLevel1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMemberGroupDiscountValueLevel1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MemberGroupDiscountValueLevel2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMemberGroupDiscountValueLevel2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MemberGroupDiscountValueLevel3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMemberGroupDiscountValueLevel3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MemberGroupDiscountValueLevel4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMemberGroupDiscountValueLevel4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchIsConfirmedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchIsConfirmed
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchConfirmDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchConfirmDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchConfirmByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchConfirmBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchIsCanceledColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchIsCanceled
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchCancelDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchCancelDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BatchCancelByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchCancelBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MemberGroupLimitedQtyByLocationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMemberGroupLimitedQtyByLocation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MemberGroupStockPromoTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMemberGroupStockPromoType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MemberGroupLimitedQtyByMemberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMemberGroupLimitedQtyByMember
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionMemberGroupPlanSchPromoMBatchRowChanging As AcPromotionMemberGroupPlanSchPromoMBatchRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionMemberGroupPlanSchPromoMBatchRowChanged As AcPromotionMemberGroupPlanSchPromoMBatchRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionMemberGroupPlanSchPromoMBatchRowDeleting As AcPromotionMemberGroupPlanSchPromoMBatchRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcPromotionMemberGroupPlanSchPromoMBatchRowDeleted As AcPromotionMemberGroupPlanSchPromoMBatchRowChangeEventHandler
+        
+    End Class
+    
+End Class

@@ -1,0 +1,518 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("ims20732AcPromotionMemberGroupAdhStockWizardDM"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class ims20732AcPromotionMemberGroupAdhStockWizardDM
+	Inherits Global.System.Data.DataSet
+	
+	Private tableAcPromotionMemberGroupPlanAdhMemGrp As AcPromotionMemberGroupPlanAdhMemGrpDataTable
+	
+	Private tableAcPromotionMemberGroupPlanAdhPromoDay As AcPromotionMemberGroupPlanAdhPromoDayDataTable
+	
+	Private tableAcPromotionMemberGroupPlanAdhPromoM As AcPromotionMemberGroupPlanAdhPromoMDataTable
+	
+	Private tableAcPromotionMemberGroupPlanAdhPromoMBatch As AcPromotionMemberGroupPlanAdhPromoMBatchDataTable
+	
+	Private tableAcPromotionMemberGroupPlanAdhStock As AcPromotionMemberGroupPlanAdhStockDataTable
+	
+	Private tableAcPromotionMemberGroupPlanAdhStockGroup As AcPromotionMemberGroupPlanAdhStockGroupDataTable
+	
+	Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Public Sub New()
+		MyBase.New
+		Me.BeginInit
+		Me.InitClass
+		Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+		AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+		AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+		Me.EndInit
+	End Sub
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+		MyBase.New(info, context, false)
+		If (Me.IsBinarySerialized(info, context) = true) Then
+			Me.InitVars(false)
+			Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+			AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+			AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+			Return
+		End If
+		Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+		If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+			Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+			ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhMemGrp")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhMemGrpDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhMemGrp")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhPromoDay")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhPromoDayDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhPromoDay")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhPromoM")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhPromoMDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhPromoM")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhPromoMBatch")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhPromoMBatchDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhPromoMBatch")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhStock")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhStockDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhStock")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhStockGroup")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhStockGroupDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhStockGroup")))
+			End If
+			Me.DataSetName = ds.DataSetName
+			Me.Prefix = ds.Prefix
+			Me.Namespace = ds.Namespace
+			Me.Locale = ds.Locale
+			Me.CaseSensitive = ds.CaseSensitive
+			Me.EnforceConstraints = ds.EnforceConstraints
+			Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+			Me.InitVars
+		Else
+			Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+		End If
+		Me.GetSerializationData(info, context)
+		Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+		AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+		AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+	End Sub
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+	 Global.System.ComponentModel.Browsable(false),  _
+	 Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+	Public ReadOnly Property AcPromotionMemberGroupPlanAdhMemGrp() As AcPromotionMemberGroupPlanAdhMemGrpDataTable
+		Get
+			Return Me.tableAcPromotionMemberGroupPlanAdhMemGrp
+		End Get
+	End Property
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+	 Global.System.ComponentModel.Browsable(false),  _
+	 Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+	Public ReadOnly Property AcPromotionMemberGroupPlanAdhPromoDay() As AcPromotionMemberGroupPlanAdhPromoDayDataTable
+		Get
+			Return Me.tableAcPromotionMemberGroupPlanAdhPromoDay
+		End Get
+	End Property
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+	 Global.System.ComponentModel.Browsable(false),  _
+	 Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+	Public ReadOnly Property AcPromotionMemberGroupPlanAdhPromoM() As AcPromotionMemberGroupPlanAdhPromoMDataTable
+		Get
+			Return Me.tableAcPromotionMemberGroupPlanAdhPromoM
+		End Get
+	End Property
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+	 Global.System.ComponentModel.Browsable(false),  _
+	 Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+	Public ReadOnly Property AcPromotionMemberGroupPlanAdhPromoMBatch() As AcPromotionMemberGroupPlanAdhPromoMBatchDataTable
+		Get
+			Return Me.tableAcPromotionMemberGroupPlanAdhPromoMBatch
+		End Get
+	End Property
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+	 Global.System.ComponentModel.Browsable(false),  _
+	 Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+	Public ReadOnly Property AcPromotionMemberGroupPlanAdhStock() As AcPromotionMemberGroupPlanAdhStockDataTable
+		Get
+			Return Me.tableAcPromotionMemberGroupPlanAdhStock
+		End Get
+	End Property
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+	 Global.System.ComponentModel.Browsable(false),  _
+	 Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+	Public ReadOnly Property AcPromotionMemberGroupPlanAdhStockGroup() As AcPromotionMemberGroupPlanAdhStockGroupDataTable
+		Get
+			Return Me.tableAcPromotionMemberGroupPlanAdhStockGroup
+		End Get
+	End Property
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+	 Global.System.ComponentModel.BrowsableAttribute(true),  _
+	 Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+	Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+		Get
+			Return Me._schemaSerializationMode
+		End Get
+		Set
+			Me._schemaSerializationMode = value
+		End Set
+	End Property
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+	 Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+	Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+		Get
+			Return MyBase.Tables
+		End Get
+	End Property
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+	 Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+	Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+		Get
+			Return MyBase.Relations
+		End Get
+	End Property
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Protected Overrides Sub InitializeDerivedDataSet()
+		Me.BeginInit
+		Me.InitClass
+		Me.EndInit
+	End Sub
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Public Overrides Function Clone() As Global.System.Data.DataSet
+		Dim cln As ims20732AcPromotionMemberGroupAdhStockWizardDM = CType(MyBase.Clone,ims20732AcPromotionMemberGroupAdhStockWizardDM)
+		cln.InitVars
+		cln.SchemaSerializationMode = Me.SchemaSerializationMode
+		Return cln
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Protected Overrides Function ShouldSerializeTables() As Boolean
+		Return false
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Protected Overrides Function ShouldSerializeRelations() As Boolean
+		Return false
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+		If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+			Me.Reset
+			Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+			ds.ReadXml(reader)
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhMemGrp")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhMemGrpDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhMemGrp")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhPromoDay")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhPromoDayDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhPromoDay")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhPromoM")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhPromoMDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhPromoM")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhPromoMBatch")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhPromoMBatchDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhPromoMBatch")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhStock")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhStockDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhStock")))
+			End If
+			If (Not (ds.Tables("AcPromotionMemberGroupPlanAdhStockGroup")) Is Nothing) Then
+				MyBase.Tables.Add(New AcPromotionMemberGroupPlanAdhStockGroupDataTable(ds.Tables("AcPromotionMemberGroupPlanAdhStockGroup")))
+			End If
+			Me.DataSetName = ds.DataSetName
+			Me.Prefix = ds.Prefix
+			Me.Namespace = ds.Namespace
+			Me.Locale = ds.Locale
+			Me.CaseSensitive = ds.CaseSensitive
+			Me.EnforceConstraints = ds.EnforceConstraints
+			Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+			Me.InitVars
+		Else
+			Me.ReadXml(reader)
+			Me.InitVars
+		End If
+	End Sub
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+		Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+		Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+		stream.Position = 0
+		Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Friend Overloads Sub InitVars()
+		Me.InitVars(true)
+	End Sub
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+		Me.tableAcPromotionMemberGroupPlanAdhMemGrp = CType(MyBase.Tables("AcPromotionMemberGroupPlanAdhMemGrp"),AcPromotionMemberGroupPlanAdhMemGrpDataTable)
+		If (initTable = true) Then
+			If (Not (Me.tableAcPromotionMemberGroupPlanAdhMemGrp) Is Nothing) Then
+				Me.tableAcPromotionMemberGroupPlanAdhMemGrp.InitVars
+			End If
+		End If
+		Me.tableAcPromotionMemberGroupPlanAdhPromoDay = CType(MyBase.Tables("AcPromotionMemberGroupPlanAdhPromoDay"),AcPromotionMemberGroupPlanAdhPromoDayDataTable)
+		If (initTable = true) Then
+			If (Not (Me.tableAcPromotionMemberGroupPlanAdhPromoDay) Is Nothing) Then
+				Me.tableAcPromotionMemberGroupPlanAdhPromoDay.InitVars
+			End If
+		End If
+		Me.tableAcPromotionMemberGroupPlanAdhPromoM = CType(MyBase.Tables("AcPromotionMemberGroupPlanAdhPromoM"),AcPromotionMemberGroupPlanAdhPromoMDataTable)
+		If (initTable = true) Then
+			If (Not (Me.tableAcPromotionMemberGroupPlanAdhPromoM) Is Nothing) Then
+				Me.tableAcPromotionMemberGroupPlanAdhPromoM.InitVars
+			End If
+		End If
+		Me.tableAcPromotionMemberGroupPlanAdhPromoMBatch = CType(MyBase.Tables("AcPromotionMemberGroupPlanAdhPromoMBatch"),AcPromotionMemberGroupPlanAdhPromoMBatchDataTable)
+		If (initTable = true) Then
+			If (Not (Me.tableAcPromotionMemberGroupPlanAdhPromoMBatch) Is Nothing) Then
+				Me.tableAcPromotionMemberGroupPlanAdhPromoMBatch.InitVars
+			End If
+		End If
+		Me.tableAcPromotionMemberGroupPlanAdhStock = CType(MyBase.Tables("AcPromotionMemberGroupPlanAdhStock"),AcPromotionMemberGroupPlanAdhStockDataTable)
+		If (initTable = true) Then
+			If (Not (Me.tableAcPromotionMemberGroupPlanAdhStock) Is Nothing) Then
+				Me.tableAcPromotionMemberGroupPlanAdhStock.InitVars
+			End If
+		End If
+		Me.tableAcPromotionMemberGroupPlanAdhStockGroup = CType(MyBase.Tables("AcPromotionMemberGroupPlanAdhStockGroup"),AcPromotionMemberGroupPlanAdhStockGroupDataTable)
+		If (initTable = true) Then
+			If (Not (Me.tableAcPromotionMemberGroupPlanAdhStockGroup) Is Nothing) Then
+				Me.tableAcPromotionMemberGroupPlanAdhStockGroup.InitVars
+			End If
+		End If
+	End Sub
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Private Sub InitClass()
+		Me.DataSetName = "ims20732AcPromotionMemberGroupAdhStockWizardDM"
+		Me.Prefix = ""
+		Me.EnforceConstraints = true
+		Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+		Me.tableAcPromotionMemberGroupPlanAdhMemGrp = New AcPromotionMemberGroupPlanAdhMemGrpDataTable()
+		MyBase.Tables.Add(Me.tableAcPromotionMemberGroupPlanAdhMemGrp)
+		Me.tableAcPromotionMemberGroupPlanAdhPromoDay = New AcPromotionMemberGroupPlanAdhPromoDayDataTable()
+		MyBase.Tables.Add(Me.tableAcPromotionMemberGroupPlanAdhPromoDay)
+		Me.tableAcPromotionMemberGroupPlanAdhPromoM = New AcPromotionMemberGroupPlanAdhPromoMDataTable()
+		MyBase.Tables.Add(Me.tableAcPromotionMemberGroupPlanAdhPromoM)
+		Me.tableAcPromotionMemberGroupPlanAdhPromoMBatch = New AcPromotionMemberGroupPlanAdhPromoMBatchDataTable()
+		MyBase.Tables.Add(Me.tableAcPromotionMemberGroupPlanAdhPromoMBatch)
+		Me.tableAcPromotionMemberGroupPlanAdhStock = New AcPromotionMemberGroupPlanAdhStockDataTable()
+		MyBase.Tables.Add(Me.tableAcPromotionMemberGroupPlanAdhStock)
+		Me.tableAcPromotionMemberGroupPlanAdhStockGroup = New AcPromotionMemberGroupPlanAdhStockGroupDataTable()
+		MyBase.Tables.Add(Me.tableAcPromotionMemberGroupPlanAdhStockGroup)
+	End Sub
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Private Function ShouldSerializeAcPromotionMemberGroupPlanAdhMemGrp() As Boolean
+		Return false
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Private Function ShouldSerializeAcPromotionMemberGroupPlanAdhPromoDay() As Boolean
+		Return false
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Private Function ShouldSerializeAcPromotionMemberGroupPlanAdhPromoM() As Boolean
+		Return false
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Private Function ShouldSerializeAcPromotionMemberGroupPlanAdhPromoMBatch() As Boolean
+		Return false
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Private Function ShouldSerializeAcPromotionMemberGroupPlanAdhStock() As Boolean
+		Return false
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Private Function ShouldSerializeAcPromotionMemberGroupPlanAdhStockGroup() As Boolean
+		Return false
+	End Function
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+		If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+			Me.InitVars
+		End If
+	End Sub
+	
+	<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+	 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+	Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+		Dim ds As ims20732AcPromotionMemberGroupAdhStockWizardDM = New ims20732AcPromotionMemberGroupAdhStockWizardDM()
+		Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+		Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+		Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+		any.Namespace = ds.Namespace
+		sequence.Items.Add(any)
+		type.Particle = sequence
+		Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+		If xs.Contains(dsSchema.TargetNamespace) Then
+			Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+			Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+			Try 
+				Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+				dsSchema.Write(s1)
+				Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+				Do While schemas.MoveNext
+					schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+					s2.SetLength(0)
+					schema.Write(s2)
+					If (s1.Length = s2.Length) Then
+						s1.Position = 0
+						s2.Position = 0
+						
+						Do While ((s1.Position <> s1.Length)  _
+									AndAlso (s1.ReadByte = s2.ReadByte))
+							
+							
+						Loop
+						If (s1.Position = s1.Length) Then
+							Return type
+						End If
+					End If
+					
+				Loop
+			Finally
+				If (Not (s1) Is Nothing) Then
+					s1.Close
+				End If
+				If (Not (s2) Is Nothing) Then
+					s2.Close
+				End If
+			End Try
+		End If
+		xs.Add(dsSchema)
+		Return type
+	End Function
+	
+	<Global.System.Serializable(),  _
+	 Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+	Partial Public Class AcPromotionMemberGroupPlanAdhMemGrpDataTable
+		Inherits Global.System.Data.TypedTableBase(Of AcPromotionMemberGroupPlanAdhMemGrpRow)
+		
+		Private columnAcPromotionMemberGroupPlanAdhMemGrpID As Global.System.Data.DataColumn
+		
+		Private columnAcPromotionMemberGroupPlanAdhPromoMBatchID As Global.System.Data.DataColumn
+		
+		Private columnAcCusGroupID As Global.System.Data.DataColumn
+		
+		Private columnCreateBy As Global.System.Data.DataColumn
+		
+		Private columnCreateDate As Global.System.Data.DataColumn
+		
+		Private columnEditBy As Global.System.Data.DataColumn
+		
+		Private columnEditDate As Global.System.Data.DataColumn
+		
+		Private columnStamp As Global.System.Data.DataColumn
+		
+		Private columnAcCusGroupDesc As Global.System.Data.DataColumn
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Public Sub New()
+			MyBase.New
+			Me.TableName = "AcPromotionMemberGroupPlanAdhMemGrp"
+			Me.BeginInit
+			Me.InitClass
+			Me.EndInit
+		End Sub
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Friend Sub New(ByVal table As Global.System.Data.DataTable)
+			MyBase.New
+			Me.TableName = table.TableName
+			If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+				Me.CaseSensitive = table.CaseSensitive
+			End If
+			If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+				Me.Locale = table.Locale
+			End If
+			If (table.Namespace <> table.DataSet.Namespace) Then
+				Me.Namespace = table.Namespace
+			End If
+			Me.Prefix = table.Prefix
+			Me.MinimumCapacity = table.MinimumCapacity
+		End Sub
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+			MyBase.New(info, context)
+			Me.InitVars
+		End Sub
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Public ReadOnly Property AcPromotionMemberGroupPlanAdhMemGrpIDColumn() As Global.System.Data.DataColumn
+			Get
+				Return Me.columnAcPromotionMemberGroupPlanAdhMemGrpID
+			End Get
+		End Property
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Public ReadOnly Property AcPromotionMemberGroupPlanAdhPromoMBatchIDColumn() As Global.System.Data.DataColumn
+			Get
+				Return Me.columnAcPromotionMemberGroupPlanAdhPromoMBatchID
+			End Get
+		End Property
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Public ReadOnly Property AcCusGroupIDColumn() As Global.System.Data.DataColumn
+			Get
+				Return Me.columnAcCusGroupID
+			End Get
+		End Property
+		
+		<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Public Event AcPromotionMemberGroupPlanAdhMemGrpRowChanging As AcPromotionMemberGroupPlanAdhMemGrpRowChangeEventHandler
+		
+		<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Public Event AcPromotionMemberGroupPlanAdhMemGrpRowChanged As AcPromotionMemberGroupPlanAdhMemGrpRowChangeEventHandler
+		
+		<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Public Event AcPromotionMemberGroupPlanAdhMemGrpRowDeleting As AcPromotionMemberGroupPlanAdhMemGrpRowChangeEventHandler
+		
+		<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+		Public Event AcPromotionMemberGroupPlanAdhMemGrpRowDeleted As AcPromotionMemberGroupPlanAdhMemGrpRowChangeEventHandler
+		
+	End Class
+	
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class ims20800AcSalesmanDM
+End Class

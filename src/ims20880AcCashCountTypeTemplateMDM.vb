@@ -1,0 +1,6 @@
+Partial Class ims20880AcCashCountTypeTemplateMDM
+    Partial Class AcCashCountTypeTemplateDDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims20920AcMemberStockGroupDM
+End Class

@@ -1,0 +1,454 @@
+Partial Public Class ims20940AcCashSalesDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcCSDOpticalContactLensDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcCSDOpticalContactLensRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightAXISCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightAXISCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightCOLCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightCOLCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightBCCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightBCCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightDIACLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightDIACL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightNearAddCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightNearAddCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftSPHCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftSPHCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftCYLCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftCYLCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftAXISCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftAXISCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftCOLCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftCOLCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftBCCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftBCCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftDIACLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftDIACL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftNearAddCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftNearAddCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightSPHReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightSPHReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightCYLReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightCYLReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightAXISReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightAXISReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightCOLReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightCOLReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightBCReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightBCReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RightDIAReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRightDIAReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftSPHReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftSPHReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftCYLReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftCYLReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftAXISReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftAXISReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftCOLReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftCOLReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftBCReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftBCReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LeftDIAReadCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeftDIAReadCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalRightSPHCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalRightSPHCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalRightCYLCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalRightCYLCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalRightAXISCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalRightAXISCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalRightCOLCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalRightCOLCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalRightBCCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalRightBCCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalRightDIACLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalRightDIACL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalRightNearAddCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalRightNearAddCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalLeftSPHCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalLeftSPHCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalLeftCYLCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalLeftCYLCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalLeftAXISCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalLeftAXISCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalLeftCOLCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalLeftCOLCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalLeftBCCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalLeftBCCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalLeftDIACLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalLeftDIACL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FinalLeftNearAddCLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFinalLeftNearAddCL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CL_TypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCL_Type
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KReadingRightColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKReadingRight
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KReadingLeftColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKReadingLeft
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CorneaDIAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCorneaDIA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RemarkColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRemark
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LensSideColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLensSide
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AcCSDOpticalContactLensRow
+            Get
+                Return CType(Me.Rows(index),AcCSDOpticalContactLensRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcCSDOpticalContactLensRow(ByVal row As AcCSDOpticalContactLensRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcCSDOpticalContactLensRow(ByVal AcCSDOpticalContactLensID As String, ByVal DocumentNo As String, ByVal ItemNo As Integer, ByVal ItemDisplaySeq As Decimal, ByVal AcCompanyID As String, ByVal AcStockID As String, ByVal AcStockUOMID As String, ByVal RightSPHCL As Decimal, ByVal RightCYLCL As Decimal, ByVal RightAXISCL As Integer, ByVal RightCOLCL As String, ByVal RightBCCL As Decimal, ByVal RightDIACL As Decimal, ByVal RightNearAddCL As Decimal, ByVal LeftSPHCL As Decimal, ByVal LeftCYLCL As Decimal, ByVal LeftAXISCL As Integer, ByVal LeftCOLCL As String, ByVal LeftBCCL As Decimal, ByVal LeftDIACL As Decimal, ByVal LeftNearAddCL As Decimal, ByVal RightSPHReadCL As Decimal, ByVal RightCYLReadCL As Decimal, ByVal RightAXISReadCL As Integer, ByVal RightCOLReadCL As String, ByVal RightBCReadCL As Decimal, ByVal RightDIAReadCL As Decimal, ByVal LeftSPHReadCL As Decimal, ByVal LeftCYLReadCL As Decimal, ByVal LeftAXISReadCL As Integer, ByVal LeftCOLReadCL As String, ByVal LeftBCReadCL As Decimal, ByVal LeftDIAReadCL As Decimal, ByVal FinalRightSPHCL As Decimal, ByVal FinalRightCYLCL As Decimal, ByVal FinalRightAXISCL As Integer, ByVal FinalRightCOLCL As String, ByVal FinalRightBCCL As Decimal, ByVal FinalRightDIACL As Decimal, ByVal FinalRightNearAddCL As Decimal, ByVal FinalLeftSPHCL As Decimal, ByVal FinalLeftCYLCL As Decimal, ByVal FinalLeftAXISCL As Integer, ByVal FinalLeftCOLCL As String, ByVal FinalLeftBCCL As Decimal, ByVal FinalLeftDIACL As Decimal, ByVal FinalLeftNearAddCL As Decimal, ByVal CL_Type As String, ByVal KReadingRight As Decimal, ByVal KReadingLeft As Decimal, ByVal CorneaDIA As Decimal, ByVal Remark As String, ByVal CreateBy As String, ByVal CreateDate As Date, ByVal EditBy As String, ByVal EditDate As Date, ByVal Stamp As Integer, ByVal LensSide As String) As AcCSDOpticalContactLensRow
+            Dim rowAcCSDOpticalContactLensRow As AcCSDOpticalContactLensRow = CType(Me.NewRow,AcCSDOpticalContactLensRow)
+            Dim columnValuesArray() As Object = New Object() {AcCSDOpticalContactLensID, DocumentNo, ItemNo, ItemDisplaySeq, AcCompanyID, AcStockID, AcStockUOMID, RightSPHCL, RightCYLCL, RightAXISCL, RightCOLCL, RightBCCL, RightDIACL, RightNearAddCL, LeftSPHCL, LeftCYLCL, LeftAXISCL, LeftCOLCL, LeftBCCL, LeftDIACL, LeftNearAddCL, RightSPHReadCL, RightCYLReadCL, RightAXISReadCL, RightCOLReadCL, RightBCReadCL, RightDIAReadCL, LeftSPHReadCL, LeftCYLReadCL, LeftAXISReadCL, LeftCOLReadCL, LeftBCReadCL, LeftDIAReadCL, FinalRightSPHCL, FinalRightCYLCL, FinalRightAXISCL, FinalRightCOLCL, FinalRightBCCL, FinalRightDIACL, FinalRightNearAddCL, FinalLeftSPHCL, FinalLeftCYLCL, FinalLeftAXISCL, FinalLeftCOLCL, FinalLeftBCCL, FinalLeftDIACL, FinalLeftNearAddCL, CL_Type, KReadingRight, KReadingLeft, CorneaDIA, Remark, CreateBy, CreateDate, EditBy, EditDate, Stamp, LensSide}
+            rowAcCSDOpticalContactLensRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcCSDOpticalContactLensRow)
+            Return rowAcCSDOpticalContactLensRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcCSDOpticalContactLensID(ByVal AcCSDOpticalContactLensID As String) As AcCSDOpticalContactLensRow
+            Return CType(Me.Rows.Find(New Object() {AcCSDOpticalContactLensID}),AcCSDOpticalContactLensRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcCSDOpticalContactLensDataTable = CType(MyBase.Clone,AcCSDOpticalContactLensDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcCSDOpticalContactLensDataTable()
+        End Function
+        
+    End Class
+    
+End Class

@@ -1,0 +1,1001 @@
+Partial Public Class ims20940AcCashSalesDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcCSMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcCSMRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnDocumentNo = New Global.System.Data.DataColumn("DocumentNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentNo)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcLocationID = New Global.System.Data.DataColumn("AcLocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationID)
+            Me.columnAcTerminalID = New Global.System.Data.DataColumn("AcTerminalID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTerminalID)
+            Me.columnAcCustomerID = New Global.System.Data.DataColumn("AcCustomerID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCustomerID)
+            Me.columnAcSalesmanID = New Global.System.Data.DataColumn("AcSalesmanID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSalesmanID)
+            Me.columnDocumentDate = New Global.System.Data.DataColumn("DocumentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDate)
+            Me.columnDocumentTime = New Global.System.Data.DataColumn("DocumentTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentTime)
+            Me.columnDocumentStatus = New Global.System.Data.DataColumn("DocumentStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentStatus)
+            Me.columnAcPersonalID = New Global.System.Data.DataColumn("AcPersonalID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcPersonalID)
+            Me.columnDocumentRemark = New Global.System.Data.DataColumn("DocumentRemark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentRemark)
+            Me.columnTableNo = New Global.System.Data.DataColumn("TableNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTableNo)
+            Me.columnPaxCount = New Global.System.Data.DataColumn("PaxCount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPaxCount)
+            Me.columnAmountCash = New Global.System.Data.DataColumn("AmountCash", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountCash)
+            Me.columnAmountCard = New Global.System.Data.DataColumn("AmountCard", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountCard)
+            Me.columnAmountOther = New Global.System.Data.DataColumn("AmountOther", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountOther)
+            Me.columnAmountChange = New Global.System.Data.DataColumn("AmountChange", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountChange)
+            Me.columnAmountGross = New Global.System.Data.DataColumn("AmountGross", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountGross)
+            Me.columnAmountDiscount = New Global.System.Data.DataColumn("AmountDiscount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountDiscount)
+            Me.columnAmountGovernmentTax = New Global.System.Data.DataColumn("AmountGovernmentTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountGovernmentTax)
+            Me.columnAmountServiceCharge = New Global.System.Data.DataColumn("AmountServiceCharge", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountServiceCharge)
+            Me.columnAmountBankCharge = New Global.System.Data.DataColumn("AmountBankCharge", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountBankCharge)
+            Me.columnAmountCentBalance = New Global.System.Data.DataColumn("AmountCentBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountCentBalance)
+            Me.columnAmountNet = New Global.System.Data.DataColumn("AmountNet", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountNet)
+            Me.columnAmountFinal = New Global.System.Data.DataColumn("AmountFinal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountFinal)
+            Me.columnAcDiscountCode = New Global.System.Data.DataColumn("AcDiscountCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcDiscountCode)
+            Me.columnDiscountReason = New Global.System.Data.DataColumn("DiscountReason", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiscountReason)
+            Me.columnRefundReceiptNo = New Global.System.Data.DataColumn("RefundReceiptNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefundReceiptNo)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnIsDepositTransaction = New Global.System.Data.DataColumn("IsDepositTransaction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsDepositTransaction)
+            Me.columnIsGSTFullTaxInv = New Global.System.Data.DataColumn("IsGSTFullTaxInv", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsGSTFullTaxInv)
+            Me.columnAcCompanyName = New Global.System.Data.DataColumn("AcCompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyName)
+            Me.columnAcLocationDesc = New Global.System.Data.DataColumn("AcLocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationDesc)
+            Me.columnAcCustomerName = New Global.System.Data.DataColumn("AcCustomerName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCustomerName)
+            Me.columnAcSalesmanName = New Global.System.Data.DataColumn("AcSalesmanName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSalesmanName)
+            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnName)
+            Me.columnAcDiscountDesc = New Global.System.Data.DataColumn("AcDiscountDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcDiscountDesc)
+            Me.columnAcCountryID = New Global.System.Data.DataColumn("AcCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCountryID)
+            Me.columnIsEnableGST = New Global.System.Data.DataColumn("IsEnableGST", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableGST)
+            Me.columnAmountGST = New Global.System.Data.DataColumn("AmountGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountGST)
+            Me.columnAmountLocalGST = New Global.System.Data.DataColumn("AmountLocalGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountLocalGST)
+            Me.columnAmountGSTExclusive = New Global.System.Data.DataColumn("AmountGSTExclusive", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountGSTExclusive)
+            Me.columnAmountLocalGSTExclusive = New Global.System.Data.DataColumn("AmountLocalGSTExclusive", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountLocalGSTExclusive)
+            Me.columnAcTaxIDServiceCharge = New Global.System.Data.DataColumn("AcTaxIDServiceCharge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTaxIDServiceCharge)
+            Me.columnIsServiceChargeCompoundTax = New Global.System.Data.DataColumn("IsServiceChargeCompoundTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsServiceChargeCompoundTax)
+            Me.columnAmountServiceChargeGSTAmount = New Global.System.Data.DataColumn("AmountServiceChargeGSTAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountServiceChargeGSTAmount)
+            Me.columnAmountServiceChargeWithGSTAmount = New Global.System.Data.DataColumn("AmountServiceChargeWithGSTAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountServiceChargeWithGSTAmount)
+            Me.columnAmountServiceChargeWithoutGSTAmount = New Global.System.Data.DataColumn("AmountServiceChargeWithoutGSTAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountServiceChargeWithoutGSTAmount)
+            Me.columnAmountItemAmountTotal = New Global.System.Data.DataColumn("AmountItemAmountTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountItemAmountTotal)
+            Me.columnAmountItemDiscountTotal = New Global.System.Data.DataColumn("AmountItemDiscountTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountItemDiscountTotal)
+            Me.columnAmountGSTTotal = New Global.System.Data.DataColumn("AmountGSTTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountGSTTotal)
+            Me.columnAmountOtherBalance = New Global.System.Data.DataColumn("AmountOtherBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmountOtherBalance)
+            Me.columnAcAccountDepartmentID = New Global.System.Data.DataColumn("AcAccountDepartmentID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountDepartmentID)
+            Me.columnAcAccountJobID = New Global.System.Data.DataColumn("AcAccountJobID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountJobID)
+            Me.columnAccountNoBankCharge = New Global.System.Data.DataColumn("AccountNoBankCharge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoBankCharge)
+            Me.columnAccountNoServiceCharge = New Global.System.Data.DataColumn("AccountNoServiceCharge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoServiceCharge)
+            Me.columnAccountNoServiceChargeGST = New Global.System.Data.DataColumn("AccountNoServiceChargeGST", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoServiceChargeGST)
+            Me.columnAccountNoDiscount = New Global.System.Data.DataColumn("AccountNoDiscount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoDiscount)
+            Me.columnAccountNoTax = New Global.System.Data.DataColumn("AccountNoTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoTax)
+            Me.columnAccountNoRoundCent = New Global.System.Data.DataColumn("AccountNoRoundCent", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoRoundCent)
+            Me.columnAccountNoOtherBalance = New Global.System.Data.DataColumn("AccountNoOtherBalance", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoOtherBalance)
+            Me.columnAccountNoSalesCashCollect = New Global.System.Data.DataColumn("AccountNoSalesCashCollect", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoSalesCashCollect)
+            Me.columnAcCountryName = New Global.System.Data.DataColumn("AcCountryName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCountryName)
+            Me.columnAccountDescBankCharge = New Global.System.Data.DataColumn("AccountDescBankCharge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescBankCharge)
+            Me.columnAccountDescServiceCharge = New Global.System.Data.DataColumn("AccountDescServiceCharge", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescServiceCharge)
+            Me.columnAccountDescServiceChargeGST = New Global.System.Data.DataColumn("AccountDescServiceChargeGST", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescServiceChargeGST)
+            Me.columnAccountDescTax = New Global.System.Data.DataColumn("AccountDescTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescTax)
+            Me.columnAccountDescDiscount = New Global.System.Data.DataColumn("AccountDescDiscount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescDiscount)
+            Me.columnAccountDescRoundCent = New Global.System.Data.DataColumn("AccountDescRoundCent", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescRoundCent)
+            Me.columnAccountDescOtherBalance = New Global.System.Data.DataColumn("AccountDescOtherBalance", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescOtherBalance)
+            Me.columnAccountDescSalesCashCollect = New Global.System.Data.DataColumn("AccountDescSalesCashCollect", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescSalesCashCollect)
+            Me.columnAcAccountDepartmentDesc = New Global.System.Data.DataColumn("AcAccountDepartmentDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountDepartmentDesc)
+            Me.columnAcAccountJobDesc = New Global.System.Data.DataColumn("AcAccountJobDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountJobDesc)
+            Me.columnShipToRemark = New Global.System.Data.DataColumn("ShipToRemark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToRemark)
+            Me.columnShipToShipVia = New Global.System.Data.DataColumn("ShipToShipVia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToShipVia)
+            Me.columnShipToAddress1 = New Global.System.Data.DataColumn("ShipToAddress1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress1)
+            Me.columnShipToAddress2 = New Global.System.Data.DataColumn("ShipToAddress2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress2)
+            Me.columnShipToAddress3 = New Global.System.Data.DataColumn("ShipToAddress3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress3)
+            Me.columnShipToAddress4 = New Global.System.Data.DataColumn("ShipToAddress4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress4)
+            Me.columnShipToPhone1 = New Global.System.Data.DataColumn("ShipToPhone1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToPhone1)
+            Me.columnShipToPhone2 = New Global.System.Data.DataColumn("ShipToPhone2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToPhone2)
+            Me.columnShipToFax = New Global.System.Data.DataColumn("ShipToFax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToFax)
+            Me.columnShipToContact1 = New Global.System.Data.DataColumn("ShipToContact1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToContact1)
+            Me.columnShipToContact2 = New Global.System.Data.DataColumn("ShipToContact2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToContact2)
+            Me.columnShipToAttention = New Global.System.Data.DataColumn("ShipToAttention", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAttention)
+            Me.columnIsRoundCent = New Global.System.Data.DataColumn("IsRoundCent", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsRoundCent)
+            Me.columnExportDeclarationNumber = New Global.System.Data.DataColumn("ExportDeclarationNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExportDeclarationNumber)
+            Me.columnAcDocumentChannelID = New Global.System.Data.DataColumn("AcDocumentChannelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcDocumentChannelID)
+            Me.columnAcDocumentChannelOrderID = New Global.System.Data.DataColumn("AcDocumentChannelOrderID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcDocumentChannelOrderID)
+            Me.columnIsEnableSLT = New Global.System.Data.DataColumn("IsEnableSLT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableSLT)
+            Me.columnIsEnableSVT = New Global.System.Data.DataColumn("IsEnableSVT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableSVT)
+            Me.columnSSTExemptionCertNumber = New Global.System.Data.DataColumn("SSTExemptionCertNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSSTExemptionCertNumber)
+            Me.columnAcShippingMethodID = New Global.System.Data.DataColumn("AcShippingMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShippingMethodID)
+            Me.columnAcShippingMethodDesc = New Global.System.Data.DataColumn("AcShippingMethodDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShippingMethodDesc)
+            Me.columnMatchPaymentCode = New Global.System.Data.DataColumn("MatchPaymentCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchPaymentCode)
+            Me.columnMatchPaymentCardNumber = New Global.System.Data.DataColumn("MatchPaymentCardNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchPaymentCardNumber)
+            Me.columnMatchPaymentApprovalCode = New Global.System.Data.DataColumn("MatchPaymentApprovalCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchPaymentApprovalCode)
+            Me.columnIsEnableEInvoiceMYS = New Global.System.Data.DataColumn("IsEnableEInvoiceMYS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableEInvoiceMYS)
+            Me.columnAcEInvoiceDocumentFlowID = New Global.System.Data.DataColumn("AcEInvoiceDocumentFlowID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentFlowID)
+            Me.columnAcEInvoiceDocumentStatusID = New Global.System.Data.DataColumn("AcEInvoiceDocumentStatusID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentStatusID)
+            Me.columnAcEInvoiceDocumentOverallStatusID = New Global.System.Data.DataColumn("AcEInvoiceDocumentOverallStatusID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentOverallStatusID)
+            Me.columnConsolidatedEInvoiceEligibleSubmitDateFrom = New Global.System.Data.DataColumn("ConsolidatedEInvoiceEligibleSubmitDateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConsolidatedEInvoiceEligibleSubmitDateFrom)
+            Me.columnConsolidatedEInvoiceEligibleSubmitDateTo = New Global.System.Data.DataColumn("ConsolidatedEInvoiceEligibleSubmitDateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConsolidatedEInvoiceEligibleSubmitDateTo)
+            Me.columnConsolidatedEInvoiceScheduledSubmitDate = New Global.System.Data.DataColumn("ConsolidatedEInvoiceScheduledSubmitDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConsolidatedEInvoiceScheduledSubmitDate)
+            Me.columnEInvoiceEligibleSubmitDateFrom = New Global.System.Data.DataColumn("EInvoiceEligibleSubmitDateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleSubmitDateFrom)
+            Me.columnEInvoiceEligibleSubmitDateTo = New Global.System.Data.DataColumn("EInvoiceEligibleSubmitDateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleSubmitDateTo)
+            Me.columnEInvoiceEligibleScheduledSubmitDate = New Global.System.Data.DataColumn("EInvoiceEligibleScheduledSubmitDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleScheduledSubmitDate)
+            Me.columnEInvoiceEligibleRequestRejectDateFrom = New Global.System.Data.DataColumn("EInvoiceEligibleRequestRejectDateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleRequestRejectDateFrom)
+            Me.columnEInvoiceEligibleRequestRejectDateTo = New Global.System.Data.DataColumn("EInvoiceEligibleRequestRejectDateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleRequestRejectDateTo)
+            Me.columnEInvoiceEligibleCancelDateFrom = New Global.System.Data.DataColumn("EInvoiceEligibleCancelDateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleCancelDateFrom)
+            Me.columnEInvoiceEligibleCancelDateTo = New Global.System.Data.DataColumn("EInvoiceEligibleCancelDateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleCancelDateTo)
+            Me.columnIsConsolidatedEInvoice = New Global.System.Data.DataColumn("IsConsolidatedEInvoice", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsConsolidatedEInvoice)
+            Me.columnEInvoiceDocumentNumber_Consolidated = New Global.System.Data.DataColumn("EInvoiceDocumentNumber_Consolidated", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentNumber_Consolidated)
+            Me.columnEInvoiceRegName_Supplier = New Global.System.Data.DataColumn("EInvoiceRegName_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegName_Supplier)
+            Me.columnEInvoiceRegName_Buyer = New Global.System.Data.DataColumn("EInvoiceRegName_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegName_Buyer)
+            Me.columnEInvoiceRegTIN_Supplier = New Global.System.Data.DataColumn("EInvoiceRegTIN_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegTIN_Supplier)
+            Me.columnEInvoiceRegNumber_Supplier = New Global.System.Data.DataColumn("EInvoiceRegNumber_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegNumber_Supplier)
+            Me.columnEInvoiceSupplierRegType = New Global.System.Data.DataColumn("EInvoiceSupplierRegType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceSupplierRegType)
+            Me.columnEInvoiceRegSSTNumber_Supplier = New Global.System.Data.DataColumn("EInvoiceRegSSTNumber_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegSSTNumber_Supplier)
+            Me.columnEInvoiceRegTourismTaxRegNumber_Supplier = New Global.System.Data.DataColumn("EInvoiceRegTourismTaxRegNumber_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegTourismTaxRegNumber_Supplier)
+            Me.columnEInvoiceRegEmail_Supplier = New Global.System.Data.DataColumn("EInvoiceRegEmail_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegEmail_Supplier)
+            Me.columnAcEInvoiceSupplierMSICID_Supplier = New Global.System.Data.DataColumn("AcEInvoiceSupplierMSICID_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceSupplierMSICID_Supplier)
+            Me.columnEInvoiceRegBusinessActivityDescription_Supplier = New Global.System.Data.DataColumn("EInvoiceRegBusinessActivityDescription_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegBusinessActivityDescription_Supplier)
+            Me.columnEInvoiceRegTIN_Buyer = New Global.System.Data.DataColumn("EInvoiceRegTIN_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegTIN_Buyer)
+            Me.columnEInvoiceRegNumber_Buyer = New Global.System.Data.DataColumn("EInvoiceRegNumber_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegNumber_Buyer)
+            Me.columnEInvoiceBuyerRegType = New Global.System.Data.DataColumn("EInvoiceBuyerRegType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceBuyerRegType)
+            Me.columnEInvoiceRegSSTNumber_Buyer = New Global.System.Data.DataColumn("EInvoiceRegSSTNumber_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegSSTNumber_Buyer)
+            Me.columnEInvoiceRegEmail_Buyer = New Global.System.Data.DataColumn("EInvoiceRegEmail_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegEmail_Buyer)
+            Me.columnEInvoiceAddressLine0_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressLine0_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine0_Supplier)
+            Me.columnEInvoiceAddressLine1_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressLine1_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine1_Supplier)
+            Me.columnEInvoiceAddressLine2_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressLine2_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine2_Supplier)
+            Me.columnEInvoiceAddressPostalZone_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressPostalZone_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressPostalZone_Supplier)
+            Me.columnEInvoiceAddressCityName_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressCityName_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressCityName_Supplier)
+            Me.columnAcEInvoiceAddressStateID_Supplier = New Global.System.Data.DataColumn("AcEInvoiceAddressStateID_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateID_Supplier)
+            Me.columnAcEInvoiceAddressCountryID_Supplier = New Global.System.Data.DataColumn("AcEInvoiceAddressCountryID_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressCountryID_Supplier)
+            Me.columnEInvoiceAddressLine0_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressLine0_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine0_Buyer)
+            Me.columnEInvoiceAddressLine1_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressLine1_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine1_Buyer)
+            Me.columnEInvoiceAddressLine2_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressLine2_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine2_Buyer)
+            Me.columnEInvoiceAddressPostalZone_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressPostalZone_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressPostalZone_Buyer)
+            Me.columnEInvoiceAddressCityName_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressCityName_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressCityName_Buyer)
+            Me.columnAcEInvoiceAddressStateID_Buyer = New Global.System.Data.DataColumn("AcEInvoiceAddressStateID_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateID_Buyer)
+            Me.columnAcEInvoiceAddressCountryID_Buyer = New Global.System.Data.DataColumn("AcEInvoiceAddressCountryID_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressCountryID_Buyer)
+            Me.columnEInvoiceRegContactNumber_Supplier = New Global.System.Data.DataColumn("EInvoiceRegContactNumber_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegContactNumber_Supplier)
+            Me.columnEInvoiceRegContactNumber_Buyer = New Global.System.Data.DataColumn("EInvoiceRegContactNumber_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegContactNumber_Buyer)
+            Me.columnEInvoiceVersion = New Global.System.Data.DataColumn("EInvoiceVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceVersion)
+            Me.columnAcEInvoiceDocumentTypeID = New Global.System.Data.DataColumn("AcEInvoiceDocumentTypeID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentTypeID)
+            Me.columnEInvoiceDocumentNumber = New Global.System.Data.DataColumn("EInvoiceDocumentNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentNumber)
+            Me.columnEInvoiceValidationUUID_Original = New Global.System.Data.DataColumn("EInvoiceValidationUUID_Original", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationUUID_Original)
+            Me.columnEInvoiceCancelReason = New Global.System.Data.DataColumn("EInvoiceCancelReason", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceCancelReason)
+            Me.columnEInvoiceDate = New Global.System.Data.DataColumn("EInvoiceDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDate)
+            Me.columnEInvoiceDateTime = New Global.System.Data.DataColumn("EInvoiceDateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDateTime)
+            Me.columnEInvoiceIssuerDigitalSignature = New Global.System.Data.DataColumn("EInvoiceIssuerDigitalSignature", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceIssuerDigitalSignature)
+            Me.columnAcEInvoiceCurrencyID = New Global.System.Data.DataColumn("AcEInvoiceCurrencyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceCurrencyID)
+            Me.columnEInvoiceCurrencyRate = New Global.System.Data.DataColumn("EInvoiceCurrencyRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceCurrencyRate)
+            Me.columnAcEInvoiceBillingFrequencyID = New Global.System.Data.DataColumn("AcEInvoiceBillingFrequencyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceBillingFrequencyID)
+            Me.columnEInvoiceBillingPeriodStartDate = New Global.System.Data.DataColumn("EInvoiceBillingPeriodStartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceBillingPeriodStartDate)
+            Me.columnEInvoiceBillingPeriodEndDate = New Global.System.Data.DataColumn("EInvoiceBillingPeriodEndDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceBillingPeriodEndDate)
+            Me.columnAcEInvoiceItemTaxTypeID_Document = New Global.System.Data.DataColumn("AcEInvoiceItemTaxTypeID_Document", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemTaxTypeID_Document)
+            Me.columnEInvoiceDocumentTaxAmountPerTaxType = New Global.System.Data.DataColumn("EInvoiceDocumentTaxAmountPerTaxType", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentTaxAmountPerTaxType)
+            Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType = New Global.System.Data.DataColumn("EInvoiceDocumentTotalTaxableAmountPerTaxType", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType)
+            Me.columnEInvoiceDocumentTaxExemptionDetails = New Global.System.Data.DataColumn("EInvoiceDocumentTaxExemptionDetails", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentTaxExemptionDetails)
+            Me.columnEInvoiceDocumentAmountExemptedFromTax = New Global.System.Data.DataColumn("EInvoiceDocumentAmountExemptedFromTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentAmountExemptedFromTax)
+            Me.columnEInvoiceTotalExcludingTax = New Global.System.Data.DataColumn("EInvoiceTotalExcludingTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalExcludingTax)
+            Me.columnEInvoiceTotalIncludingTax = New Global.System.Data.DataColumn("EInvoiceTotalIncludingTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalIncludingTax)
+            Me.columnEInvoiceTotalNetAmount = New Global.System.Data.DataColumn("EInvoiceTotalNetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalNetAmount)
+            Me.columnEInvoiceTotalDiscountValue = New Global.System.Data.DataColumn("EInvoiceTotalDiscountValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalDiscountValue)
+            Me.columnEInvoiceTotalFeeChargeAmount = New Global.System.Data.DataColumn("EInvoiceTotalFeeChargeAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalFeeChargeAmount)
+            Me.columnEInvoiceTotalTaxAmount = New Global.System.Data.DataColumn("EInvoiceTotalTaxAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalTaxAmount)
+            Me.columnEInvoiceTotalPayableAmount = New Global.System.Data.DataColumn("EInvoiceTotalPayableAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalPayableAmount)
+            Me.columnEInvoiceRoundingAmount = New Global.System.Data.DataColumn("EInvoiceRoundingAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRoundingAmount)
+            Me.columnAcEInvoicePaymentModeID = New Global.System.Data.DataColumn("AcEInvoicePaymentModeID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoicePaymentModeID)
+            Me.columnEInvoiceSupplierBankAccountNumber = New Global.System.Data.DataColumn("EInvoiceSupplierBankAccountNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceSupplierBankAccountNumber)
+            Me.columnEInvoicePaymentTerms = New Global.System.Data.DataColumn("EInvoicePaymentTerms", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePaymentTerms)
+            Me.columnEInvoicePrePaymentAmount = New Global.System.Data.DataColumn("EInvoicePrePaymentAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePrePaymentAmount)
+            Me.columnEInvoicePrePaymentDate = New Global.System.Data.DataColumn("EInvoicePrePaymentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePrePaymentDate)
+            Me.columnEInvoicePrePaymentDateTime = New Global.System.Data.DataColumn("EInvoicePrePaymentDateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePrePaymentDateTime)
+            Me.columnEInvoicePrePaymentReferenceNumber = New Global.System.Data.DataColumn("EInvoicePrePaymentReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePrePaymentReferenceNumber)
+            Me.columnEInvoiceBillReferenceNumber = New Global.System.Data.DataColumn("EInvoiceBillReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceBillReferenceNumber)
+            Me.columnEInvoiceIsShippingRecipientApplicable = New Global.System.Data.DataColumn("EInvoiceIsShippingRecipientApplicable", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceIsShippingRecipientApplicable)
+            Me.columnEInvoiceIsBillingSameAsShipping = New Global.System.Data.DataColumn("EInvoiceIsBillingSameAsShipping", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceIsBillingSameAsShipping)
+            Me.columnEInvoiceShippingRecipientName = New Global.System.Data.DataColumn("EInvoiceShippingRecipientName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientName)
+            Me.columnEInvoiceShippingRecipientAddressLine0 = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressLine0", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressLine0)
+            Me.columnEInvoiceShippingRecipientAddressLine1 = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressLine1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressLine1)
+            Me.columnEInvoiceShippingRecipientAddressLine2 = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressLine2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressLine2)
+            Me.columnEInvoiceShippingRecipientAddressPostalZone = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressPostalZone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressPostalZone)
+            Me.columnEInvoiceShippingRecipientAddressCityName = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressCityName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressCityName)
+            Me.columnAcEInvoiceAddressStateID_ShippingRecipient = New Global.System.Data.DataColumn("AcEInvoiceAddressStateID_ShippingRecipient", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateID_ShippingRecipient)
+            Me.columnAcEInvoiceAddressCountryID_ShippingRecipient = New Global.System.Data.DataColumn("AcEInvoiceAddressCountryID_ShippingRecipient", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressCountryID_ShippingRecipient)
+            Me.columnEInvoiceShippingRecipientTIN = New Global.System.Data.DataColumn("EInvoiceShippingRecipientTIN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientTIN)
+            Me.columnEInvoiceShippingRecipientRegNumber = New Global.System.Data.DataColumn("EInvoiceShippingRecipientRegNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientRegNumber)
+            Me.columnEInvoiceShippingRecipientRegType = New Global.System.Data.DataColumn("EInvoiceShippingRecipientRegType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientRegType)
+            Me.columnEInvoiceCustomsFormReferenceNumber = New Global.System.Data.DataColumn("EInvoiceCustomsFormReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceCustomsFormReferenceNumber)
+            Me.columnEInvoiceIncoterms = New Global.System.Data.DataColumn("EInvoiceIncoterms", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceIncoterms)
+            Me.columnEInvoiceFreeTradeAgreement = New Global.System.Data.DataColumn("EInvoiceFreeTradeAgreement", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceFreeTradeAgreement)
+            Me.columnEInvoiceAuthorisationNumberForCertifiedExporter = New Global.System.Data.DataColumn("EInvoiceAuthorisationNumberForCertifiedExporter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAuthorisationNumberForCertifiedExporter)
+            Me.columnEInvoiceCustomsFormNo2ReferenceNumber = New Global.System.Data.DataColumn("EInvoiceCustomsFormNo2ReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceCustomsFormNo2ReferenceNumber)
+            Me.columnEInvoiceAdditionalDiscountAmount = New Global.System.Data.DataColumn("EInvoiceAdditionalDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAdditionalDiscountAmount)
+            Me.columnEInvoiceAdditionalFeeAmount = New Global.System.Data.DataColumn("EInvoiceAdditionalFeeAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAdditionalFeeAmount)
+            Me.columnEInvoiceOtherChargesIsEnabled = New Global.System.Data.DataColumn("EInvoiceOtherChargesIsEnabled", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceOtherChargesIsEnabled)
+            Me.columnEInvoiceOtherChargesAmount = New Global.System.Data.DataColumn("EInvoiceOtherChargesAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceOtherChargesAmount)
+            Me.columnEInvoiceOtherChargesReason = New Global.System.Data.DataColumn("EInvoiceOtherChargesReason", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceOtherChargesReason)
+            Me.columnEInvoiceSubmissionUUID = New Global.System.Data.DataColumn("EInvoiceSubmissionUUID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceSubmissionUUID)
+            Me.columnEInvoiceValidationUUID = New Global.System.Data.DataColumn("EInvoiceValidationUUID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationUUID)
+            Me.columnEInvoiceValidationDateTime = New Global.System.Data.DataColumn("EInvoiceValidationDateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationDateTime)
+            Me.columnEInvoiceValidationDate = New Global.System.Data.DataColumn("EInvoiceValidationDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationDate)
+            Me.columnEInvoiceValidationLink = New Global.System.Data.DataColumn("EInvoiceValidationLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationLink)
+            Me.columnEInvoiceProcessStamp = New Global.System.Data.DataColumn("EInvoiceProcessStamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessStamp)
+            Me.columnEInvoiceProcessName = New Global.System.Data.DataColumn("EInvoiceProcessName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessName)
+            Me.columnEInvoiceProcessBy = New Global.System.Data.DataColumn("EInvoiceProcessBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessBy)
+            Me.columnEInvoiceProcessStartDate = New Global.System.Data.DataColumn("EInvoiceProcessStartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessStartDate)
+            Me.columnEInvoiceProcessEndDate = New Global.System.Data.DataColumn("EInvoiceProcessEndDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessEndDate)
+            Me.columnEInvoiceProcessLog = New Global.System.Data.DataColumn("EInvoiceProcessLog", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessLog)
+            Me.columnEInvoiceTELBEBEXSelfServiceUrl = New Global.System.Data.DataColumn("EInvoiceTELBEBEXSelfServiceUrl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTELBEBEXSelfServiceUrl)
+            Me.columnAcEInvoiceDocumentOverallFlowID = New Global.System.Data.DataColumn("AcEInvoiceDocumentOverallFlowID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentOverallFlowID)
+            Me.columnAcEInvoiceAddressStateDesc_Supplier = New Global.System.Data.DataColumn("AcEInvoiceAddressStateDesc_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateDesc_Supplier)
+            Me.columnAcEInvoiceAddressStateDesc_Buyer = New Global.System.Data.DataColumn("AcEInvoiceAddressStateDesc_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateDesc_Buyer)
+            Me.columnAcEInvoiceAddressStateDesc_ShippingRecipient = New Global.System.Data.DataColumn("AcEInvoiceAddressStateDesc_ShippingRecipient", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateDesc_ShippingRecipient)
+            Me.columnAcEInvoiceDocumentTypeDesc = New Global.System.Data.DataColumn("AcEInvoiceDocumentTypeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentTypeDesc)
+            Me.columnAcEInvoicePaymentModeDesc = New Global.System.Data.DataColumn("AcEInvoicePaymentModeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoicePaymentModeDesc)
+            Me.columnAcEInvoiceItemTaxTypeDesc_Document = New Global.System.Data.DataColumn("AcEInvoiceItemTaxTypeDesc_Document", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemTaxTypeDesc_Document)
+            Me.columnEInvoiceMatchType = New Global.System.Data.DataColumn("EInvoiceMatchType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceMatchType)
+            Me.columnEInvoiceMatchDocumentNo = New Global.System.Data.DataColumn("EInvoiceMatchDocumentNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceMatchDocumentNo)
+            Me.columnEInvoiceMatchReferenceNumber = New Global.System.Data.DataColumn("EInvoiceMatchReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceMatchReferenceNumber)
+            Me.columnPreviousMileage = New Global.System.Data.DataColumn("PreviousMileage", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreviousMileage)
+            Me.columnCurrentMileage = New Global.System.Data.DataColumn("CurrentMileage", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrentMileage)
+            Me.columnIsPresetNextServiceDate = New Global.System.Data.DataColumn("IsPresetNextServiceDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsPresetNextServiceDate)
+            Me.columnNextServiceDate = New Global.System.Data.DataColumn("NextServiceDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNextServiceDate)
+            Me.columnAcWSMechanicID = New Global.System.Data.DataColumn("AcWSMechanicID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcWSMechanicID)
+            Me.columnAcWSMechanicName = New Global.System.Data.DataColumn("AcWSMechanicName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcWSMechanicName)
+            Me.columnNextServiceMileage = New Global.System.Data.DataColumn("NextServiceMileage", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNextServiceMileage)
+            Me.columnEyePractitioner = New Global.System.Data.DataColumn("EyePractitioner", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEyePractitioner)
+            Me.columnAcPOSOrderStatusID = New Global.System.Data.DataColumn("AcPOSOrderStatusID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcPOSOrderStatusID)
+            Me.columnRefNo = New Global.System.Data.DataColumn("RefNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefNo)
+            Me.columnRefundReason = New Global.System.Data.DataColumn("RefundReason", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefundReason)
+            Me.columnRefundReasonRemark = New Global.System.Data.DataColumn("RefundReasonRemark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefundReasonRemark)
+            Me.columnRefundApprovedBy = New Global.System.Data.DataColumn("RefundApprovedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefundApprovedBy)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcCSM", New Global.System.Data.DataColumn() {Me.columnDocumentNo}, true))
+            Me.columnDocumentNo.AllowDBNull = false
+            Me.columnDocumentNo.Unique = true
+            Me.columnDocumentNo.Caption = "Document Number"
+            Me.columnDocumentNo.MaxLength = 20
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.Caption = "Company ID"
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcLocationID.AllowDBNull = false
+            Me.columnAcLocationID.Caption = "Location ID"
+            Me.columnAcLocationID.MaxLength = 20
+            Me.columnAcTerminalID.AllowDBNull = false
+            Me.columnAcTerminalID.Caption = "Terminal ID"
+            Me.columnAcTerminalID.MaxLength = 20
+            Me.columnAcCustomerID.AllowDBNull = false
+            Me.columnAcCustomerID.Caption = "Customer ID"
+            Me.columnAcCustomerID.MaxLength = 20
+            Me.columnAcSalesmanID.AllowDBNull = false
+            Me.columnAcSalesmanID.Caption = "Salesman ID"
+            Me.columnAcSalesmanID.MaxLength = 20
+            Me.columnDocumentDate.AllowDBNull = false
+            Me.columnDocumentDate.Caption = "Document Date"
+            Me.columnDocumentTime.AllowDBNull = false
+            Me.columnDocumentTime.Caption = "Document Time"
+            Me.columnDocumentStatus.AllowDBNull = false
+            Me.columnDocumentStatus.Caption = "Document Status"
+            Me.columnDocumentStatus.MaxLength = 1
+            Me.columnAcPersonalID.AllowDBNull = false
+            Me.columnAcPersonalID.Caption = "Cashier ID"
+            Me.columnAcPersonalID.MaxLength = 20
+            Me.columnDocumentRemark.Caption = "Remark"
+            Me.columnDocumentRemark.MaxLength = 100
+            Me.columnTableNo.Caption = "Table Number"
+            Me.columnTableNo.MaxLength = 20
+            Me.columnPaxCount.AllowDBNull = false
+            Me.columnPaxCount.Caption = "Pax Count"
+            Me.columnAmountCash.AllowDBNull = false
+            Me.columnAmountCash.Caption = "Collected Cash"
+            Me.columnAmountCard.AllowDBNull = false
+            Me.columnAmountCard.Caption = "Collected Card"
+            Me.columnAmountOther.AllowDBNull = false
+            Me.columnAmountOther.Caption = "Collected Other"
+            Me.columnAmountChange.AllowDBNull = false
+            Me.columnAmountChange.Caption = "Change Amount"
+            Me.columnAmountGross.AllowDBNull = false
+            Me.columnAmountGross.Caption = "Gross Amount"
+            Me.columnAmountDiscount.AllowDBNull = false
+            Me.columnAmountDiscount.Caption = "Discount Amount"
+            Me.columnAmountGovernmentTax.AllowDBNull = false
+            Me.columnAmountGovernmentTax.Caption = "Government Tax Amount"
+            Me.columnAmountServiceCharge.AllowDBNull = false
+            Me.columnAmountServiceCharge.Caption = "Service Charge Amount"
+            Me.columnAmountBankCharge.AllowDBNull = false
+            Me.columnAmountBankCharge.Caption = "Bank Charge"
+            Me.columnAmountCentBalance.AllowDBNull = false
+            Me.columnAmountCentBalance.Caption = "Cent Balance"
+            Me.columnAmountNet.AllowDBNull = false
+            Me.columnAmountNet.Caption = "Net Amount"
+            Me.columnAmountFinal.AllowDBNull = false
+            Me.columnAmountFinal.Caption = "Final Amount"
+            Me.columnAcDiscountCode.Caption = "Discount Code"
+            Me.columnAcDiscountCode.MaxLength = 20
+            Me.columnDiscountReason.Caption = "Discount Reason"
+            Me.columnDiscountReason.MaxLength = 100
+            Me.columnRefundReceiptNo.Caption = "Refund Receipt Number"
+            Me.columnRefundReceiptNo.MaxLength = 20
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+            Me.columnIsDepositTransaction.AllowDBNull = false
+            Me.columnIsDepositTransaction.Caption = "Is Deposit Transaction"
+            Me.columnIsDepositTransaction.MaxLength = 1
+            Me.columnIsGSTFullTaxInv.AllowDBNull = false
+            Me.columnIsGSTFullTaxInv.Caption = "Is GST Full Tax Invoice"
+            Me.columnIsGSTFullTaxInv.MaxLength = 1
+            Me.columnAcCompanyName.Caption = "Company Name"
+            Me.columnAcCompanyName.MaxLength = 100
+            Me.columnAcLocationDesc.Caption = "Location Description"
+            Me.columnAcLocationDesc.MaxLength = 100
+            Me.columnAcCustomerName.Caption = "Customer Name"
+            Me.columnAcCustomerName.MaxLength = 100
+            Me.columnAcSalesmanName.Caption = "Salesman Name"
+            Me.columnAcSalesmanName.MaxLength = 100
+            Me.columnName.Caption = "Cashier Name"
+            Me.columnName.MaxLength = 100
+            Me.columnAcDiscountDesc.Caption = "Discount Description"
+            Me.columnAcDiscountDesc.MaxLength = 100
+            Me.columnAcCountryID.Caption = "Export To Country"
+            Me.columnAcCountryID.MaxLength = 20
+            Me.columnIsEnableGST.AllowDBNull = false
+            Me.columnIsEnableGST.Caption = "Is Enable GST"
+            Me.columnIsEnableGST.MaxLength = 1
+            Me.columnAmountGST.AllowDBNull = false
+            Me.columnAmountGST.Caption = "Tax Amount (Item)"
+            Me.columnAmountLocalGST.AllowDBNull = false
+            Me.columnAmountLocalGST.Caption = "Tax Amount (Local)"
+            Me.columnAmountGSTExclusive.AllowDBNull = false
+            Me.columnAmountGSTExclusive.Caption = "Tax Amount (Exclusive)"
+            Me.columnAmountLocalGSTExclusive.AllowDBNull = false
+            Me.columnAmountLocalGSTExclusive.Caption = "Tax Amount (Local Exclusive)"
+            Me.columnAcTaxIDServiceCharge.AllowDBNull = false
+            Me.columnAcTaxIDServiceCharge.Caption = "GST Code (Service Charge)"
+            Me.columnAcTaxIDServiceCharge.MaxLength = 20
+            Me.columnIsServiceChargeCompoundTax.AllowDBNull = false
+            Me.columnIsServiceChargeCompoundTax.Caption = "Service Charge (GST Inclusive)"
+            Me.columnIsServiceChargeCompoundTax.MaxLength = 1
+            Me.columnAmountServiceChargeGSTAmount.AllowDBNull = false
+            Me.columnAmountServiceChargeGSTAmount.Caption = "GST Amount (Service Charge)"
+            Me.columnAmountServiceChargeWithGSTAmount.AllowDBNull = false
+            Me.columnAmountServiceChargeWithGSTAmount.Caption = "Service Charge (With GST)"
+            Me.columnAmountServiceChargeWithoutGSTAmount.AllowDBNull = false
+            Me.columnAmountServiceChargeWithoutGSTAmount.Caption = "Service Charge (Without GST)"
+            Me.columnAmountItemAmountTotal.AllowDBNull = false
+            Me.columnAmountItemAmountTotal.Caption = "Item Amount Total (Before Discount)"
+            Me.columnAmountItemDiscountTotal.AllowDBNull = false
+            Me.columnAmountItemDiscountTotal.Caption = "Item Discount Total"
+            Me.columnAmountGSTTotal.AllowDBNull = false
+            Me.columnAmountGSTTotal.Caption = "Tax Total"
+            Me.columnAmountOtherBalance.AllowDBNull = false
+            Me.columnAmountOtherBalance.Caption = "Other Balance Amount"
+            Me.columnAcAccountDepartmentID.AllowDBNull = false
+            Me.columnAcAccountDepartmentID.Caption = "Account Department ID"
+            Me.columnAcAccountDepartmentID.MaxLength = 20
+            Me.columnAcAccountJobID.AllowDBNull = false
+            Me.columnAcAccountJobID.Caption = "Account Job ID"
+            Me.columnAcAccountJobID.MaxLength = 20
+            Me.columnAccountNoBankCharge.AllowDBNull = false
+            Me.columnAccountNoBankCharge.Caption = "Account Number (Bank Charge)"
+            Me.columnAccountNoBankCharge.MaxLength = 20
+            Me.columnAccountNoServiceCharge.AllowDBNull = false
+            Me.columnAccountNoServiceCharge.Caption = "Account Number (Service Charge)"
+            Me.columnAccountNoServiceCharge.MaxLength = 20
+            Me.columnAccountNoServiceChargeGST.AllowDBNull = false
+            Me.columnAccountNoServiceChargeGST.Caption = "Account Number (Service Charge GST)"
+            Me.columnAccountNoServiceChargeGST.MaxLength = 20
+            Me.columnAccountNoDiscount.AllowDBNull = false
+            Me.columnAccountNoDiscount.Caption = "Account Number (Sales Discount)"
+            Me.columnAccountNoDiscount.MaxLength = 20
+            Me.columnAccountNoTax.AllowDBNull = false
+            Me.columnAccountNoTax.Caption = "Account Number (Sales Tax)"
+            Me.columnAccountNoTax.MaxLength = 20
+            Me.columnAccountNoRoundCent.AllowDBNull = false
+            Me.columnAccountNoRoundCent.Caption = "Account Number (Round Cent)"
+            Me.columnAccountNoRoundCent.MaxLength = 20
+            Me.columnAccountNoOtherBalance.AllowDBNull = false
+            Me.columnAccountNoOtherBalance.Caption = "Account Number (Other Balance)"
+            Me.columnAccountNoOtherBalance.MaxLength = 20
+            Me.columnAccountNoSalesCashCollect.AllowDBNull = false
+            Me.columnAccountNoSalesCashCollect.Caption = "Account Number (Sales Cash Collect)"
+            Me.columnAccountNoSalesCashCollect.MaxLength = 20
+            Me.columnAcCountryName.Caption = "Country Name"
+            Me.columnAcCountryName.MaxLength = 100
+            Me.columnAccountDescBankCharge.AllowDBNull = false
+            Me.columnAccountDescBankCharge.Caption = "Account Description (Bank Charge)"
+            Me.columnAccountDescBankCharge.MaxLength = 100
+            Me.columnAccountDescServiceCharge.AllowDBNull = false
+            Me.columnAccountDescServiceCharge.Caption = "Account Description (Service Charge)"
+            Me.columnAccountDescServiceCharge.MaxLength = 100
+            Me.columnAccountDescServiceChargeGST.AllowDBNull = false
+            Me.columnAccountDescServiceChargeGST.Caption = "Account Description (Service Charge GST)"
+            Me.columnAccountDescServiceChargeGST.MaxLength = 100
+            Me.columnAccountDescTax.AllowDBNull = false
+            Me.columnAccountDescTax.Caption = "Account Description (Sales Tax)"
+            Me.columnAccountDescTax.MaxLength = 100
+            Me.columnAccountDescDiscount.AllowDBNull = false
+            Me.columnAccountDescDiscount.Caption = "Account Description (Sales Discount)"
+            Me.columnAccountDescDiscount.MaxLength = 100
+            Me.columnAccountDescRoundCent.AllowDBNull = false
+            Me.columnAccountDescRoundCent.Caption = "Account Description (Round Cent)"
+            Me.columnAccountDescRoundCent.MaxLength = 100
+            Me.columnAccountDescOtherBalance.AllowDBNull = false
+            Me.columnAccountDescOtherBalance.Caption = "Account Description (Other Balance)"
+            Me.columnAccountDescOtherBalance.MaxLength = 100
+            Me.columnAccountDescSalesCashCollect.AllowDBNull = false
+            Me.columnAccountDescSalesCashCollect.Caption = "Account Description (Sales Cash Collect)"
+            Me.columnAccountDescSalesCashCollect.MaxLength = 100
+            Me.columnAcAccountDepartmentDesc.AllowDBNull = false
+            Me.columnAcAccountDepartmentDesc.Caption = "Account Department Description"
+            Me.columnAcAccountDepartmentDesc.MaxLength = 100
+            Me.columnAcAccountJobDesc.AllowDBNull = false
+            Me.columnAcAccountJobDesc.Caption = "Account Job Description"
+            Me.columnAcAccountJobDesc.MaxLength = 100
+            Me.columnShipToRemark.Caption = "Ship To Remark"
+            Me.columnShipToRemark.MaxLength = 100
+            Me.columnShipToShipVia.Caption = "Ship To Ship Via"
+            Me.columnShipToShipVia.MaxLength = 20
+            Me.columnShipToAddress1.Caption = "Ship To Address 1"
+            Me.columnShipToAddress2.Caption = "Ship To Address 2"
+            Me.columnShipToAddress2.MaxLength = 100
+            Me.columnShipToAddress3.Caption = "Ship To Address 3"
+            Me.columnShipToAddress3.MaxLength = 100
+            Me.columnShipToAddress4.Caption = "Ship To Address 4"
+            Me.columnShipToAddress4.MaxLength = 100
+            Me.columnShipToPhone1.Caption = "Ship To Phone 1"
+            Me.columnShipToPhone1.MaxLength = 100
+            Me.columnShipToPhone2.Caption = "Ship To Phone 2"
+            Me.columnShipToPhone2.MaxLength = 100
+            Me.columnShipToFax.Caption = "Ship To Fax"
+            Me.columnShipToFax.MaxLength = 100
+            Me.columnShipToContact1.Caption = "Ship To Contact 1"
+            Me.columnShipToContact1.MaxLength = 100
+            Me.columnShipToContact2.Caption = "Ship To Contact 2"
+            Me.columnShipToContact2.MaxLength = 100
+            Me.columnShipToAttention.Caption = "Ship To Attention"
+            Me.columnShipToAttention.MaxLength = 100
+            Me.columnIsRoundCent.AllowDBNull = false
+            Me.columnIsRoundCent.Caption = "Round Cent"
+            Me.columnIsRoundCent.MaxLength = 1
+            Me.columnExportDeclarationNumber.Caption = "Export Declaration Number"
+            Me.columnExportDeclarationNumber.MaxLength = 30
+            Me.columnAcDocumentChannelID.Caption = "Document Channel ID"
+            Me.columnAcDocumentChannelID.MaxLength = 20
+            Me.columnAcDocumentChannelOrderID.Caption = "Document Channel Order ID"
+            Me.columnAcDocumentChannelOrderID.MaxLength = 50
+            Me.columnIsEnableSLT.AllowDBNull = false
+            Me.columnIsEnableSLT.Caption = "Is Enable SLT"
+            Me.columnIsEnableSLT.MaxLength = 1
+            Me.columnIsEnableSVT.AllowDBNull = false
+            Me.columnIsEnableSVT.Caption = "Is Enable SVT"
+            Me.columnIsEnableSVT.MaxLength = 1
+            Me.columnSSTExemptionCertNumber.Caption = "SST Exemption Cert Number"
+            Me.columnSSTExemptionCertNumber.MaxLength = 30
+            Me.columnAcShippingMethodID.Caption = "Shipping Method ID"
+            Me.columnAcShippingMethodID.MaxLength = 20
+            Me.columnAcShippingMethodDesc.Caption = "Shipping Method Description"
+            Me.columnAcShippingMethodDesc.MaxLength = 100
+            Me.columnMatchPaymentCode.Caption = "Matched Payment Code"
+            Me.columnMatchPaymentCardNumber.Caption = "Matched Payment Card Number"
+            Me.columnMatchPaymentApprovalCode.Caption = "Matched Payment Approval Code"
+            Me.columnIsEnableEInvoiceMYS.AllowDBNull = false
+            Me.columnIsEnableEInvoiceMYS.Caption = "Enabled E-Invoice"
+            Me.columnIsEnableEInvoiceMYS.DefaultValue = CType("N",String)
+            Me.columnIsEnableEInvoiceMYS.MaxLength = 1
+            Me.columnAcEInvoiceDocumentFlowID.AllowDBNull = false
+            Me.columnAcEInvoiceDocumentFlowID.Caption = "Document Flow ID (E-Invoice)"
+            Me.columnAcEInvoiceDocumentFlowID.DefaultValue = CType("Open",String)
+            Me.columnAcEInvoiceDocumentFlowID.MaxLength = 100
+            Me.columnAcEInvoiceDocumentStatusID.Caption = "Document Status ID (E-Invoice)"
+            Me.columnAcEInvoiceDocumentStatusID.MaxLength = 40
+            Me.columnAcEInvoiceDocumentOverallStatusID.Caption = "Document Overall Status ID (E-Invoice)"
+            Me.columnAcEInvoiceDocumentOverallStatusID.MaxLength = 40
+            Me.columnConsolidatedEInvoiceEligibleSubmitDateFrom.Caption = "Consolidated E-Invoice Eligible Submit Date From"
+            Me.columnConsolidatedEInvoiceEligibleSubmitDateTo.Caption = "Consolidated E-Invoice Eligible Submit Date To"
+            Me.columnConsolidatedEInvoiceScheduledSubmitDate.Caption = "Consolidated E-Invoice Eligible Submit Date"
+            Me.columnEInvoiceEligibleSubmitDateFrom.Caption = "E-Invoice Eligible Submit Date From"
+            Me.columnEInvoiceEligibleSubmitDateTo.Caption = "E-Invoice Eligible Submit Date To"
+            Me.columnEInvoiceEligibleScheduledSubmitDate.Caption = "E-Invoice Eligible Submit Date"
+            Me.columnEInvoiceEligibleRequestRejectDateFrom.Caption = "E-Invoice Eligible Request Reject Date From"
+            Me.columnEInvoiceEligibleRequestRejectDateTo.Caption = "E-Invoice Eligible Request Reject Date To"
+            Me.columnEInvoiceEligibleCancelDateFrom.Caption = "E-Invoice Eligible Cancel Date From"
+            Me.columnEInvoiceEligibleCancelDateTo.Caption = "E-Invoice Eligible Cancel Date To"
+            Me.columnIsConsolidatedEInvoice.Caption = "Is Consolidated E-Invoice"
+            Me.columnIsConsolidatedEInvoice.DefaultValue = CType("N",String)
+            Me.columnIsConsolidatedEInvoice.MaxLength = 1
+            Me.columnEInvoiceDocumentNumber_Consolidated.Caption = "Document Number (Consolidated) (E-Invoice)"
+            Me.columnEInvoiceDocumentNumber_Consolidated.MaxLength = 50
+            Me.columnEInvoiceRegName_Supplier.Caption = "Supplier Registration Name (F1) (E-Invoice)"
+            Me.columnEInvoiceRegName_Buyer.Caption = "Buyer Registration Name (F2) (E-Invoice)"
+            Me.columnEInvoiceRegName_Buyer.MaxLength = 300
+            Me.columnEInvoiceRegTIN_Supplier.Caption = "Supplier TIN (F3) (E-Invoice)"
+            Me.columnEInvoiceRegTIN_Supplier.MaxLength = 40
+            Me.columnEInvoiceRegNumber_Supplier.Caption = "Supplier Registration Number (F4) (E-Invoice)"
+            Me.columnEInvoiceRegNumber_Supplier.MaxLength = 40
+            Me.columnEInvoiceSupplierRegType.Caption = "Supplier Registration Number Type (F4) (E-Invoice)"
+            Me.columnEInvoiceSupplierRegType.DefaultValue = CType("BRN",String)
+            Me.columnEInvoiceSupplierRegType.MaxLength = 20
+            Me.columnEInvoiceRegSSTNumber_Supplier.Caption = "Supplier SST Number (F5) (E-Invoice)"
+            Me.columnEInvoiceRegSSTNumber_Supplier.MaxLength = 40
+            Me.columnEInvoiceRegTourismTaxRegNumber_Supplier.Caption = "Supplier Tourism Tax Number (F6) (E-Invoice)"
+            Me.columnEInvoiceRegTourismTaxRegNumber_Supplier.MaxLength = 40
+            Me.columnEInvoiceRegEmail_Supplier.Caption = "Supplier Email (F7) (E-Invoice)"
+            Me.columnEInvoiceRegEmail_Supplier.MaxLength = 320
+            Me.columnAcEInvoiceSupplierMSICID_Supplier.Caption = "Supplier MSIC ID (F8) (E-Invoice)"
+            Me.columnAcEInvoiceSupplierMSICID_Supplier.MaxLength = 5
+            Me.columnEInvoiceRegBusinessActivityDescription_Supplier.Caption = "Supplier Business Activity Description (F9) (E-Invoice)"
+            Me.columnEInvoiceRegBusinessActivityDescription_Supplier.MaxLength = 320
+            Me.columnEInvoiceRegTIN_Buyer.Caption = "Buyer TIN (F10) (E-Invoice)"
+            Me.columnEInvoiceRegTIN_Buyer.MaxLength = 40
+            Me.columnEInvoiceRegNumber_Buyer.Caption = "Buyer Registration Number (F11) (E-Invoice)"
+            Me.columnEInvoiceRegNumber_Buyer.MaxLength = 40
+            Me.columnEInvoiceBuyerRegType.Caption = "Buyer Registration Number Type (F11) (E-Invoice)"
+            Me.columnEInvoiceBuyerRegType.DefaultValue = CType("BRN",String)
+            Me.columnEInvoiceBuyerRegType.MaxLength = 20
+            Me.columnEInvoiceRegSSTNumber_Buyer.Caption = "Buyer SST Number (F12) (E-Invoice)"
+            Me.columnEInvoiceRegSSTNumber_Buyer.MaxLength = 40
+            Me.columnEInvoiceRegEmail_Buyer.Caption = "Buyer Email (F13) (E-Invoice)"
+            Me.columnEInvoiceRegEmail_Buyer.MaxLength = 320
+            Me.columnEInvoiceAddressLine0_Supplier.Caption = "Supplier Address Line 0 (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressLine0_Supplier.MaxLength = 150
+            Me.columnEInvoiceAddressLine1_Supplier.Caption = "Supplier Address Line 1 (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressLine1_Supplier.MaxLength = 150
+            Me.columnEInvoiceAddressLine2_Supplier.Caption = "Supplier Address Line 2 (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressLine2_Supplier.MaxLength = 150
+            Me.columnEInvoiceAddressPostalZone_Supplier.Caption = "Supplier Address Postal Zone (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressPostalZone_Supplier.MaxLength = 50
+            Me.columnEInvoiceAddressCityName_Supplier.Caption = "Supplier Address City Name (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressCityName_Supplier.MaxLength = 50
+            Me.columnAcEInvoiceAddressStateID_Supplier.Caption = "Supplier Address State ID (F14) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateID_Supplier.MaxLength = 20
+            Me.columnAcEInvoiceAddressCountryID_Supplier.Caption = "Supplier Address Country ID (F14) (E-Invoice)"
+            Me.columnAcEInvoiceAddressCountryID_Supplier.MaxLength = 20
+            Me.columnEInvoiceAddressLine0_Buyer.Caption = "Buyer Address Line 0 (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressLine0_Buyer.MaxLength = 150
+            Me.columnEInvoiceAddressLine1_Buyer.Caption = "Buyer Address Line 1 (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressLine1_Buyer.MaxLength = 150
+            Me.columnEInvoiceAddressLine2_Buyer.Caption = "Buyer Address Line 2 (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressLine2_Buyer.MaxLength = 150
+            Me.columnEInvoiceAddressPostalZone_Buyer.Caption = "Buyer Address Postal Zone (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressPostalZone_Buyer.MaxLength = 50
+            Me.columnEInvoiceAddressCityName_Buyer.Caption = "Buyer Address City Name (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressCityName_Buyer.MaxLength = 50
+            Me.columnAcEInvoiceAddressStateID_Buyer.Caption = "Buyer Address State ID (F15) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateID_Buyer.MaxLength = 20
+            Me.columnAcEInvoiceAddressCountryID_Buyer.Caption = "Buyer Address Country ID (F15) (E-Invoice)"
+            Me.columnAcEInvoiceAddressCountryID_Buyer.MaxLength = 20
+            Me.columnEInvoiceRegContactNumber_Supplier.Caption = "Supplier Contact Number (F16) (E-Invoice)"
+            Me.columnEInvoiceRegContactNumber_Supplier.MaxLength = 15
+            Me.columnEInvoiceRegContactNumber_Buyer.Caption = "Buyer Contact Number (F17) (E-Invoice)"
+            Me.columnEInvoiceRegContactNumber_Buyer.MaxLength = 15
+            Me.columnEInvoiceVersion.Caption = "E-Invoice Version (F18) (E-Invoice)"
+            Me.columnEInvoiceVersion.MaxLength = 20
+            Me.columnAcEInvoiceDocumentTypeID.Caption = "E-Invoice Type ID (F19) (E-Invoice)"
+            Me.columnAcEInvoiceDocumentTypeID.MaxLength = 20
+            Me.columnEInvoiceDocumentNumber.Caption = "E-Invoice Code / Number (F20) (E-Invoice)"
+            Me.columnEInvoiceDocumentNumber.MaxLength = 50
+            Me.columnEInvoiceValidationUUID_Original.Caption = "Original E-Invoice Validated UUID (F21) (E-Invoice)"
+            Me.columnEInvoiceValidationUUID_Original.MaxLength = 40
+            Me.columnEInvoiceCancelReason.Caption = "Cancel Reason (F21) (E-Invoice)"
+            Me.columnEInvoiceCancelReason.MaxLength = 300
+            Me.columnEInvoiceDate.Caption = "E-Invoice Date (F22) (E-Invoice)"
+            Me.columnEInvoiceDateTime.Caption = "E-Invoice Date && Time (F22) (E-Invoice)"
+            Me.columnEInvoiceIssuerDigitalSignature.Caption = "Issuer Digital Signature (F23) (E-Invoice)"
+            Me.columnAcEInvoiceCurrencyID.Caption = "Currency ID (F24) (E-Invoice)"
+            Me.columnAcEInvoiceCurrencyID.MaxLength = 5
+            Me.columnEInvoiceCurrencyRate.AllowDBNull = false
+            Me.columnEInvoiceCurrencyRate.Caption = "Currency Rate (F25) (E-Invoice)"
+            Me.columnEInvoiceCurrencyRate.DefaultValue = CType(0,Decimal)
+            Me.columnAcEInvoiceBillingFrequencyID.Caption = "Billing Frequency ID (F26) (E-Invoice)"
+            Me.columnAcEInvoiceBillingFrequencyID.MaxLength = 20
+            Me.columnEInvoiceBillingPeriodStartDate.Caption = "Billing Period Start Date (F27) (E-Invoice)"
+            Me.columnEInvoiceBillingPeriodEndDate.Caption = "Billing Period End Date (F27) (E-Invoice)"
+            Me.columnAcEInvoiceItemTaxTypeID_Document.Caption = "Tax Type ID (Invoice Level) (F31) (E-Invoice)"
+            Me.columnAcEInvoiceItemTaxTypeID_Document.MaxLength = 20
+            Me.columnEInvoiceDocumentTaxAmountPerTaxType.AllowDBNull = false
+            Me.columnEInvoiceDocumentTaxAmountPerTaxType.Caption = "Tax Amount of Tax Type (Invoice Level) (F33) (E-Invoice)"
+            Me.columnEInvoiceDocumentTaxAmountPerTaxType.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType.AllowDBNull = false
+            Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType.Caption = "Taxable Amount of Tax Type (Invoice Level) (F42) (E-Invoice)"
+            Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceDocumentTaxExemptionDetails.Caption = "Tax Exemption Details (Invoice Level) (F34) (E-Invoice)"
+            Me.columnEInvoiceDocumentTaxExemptionDetails.MaxLength = 300
+            Me.columnEInvoiceDocumentAmountExemptedFromTax.AllowDBNull = false
+            Me.columnEInvoiceDocumentAmountExemptedFromTax.Caption = "Amount Exemption from Tax (Invoice Level) (F35) (E-Invoice)"
+            Me.columnEInvoiceDocumentAmountExemptedFromTax.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalExcludingTax.AllowDBNull = false
+            Me.columnEInvoiceTotalExcludingTax.Caption = "Total Excluding Tax (F37) (E-Invoice)"
+            Me.columnEInvoiceTotalExcludingTax.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalIncludingTax.AllowDBNull = false
+            Me.columnEInvoiceTotalIncludingTax.Caption = "Total Including Tax (F38) (E-Invoice)"
+            Me.columnEInvoiceTotalIncludingTax.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalNetAmount.AllowDBNull = false
+            Me.columnEInvoiceTotalNetAmount.Caption = "Total Net Amount (F39) (E-Invoice)"
+            Me.columnEInvoiceTotalNetAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalDiscountValue.AllowDBNull = false
+            Me.columnEInvoiceTotalDiscountValue.Caption = "Total Discount Value (F46 Total of Item and Invoice Level) (E-Invoice)"
+            Me.columnEInvoiceTotalDiscountValue.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalFeeChargeAmount.AllowDBNull = false
+            Me.columnEInvoiceTotalFeeChargeAmount.Caption = "Total Fee Charge Amount (F48 Total of Item and Invoice Level) (E-Invoice)"
+            Me.columnEInvoiceTotalFeeChargeAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalTaxAmount.AllowDBNull = false
+            Me.columnEInvoiceTotalTaxAmount.Caption = "Total Tax Amount (F33 Total of Items and Invoice Level) (E-Invoice)"
+            Me.columnEInvoiceTotalTaxAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalPayableAmount.AllowDBNull = false
+            Me.columnEInvoiceTotalPayableAmount.Caption = "Total Payable Amount (F40) (E-Invoice)"
+            Me.columnEInvoiceTotalPayableAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceRoundingAmount.AllowDBNull = false
+            Me.columnEInvoiceRoundingAmount.Caption = "Rounding Amount (F41) (E-Invoice)"
+            Me.columnAcEInvoicePaymentModeID.Caption = "Payment Mode ID (F49) (E-Invoice)"
+            Me.columnAcEInvoicePaymentModeID.MaxLength = 20
+            Me.columnEInvoiceSupplierBankAccountNumber.Caption = "Supplier Bank Account Number (F50) (E-Invoice)"
+            Me.columnEInvoiceSupplierBankAccountNumber.MaxLength = 150
+            Me.columnEInvoicePaymentTerms.Caption = "Payment Terms (F51) (E-Invoice)"
+            Me.columnEInvoicePaymentTerms.MaxLength = 300
+            Me.columnEInvoicePrePaymentAmount.AllowDBNull = false
+            Me.columnEInvoicePrePaymentAmount.Caption = "PrePayment Amount (F52) (E-Invoice)"
+            Me.columnEInvoicePrePaymentDate.Caption = "PrePayment Date (F53) (E-Invoice)"
+            Me.columnEInvoicePrePaymentDateTime.Caption = "PrePayment Date && Time (F53) (E-Invoice)"
+            Me.columnEInvoicePrePaymentReferenceNumber.Caption = "PrePayment Reference Number (F54) (E-Invoice)"
+            Me.columnEInvoicePrePaymentReferenceNumber.MaxLength = 150
+            Me.columnEInvoiceBillReferenceNumber.Caption = "Bill Reference Number (F55) (E-Invoice)"
+            Me.columnEInvoiceBillReferenceNumber.MaxLength = 150
+            Me.columnEInvoiceIsShippingRecipientApplicable.AllowDBNull = false
+            Me.columnEInvoiceIsShippingRecipientApplicable.Caption = "Shipping Recipient Applicable (E-Invoice)"
+            Me.columnEInvoiceIsShippingRecipientApplicable.DefaultValue = CType("N",String)
+            Me.columnEInvoiceIsShippingRecipientApplicable.MaxLength = 1
+            Me.columnEInvoiceIsBillingSameAsShipping.AllowDBNull = false
+            Me.columnEInvoiceIsBillingSameAsShipping.Caption = "Billing Same as Shipping (E-Invoice)"
+            Me.columnEInvoiceIsBillingSameAsShipping.DefaultValue = CType("Y",String)
+            Me.columnEInvoiceIsBillingSameAsShipping.MaxLength = 1
+            Me.columnEInvoiceShippingRecipientName.Caption = "Shipping Recipient Name (Appx 2-A F1) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientName.MaxLength = 300
+            Me.columnEInvoiceShippingRecipientAddressLine0.Caption = "Shipping Recipient Address Line 0 (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressLine0.MaxLength = 150
+            Me.columnEInvoiceShippingRecipientAddressLine1.Caption = "Shipping Recipient Address Line 1 (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressLine1.MaxLength = 150
+            Me.columnEInvoiceShippingRecipientAddressLine2.Caption = "Shipping Recipient Address Line 2 (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressLine2.MaxLength = 150
+            Me.columnEInvoiceShippingRecipientAddressPostalZone.Caption = "Shipping Recipient Address Postal Zone (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressPostalZone.MaxLength = 50
+            Me.columnEInvoiceShippingRecipientAddressCityName.Caption = "Shipping Recipient Address City Name (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressCityName.MaxLength = 50
+            Me.columnAcEInvoiceAddressStateID_ShippingRecipient.Caption = "Shipping Recipient Address State ID (Appx 2-A F2) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateID_ShippingRecipient.MaxLength = 20
+            Me.columnAcEInvoiceAddressCountryID_ShippingRecipient.Caption = "Shipping Recipient Address Country ID (Appx 2-A F2) (E-Invoice)"
+            Me.columnAcEInvoiceAddressCountryID_ShippingRecipient.MaxLength = 20
+            Me.columnEInvoiceShippingRecipientTIN.Caption = "Shipping Recipient TIN (Appx 2-A F3) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientTIN.MaxLength = 40
+            Me.columnEInvoiceShippingRecipientRegNumber.Caption = "Shipping Recipient Registration Number (Appx 2-A F4) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientRegNumber.MaxLength = 40
+            Me.columnEInvoiceShippingRecipientRegType.Caption = "Shipping Recipient Registration Number Type (Appx 2-A F4) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientRegType.DefaultValue = CType("BRN",String)
+            Me.columnEInvoiceShippingRecipientRegType.MaxLength = 20
+            Me.columnEInvoiceCustomsFormReferenceNumber.Caption = "Reference Number of Custom (Appx 2-B F1) (E-Invoice)"
+            Me.columnEInvoiceIncoterms.Caption = "Reference Number of Custom (Appx 2-B F2) (E-Invoice)"
+            Me.columnEInvoiceIncoterms.MaxLength = 3
+            Me.columnEInvoiceFreeTradeAgreement.Caption = "Free Trade Agreement (FTA) (Appx 2-C F2)"
+            Me.columnEInvoiceFreeTradeAgreement.MaxLength = 300
+            Me.columnEInvoiceAuthorisationNumberForCertifiedExporter.Caption = "Authorisation Number (Appx 2-C F3) (E-Invoice)"
+            Me.columnEInvoiceAuthorisationNumberForCertifiedExporter.MaxLength = 300
+            Me.columnEInvoiceCustomsFormNo2ReferenceNumber.Caption = "Form No. 2 Ref Number (Appx 2-C F4) (E-Invoice)"
+            Me.columnEInvoiceCustomsFormNo2ReferenceNumber.MaxLength = 12
+            Me.columnEInvoiceAdditionalDiscountAmount.Caption = "Additional Discount Amount (Not in Guideline but in API) (E-Invoice)"
+            Me.columnEInvoiceAdditionalDiscountAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceAdditionalFeeAmount.Caption = "Additional Fee Amount (Not in Guideline but in API) (E-Invoice)"
+            Me.columnEInvoiceAdditionalFeeAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceOtherChargesIsEnabled.AllowDBNull = false
+            Me.columnEInvoiceOtherChargesIsEnabled.Caption = "Other Charges Is Enabled (Appx 2-C F6) (E-Invoice)"
+            Me.columnEInvoiceOtherChargesIsEnabled.DefaultValue = CType("N",String)
+            Me.columnEInvoiceOtherChargesIsEnabled.MaxLength = 1
+            Me.columnEInvoiceOtherChargesAmount.Caption = "Other Charges Amount (Appx 2-C F6) (E-Invoice)"
+            Me.columnEInvoiceOtherChargesAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceOtherChargesReason.Caption = "Other Charges Reason (Appx 2-C F6) (E-Invoice)"
+            Me.columnEInvoiceOtherChargesReason.MaxLength = 300
+            Me.columnEInvoiceSubmissionUUID.Caption = "Submission UUID (E-Invoice)"
+            Me.columnEInvoiceSubmissionUUID.MaxLength = 40
+            Me.columnEInvoiceValidationUUID.Caption = "Validation UUID (E-Invoice)"
+            Me.columnEInvoiceValidationUUID.MaxLength = 40
+            Me.columnEInvoiceValidationDateTime.Caption = "Validation Date && Time (E-Invoice)"
+            Me.columnEInvoiceValidationDate.Caption = "Validation Date (E-Invoice)"
+            Me.columnEInvoiceValidationLink.Caption = "Validation Link (E-Invoice)"
+            Me.columnEInvoiceProcessStamp.AllowDBNull = false
+            Me.columnEInvoiceProcessStamp.Caption = "Process Stamp (E-Invoice)"
+            Me.columnEInvoiceProcessStamp.DefaultValue = CType(0,Integer)
+            Me.columnEInvoiceProcessName.Caption = "Process Name (E-Invoice)"
+            Me.columnEInvoiceProcessName.MaxLength = 100
+            Me.columnEInvoiceProcessBy.Caption = "Process By (E-Invoice)"
+            Me.columnEInvoiceProcessBy.MaxLength = 40
+            Me.columnEInvoiceProcessStartDate.Caption = "Process Start Time (E-Invoice)"
+            Me.columnEInvoiceProcessEndDate.Caption = "Process End Time (E-Invoice)"
+            Me.columnEInvoiceProcessLog.Caption = "Process Log (E-Invoice)"
+            Me.columnEInvoiceTELBEBEXSelfServiceUrl.Caption = "Smart E-Invoice Platform Self Service Url (E-Invoice)"
+            Me.columnAcEInvoiceDocumentOverallFlowID.AllowDBNull = false
+            Me.columnAcEInvoiceDocumentOverallFlowID.Caption = "Document Overall Flow ID (E-Invoice)"
+            Me.columnAcEInvoiceDocumentOverallFlowID.DefaultValue = CType("Open",String)
+            Me.columnAcEInvoiceDocumentOverallFlowID.MaxLength = 100
+            Me.columnAcEInvoiceAddressStateDesc_Supplier.Caption = "Supplier Address State Description (F14) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateDesc_Supplier.MaxLength = 100
+            Me.columnAcEInvoiceAddressStateDesc_Buyer.Caption = "Buyer Address State Description (F15) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateDesc_Buyer.MaxLength = 100
+            Me.columnAcEInvoiceAddressStateDesc_ShippingRecipient.Caption = "Shipping Recipient Address State Description (Appx 2-A F2) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateDesc_ShippingRecipient.MaxLength = 100
+            Me.columnAcEInvoiceDocumentTypeDesc.Caption = "Document Type Description (F19) (E-Invoice)"
+            Me.columnAcEInvoiceDocumentTypeDesc.MaxLength = 100
+            Me.columnAcEInvoicePaymentModeDesc.Caption = "Payment Mode Description (F49) (E-Invoice)"
+            Me.columnAcEInvoicePaymentModeDesc.MaxLength = 100
+            Me.columnAcEInvoiceItemTaxTypeDesc_Document.Caption = "Tax Type Description (Invoice Level) (F31) (E-Invoice)"
+            Me.columnAcEInvoiceItemTaxTypeDesc_Document.MaxLength = 100
+            Me.columnEInvoiceMatchType.Caption = "E-Invoice Match Type"
+            Me.columnEInvoiceMatchType.MaxLength = 20
+            Me.columnEInvoiceMatchDocumentNo.Caption = "E-Invoice Match Document No"
+            Me.columnEInvoiceMatchDocumentNo.MaxLength = 20
+            Me.columnEInvoiceMatchReferenceNumber.Caption = "E-Invoice Match Reference Number"
+            Me.columnEInvoiceMatchReferenceNumber.MaxLength = 20
+            Me.columnPreviousMileage.Caption = "Previous Mileage"
+            Me.columnCurrentMileage.Caption = "Current Mileage"
+            Me.columnIsPresetNextServiceDate.Caption = "Is Preset Next Service Date"
+            Me.columnIsPresetNextServiceDate.MaxLength = 1
+            Me.columnNextServiceDate.Caption = "Next Service Date"
+            Me.columnAcWSMechanicID.Caption = "Mechanic ID"
+            Me.columnAcWSMechanicID.MaxLength = 20
+            Me.columnAcWSMechanicName.Caption = "Mechanic Name"
+            Me.columnAcWSMechanicName.MaxLength = 100
+            Me.columnNextServiceMileage.Caption = "Next Service Mileage"
+            Me.columnNextServiceMileage.DefaultValue = CType(0,Integer)
+            Me.columnEyePractitioner.Caption = "Eye Practitioner"
+            Me.columnEyePractitioner.MaxLength = 20
+            Me.columnAcPOSOrderStatusID.Caption = "Order Status ID"
+            Me.columnAcPOSOrderStatusID.MaxLength = 20
+            Me.columnRefNo.Caption = "Ref No"
+            Me.columnRefNo.MaxLength = 20
+            Me.columnRefundReason.MaxLength = 200
+            Me.columnRefundReasonRemark.MaxLength = 200
+            Me.columnRefundApprovedBy.MaxLength = 20
+            Me.columnIsSVDP = New Global.System.Data.DataColumn("IsSVDP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsSVDP)
+            Me.columnIsSVDP.DefaultValue = CType("N",String)
+            Me.columnIsSVDP.MaxLength = 1
+        End Sub
+        
+    End Class
+    
+End Class

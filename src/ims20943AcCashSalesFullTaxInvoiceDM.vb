@@ -1,0 +1,5 @@
+Option Explicit On
+
+Partial Class ims20943AcCashSalesFullTaxInvoiceDM
+
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class ims20960AcFileIntegrateMDM
+End Class

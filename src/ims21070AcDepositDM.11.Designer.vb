@@ -1,0 +1,524 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims21070AcDepositDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcCSDDepositOpticalContactLensDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcCSDDepositOpticalContactLensRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcCSDDepositOpticalContactLensID = New Global.System.Data.DataColumn("AcCSDDepositOpticalContactLensID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCSDDepositOpticalContactLensID)
+            Me.columnDocumentNo = New Global.System.Data.DataColumn("DocumentNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentNo)
+            Me.columnItemNo = New Global.System.Data.DataColumn("ItemNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemNo)
+            Me.columnItemDisplaySeq = New Global.System.Data.DataColumn("ItemDisplaySeq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemDisplaySeq)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcStockID = New Global.System.Data.DataColumn("AcStockID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockID)
+            Me.columnAcStockUOMID = New Global.System.Data.DataColumn("AcStockUOMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMID)
+            Me.columnRightSPHCL = New Global.System.Data.DataColumn("RightSPHCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightSPHCL)
+            Me.columnRightCYLCL = New Global.System.Data.DataColumn("RightCYLCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightCYLCL)
+            Me.columnRightAXISCL = New Global.System.Data.DataColumn("RightAXISCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightAXISCL)
+            Me.columnRightCOLCL = New Global.System.Data.DataColumn("RightCOLCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightCOLCL)
+            Me.columnRightBCCL = New Global.System.Data.DataColumn("RightBCCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightBCCL)
+            Me.columnRightDIACL = New Global.System.Data.DataColumn("RightDIACL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightDIACL)
+            Me.columnRightNearAddCL = New Global.System.Data.DataColumn("RightNearAddCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightNearAddCL)
+            Me.columnLeftSPHCL = New Global.System.Data.DataColumn("LeftSPHCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftSPHCL)
+            Me.columnLeftCYLCL = New Global.System.Data.DataColumn("LeftCYLCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftCYLCL)
+            Me.columnLeftAXISCL = New Global.System.Data.DataColumn("LeftAXISCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftAXISCL)
+            Me.columnLeftCOLCL = New Global.System.Data.DataColumn("LeftCOLCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftCOLCL)
+            Me.columnLeftBCCL = New Global.System.Data.DataColumn("LeftBCCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftBCCL)
+            Me.columnLeftDIACL = New Global.System.Data.DataColumn("LeftDIACL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftDIACL)
+            Me.columnLeftNearAddCL = New Global.System.Data.DataColumn("LeftNearAddCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftNearAddCL)
+            Me.columnRightSPHReadCL = New Global.System.Data.DataColumn("RightSPHReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightSPHReadCL)
+            Me.columnRightCYLReadCL = New Global.System.Data.DataColumn("RightCYLReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightCYLReadCL)
+            Me.columnRightAXISReadCL = New Global.System.Data.DataColumn("RightAXISReadCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightAXISReadCL)
+            Me.columnRightCOLReadCL = New Global.System.Data.DataColumn("RightCOLReadCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightCOLReadCL)
+            Me.columnRightBCReadCL = New Global.System.Data.DataColumn("RightBCReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightBCReadCL)
+            Me.columnRightDIAReadCL = New Global.System.Data.DataColumn("RightDIAReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightDIAReadCL)
+            Me.columnLeftSPHReadCL = New Global.System.Data.DataColumn("LeftSPHReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftSPHReadCL)
+            Me.columnLeftCYLReadCL = New Global.System.Data.DataColumn("LeftCYLReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftCYLReadCL)
+            Me.columnLeftAXISReadCL = New Global.System.Data.DataColumn("LeftAXISReadCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftAXISReadCL)
+            Me.columnLeftCOLReadCL = New Global.System.Data.DataColumn("LeftCOLReadCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftCOLReadCL)
+            Me.columnLeftBCReadCL = New Global.System.Data.DataColumn("LeftBCReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftBCReadCL)
+            Me.columnLeftDIAReadCL = New Global.System.Data.DataColumn("LeftDIAReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftDIAReadCL)
+            Me.columnFinalRightSPHCL = New Global.System.Data.DataColumn("FinalRightSPHCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightSPHCL)
+            Me.columnFinalRightCYLCL = New Global.System.Data.DataColumn("FinalRightCYLCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightCYLCL)
+            Me.columnFinalRightAXISCL = New Global.System.Data.DataColumn("FinalRightAXISCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightAXISCL)
+            Me.columnFinalRightCOLCL = New Global.System.Data.DataColumn("FinalRightCOLCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightCOLCL)
+            Me.columnFinalRightBCCL = New Global.System.Data.DataColumn("FinalRightBCCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightBCCL)
+            Me.columnFinalRightDIACL = New Global.System.Data.DataColumn("FinalRightDIACL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightDIACL)
+            Me.columnFinalRightNearAddCL = New Global.System.Data.DataColumn("FinalRightNearAddCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightNearAddCL)
+            Me.columnFinalLeftSPHCL = New Global.System.Data.DataColumn("FinalLeftSPHCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftSPHCL)
+            Me.columnFinalLeftCYLCL = New Global.System.Data.DataColumn("FinalLeftCYLCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftCYLCL)
+            Me.columnFinalLeftAXISCL = New Global.System.Data.DataColumn("FinalLeftAXISCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftAXISCL)
+            Me.columnFinalLeftCOLCL = New Global.System.Data.DataColumn("FinalLeftCOLCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftCOLCL)
+            Me.columnFinalLeftBCCL = New Global.System.Data.DataColumn("FinalLeftBCCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftBCCL)
+            Me.columnFinalLeftDIACL = New Global.System.Data.DataColumn("FinalLeftDIACL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftDIACL)
+            Me.columnFinalLeftNearAddCL = New Global.System.Data.DataColumn("FinalLeftNearAddCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftNearAddCL)
+            Me.columnCL_Type = New Global.System.Data.DataColumn("CL_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCL_Type)
+            Me.columnKReadingRight = New Global.System.Data.DataColumn("KReadingRight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKReadingRight)
+            Me.columnKReadingLeft = New Global.System.Data.DataColumn("KReadingLeft", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKReadingLeft)
+            Me.columnCorneaDIA = New Global.System.Data.DataColumn("CorneaDIA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCorneaDIA)
+            Me.columnRemark = New Global.System.Data.DataColumn("Remark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemark)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnLensSide = New Global.System.Data.DataColumn("LensSide", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLensSide)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcCSDDepositOpticalContactLensID}, true))
+            Me.columnAcCSDDepositOpticalContactLensID.AllowDBNull = false
+            Me.columnAcCSDDepositOpticalContactLensID.Unique = true
+            Me.columnAcCSDDepositOpticalContactLensID.Caption = "Record ID"
+            Me.columnAcCSDDepositOpticalContactLensID.MaxLength = 40
+            Me.columnDocumentNo.AllowDBNull = false
+            Me.columnDocumentNo.Caption = "Document Number"
+            Me.columnDocumentNo.MaxLength = 20
+            Me.columnItemNo.AllowDBNull = false
+            Me.columnItemNo.Caption = "Item Number"
+            Me.columnItemDisplaySeq.Caption = "Seq"
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.Caption = "Company ID"
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcStockID.AllowDBNull = false
+            Me.columnAcStockID.Caption = "Stock ID"
+            Me.columnAcStockID.MaxLength = 40
+            Me.columnAcStockUOMID.AllowDBNull = false
+            Me.columnAcStockUOMID.Caption = "Stock UOM ID"
+            Me.columnAcStockUOMID.MaxLength = 20
+            Me.columnRightSPHCL.Caption = "SPHERE"
+            Me.columnRightCYLCL.Caption = "CYL"
+            Me.columnRightAXISCL.Caption = "AXIS"
+            Me.columnRightCOLCL.Caption = "COL"
+            Me.columnRightCOLCL.MaxLength = 20
+            Me.columnRightBCCL.Caption = "BC"
+            Me.columnRightDIACL.Caption = "DIA"
+            Me.columnRightNearAddCL.Caption = "NEAR ADD"
+            Me.columnLeftSPHCL.Caption = "SPHERE"
+            Me.columnLeftCYLCL.Caption = "CYL"
+            Me.columnLeftAXISCL.Caption = "AXIS"
+            Me.columnLeftCOLCL.Caption = "COL"
+            Me.columnLeftCOLCL.MaxLength = 20
+            Me.columnLeftBCCL.Caption = "BC"
+            Me.columnLeftDIACL.Caption = "DIA"
+            Me.columnLeftNearAddCL.Caption = "NEAR ADD"
+            Me.columnRightSPHReadCL.Caption = "SPHERE"
+            Me.columnRightCYLReadCL.Caption = "CYL"
+            Me.columnRightAXISReadCL.Caption = "AXIS"
+            Me.columnRightCOLReadCL.Caption = "COL"
+            Me.columnRightCOLReadCL.MaxLength = 20
+            Me.columnRightBCReadCL.Caption = "BC"
+            Me.columnRightDIAReadCL.Caption = "DIA"
+            Me.columnLeftSPHReadCL.Caption = "SPHERE"
+            Me.columnLeftCYLReadCL.Caption = "CYL"
+            Me.columnLeftAXISReadCL.Caption = "AXIS"
+            Me.columnLeftCOLReadCL.Caption = "COL"
+            Me.columnLeftBCReadCL.Caption = "BC"
+            Me.columnLeftDIAReadCL.Caption = "DIA"
+            Me.columnFinalRightSPHCL.Caption = "SPHERE"
+            Me.columnFinalRightCYLCL.Caption = "CYL"
+            Me.columnFinalRightAXISCL.Caption = "AXIS"
+            Me.columnFinalRightCOLCL.Caption = "COL"
+            Me.columnFinalRightBCCL.Caption = "BC"
+            Me.columnFinalRightDIACL.Caption = "DIA"
+            Me.columnFinalRightNearAddCL.Caption = "NEAR ADD"
+            Me.columnFinalLeftSPHCL.Caption = "SPHERE"
+            Me.columnFinalLeftCYLCL.Caption = "CYL"
+            Me.columnFinalLeftAXISCL.Caption = "AXIS"
+            Me.columnFinalLeftCOLCL.Caption = "COL"
+            Me.columnFinalLeftBCCL.Caption = "BC"
+            Me.columnFinalLeftDIACL.Caption = "DIA"
+            Me.columnFinalLeftNearAddCL.Caption = "NEAR ADD"
+            Me.columnCL_Type.Caption = "CL TYPE"
+            Me.columnKReadingRight.Caption = "RIGHT"
+            Me.columnKReadingLeft.Caption = "LEFT"
+            Me.columnCorneaDIA.Caption = "CORNEA DIA"
+            Me.columnCreateBy.Caption = "Create By"
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnCreateDate.Caption = "Create Date"
+            Me.columnEditBy.Caption = "Edit By"
+            Me.columnEditBy.MaxLength = 20
+            Me.columnEditDate.Caption = "Edit Date"
+            Me.columnLensSide.Caption = "Lens Side"
+            Me.columnLensSide.MaxLength = 10
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewAcCSDDepositOpticalContactLensRow() As AcCSDDepositOpticalContactLensRow
+            Return CType(Me.NewRow,AcCSDDepositOpticalContactLensRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AcCSDDepositOpticalContactLensRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AcCSDDepositOpticalContactLensRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.AcCSDDepositOpticalContactLensRowChangedEvent) Is Nothing) Then
+                RaiseEvent AcCSDDepositOpticalContactLensRowChanged(Me, New AcCSDDepositOpticalContactLensRowChangeEvent(CType(e.Row,AcCSDDepositOpticalContactLensRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.AcCSDDepositOpticalContactLensRowChangingEvent) Is Nothing) Then
+                RaiseEvent AcCSDDepositOpticalContactLensRowChanging(Me, New AcCSDDepositOpticalContactLensRowChangeEvent(CType(e.Row,AcCSDDepositOpticalContactLensRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.AcCSDDepositOpticalContactLensRowDeletedEvent) Is Nothing) Then
+                RaiseEvent AcCSDDepositOpticalContactLensRowDeleted(Me, New AcCSDDepositOpticalContactLensRowChangeEvent(CType(e.Row,AcCSDDepositOpticalContactLensRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.AcCSDDepositOpticalContactLensRowDeletingEvent) Is Nothing) Then
+                RaiseEvent AcCSDDepositOpticalContactLensRowDeleting(Me, New AcCSDDepositOpticalContactLensRowChangeEvent(CType(e.Row,AcCSDDepositOpticalContactLensRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcCSDDepositOpticalContactLensRow(ByVal row As AcCSDDepositOpticalContactLensRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims21070AcDepositDM = New ims21070AcDepositDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcCSDDepositOpticalContactLensDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcCSDDepositOpticalLensDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcCSDDepositOpticalLensRow)
+        
+        Private columnAcCSDDepositOpticalLensID As Global.System.Data.DataColumn
+        
+        Private columnDocumentNo As Global.System.Data.DataColumn
+        
+        Private columnItemNo As Global.System.Data.DataColumn
+        
+        Private columnItemDisplaySeq As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnAcStockID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMID As Global.System.Data.DataColumn
+        
+        Private columnRightSPHSpec As Global.System.Data.DataColumn
+        
+        Private columnRightCYLSpec As Global.System.Data.DataColumn
+        
+        Private columnRightAXISSpec As Global.System.Data.DataColumn
+        
+        Private columnRightPRISMSpec As Global.System.Data.DataColumn
+        
+        Private columnRightVASpec As Global.System.Data.DataColumn
+        
+        Private columnRightNearAddSpec As Global.System.Data.DataColumn
+        
+        Private columnLeftSPHSpec As Global.System.Data.DataColumn
+        
+        Private columnLeftCYLSpec As Global.System.Data.DataColumn
+        
+        Private columnLeftAXISSpec As Global.System.Data.DataColumn
+        
+        Private columnLeftPRISMSpec As Global.System.Data.DataColumn
+        
+        Private columnLeftVASpec As Global.System.Data.DataColumn
+        
+        Private columnLeftNearAddSpec As Global.System.Data.DataColumn
+        
+        Private columnRightSPHRead As Global.System.Data.DataColumn
+        
+        Private columnRightCYLRead As Global.System.Data.DataColumn
+        
+        Private columnRightAXISRead As Global.System.Data.DataColumn
+        
+        Private columnRightPRISMRead As Global.System.Data.DataColumn
+        
+        Private columnRightVARead As Global.System.Data.DataColumn
+        
+        Private columnLeftSPHRead As Global.System.Data.DataColumn
+        
+        Private columnLeftCYLRead As Global.System.Data.DataColumn
+        
+        Private columnLeftAXISRead As Global.System.Data.DataColumn
+        
+        Private columnLeftPRISMRead As Global.System.Data.DataColumn
+        
+        Private columnLeftVARead As Global.System.Data.DataColumn
+        
+        Private columnPDDistanceRight As Global.System.Data.DataColumn
+        
+        Private columnPDDistanceLeft As Global.System.Data.DataColumn
+        
+        Private columnPDNearRight As Global.System.Data.DataColumn
+        
+        Private columnPDNearLeft As Global.System.Data.DataColumn
+        
+        Private columnSegmentRight As Global.System.Data.DataColumn
+        
+        Private columnSegmentLeft As Global.System.Data.DataColumn
+        
+        Private columnPupilRight As Global.System.Data.DataColumn
+        
+        Private columnPupilLeft As Global.System.Data.DataColumn
+        
+        Private columnLensIndex As Global.System.Data.DataColumn
+        
+        Private columnLensCoating As Global.System.Data.DataColumn
+        
+        Private columnLensTint As Global.System.Data.DataColumn
+        
+        Private columnLensDesignType As Global.System.Data.DataColumn
+        
+        Private columnLensMaterialType As Global.System.Data.DataColumn
+        
+        Private columnLensEdgingType As Global.System.Data.DataColumn
+        
+        Private columnRemark As Global.System.Data.DataColumn
+        
+        Private columnSpecType As Global.System.Data.DataColumn
+        
+        Private columnLensSide As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcCSDDepositOpticalLens"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCSDDepositOpticalLensIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCSDDepositOpticalLensID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DocumentNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDocumentNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemDisplaySeqColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemDisplaySeq
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCSDDepositOpticalLensRowChanging As AcCSDDepositOpticalLensRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCSDDepositOpticalLensRowChanged As AcCSDDepositOpticalLensRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCSDDepositOpticalLensRowDeleting As AcCSDDepositOpticalLensRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCSDDepositOpticalLensRowDeleted As AcCSDDepositOpticalLensRowChangeEventHandler
+        
+    End Class
+    
+End Class

@@ -1,0 +1,155 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims21180AcSupPurchaseOrderMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcSupPurchaseOrderDOpticalLensDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcSupPurchaseOrderDOpticalLensRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcSupPurchaseOrderDOpticalLensRow(ByVal row As AcSupPurchaseOrderDOpticalLensRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcSupPurchaseOrderDOpticalLensRow( _
+                    ByVal AcSupPurchaseOrderDOpticalLensID As String,  _
+                    ByVal AcSupPurchaseOrderMID As String,  _
+                    ByVal ItemNo As Integer,  _
+                    ByVal ItemDisplaySeq As Decimal,  _
+                    ByVal AcCompanyID As String,  _
+                    ByVal AcStockID As String,  _
+                    ByVal AcStockUOMID As String,  _
+                    ByVal RightSPHSpec As Decimal,  _
+                    ByVal RightCYLSpec As Decimal,  _
+                    ByVal RightAXISSpec As Integer,  _
+                    ByVal RightPRISMSpec As String,  _
+                    ByVal RightVASpec As String,  _
+                    ByVal RightNearAddSpec As Decimal,  _
+                    ByVal LeftSPHSpec As Decimal,  _
+                    ByVal LeftCYLSpec As Decimal,  _
+                    ByVal LeftAXISSpec As Integer,  _
+                    ByVal LeftPRISMSpec As String,  _
+                    ByVal LeftVASpec As String,  _
+                    ByVal LeftNearAddSpec As Decimal,  _
+                    ByVal RightSPHRead As Decimal,  _
+                    ByVal RightCYLRead As Decimal,  _
+                    ByVal RightAXISRead As Integer,  _
+                    ByVal RightPRISMRead As String,  _
+                    ByVal RightVARead As String,  _
+                    ByVal LeftSPHRead As Decimal,  _
+                    ByVal LeftCYLRead As Decimal,  _
+                    ByVal LeftAXISRead As Integer,  _
+                    ByVal LeftPRISMRead As String,  _
+                    ByVal LeftVARead As String,  _
+                    ByVal PDDistanceRight As Decimal,  _
+                    ByVal PDDistanceLeft As Decimal,  _
+                    ByVal PDNearRight As Decimal,  _
+                    ByVal PDNearLeft As Decimal,  _
+                    ByVal SegmentRight As Decimal,  _
+                    ByVal SegmentLeft As Decimal,  _
+                    ByVal PupilRight As Decimal,  _
+                    ByVal PupilLeft As Decimal,  _
+                    ByVal LensIndex As Decimal,  _
+                    ByVal LensCoating As String,  _
+                    ByVal LensTint As String,  _
+                    ByVal LensDesignType As String,  _
+                    ByVal LensMaterialType As String,  _
+                    ByVal LensEdgingType As String,  _
+                    ByVal Remark As String,  _
+                    ByVal SpecType As String,  _
+                    ByVal LensSide As String,  _
+                    ByVal CreateBy As String,  _
+                    ByVal CreateDate As Date,  _
+                    ByVal EditBy As String,  _
+                    ByVal EditDate As Date,  _
+                    ByVal Stamp As Integer) As AcSupPurchaseOrderDOpticalLensRow
+            Dim rowAcSupPurchaseOrderDOpticalLensRow As AcSupPurchaseOrderDOpticalLensRow = CType(Me.NewRow,AcSupPurchaseOrderDOpticalLensRow)
+            Dim columnValuesArray() As Object = New Object() {AcSupPurchaseOrderDOpticalLensID, AcSupPurchaseOrderMID, ItemNo, ItemDisplaySeq, AcCompanyID, AcStockID, AcStockUOMID, RightSPHSpec, RightCYLSpec, RightAXISSpec, RightPRISMSpec, RightVASpec, RightNearAddSpec, LeftSPHSpec, LeftCYLSpec, LeftAXISSpec, LeftPRISMSpec, LeftVASpec, LeftNearAddSpec, RightSPHRead, RightCYLRead, RightAXISRead, RightPRISMRead, RightVARead, LeftSPHRead, LeftCYLRead, LeftAXISRead, LeftPRISMRead, LeftVARead, PDDistanceRight, PDDistanceLeft, PDNearRight, PDNearLeft, SegmentRight, SegmentLeft, PupilRight, PupilLeft, LensIndex, LensCoating, LensTint, LensDesignType, LensMaterialType, LensEdgingType, Remark, SpecType, LensSide, CreateBy, CreateDate, EditBy, EditDate, Stamp}
+            rowAcSupPurchaseOrderDOpticalLensRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcSupPurchaseOrderDOpticalLensRow)
+            Return rowAcSupPurchaseOrderDOpticalLensRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcSupPurchaseOrderDOpticalLensID(ByVal AcSupPurchaseOrderDOpticalLensID As String) As AcSupPurchaseOrderDOpticalLensRow
+            Return CType(Me.Rows.Find(New Object() {AcSupPurchaseOrderDOpticalLensID}),AcSupPurchaseOrderDOpticalLensRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcSupPurchaseOrderDOpticalLensDataTable = CType(MyBase.Clone,AcSupPurchaseOrderDOpticalLensDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcSupPurchaseOrderDOpticalLensDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnAcSupPurchaseOrderDOpticalLensID = MyBase.Columns("AcSupPurchaseOrderDOpticalLensID")
+            Me.columnAcSupPurchaseOrderMID = MyBase.Columns("AcSupPurchaseOrderMID")
+            Me.columnItemNo = MyBase.Columns("ItemNo")
+            Me.columnItemDisplaySeq = MyBase.Columns("ItemDisplaySeq")
+            Me.columnAcCompanyID = MyBase.Columns("AcCompanyID")
+            Me.columnAcStockID = MyBase.Columns("AcStockID")
+            Me.columnAcStockUOMID = MyBase.Columns("AcStockUOMID")
+            Me.columnRightSPHSpec = MyBase.Columns("RightSPHSpec")
+            Me.columnRightCYLSpec = MyBase.Columns("RightCYLSpec")
+            Me.columnRightAXISSpec = MyBase.Columns("RightAXISSpec")
+            Me.columnRightPRISMSpec = MyBase.Columns("RightPRISMSpec")
+            Me.columnRightVASpec = MyBase.Columns("RightVASpec")
+            Me.columnRightNearAddSpec = MyBase.Columns("RightNearAddSpec")
+            Me.columnLeftSPHSpec = MyBase.Columns("LeftSPHSpec")
+            Me.columnLeftCYLSpec = MyBase.Columns("LeftCYLSpec")
+            Me.columnLeftAXISSpec = MyBase.Columns("LeftAXISSpec")
+            Me.columnLeftPRISMSpec = MyBase.Columns("LeftPRISMSpec")
+            Me.columnLeftVASpec = MyBase.Columns("LeftVASpec")
+            Me.columnLeftNearAddSpec = MyBase.Columns("LeftNearAddSpec")
+            Me.columnRightSPHRead = MyBase.Columns("RightSPHRead")
+            Me.columnRightCYLRead = MyBase.Columns("RightCYLRead")
+            Me.columnRightAXISRead = MyBase.Columns("RightAXISRead")
+            Me.columnRightPRISMRead = MyBase.Columns("RightPRISMRead")
+            Me.columnRightVARead = MyBase.Columns("RightVARead")
+            Me.columnLeftSPHRead = MyBase.Columns("LeftSPHRead")
+            Me.columnLeftCYLRead = MyBase.Columns("LeftCYLRead")
+            Me.columnLeftAXISRead = MyBase.Columns("LeftAXISRead")
+            Me.columnLeftPRISMRead = MyBase.Columns("LeftPRISMRead")
+            Me.columnLeftVARead = MyBase.Columns("LeftVARead")
+            Me.columnPDDistanceRight = MyBase.Columns("PDDistanceRight")
+            Me.columnPDDistanceLeft = MyBase.Columns("PDDistanceLeft")
+            Me.columnPDNearRight = MyBase.Columns("PDNearRight")
+            Me.columnPDNearLeft = MyBase.Columns("PDNearLeft")
+            Me.columnSegmentRight = MyBase.Columns("SegmentRight")
+            Me.columnSegmentLeft = MyBase.Columns("SegmentLeft")
+            Me.columnPupilRight = MyBase.Columns("PupilRight")
+            Me.columnPupilLeft = MyBase.Columns("PupilLeft")
+            Me.columnLensIndex = MyBase.Columns("LensIndex")
+            Me.columnLensCoating = MyBase.Columns("LensCoating")
+            Me.columnLensTint = MyBase.Columns("LensTint")
+            Me.columnLensDesignType = MyBase.Columns("LensDesignType")
+            Me.columnLensMaterialType = MyBase.Columns("LensMaterialType")
+            Me.columnLensEdgingType = MyBase.Columns("LensEdgingType")
+            Me.columnRemark = MyBase.Columns("Remark")
+            Me.columnSpecType = MyBase.Columns("SpecType")
+            Me.columnLensSide = MyBase.Columns("LensSide")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+        End Sub
+        
+    End Class
+    
+End Class

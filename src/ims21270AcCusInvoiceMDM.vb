@@ -1,0 +1,510 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims21270AcCusInvoiceMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcCusInvoiceDOpticalContactLensDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcCusInvoiceDOpticalContactLensRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' MyBase.Clone copies the structure through CreateInstance. InitVars then rebinds the
+            ' typed column fields to the clone's own columns, so the clone's typed accessors do
+            ' not use fields that are unset or that belong to the source table.
+            Dim cln As AcCusInvoiceDOpticalContactLensDataTable = CType(MyBase.Clone,AcCusInvoiceDOpticalContactLensDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' DataTable.Clone and Copy call this to get an empty instance of the same typed class.
+            ' Returning a plain DataTable would make the CType in Clone fail.
+            Return New AcCusInvoiceDOpticalContactLensDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            ' Each lookup is by column name, and the DataColumnCollection indexer returns Nothing
+            ' when a name is absent. A name here that differs from the one in InitClass leaves its
+            ' field Nothing without raising an error.
+            Me.columnAcCusInvoiceDOpticalContactLensID = MyBase.Columns("AcCusInvoiceDOpticalContactLensID")
+            Me.columnAcCusInvoiceMID = MyBase.Columns("AcCusInvoiceMID")
+            Me.columnItemNo = MyBase.Columns("ItemNo")
+            Me.columnItemDisplaySeq = MyBase.Columns("ItemDisplaySeq")
+            Me.columnAcCompanyID = MyBase.Columns("AcCompanyID")
+            Me.columnAcStockID = MyBase.Columns("AcStockID")
+            Me.columnAcStockUOMID = MyBase.Columns("AcStockUOMID")
+            Me.columnRightSPHCL = MyBase.Columns("RightSPHCL")
+            Me.columnRightCYLCL = MyBase.Columns("RightCYLCL")
+            Me.columnRightAXISCL = MyBase.Columns("RightAXISCL")
+            Me.columnRightCOLCL = MyBase.Columns("RightCOLCL")
+            Me.columnRightBCCL = MyBase.Columns("RightBCCL")
+            Me.columnRightDIACL = MyBase.Columns("RightDIACL")
+            Me.columnRightNearAddCL = MyBase.Columns("RightNearAddCL")
+            Me.columnLeftSPHCL = MyBase.Columns("LeftSPHCL")
+            Me.columnLeftCYLCL = MyBase.Columns("LeftCYLCL")
+            Me.columnLeftAXISCL = MyBase.Columns("LeftAXISCL")
+            Me.columnLeftCOLCL = MyBase.Columns("LeftCOLCL")
+            Me.columnLeftBCCL = MyBase.Columns("LeftBCCL")
+            Me.columnLeftDIACL = MyBase.Columns("LeftDIACL")
+            Me.columnLeftNearAddCL = MyBase.Columns("LeftNearAddCL")
+            Me.columnRightSPHReadCL = MyBase.Columns("RightSPHReadCL")
+            Me.columnRightCYLReadCL = MyBase.Columns("RightCYLReadCL")
+            Me.columnRightAXISReadCL = MyBase.Columns("RightAXISReadCL")
+            Me.columnRightCOLReadCL = MyBase.Columns("RightCOLReadCL")
+            Me.columnRightBCReadCL = MyBase.Columns("RightBCReadCL")
+            Me.columnRightDIAReadCL = MyBase.Columns("RightDIAReadCL")
+            Me.columnLeftSPHReadCL = MyBase.Columns("LeftSPHReadCL")
+            Me.columnLeftCYLReadCL = MyBase.Columns("LeftCYLReadCL")
+            Me.columnLeftAXISReadCL = MyBase.Columns("LeftAXISReadCL")
+            Me.columnLeftCOLReadCL = MyBase.Columns("LeftCOLReadCL")
+            Me.columnLeftBCReadCL = MyBase.Columns("LeftBCReadCL")
+            Me.columnLeftDIAReadCL = MyBase.Columns("LeftDIAReadCL")
+            Me.columnFinalRightSPHCL = MyBase.Columns("FinalRightSPHCL")
+            Me.columnFinalRightCYLCL = MyBase.Columns("FinalRightCYLCL")
+            Me.columnFinalRightAXISCL = MyBase.Columns("FinalRightAXISCL")
+            Me.columnFinalRightCOLCL = MyBase.Columns("FinalRightCOLCL")
+            Me.columnFinalRightBCCL = MyBase.Columns("FinalRightBCCL")
+            Me.columnFinalRightDIACL = MyBase.Columns("FinalRightDIACL")
+            Me.columnFinalRightNearAddCL = MyBase.Columns("FinalRightNearAddCL")
+            Me.columnFinalLeftSPHCL = MyBase.Columns("FinalLeftSPHCL")
+            Me.columnFinalLeftCYLCL = MyBase.Columns("FinalLeftCYLCL")
+            Me.columnFinalLeftAXISCL = MyBase.Columns("FinalLeftAXISCL")
+            Me.columnFinalLeftCOLCL = MyBase.Columns("FinalLeftCOLCL")
+            Me.columnFinalLeftBCCL = MyBase.Columns("FinalLeftBCCL")
+            Me.columnFinalLeftDIACL = MyBase.Columns("FinalLeftDIACL")
+            Me.columnFinalLeftNearAddCL = MyBase.Columns("FinalLeftNearAddCL")
+            Me.columnCL_Type = MyBase.Columns("CL_Type")
+            Me.columnKReadingRight = MyBase.Columns("KReadingRight")
+            Me.columnKReadingLeft = MyBase.Columns("KReadingLeft")
+            Me.columnCorneaDIA = MyBase.Columns("CorneaDIA")
+            Me.columnRemark = MyBase.Columns("Remark")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+            Me.columnLensSide = MyBase.Columns("LensSide")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            ' Columns are added in this order, which sets their ordinals. Inserting or reordering
+            ' columns shifts ItemArray positions and any code that reads columns by index.
+            Me.columnAcCusInvoiceDOpticalContactLensID = New Global.System.Data.DataColumn("AcCusInvoiceDOpticalContactLensID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCusInvoiceDOpticalContactLensID)
+            Me.columnAcCusInvoiceMID = New Global.System.Data.DataColumn("AcCusInvoiceMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCusInvoiceMID)
+            Me.columnItemNo = New Global.System.Data.DataColumn("ItemNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemNo)
+            ' ItemDisplaySeq is Decimal rather than Integer, so a value such as 1.5 can sit
+            ' between 1 and 2.
+            Me.columnItemDisplaySeq = New Global.System.Data.DataColumn("ItemDisplaySeq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemDisplaySeq)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcStockID = New Global.System.Data.DataColumn("AcStockID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockID)
+            Me.columnAcStockUOMID = New Global.System.Data.DataColumn("AcStockUOMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMID)
+            Me.columnRightSPHCL = New Global.System.Data.DataColumn("RightSPHCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightSPHCL)
+            Me.columnRightCYLCL = New Global.System.Data.DataColumn("RightCYLCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightCYLCL)
+            ' Every AXIS column is Integer. The SPHERE, CYL, BC, DIA and NEAR ADD columns are
+            ' Decimal, so a fractional axis cannot be stored.
+            Me.columnRightAXISCL = New Global.System.Data.DataColumn("RightAXISCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightAXISCL)
+            Me.columnRightCOLCL = New Global.System.Data.DataColumn("RightCOLCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightCOLCL)
+            Me.columnRightBCCL = New Global.System.Data.DataColumn("RightBCCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightBCCL)
+            Me.columnRightDIACL = New Global.System.Data.DataColumn("RightDIACL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightDIACL)
+            Me.columnRightNearAddCL = New Global.System.Data.DataColumn("RightNearAddCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightNearAddCL)
+            Me.columnLeftSPHCL = New Global.System.Data.DataColumn("LeftSPHCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftSPHCL)
+            Me.columnLeftCYLCL = New Global.System.Data.DataColumn("LeftCYLCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftCYLCL)
+            Me.columnLeftAXISCL = New Global.System.Data.DataColumn("LeftAXISCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftAXISCL)
+            Me.columnLeftCOLCL = New Global.System.Data.DataColumn("LeftCOLCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftCOLCL)
+            Me.columnLeftBCCL = New Global.System.Data.DataColumn("LeftBCCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftBCCL)
+            Me.columnLeftDIACL = New Global.System.Data.DataColumn("LeftDIACL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftDIACL)
+            Me.columnLeftNearAddCL = New Global.System.Data.DataColumn("LeftNearAddCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftNearAddCL)
+            Me.columnRightSPHReadCL = New Global.System.Data.DataColumn("RightSPHReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightSPHReadCL)
+            Me.columnRightCYLReadCL = New Global.System.Data.DataColumn("RightCYLReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightCYLReadCL)
+            Me.columnRightAXISReadCL = New Global.System.Data.DataColumn("RightAXISReadCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightAXISReadCL)
+            Me.columnRightCOLReadCL = New Global.System.Data.DataColumn("RightCOLReadCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightCOLReadCL)
+            Me.columnRightBCReadCL = New Global.System.Data.DataColumn("RightBCReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightBCReadCL)
+            Me.columnRightDIAReadCL = New Global.System.Data.DataColumn("RightDIAReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRightDIAReadCL)
+            Me.columnLeftSPHReadCL = New Global.System.Data.DataColumn("LeftSPHReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftSPHReadCL)
+            Me.columnLeftCYLReadCL = New Global.System.Data.DataColumn("LeftCYLReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftCYLReadCL)
+            Me.columnLeftAXISReadCL = New Global.System.Data.DataColumn("LeftAXISReadCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftAXISReadCL)
+            Me.columnLeftCOLReadCL = New Global.System.Data.DataColumn("LeftCOLReadCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftCOLReadCL)
+            Me.columnLeftBCReadCL = New Global.System.Data.DataColumn("LeftBCReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftBCReadCL)
+            Me.columnLeftDIAReadCL = New Global.System.Data.DataColumn("LeftDIAReadCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeftDIAReadCL)
+            Me.columnFinalRightSPHCL = New Global.System.Data.DataColumn("FinalRightSPHCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightSPHCL)
+            Me.columnFinalRightCYLCL = New Global.System.Data.DataColumn("FinalRightCYLCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightCYLCL)
+            Me.columnFinalRightAXISCL = New Global.System.Data.DataColumn("FinalRightAXISCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightAXISCL)
+            Me.columnFinalRightCOLCL = New Global.System.Data.DataColumn("FinalRightCOLCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightCOLCL)
+            Me.columnFinalRightBCCL = New Global.System.Data.DataColumn("FinalRightBCCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightBCCL)
+            Me.columnFinalRightDIACL = New Global.System.Data.DataColumn("FinalRightDIACL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightDIACL)
+            Me.columnFinalRightNearAddCL = New Global.System.Data.DataColumn("FinalRightNearAddCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalRightNearAddCL)
+            Me.columnFinalLeftSPHCL = New Global.System.Data.DataColumn("FinalLeftSPHCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftSPHCL)
+            Me.columnFinalLeftCYLCL = New Global.System.Data.DataColumn("FinalLeftCYLCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftCYLCL)
+            Me.columnFinalLeftAXISCL = New Global.System.Data.DataColumn("FinalLeftAXISCL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftAXISCL)
+            Me.columnFinalLeftCOLCL = New Global.System.Data.DataColumn("FinalLeftCOLCL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftCOLCL)
+            Me.columnFinalLeftBCCL = New Global.System.Data.DataColumn("FinalLeftBCCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftBCCL)
+            Me.columnFinalLeftDIACL = New Global.System.Data.DataColumn("FinalLeftDIACL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftDIACL)
+            Me.columnFinalLeftNearAddCL = New Global.System.Data.DataColumn("FinalLeftNearAddCL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFinalLeftNearAddCL)
+            Me.columnCL_Type = New Global.System.Data.DataColumn("CL_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCL_Type)
+            Me.columnKReadingRight = New Global.System.Data.DataColumn("KReadingRight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKReadingRight)
+            Me.columnKReadingLeft = New Global.System.Data.DataColumn("KReadingLeft", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKReadingLeft)
+            Me.columnCorneaDIA = New Global.System.Data.DataColumn("CorneaDIA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCorneaDIA)
+            Me.columnRemark = New Global.System.Data.DataColumn("Remark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemark)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            ' Stamp has no AllowDBNull setting, so it defaults to allowing DBNull.
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnLensSide = New Global.System.Data.DataColumn("LensSide", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLensSide)
+            ' The final True makes this unique constraint the table's primary key. Rows.Find
+            ' searches on the record ID, and adding a second row with the same ID throws
+            ' ConstraintException.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAcCusInvoiceDOpticalContactLensID}, true))
+            ' These non-nullable columns must be given values before the row is added. Otherwise
+            ' adding it throws NoNullAllowedException.
+            Me.columnAcCusInvoiceDOpticalContactLensID.AllowDBNull = false
+            Me.columnAcCusInvoiceDOpticalContactLensID.Unique = true
+            Me.columnAcCusInvoiceDOpticalContactLensID.Caption = "Record ID"
+            ' For string columns, a value longer than MaxLength is rejected with an
+            ' ArgumentException when it is assigned. For example, a 41-character record ID fails.
+            Me.columnAcCusInvoiceDOpticalContactLensID.MaxLength = 40
+            ' Every column not marked here keeps the default AllowDBNull of True. This includes
+            ' all the eye measurements, so they may be DBNull.
+            Me.columnAcCusInvoiceMID.AllowDBNull = false
+            Me.columnAcCusInvoiceMID.Caption = "Document Number"
+            Me.columnAcCusInvoiceMID.MaxLength = 20
+            Me.columnItemNo.AllowDBNull = false
+            Me.columnItemNo.Caption = "Item Number"
+            Me.columnItemDisplaySeq.Caption = "Seq"
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.Caption = "Company ID"
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcStockID.AllowDBNull = false
+            Me.columnAcStockID.Caption = "Stock ID"
+            Me.columnAcStockID.MaxLength = 40
+            Me.columnAcStockUOMID.AllowDBNull = false
+            Me.columnAcStockUOMID.Caption = "Stock UOM ID"
+            Me.columnAcStockUOMID.MaxLength = 20
+            ' The same caption is repeated across the Right, Left, Read and Final groups, and
+            ' KReadingRight and KReadingLeft show only RIGHT and LEFT. Code must tell these
+            ' columns apart by ColumnName, never by Caption.
+            Me.columnRightSPHCL.Caption = "SPHERE"
+            Me.columnRightCYLCL.Caption = "CYL"
+            Me.columnRightAXISCL.Caption = "AXIS"
+            Me.columnRightCOLCL.Caption = "COL"
+            Me.columnRightCOLCL.MaxLength = 20
+            Me.columnRightBCCL.Caption = "BC"
+            Me.columnRightDIACL.Caption = "DIA"
+            Me.columnRightNearAddCL.Caption = "NEAR ADD"
+            Me.columnLeftSPHCL.Caption = "SPHERE"
+            Me.columnLeftCYLCL.Caption = "CYL"
+            Me.columnLeftAXISCL.Caption = "AXIS"
+            Me.columnLeftCOLCL.Caption = "COL"
+            Me.columnLeftCOLCL.MaxLength = 20
+            Me.columnLeftBCCL.Caption = "BC"
+            Me.columnLeftDIACL.Caption = "DIA"
+            Me.columnLeftNearAddCL.Caption = "NEAR ADD"
+            Me.columnRightSPHReadCL.Caption = "SPHERE"
+            Me.columnRightCYLReadCL.Caption = "CYL"
+            Me.columnRightAXISReadCL.Caption = "AXIS"
+            Me.columnRightCOLReadCL.Caption = "COL"
+            Me.columnRightCOLReadCL.MaxLength = 20
+            Me.columnRightBCReadCL.Caption = "BC"
+            Me.columnRightDIAReadCL.Caption = "DIA"
+            Me.columnLeftSPHReadCL.Caption = "SPHERE"
+            Me.columnLeftCYLReadCL.Caption = "CYL"
+            Me.columnLeftAXISReadCL.Caption = "AXIS"
+            Me.columnLeftCOLReadCL.Caption = "COL"
+            Me.columnLeftBCReadCL.Caption = "BC"
+            Me.columnLeftDIAReadCL.Caption = "DIA"
+            Me.columnFinalRightSPHCL.Caption = "SPHERE"
+            Me.columnFinalRightCYLCL.Caption = "CYL"
+            Me.columnFinalRightAXISCL.Caption = "AXIS"
+            Me.columnFinalRightCOLCL.Caption = "COL"
+            Me.columnFinalRightBCCL.Caption = "BC"
+            Me.columnFinalRightDIACL.Caption = "DIA"
+            Me.columnFinalRightNearAddCL.Caption = "NEAR ADD"
+            Me.columnFinalLeftSPHCL.Caption = "SPHERE"
+            Me.columnFinalLeftCYLCL.Caption = "CYL"
+            Me.columnFinalLeftAXISCL.Caption = "AXIS"
+            Me.columnFinalLeftCOLCL.Caption = "COL"
+            Me.columnFinalLeftBCCL.Caption = "BC"
+            Me.columnFinalLeftDIACL.Caption = "DIA"
+            Me.columnFinalLeftNearAddCL.Caption = "NEAR ADD"
+            Me.columnCL_Type.Caption = "CL TYPE"
+            Me.columnKReadingRight.Caption = "RIGHT"
+            Me.columnKReadingLeft.Caption = "LEFT"
+            Me.columnCorneaDIA.Caption = "CORNEA DIA"
+            Me.columnCreateBy.Caption = "Create By"
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnCreateDate.Caption = "Create Date"
+            Me.columnEditBy.Caption = "Edit By"
+            Me.columnEditBy.MaxLength = 20
+            Me.columnEditDate.Caption = "Edit Date"
+            Me.columnLensSide.Caption = "Lens Side"
+            Me.columnLensSide.MaxLength = 10
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewAcCusInvoiceDOpticalContactLensRow() As AcCusInvoiceDOpticalContactLensRow
+            ' NewRow returns a detached row that already has this table's schema. It joins the
+            ' table only after Rows.Add, and the cast succeeds because NewRowFromBuilder always
+            ' builds the typed row.
+            Return CType(Me.NewRow,AcCusInvoiceDOpticalContactLensRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' DataTable calls this for every row it creates, including rows from NewRow and from
+            ' loading. The typed casts in this class depend on it.
+            Return New AcCusInvoiceDOpticalContactLensRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            ' The table uses this type when it allocates row arrays, so arrays it builds, such as
+            ' those from Select, hold the typed row class.
+            Return GetType(AcCusInvoiceDOpticalContactLensRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' Base handling runs first, so handlers on the plain DataTable events see the change
+            ' before the typed event is raised.
+            MyBase.OnRowChanged(e)
+            ' The handler check skips building the event argument when nothing is subscribed.
+            If (Not (Me.AcCusInvoiceDOpticalContactLensRowChangedEvent) Is Nothing) Then
+                RaiseEvent AcCusInvoiceDOpticalContactLensRowChanged(Me, New AcCusInvoiceDOpticalContactLensRowChangeEvent(CType(e.Row,AcCusInvoiceDOpticalContactLensRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            ' A handler that throws here stops the pending change from being applied.
+            If (Not (Me.AcCusInvoiceDOpticalContactLensRowChangingEvent) Is Nothing) Then
+                RaiseEvent AcCusInvoiceDOpticalContactLensRowChanging(Me, New AcCusInvoiceDOpticalContactLensRowChangeEvent(CType(e.Row,AcCusInvoiceDOpticalContactLensRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            ' By now the row is in the Deleted state, so handlers reading its current values get
+            ' DeletedRowInaccessibleException. Only the original version can be read, and only if
+            ' it exists.
+            If (Not (Me.AcCusInvoiceDOpticalContactLensRowDeletedEvent) Is Nothing) Then
+                RaiseEvent AcCusInvoiceDOpticalContactLensRowDeleted(Me, New AcCusInvoiceDOpticalContactLensRowChangeEvent(CType(e.Row,AcCusInvoiceDOpticalContactLensRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.AcCusInvoiceDOpticalContactLensRowDeletingEvent) Is Nothing) Then
+                RaiseEvent AcCusInvoiceDOpticalContactLensRowDeleting(Me, New AcCusInvoiceDOpticalContactLensRowChangeEvent(CType(e.Row,AcCusInvoiceDOpticalContactLensRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcCusInvoiceDOpticalContactLensRow(ByVal row As AcCusInvoiceDOpticalContactLensRow)
+            ' Rows.Remove drops the row at once instead of marking it Deleted. A table adapter
+            ' update therefore sends no delete for it. Call Delete on the row when the database
+            ' row should go too.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            ' A new dataset instance is built only to read its namespace and serializable schema.
+            ' It is not returned or kept.
+            Dim ds As ims21270AcCusInvoiceMDM = New ims21270AcCusInvoiceMDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            ' In the XmlSchema object model, Decimal.MaxValue stands for maxOccurs="unbounded".
+            ' Zero or more schema elements may precede the diffgram.
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            ' The diffgram element must appear once. MaxOccurs keeps its default of 1.
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            ' The fixed namespace and tableTypeName attributes let a consumer of the schema map
+            ' the complex type back to this table class inside this dataset.
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcCusInvoiceDOpticalContactLensDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' Add the dataset schema to the set only if no schema with the same bytes is already
+            ' stored under its target namespace. XmlSchemaSet rejects or duplicates a second copy,
+            ' and several typed tables of one dataset all call this method against the same set.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    ' The dataset schema is serialized once, outside the loop. The same s1 is
+                    ' rewound for each comparison.
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' s2 is reused for every candidate, so it is truncated first. Otherwise
+                        ' the bytes of the previous schema would remain and the lengths could
+                        ' never match.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Equal length is a cheap first test. Only same-length candidates are
+                        ' compared byte by byte.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' Stops at the first differing byte or at the end of s1. Since the
+                            ' lengths are equal, reaching the end means every byte matched.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' An identical schema is already in the set, so return without adding.
+                            ' The Finally block still closes both streams on this early exit.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    ' Runs on every exit path: after a match, after the loop, or if Write throws.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' Reached when no matching schema was found, or when the namespace was absent
+            ' altogether.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class AcCusInvoiceDRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            ' Rows are created only by the table through a DataRowBuilder. That is why the
+            ' constructor is Friend and the owning table is known here.
+            MyBase.New(rb)
+            Me.tableAcCusInvoiceD = CType(Me.Table,AcCusInvoiceDDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcCusInvoiceDID() As String
+            Get
+                ' If the stored value is DBNull, this CType throws InvalidCastException instead of
+                ' returning Nothing.
+                Return CType(Me(Me.tableAcCusInvoiceD.AcCusInvoiceDIDColumn),String)
+            End Get
+            Set
+                ' The assigned value is checked against the column's type, null, length and unique
+                ' rules when the row is in a table.
+                Me(Me.tableAcCusInvoiceD.AcCusInvoiceDIDColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

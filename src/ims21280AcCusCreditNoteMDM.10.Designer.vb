@@ -1,0 +1,307 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims21280AcCusCreditNoteMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcCusCreditNoteMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcCusCreditNoteMRow)
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCusCreditNoteMRowDeleted As AcCusCreditNoteMRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcCusCreditNoteMRow(ByVal row As AcCusCreditNoteMRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcCusCreditNoteMRow( _
+                    ByVal AcCusCreditNoteMID As String,  _
+                    ByVal AcCustomerID As String,  _
+                    ByVal AcLocationID As String,  _
+                    ByVal DocumentDate As Date,  _
+                    ByVal AcTermID As String,  _
+                    ByVal AcSalesmanID As String,  _
+                    ByVal DocumentItemGrossTotal As Decimal,  _
+                    ByVal DocumentItemDiscountTotal As Decimal,  _
+                    ByVal DocumentItemTotalPrice As Decimal,  _
+                    ByVal DocumentDiscountType As String,  _
+                    ByVal DocumentDiscountAmount As Decimal,  _
+                    ByVal DocumentNetAmount As Decimal,  _
+                    ByVal DocumentCentBalance As Decimal,  _
+                    ByVal DocumentFinalAmount As Decimal,  _
+                    ByVal AcCurrencyID As String,  _
+                    ByVal CurrencyRate As Decimal,  _
+                    ByVal DocumentLocalItemTotalPrice As Decimal,  _
+                    ByVal DocumentLocalDiscountAmount As Decimal,  _
+                    ByVal DocumentLocalNetAmount As Decimal,  _
+                    ByVal DocumentLocalCentBalance As Decimal,  _
+                    ByVal DocumentLocalFinalAmount As Decimal,  _
+                    ByVal DocumentItemAppliedAmount As Decimal,  _
+                    ByVal DocumentUnappliedAmount As Decimal,  _
+                    ByVal RefDocumentNo As String,  _
+                    ByVal DocumentRemark As String,  _
+                    ByVal ExtraRemark1 As String,  _
+                    ByVal ExtraRemark2 As String,  _
+                    ByVal ExtraRemark3 As String,  _
+                    ByVal ExtraRemark4 As String,  _
+                    ByVal DocumentNote As String,  _
+                    ByVal IsCancel As String,  _
+                    ByVal DocumentYourReference As String,  _
+                    ByVal ShipToRemark As String,  _
+                    ByVal ShipToShipVia As String,  _
+                    ByVal ShipToAddress1 As String,  _
+                    ByVal ShipToAddress2 As String,  _
+                    ByVal ShipToAddress3 As String,  _
+                    ByVal ShipToAddress4 As String,  _
+                    ByVal ShipToPhone1 As String,  _
+                    ByVal ShipToPhone2 As String,  _
+                    ByVal ShipToFax As String,  _
+                    ByVal ShipToContact1 As String,  _
+                    ByVal ShipToContact2 As String,  _
+                    ByVal ShipToAttention As String,  _
+                    ByVal CreateBy As String,  _
+                    ByVal CreateDate As Date,  _
+                    ByVal EditBy As String,  _
+                    ByVal EditDate As Date,  _
+                    ByVal Stamp As Integer,  _
+                    ByVal AcCustomerName As String,  _
+                    ByVal AcTermDesc As String,  _
+                    ByVal AcSalesmanName As String,  _
+                    ByVal AcLocationDesc As String,  _
+                    ByVal AcCompanyID As String,  _
+                    ByVal AcCompanyName As String,  _
+                    ByVal IsEnableGST As String,  _
+                    ByVal DocumentItemGrossTotalWithGST As Decimal,  _
+                    ByVal DocumentItemGrossTotalWithoutGST As Decimal,  _
+                    ByVal DocumentItemDiscountAmountWithGST As Decimal,  _
+                    ByVal DocumentItemDiscountAmountWithoutGST As Decimal,  _
+                    ByVal DocumentItemTotalPriceWithGST As Decimal,  _
+                    ByVal DocumentItemTotalPriceWithoutGST As Decimal,  _
+                    ByVal DocumentItemGSTAmount As Decimal,  _
+                    ByVal DocumentItemLocalGSTAmount As Decimal,  _
+                    ByVal DocumentLocalItemGrossTotal As Decimal,  _
+                    ByVal DocumentLocalItemGrossTotalWithGST As Decimal,  _
+                    ByVal DocumentLocalItemGrossTotalWithoutGST As Decimal,  _
+                    ByVal DocumentLocalItemDiscountTotalWithGST As Decimal,  _
+                    ByVal DocumentLocalItemDiscountTotalWithoutGST As Decimal,  _
+                    ByVal AccountNoTrade As String,  _
+                    ByVal AccountNoDiscount As String,  _
+                    ByVal AccountNoTax As String,  _
+                    ByVal AccountDescTrade As String,  _
+                    ByVal AccountDescTax As String,  _
+                    ByVal AccountDescDiscount As String,  _
+                    ByVal AcCountryID As String,  _
+                    ByVal AcCountryName As String,  _
+                    ByVal AcAccountJobID As String,  _
+                    ByVal AcAccountDepartmentID As String,  _
+                    ByVal AcAccountJobDesc As String,  _
+                    ByVal AcAccountDepartmentDesc As String,  _
+                    ByVal IsRoundCent As String,  _
+                    ByVal ExportDeclarationNumber As String,  _
+                    ByVal DocumentItemCurrencyAppliedAmount As Decimal,  _
+                    ByVal DocumentUnappliedCurrencyAmount As Decimal,  _
+                    ByVal DocumentItemExchangeGainAmount As Decimal,  _
+                    ByVal DocumentItemExchangeLossAmount As Decimal,  _
+                    ByVal DocumentItemExchangeGainLossAmount As Decimal,  _
+                    ByVal IsEnableSLT As String,  _
+                    ByVal IsEnableSVT As String,  _
+                    ByVal SSTExemptionCertNumber As String,  _
+                    ByVal AcShippingMethodID As String,  _
+                    ByVal AcShippingMethodDesc As String,  _
+                    ByVal IsEnableEInvoiceMYS As String,  _
+                    ByVal AcEInvoiceDocumentFlowID As String,  _
+                    ByVal AcEInvoiceDocumentStatusID As String,  _
+                    ByVal AcEInvoiceDocumentOverallStatusID As String,  _
+                    ByVal ConsolidatedEInvoiceEligibleSubmitDateFrom As Date,  _
+                    ByVal ConsolidatedEInvoiceEligibleSubmitDateTo As Date,  _
+                    ByVal ConsolidatedEInvoiceScheduledSubmitDate As Date,  _
+                    ByVal EInvoiceEligibleSubmitDateFrom As Date,  _
+                    ByVal EInvoiceEligibleSubmitDateTo As Date,  _
+                    ByVal EInvoiceEligibleScheduledSubmitDate As Date,  _
+                    ByVal EInvoiceEligibleRequestRejectDateFrom As Date,  _
+                    ByVal EInvoiceEligibleRequestRejectDateTo As Date,  _
+                    ByVal EInvoiceEligibleCancelDateFrom As Date,  _
+                    ByVal EInvoiceEligibleCancelDateTo As Date,  _
+                    ByVal IsConsolidatedEInvoice As String,  _
+                    ByVal EInvoiceDocumentNumber_Consolidated As String,  _
+                    ByVal EInvoiceRegName_Supplier As String,  _
+                    ByVal EInvoiceRegName_Buyer As String,  _
+                    ByVal EInvoiceRegTIN_Supplier As String,  _
+                    ByVal EInvoiceRegNumber_Supplier As String,  _
+                    ByVal EInvoiceSupplierRegType As String,  _
+                    ByVal EInvoiceRegSSTNumber_Supplier As String,  _
+                    ByVal EInvoiceRegTourismTaxRegNumber_Supplier As String,  _
+                    ByVal EInvoiceRegEmail_Supplier As String,  _
+                    ByVal AcEInvoiceSupplierMSICID_Supplier As String,  _
+                    ByVal EInvoiceRegBusinessActivityDescription_Supplier As String,  _
+                    ByVal EInvoiceRegTIN_Buyer As String,  _
+                    ByVal EInvoiceRegNumber_Buyer As String,  _
+                    ByVal EInvoiceBuyerRegType As String,  _
+                    ByVal EInvoiceRegSSTNumber_Buyer As String,  _
+                    ByVal EInvoiceRegEmail_Buyer As String,  _
+                    ByVal EInvoiceAddressLine0_Supplier As String,  _
+                    ByVal EInvoiceAddressLine1_Supplier As String,  _
+                    ByVal EInvoiceAddressLine2_Supplier As String,  _
+                    ByVal EInvoiceAddressPostalZone_Supplier As String,  _
+                    ByVal EInvoiceAddressCityName_Supplier As String,  _
+                    ByVal AcEInvoiceAddressStateID_Supplier As String,  _
+                    ByVal AcEInvoiceAddressCountryID_Supplier As String,  _
+                    ByVal EInvoiceAddressLine0_Buyer As String,  _
+                    ByVal EInvoiceAddressLine1_Buyer As String,  _
+                    ByVal EInvoiceAddressLine2_Buyer As String,  _
+                    ByVal EInvoiceAddressPostalZone_Buyer As String,  _
+                    ByVal EInvoiceAddressCityName_Buyer As String,  _
+                    ByVal AcEInvoiceAddressStateID_Buyer As String,  _
+                    ByVal AcEInvoiceAddressCountryID_Buyer As String,  _
+                    ByVal EInvoiceRegContactNumber_Supplier As String,  _
+                    ByVal EInvoiceRegContactNumber_Buyer As String,  _
+                    ByVal EInvoiceVersion As String,  _
+                    ByVal AcEInvoiceDocumentTypeID As String,  _
+                    ByVal EInvoiceDocumentNumber As String,  _
+                    ByVal EInvoiceValidationUUID_Original As String,  _
+                    ByVal EInvoiceCancelReason As String,  _
+                    ByVal EInvoiceDate As Date,  _
+                    ByVal EInvoiceDateTime As Date,  _
+                    ByVal EInvoiceIssuerDigitalSignature As String,  _
+                    ByVal AcEInvoiceCurrencyID As String,  _
+                    ByVal EInvoiceCurrencyRate As Decimal,  _
+                    ByVal AcEInvoiceBillingFrequencyID As String,  _
+                    ByVal EInvoiceBillingPeriodStartDate As Date,  _
+                    ByVal EInvoiceBillingPeriodEndDate As Date,  _
+                    ByVal AcEInvoiceItemTaxTypeID_Document As String,  _
+                    ByVal EInvoiceDocumentTaxAmountPerTaxType As Decimal,  _
+                    ByVal EInvoiceDocumentTotalTaxableAmountPerTaxType As Decimal,  _
+                    ByVal EInvoiceDocumentTaxExemptionDetails As String,  _
+                    ByVal EInvoiceDocumentAmountExemptedFromTax As Decimal,  _
+                    ByVal EInvoiceTotalExcludingTax As Decimal,  _
+                    ByVal EInvoiceTotalIncludingTax As Decimal,  _
+                    ByVal EInvoiceTotalNetAmount As Decimal,  _
+                    ByVal EInvoiceTotalDiscountValue As Decimal,  _
+                    ByVal EInvoiceTotalFeeChargeAmount As Decimal,  _
+                    ByVal EInvoiceTotalTaxAmount As Decimal,  _
+                    ByVal EInvoiceTotalPayableAmount As Decimal,  _
+                    ByVal EInvoiceRoundingAmount As Decimal,  _
+                    ByVal AcEInvoicePaymentModeID As String,  _
+                    ByVal EInvoiceSupplierBankAccountNumber As String,  _
+                    ByVal EInvoicePaymentTerms As String,  _
+                    ByVal EInvoicePrePaymentAmount As Decimal,  _
+                    ByVal EInvoicePrePaymentDate As Date,  _
+                    ByVal EInvoicePrePaymentDateTime As Date,  _
+                    ByVal EInvoicePrePaymentReferenceNumber As String,  _
+                    ByVal EInvoiceBillReferenceNumber As String,  _
+                    ByVal EInvoiceIsShippingRecipientApplicable As String,  _
+                    ByVal EInvoiceIsBillingSameAsShipping As String,  _
+                    ByVal EInvoiceShippingRecipientName As String,  _
+                    ByVal EInvoiceShippingRecipientAddressLine0 As String,  _
+                    ByVal EInvoiceShippingRecipientAddressLine1 As String,  _
+                    ByVal EInvoiceShippingRecipientAddressLine2 As String,  _
+                    ByVal EInvoiceShippingRecipientAddressPostalZone As String,  _
+                    ByVal EInvoiceShippingRecipientAddressCityName As String,  _
+                    ByVal AcEInvoiceAddressStateID_ShippingRecipient As String,  _
+                    ByVal AcEInvoiceAddressCountryID_ShippingRecipient As String,  _
+                    ByVal EInvoiceShippingRecipientTIN As String,  _
+                    ByVal EInvoiceShippingRecipientRegNumber As String,  _
+                    ByVal EInvoiceShippingRecipientRegType As String,  _
+                    ByVal EInvoiceCustomsFormReferenceNumber As String,  _
+                    ByVal EInvoiceIncoterms As String,  _
+                    ByVal EInvoiceFreeTradeAgreement As String,  _
+                    ByVal EInvoiceAuthorisationNumberForCertifiedExporter As String,  _
+                    ByVal EInvoiceCustomsFormNo2ReferenceNumber As String,  _
+                    ByVal EInvoiceAdditionalDiscountAmount As Decimal,  _
+                    ByVal EInvoiceAdditionalFeeAmount As Decimal,  _
+                    ByVal EInvoiceOtherChargesIsEnabled As String,  _
+                    ByVal EInvoiceOtherChargesAmount As Decimal,  _
+                    ByVal EInvoiceOtherChargesReason As String,  _
+                    ByVal EInvoiceSubmissionUUID As String,  _
+                    ByVal EInvoiceValidationUUID As String,  _
+                    ByVal EInvoiceValidationDateTime As Date,  _
+                    ByVal EInvoiceValidationDate As Date,  _
+                    ByVal EInvoiceValidationLink As String,  _
+                    ByVal EInvoiceProcessStamp As Integer,  _
+                    ByVal EInvoiceProcessName As String,  _
+                    ByVal EInvoiceProcessBy As String,  _
+                    ByVal EInvoiceProcessStartDate As Date,  _
+                    ByVal EInvoiceProcessEndDate As Date,  _
+                    ByVal EInvoiceProcessLog As String,  _
+                    ByVal EInvoiceTELBEBEXSelfServiceUrl As String,  _
+                    ByVal AcEInvoiceDocumentOverallFlowID As String,  _
+                    ByVal AcEInvoiceAddressStateDesc_Supplier As String,  _
+                    ByVal AcEInvoiceAddressStateDesc_Buyer As String,  _
+                    ByVal AcEInvoiceAddressStateDesc_ShippingRecipient As String,  _
+                    ByVal AcEInvoiceDocumentTypeDesc As String,  _
+                    ByVal AcEInvoicePaymentModeDesc As String,  _
+                    ByVal AcEInvoiceItemTaxTypeDesc_Document As String,  _
+                    ByVal EInvoiceMatchType As String,  _
+                    ByVal EInvoiceMatchDocumentNo As String,  _
+                    ByVal EInvoiceMatchReferenceNumber As String,  _
+                    ByVal EInvoicePeppolReceiverID As String,  _
+                    ByVal AcPeppolTransactionMID As String,  _
+                    ByVal PeppolGalsaroSyncDateTime As Date,  _
+                    ByVal IsIncomingPeppolRequest As Boolean,  _
+                    ByVal PeppolStatus As String,  _
+                    ByVal PeppolCustomizationID As String,  _
+                    ByVal PeppolSenderID As String,  _
+                    ByVal PeppolSubmissionType As String,  _
+                    ByVal EInvoiceValidationQRImg As String,  _
+                    ByVal PeppolPaymentTNC_Supplier As String,  _
+                    ByVal PeppolInvoiceReferenceID As String,  _
+                    ByVal AcEInvoiceCurrencyID_Invoice As String,  _
+                    ByVal AcEInvoiceCurrencyID_Tax As String,  _
+                    ByVal PeppolInvoicePaymentDueDate As Date,  _
+                    ByVal AcPeppolBillingFrequencyID As String,  _
+                    ByVal PeppolInvoiceNote As String,  _
+                    ByVal PeppolPurchaseOrderReference As String,  _
+                    ByVal PeppolSupplierBankAccountName As String,  _
+                    ByVal PeppolOtherDetailsReason As String,  _
+                    ByVal PeppolFileSourceSystem As String,  _
+                    ByVal PeppolReserveField1 As String,  _
+                    ByVal PeppolReserveField2 As String,  _
+                    ByVal PeppolReserveField3 As String,  _
+                    ByVal PeppolReserveField4 As String,  _
+                    ByVal PeppolReserveField5 As String,  _
+                    ByVal PeppolReserveField6 As String,  _
+                    ByVal PeppolReserveField7 As String,  _
+                    ByVal PeppolReserveField8 As String,  _
+                    ByVal PeppolReserveField9 As String,  _
+                    ByVal PeppolReserveField10 As String,  _
+                    ByVal PeppolSubmissionCallbackUrl As String,  _
+                    ByVal AcPeppolTransactionDID As String,  _
+                    ByVal PeppolOriginalInvoiceNo As String,  _
+                    ByVal PeppolSellerItemName As String,  _
+                    ByVal PeppolSellerItemID As String,  _
+                    ByVal PeppolPurchaseOrderLineReference As String,  _
+                    ByVal EInvoiceItemTotalIncludingTax As Decimal) As AcCusCreditNoteMRow
+            Dim rowAcCusCreditNoteMRow As AcCusCreditNoteMRow = CType(Me.NewRow,AcCusCreditNoteMRow)
+            Dim columnValuesArray() As Object = New Object() {AcCusCreditNoteMID, AcCustomerID, AcLocationID, DocumentDate, AcTermID, AcSalesmanID, DocumentItemGrossTotal, DocumentItemDiscountTotal, DocumentItemTotalPrice, DocumentDiscountType, DocumentDiscountAmount, DocumentNetAmount, DocumentCentBalance, DocumentFinalAmount, AcCurrencyID, CurrencyRate, DocumentLocalItemTotalPrice, DocumentLocalDiscountAmount, DocumentLocalNetAmount, DocumentLocalCentBalance, DocumentLocalFinalAmount, DocumentItemAppliedAmount, DocumentUnappliedAmount, RefDocumentNo, DocumentRemark, ExtraRemark1, ExtraRemark2, ExtraRemark3, ExtraRemark4, DocumentNote, IsCancel, DocumentYourReference, ShipToRemark, ShipToShipVia, ShipToAddress1, ShipToAddress2, ShipToAddress3, ShipToAddress4, ShipToPhone1, ShipToPhone2, ShipToFax, ShipToContact1, ShipToContact2, ShipToAttention, CreateBy, CreateDate, EditBy, EditDate, Stamp, AcCustomerName, AcTermDesc, AcSalesmanName, AcLocationDesc, AcCompanyID, AcCompanyName, IsEnableGST, DocumentItemGrossTotalWithGST, DocumentItemGrossTotalWithoutGST, DocumentItemDiscountAmountWithGST, DocumentItemDiscountAmountWithoutGST, DocumentItemTotalPriceWithGST, DocumentItemTotalPriceWithoutGST, DocumentItemGSTAmount, DocumentItemLocalGSTAmount, DocumentLocalItemGrossTotal, DocumentLocalItemGrossTotalWithGST, DocumentLocalItemGrossTotalWithoutGST, DocumentLocalItemDiscountTotalWithGST, DocumentLocalItemDiscountTotalWithoutGST, AccountNoTrade, AccountNoDiscount, AccountNoTax, AccountDescTrade, AccountDescTax, AccountDescDiscount, AcCountryID, AcCountryName, AcAccountJobID, AcAccountDepartmentID, AcAccountJobDesc, AcAccountDepartmentDesc, IsRoundCent, ExportDeclarationNumber, DocumentItemCurrencyAppliedAmount, DocumentUnappliedCurrencyAmount, DocumentItemExchangeGainAmount, DocumentItemExchangeLossAmount, DocumentItemExchangeGainLossAmount, IsEnableSLT, IsEnableSVT, SSTExemptionCertNumber, AcShippingMethodID, AcShippingMethodDesc, IsEnableEInvoiceMYS, AcEInvoiceDocumentFlowID, AcEInvoiceDocumentStatusID, AcEInvoiceDocumentOverallStatusID, ConsolidatedEInvoiceEligibleSubmitDateFrom, ConsolidatedEInvoiceEligibleSubmitDateTo, ConsolidatedEInvoiceScheduledSubmitDate, EInvoiceEligibleSubmitDateFrom, EInvoiceEligibleSubmitDateTo, EInvoiceEligibleScheduledSubmitDate, EInvoiceEligibleRequestRejectDateFrom, EInvoiceEligibleRequestRejectDateTo, EInvoiceEligibleCancelDateFrom, EInvoiceEligibleCancelDateTo, IsConsolidatedEInvoice, EInvoiceDocumentNumber_Consolidated, EInvoiceRegName_Supplier, EInvoiceRegName_Buyer, EInvoiceRegTIN_Supplier, EInvoiceRegNumber_Supplier, EInvoiceSupplierRegType, EInvoiceRegSSTNumber_Supplier, EInvoiceRegTourismTaxRegNumber_Supplier, EInvoiceRegEmail_Supplier, AcEInvoiceSupplierMSICID_Supplier, EInvoiceRegBusinessActivityDescription_Supplier, EInvoiceRegTIN_Buyer, EInvoiceRegNumber_Buyer, EInvoiceBuyerRegType, EInvoiceRegSSTNumber_Buyer, EInvoiceRegEmail_Buyer, EInvoiceAddressLine0_Supplier, EInvoiceAddressLine1_Supplier, EInvoiceAddressLine2_Supplier, EInvoiceAddressPostalZone_Supplier, EInvoiceAddressCityName_Supplier, AcEInvoiceAddressStateID_Supplier, AcEInvoiceAddressCountryID_Supplier, EInvoiceAddressLine0_Buyer, EInvoiceAddressLine1_Buyer, EInvoiceAddressLine2_Buyer, EInvoiceAddressPostalZone_Buyer, EInvoiceAddressCityName_Buyer, AcEInvoiceAddressStateID_Buyer, AcEInvoiceAddressCountryID_Buyer, EInvoiceRegContactNumber_Supplier, EInvoiceRegContactNumber_Buyer, EInvoiceVersion, AcEInvoiceDocumentTypeID, EInvoiceDocumentNumber, EInvoiceValidationUUID_Original, EInvoiceCancelReason, EInvoiceDate, EInvoiceDateTime, EInvoiceIssuerDigitalSignature, AcEInvoiceCurrencyID, EInvoiceCurrencyRate, AcEInvoiceBillingFrequencyID, EInvoiceBillingPeriodStartDate, EInvoiceBillingPeriodEndDate, AcEInvoiceItemTaxTypeID_Document, EInvoiceDocumentTaxAmountPerTaxType, EInvoiceDocumentTotalTaxableAmountPerTaxType, EInvoiceDocumentTaxExemptionDetails, EInvoiceDocumentAmountExemptedFromTax, EInvoiceTotalExcludingTax, EInvoiceTotalIncludingTax, EInvoiceTotalNetAmount, EInvoiceTotalDiscountValue, EInvoiceTotalFeeChargeAmount, EInvoiceTotalTaxAmount, EInvoiceTotalPayableAmount, EInvoiceRoundingAmount, AcEInvoicePaymentModeID, EInvoiceSupplierBankAccountNumber, EInvoicePaymentTerms, EInvoicePrePaymentAmount, EInvoicePrePaymentDate, EInvoicePrePaymentDateTime, EInvoicePrePaymentReferenceNumber, EInvoiceBillReferenceNumber, EInvoiceIsShippingRecipientApplicable, EInvoiceIsBillingSameAsShipping, EInvoiceShippingRecipientName, EInvoiceShippingRecipientAddressLine0, EInvoiceShippingRecipientAddressLine1, EInvoiceShippingRecipientAddressLine2, EInvoiceShippingRecipientAddressPostalZone, EInvoiceShippingRecipientAddressCityName, AcEInvoiceAddressStateID_ShippingRecipient, AcEInvoiceAddressCountryID_ShippingRecipient, EInvoiceShippingRecipientTIN, EInvoiceShippingRecipientRegNumber, EInvoiceShippingRecipientRegType, EInvoiceCustomsFormReferenceNumber, EInvoiceIncoterms, EInvoiceFreeTradeAgreement, EInvoiceAuthorisationNumberForCertifiedExporter, EInvoiceCustomsFormNo2ReferenceNumber, EInvoiceAdditionalDiscountAmount, EInvoiceAdditionalFeeAmount, EInvoiceOtherChargesIsEnabled, EInvoiceOtherChargesAmount, EInvoiceOtherChargesReason, EInvoiceSubmissionUUID, EInvoiceValidationUUID, EInvoiceValidationDateTime, EInvoiceValidationDate, EInvoiceValidationLink, EInvoiceProcessStamp, EInvoiceProcessName, EInvoiceProcessBy, EInvoiceProcessStartDate, EInvoiceProcessEndDate, EInvoiceProcessLog, EInvoiceTELBEBEXSelfServiceUrl, AcEInvoiceDocumentOverallFlowID, AcEInvoiceAddressStateDesc_Supplier, AcEInvoiceAddressStateDesc_Buyer, AcEInvoiceAddressStateDesc_ShippingRecipient, AcEInvoiceDocumentTypeDesc, AcEInvoicePaymentModeDesc, AcEInvoiceItemTaxTypeDesc_Document, EInvoiceMatchType, EInvoiceMatchDocumentNo, EInvoiceMatchReferenceNumber, EInvoicePeppolReceiverID, AcPeppolTransactionMID, PeppolGalsaroSyncDateTime, IsIncomingPeppolRequest, PeppolStatus, PeppolCustomizationID, PeppolSenderID, PeppolSubmissionType, EInvoiceValidationQRImg, PeppolPaymentTNC_Supplier, PeppolInvoiceReferenceID, AcEInvoiceCurrencyID_Invoice, AcEInvoiceCurrencyID_Tax, PeppolInvoicePaymentDueDate, AcPeppolBillingFrequencyID, PeppolInvoiceNote, PeppolPurchaseOrderReference, PeppolSupplierBankAccountName, PeppolOtherDetailsReason, PeppolFileSourceSystem, PeppolReserveField1, PeppolReserveField2, PeppolReserveField3, PeppolReserveField4, PeppolReserveField5, PeppolReserveField6, PeppolReserveField7, PeppolReserveField8, PeppolReserveField9, PeppolReserveField10, PeppolSubmissionCallbackUrl, AcPeppolTransactionDID, PeppolOriginalInvoiceNo, PeppolSellerItemName, PeppolSellerItemID, PeppolPurchaseOrderLineReference, EInvoiceItemTotalIncludingTax}
+            rowAcCusCreditNoteMRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcCusCreditNoteMRow)
+            Return rowAcCusCreditNoteMRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcCusCreditNoteMID(ByVal AcCusCreditNoteMID As String) As AcCusCreditNoteMRow
+            Return CType(Me.Rows.Find(New Object() {AcCusCreditNoteMID}),AcCusCreditNoteMRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcCusCreditNoteMDataTable = CType(MyBase.Clone,AcCusCreditNoteMDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcCusCreditNoteMDataTable()
+        End Function
+        
+    End Class
+    
+End Class

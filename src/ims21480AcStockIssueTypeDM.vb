@@ -1,0 +1,3 @@
+Partial Class ims21480AcStockIssueTypeDM
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims21562AcSupSelfBilledDocumentAsDM
+End Class

@@ -1,0 +1,457 @@
+Partial Public Class ims21640AcCusReceiptMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcCusReceiptDDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcCusReceiptDRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcCusReceiptDID = New Global.System.Data.DataColumn("AcCusReceiptDID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCusReceiptDID)
+            Me.columnAcCusReceiptMID = New Global.System.Data.DataColumn("AcCusReceiptMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCusReceiptMID)
+            Me.columnItemNo = New Global.System.Data.DataColumn("ItemNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemNo)
+            Me.columnItemDisplaySeq = New Global.System.Data.DataColumn("ItemDisplaySeq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemDisplaySeq)
+            Me.columnMatchType = New Global.System.Data.DataColumn("MatchType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchType)
+            Me.columnMatchDocumentNo = New Global.System.Data.DataColumn("MatchDocumentNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchDocumentNo)
+            Me.columnMatchDocumentDate = New Global.System.Data.DataColumn("MatchDocumentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchDocumentDate)
+            Me.columnAcTermID = New Global.System.Data.DataColumn("AcTermID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTermID)
+            Me.columnItemAmount = New Global.System.Data.DataColumn("ItemAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemAmount)
+            Me.columnItemAppliedDiscountAmount = New Global.System.Data.DataColumn("ItemAppliedDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemAppliedDiscountAmount)
+            Me.columnItemAppliedAmount = New Global.System.Data.DataColumn("ItemAppliedAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemAppliedAmount)
+            Me.columnItemBalanceAmount = New Global.System.Data.DataColumn("ItemBalanceAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemBalanceAmount)
+            Me.columnItemRemark1 = New Global.System.Data.DataColumn("ItemRemark1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemRemark1)
+            Me.columnItemRemark2 = New Global.System.Data.DataColumn("ItemRemark2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemRemark2)
+            Me.columnItemRemark3 = New Global.System.Data.DataColumn("ItemRemark3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemRemark3)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnTermDays = New Global.System.Data.DataColumn("TermDays", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTermDays)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnItemUnitPrice = New Global.System.Data.DataColumn("ItemUnitPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemUnitPrice)
+            Me.columnItemQuantity = New Global.System.Data.DataColumn("ItemQuantity", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemQuantity)
+            Me.columnItemGrossTotal = New Global.System.Data.DataColumn("ItemGrossTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemGrossTotal)
+            Me.columnItemDiscountType = New Global.System.Data.DataColumn("ItemDiscountType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemDiscountType)
+            Me.columnItemDiscountAmount = New Global.System.Data.DataColumn("ItemDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemDiscountAmount)
+            Me.columnItemTotalPrice = New Global.System.Data.DataColumn("ItemTotalPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemTotalPrice)
+            Me.columnItemCurrencyRate = New Global.System.Data.DataColumn("ItemCurrencyRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemCurrencyRate)
+            Me.columnItemCurrencyRatePayment = New Global.System.Data.DataColumn("ItemCurrencyRatePayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemCurrencyRatePayment)
+            Me.columnItemLocalGrossTotal = New Global.System.Data.DataColumn("ItemLocalGrossTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalGrossTotal)
+            Me.columnItemLocalDiscountAmount = New Global.System.Data.DataColumn("ItemLocalDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalDiscountAmount)
+            Me.columnItemLocalTotalPrice = New Global.System.Data.DataColumn("ItemLocalTotalPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalTotalPrice)
+            Me.columnAcTaxID = New Global.System.Data.DataColumn("AcTaxID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTaxID)
+            Me.columnItemIsGSTInclusive = New Global.System.Data.DataColumn("ItemIsGSTInclusive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemIsGSTInclusive)
+            Me.columnItemIsCapitalGoods = New Global.System.Data.DataColumn("ItemIsCapitalGoods", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemIsCapitalGoods)
+            Me.columnItemGSTPercent = New Global.System.Data.DataColumn("ItemGSTPercent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemGSTPercent)
+            Me.columnItemUnitPriceInput = New Global.System.Data.DataColumn("ItemUnitPriceInput", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemUnitPriceInput)
+            Me.columnItemUnitPriceWithGST = New Global.System.Data.DataColumn("ItemUnitPriceWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemUnitPriceWithGST)
+            Me.columnItemUnitPriceWithoutGST = New Global.System.Data.DataColumn("ItemUnitPriceWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemUnitPriceWithoutGST)
+            Me.columnItemGrossTotalWithGST = New Global.System.Data.DataColumn("ItemGrossTotalWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemGrossTotalWithGST)
+            Me.columnItemGrossTotalWithoutGST = New Global.System.Data.DataColumn("ItemGrossTotalWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemGrossTotalWithoutGST)
+            Me.columnItemDiscountAmountWithGST = New Global.System.Data.DataColumn("ItemDiscountAmountWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemDiscountAmountWithGST)
+            Me.columnItemDiscountAmountWithoutGST = New Global.System.Data.DataColumn("ItemDiscountAmountWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemDiscountAmountWithoutGST)
+            Me.columnItemTotalPriceWithGST = New Global.System.Data.DataColumn("ItemTotalPriceWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemTotalPriceWithGST)
+            Me.columnItemTotalPriceWithoutGST = New Global.System.Data.DataColumn("ItemTotalPriceWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemTotalPriceWithoutGST)
+            Me.columnItemGSTAmount = New Global.System.Data.DataColumn("ItemGSTAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemGSTAmount)
+            Me.columnItemLocalGSTAmount = New Global.System.Data.DataColumn("ItemLocalGSTAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalGSTAmount)
+            Me.columnItemLocalGrossTotalWithGST = New Global.System.Data.DataColumn("ItemLocalGrossTotalWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalGrossTotalWithGST)
+            Me.columnItemLocalGrossTotalWithoutGST = New Global.System.Data.DataColumn("ItemLocalGrossTotalWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalGrossTotalWithoutGST)
+            Me.columnItemLocalDiscountAmountWithGST = New Global.System.Data.DataColumn("ItemLocalDiscountAmountWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalDiscountAmountWithGST)
+            Me.columnItemLocalDiscountAmountWithoutGST = New Global.System.Data.DataColumn("ItemLocalDiscountAmountWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalDiscountAmountWithoutGST)
+            Me.columnItemLocalTotalPriceWithGST = New Global.System.Data.DataColumn("ItemLocalTotalPriceWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalTotalPriceWithGST)
+            Me.columnItemLocalTotalPriceWithoutGST = New Global.System.Data.DataColumn("ItemLocalTotalPriceWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemLocalTotalPriceWithoutGST)
+            Me.columnAccountNoItem = New Global.System.Data.DataColumn("AccountNoItem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoItem)
+            Me.columnAccountNoGST = New Global.System.Data.DataColumn("AccountNoGST", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoGST)
+            Me.columnAccountDescItem = New Global.System.Data.DataColumn("AccountDescItem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescItem)
+            Me.columnAccountDescGST = New Global.System.Data.DataColumn("AccountDescGST", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescGST)
+            Me.columnAcLocationID = New Global.System.Data.DataColumn("AcLocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationID)
+            Me.columnAcLocationDesc = New Global.System.Data.DataColumn("AcLocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationDesc)
+            Me.columnAcAccountJobID = New Global.System.Data.DataColumn("AcAccountJobID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountJobID)
+            Me.columnAcAccountDepartmentID = New Global.System.Data.DataColumn("AcAccountDepartmentID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountDepartmentID)
+            Me.columnAcAccountJobDesc = New Global.System.Data.DataColumn("AcAccountJobDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountJobDesc)
+            Me.columnAcAccountDepartmentDesc = New Global.System.Data.DataColumn("AcAccountDepartmentDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountDepartmentDesc)
+            Me.columnAcCompanyName = New Global.System.Data.DataColumn("AcCompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyName)
+            Me.columnIsBadDebtRelief = New Global.System.Data.DataColumn("IsBadDebtRelief", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsBadDebtRelief)
+            Me.columnTotalItemAppliedAmountOnPDC = New Global.System.Data.DataColumn("TotalItemAppliedAmountOnPDC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalItemAppliedAmountOnPDC)
+            Me.columnItemCurrencyAmount = New Global.System.Data.DataColumn("ItemCurrencyAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemCurrencyAmount)
+            Me.columnItemCurrencyAppliedDiscountAmount = New Global.System.Data.DataColumn("ItemCurrencyAppliedDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemCurrencyAppliedDiscountAmount)
+            Me.columnItemCurrencyAppliedAmount = New Global.System.Data.DataColumn("ItemCurrencyAppliedAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemCurrencyAppliedAmount)
+            Me.columnItemCurrencyBalanceAmount = New Global.System.Data.DataColumn("ItemCurrencyBalanceAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemCurrencyBalanceAmount)
+            Me.columnItemExchangeGainAmount = New Global.System.Data.DataColumn("ItemExchangeGainAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemExchangeGainAmount)
+            Me.columnItemExchangeLossAmount = New Global.System.Data.DataColumn("ItemExchangeLossAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemExchangeLossAmount)
+            Me.columnItemExchangeGainLossAmount = New Global.System.Data.DataColumn("ItemExchangeGainLossAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemExchangeGainLossAmount)
+            Me.columnTotalItemCurrencyAppliedAmountOnPDC = New Global.System.Data.DataColumn("TotalItemCurrencyAppliedAmountOnPDC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalItemCurrencyAppliedAmountOnPDC)
+            Me.columnAcTaxIDRealizedGainLoss = New Global.System.Data.DataColumn("AcTaxIDRealizedGainLoss", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTaxIDRealizedGainLoss)
+            Me.columnMatchDocumentCurrencyRate = New Global.System.Data.DataColumn("MatchDocumentCurrencyRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchDocumentCurrencyRate)
+            Me.columnAcCustomerID = New Global.System.Data.DataColumn("AcCustomerID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCustomerID)
+            Me.columnAcCustomerName = New Global.System.Data.DataColumn("AcCustomerName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCustomerName)
+            Me.columnTaxType = New Global.System.Data.DataColumn("TaxType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTaxType)
+            Me.columnAcTariffID = New Global.System.Data.DataColumn("AcTariffID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTariffID)
+            Me.columnMatchDocumentAcLocationID = New Global.System.Data.DataColumn("MatchDocumentAcLocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchDocumentAcLocationID)
+            Me.columnAcEInvoiceItemClassificationID = New Global.System.Data.DataColumn("AcEInvoiceItemClassificationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemClassificationID)
+            Me.columnEInvoiceItemDescription = New Global.System.Data.DataColumn("EInvoiceItemDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemDescription)
+            Me.columnEInvoiceItemUnitPrice = New Global.System.Data.DataColumn("EInvoiceItemUnitPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemUnitPrice)
+            Me.columnAcEInvoiceItemTaxTypeID = New Global.System.Data.DataColumn("AcEInvoiceItemTaxTypeID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemTaxTypeID)
+            Me.columnEInvoiceItemTaxRate = New Global.System.Data.DataColumn("EInvoiceItemTaxRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemTaxRate)
+            Me.columnEInvoiceItemTaxAmount = New Global.System.Data.DataColumn("EInvoiceItemTaxAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemTaxAmount)
+            Me.columnEInvoiceItemTaxExemptionDetails = New Global.System.Data.DataColumn("EInvoiceItemTaxExemptionDetails", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemTaxExemptionDetails)
+            Me.columnEInvoiceItemAmountExemptedFromTax = New Global.System.Data.DataColumn("EInvoiceItemAmountExemptedFromTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemAmountExemptedFromTax)
+            Me.columnEInvoiceItemSubTotal = New Global.System.Data.DataColumn("EInvoiceItemSubTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemSubTotal)
+            Me.columnEInvoiceItemTotalExcludingTax = New Global.System.Data.DataColumn("EInvoiceItemTotalExcludingTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemTotalExcludingTax)
+            Me.columnEInvoiceItemQuantity = New Global.System.Data.DataColumn("EInvoiceItemQuantity", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemQuantity)
+            Me.columnEInvoiceItemMeasurement = New Global.System.Data.DataColumn("EInvoiceItemMeasurement", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemMeasurement)
+            Me.columnEInvoiceItemDiscountRate = New Global.System.Data.DataColumn("EInvoiceItemDiscountRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemDiscountRate)
+            Me.columnEInvoiceItemDiscountAmount = New Global.System.Data.DataColumn("EInvoiceItemDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemDiscountAmount)
+            Me.columnEInvoiceItemFeeChargeRate = New Global.System.Data.DataColumn("EInvoiceItemFeeChargeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemFeeChargeRate)
+            Me.columnEInvoiceItemFeeChargeAmount = New Global.System.Data.DataColumn("EInvoiceItemFeeChargeAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemFeeChargeAmount)
+            Me.columnEInvoiceItemProductTariffCode = New Global.System.Data.DataColumn("EInvoiceItemProductTariffCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceItemProductTariffCode)
+            Me.columnAcEInvoiceItemOriginCountryID = New Global.System.Data.DataColumn("AcEInvoiceItemOriginCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemOriginCountryID)
+            Me.columnAcEInvoiceItemClassificationDesc = New Global.System.Data.DataColumn("AcEInvoiceItemClassificationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemClassificationDesc)
+            Me.columnAcEInvoiceItemTaxTypeDesc = New Global.System.Data.DataColumn("AcEInvoiceItemTaxTypeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemTaxTypeDesc)
+            Me.columnMatchDocumentAcLocationDesc = New Global.System.Data.DataColumn("MatchDocumentAcLocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchDocumentAcLocationDesc)
+            Me.columnOverdue = New Global.System.Data.DataColumn("Overdue", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOverdue)
+            Me.columnAcEInvoiceItemUnitTypeDesc = New Global.System.Data.DataColumn("AcEInvoiceItemUnitTypeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemUnitTypeDesc)
+            Me.columnItemRemarkDate1 = New Global.System.Data.DataColumn("ItemRemarkDate1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemRemarkDate1)
+            Me.columnItemRemarkDate2 = New Global.System.Data.DataColumn("ItemRemarkDate2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemRemarkDate2)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcCusReceiptD", New Global.System.Data.DataColumn() {Me.columnAcCusReceiptDID}, true))
+            Me.columnAcCusReceiptDID.AllowDBNull = false
+            Me.columnAcCusReceiptDID.Unique = true
+            Me.columnAcCusReceiptDID.Caption = "Record ID"
+            Me.columnAcCusReceiptDID.MaxLength = 40
+            Me.columnAcCusReceiptMID.AllowDBNull = false
+            Me.columnAcCusReceiptMID.Caption = "Document Number"
+            Me.columnAcCusReceiptMID.MaxLength = 20
+            Me.columnItemNo.AllowDBNull = false
+            Me.columnItemNo.Caption = "Item Number"
+            Me.columnItemDisplaySeq.AllowDBNull = false
+            Me.columnItemDisplaySeq.Caption = "Seq"
+            Me.columnMatchType.AllowDBNull = false
+            Me.columnMatchType.Caption = "Match Type"
+            Me.columnMatchType.MaxLength = 20
+            Me.columnMatchDocumentNo.AllowDBNull = false
+            Me.columnMatchDocumentNo.Caption = "Match Document Number"
+            Me.columnMatchDocumentNo.MaxLength = 20
+            Me.columnMatchDocumentDate.AllowDBNull = false
+            Me.columnMatchDocumentDate.Caption = "Match Document Date"
+            Me.columnAcTermID.AllowDBNull = false
+            Me.columnAcTermID.Caption = "Term ID"
+            Me.columnAcTermID.MaxLength = 20
+            Me.columnItemAmount.AllowDBNull = false
+            Me.columnItemAmount.Caption = "Original Amount (Local)"
+            Me.columnItemAppliedDiscountAmount.AllowDBNull = false
+            Me.columnItemAppliedDiscountAmount.Caption = "Discount Amount (Local)"
+            Me.columnItemAppliedAmount.AllowDBNull = false
+            Me.columnItemAppliedAmount.Caption = "Applied Amount (Local)"
+            Me.columnItemBalanceAmount.AllowDBNull = false
+            Me.columnItemBalanceAmount.Caption = "Balance Amount (Local)"
+            Me.columnItemRemark1.Caption = "Item Remark 1"
+            Me.columnItemRemark2.Caption = "Item Remark 2"
+            Me.columnItemRemark3.Caption = "Remark 3"
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+            Me.columnTermDays.AllowDBNull = false
+            Me.columnTermDays.Caption = "Term Days"
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.Caption = "Company ID"
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnItemUnitPrice.AllowDBNull = false
+            Me.columnItemUnitPrice.Caption = "Unit Price*"
+            Me.columnItemQuantity.AllowDBNull = false
+            Me.columnItemQuantity.Caption = "Quantity"
+            Me.columnItemGrossTotal.AllowDBNull = false
+            Me.columnItemGrossTotal.Caption = "Gross Total"
+            Me.columnItemDiscountType.Caption = "Discount"
+            Me.columnItemDiscountType.MaxLength = 20
+            Me.columnItemDiscountAmount.AllowDBNull = false
+            Me.columnItemDiscountAmount.Caption = "Discount Amount"
+            Me.columnItemTotalPrice.AllowDBNull = false
+            Me.columnItemTotalPrice.Caption = "Total Price"
+            Me.columnItemCurrencyRate.AllowDBNull = false
+            Me.columnItemCurrencyRate.Caption = "Currency Rate"
+            Me.columnItemCurrencyRatePayment.AllowDBNull = false
+            Me.columnItemCurrencyRatePayment.Caption = "Payment Currency Rate"
+            Me.columnItemLocalGrossTotal.AllowDBNull = false
+            Me.columnItemLocalGrossTotal.Caption = "Local Gross Total"
+            Me.columnItemLocalDiscountAmount.AllowDBNull = false
+            Me.columnItemLocalDiscountAmount.Caption = "Local Discount Amount"
+            Me.columnItemLocalTotalPrice.AllowDBNull = false
+            Me.columnItemLocalTotalPrice.Caption = "Local Total Price"
+            Me.columnAcTaxID.Caption = "Tax Code"
+            Me.columnAcTaxID.MaxLength = 20
+            Me.columnItemIsGSTInclusive.AllowDBNull = false
+            Me.columnItemIsGSTInclusive.Caption = "Price Inclusive Tax"
+            Me.columnItemIsGSTInclusive.MaxLength = 1
+            Me.columnItemIsCapitalGoods.AllowDBNull = false
+            Me.columnItemIsCapitalGoods.Caption = "Is Capital Goods"
+            Me.columnItemIsCapitalGoods.MaxLength = 1
+            Me.columnItemGSTPercent.AllowDBNull = false
+            Me.columnItemGSTPercent.Caption = "Tax Percent"
+            Me.columnItemUnitPriceInput.AllowDBNull = false
+            Me.columnItemUnitPriceInput.Caption = "Unit Price"
+            Me.columnItemUnitPriceWithGST.AllowDBNull = false
+            Me.columnItemUnitPriceWithGST.Caption = "Unit Price (With Tax)"
+            Me.columnItemUnitPriceWithoutGST.AllowDBNull = false
+            Me.columnItemUnitPriceWithoutGST.Caption = "Unit Price (Without Tax)"
+            Me.columnItemGrossTotalWithGST.AllowDBNull = false
+            Me.columnItemGrossTotalWithGST.Caption = "Gross Total (With Tax)"
+            Me.columnItemGrossTotalWithoutGST.AllowDBNull = false
+            Me.columnItemGrossTotalWithoutGST.Caption = "Gross Total (Without Tax)"
+            Me.columnItemDiscountAmountWithGST.AllowDBNull = false
+            Me.columnItemDiscountAmountWithGST.Caption = "Discount Amount (With Tax)"
+            Me.columnItemDiscountAmountWithoutGST.AllowDBNull = false
+            Me.columnItemDiscountAmountWithoutGST.Caption = "Discount Amount (Without Tax)"
+            Me.columnItemTotalPriceWithGST.AllowDBNull = false
+            Me.columnItemTotalPriceWithGST.Caption = "Total Price (With Tax)"
+            Me.columnItemTotalPriceWithoutGST.AllowDBNull = false
+            Me.columnItemTotalPriceWithoutGST.Caption = "Total Price (Without Tax)"
+            Me.columnItemGSTAmount.AllowDBNull = false
+            Me.columnItemGSTAmount.Caption = "Tax Amount"
+            Me.columnItemLocalGSTAmount.AllowDBNull = false
+            Me.columnItemLocalGSTAmount.Caption = "Local Tax Amount"
+            Me.columnItemLocalGrossTotalWithGST.AllowDBNull = false
+            Me.columnItemLocalGrossTotalWithGST.Caption = "Local Gross Total (With Tax)"
+            Me.columnItemLocalGrossTotalWithoutGST.AllowDBNull = false
+            Me.columnItemLocalGrossTotalWithoutGST.Caption = "Local Gross Total (Without Tax)"
+            Me.columnItemLocalDiscountAmountWithGST.AllowDBNull = false
+            Me.columnItemLocalDiscountAmountWithGST.Caption = "Local Discount Amount (With Tax)"
+            Me.columnItemLocalDiscountAmountWithoutGST.AllowDBNull = false
+            Me.columnItemLocalDiscountAmountWithoutGST.Caption = "Local Discount Amount (Without Tax)"
+            Me.columnItemLocalTotalPriceWithGST.AllowDBNull = false
+            Me.columnItemLocalTotalPriceWithGST.Caption = "Local Total Price (With Tax)"
+            Me.columnItemLocalTotalPriceWithoutGST.AllowDBNull = false
+            Me.columnItemLocalTotalPriceWithoutGST.Caption = "Local Total Price (Without Tax)"
+            Me.columnAccountNoItem.AllowDBNull = false
+            Me.columnAccountNoItem.Caption = "Account Number (Item)"
+            Me.columnAccountNoItem.MaxLength = 20
+            Me.columnAccountNoGST.AllowDBNull = false
+            Me.columnAccountNoGST.Caption = "Account Number (Tax)"
+            Me.columnAccountNoGST.MaxLength = 20
+            Me.columnAccountDescItem.AllowDBNull = false
+            Me.columnAccountDescItem.Caption = "Account Description (Item)"
+            Me.columnAccountDescItem.MaxLength = 100
+            Me.columnAccountDescGST.Caption = "Account Description (Tax)"
+            Me.columnAccountDescGST.MaxLength = 100
+            Me.columnAcLocationID.AllowDBNull = false
+            Me.columnAcLocationID.Caption = "Location ID"
+            Me.columnAcLocationID.MaxLength = 20
+            Me.columnAcLocationDesc.Caption = "Location Description"
+            Me.columnAcLocationDesc.MaxLength = 100
+            Me.columnAcAccountJobID.AllowDBNull = false
+            Me.columnAcAccountJobID.Caption = "Account Job ID"
+            Me.columnAcAccountJobID.MaxLength = 20
+            Me.columnAcAccountDepartmentID.AllowDBNull = false
+            Me.columnAcAccountDepartmentID.Caption = "Account Department ID"
+            Me.columnAcAccountDepartmentID.MaxLength = 20
+            Me.columnAcAccountJobDesc.AllowDBNull = false
+            Me.columnAcAccountJobDesc.Caption = "Account Job Description"
+            Me.columnAcAccountJobDesc.MaxLength = 100
+            Me.columnAcAccountDepartmentDesc.AllowDBNull = false
+            Me.columnAcAccountDepartmentDesc.Caption = "Account Department Description"
+            Me.columnAcAccountDepartmentDesc.MaxLength = 100
+            Me.columnAcCompanyName.Caption = "Company Name"
+            Me.columnAcCompanyName.MaxLength = 100
+            Me.columnIsBadDebtRelief.AllowDBNull = false
+            Me.columnIsBadDebtRelief.Caption = "Is Bad Debt Relief Document"
+            Me.columnIsBadDebtRelief.MaxLength = 1
+            Me.columnTotalItemAppliedAmountOnPDC.AllowDBNull = false
+            Me.columnTotalItemAppliedAmountOnPDC.Caption = "PDC Applied Amount (Local)"
+            Me.columnItemCurrencyAmount.AllowDBNull = false
+            Me.columnItemCurrencyAmount.Caption = "Original Amount"
+            Me.columnItemCurrencyAppliedDiscountAmount.AllowDBNull = false
+            Me.columnItemCurrencyAppliedDiscountAmount.Caption = "Discount Amount"
+            Me.columnItemCurrencyAppliedAmount.AllowDBNull = false
+            Me.columnItemCurrencyAppliedAmount.Caption = "Applied Amount"
+            Me.columnItemCurrencyBalanceAmount.AllowDBNull = false
+            Me.columnItemCurrencyBalanceAmount.Caption = "Balance Amount"
+            Me.columnItemExchangeGainAmount.AllowDBNull = false
+            Me.columnItemExchangeGainAmount.Caption = "Realised Gain Amount"
+            Me.columnItemExchangeLossAmount.AllowDBNull = false
+            Me.columnItemExchangeLossAmount.Caption = "Realised Loss Amount"
+            Me.columnItemExchangeGainLossAmount.AllowDBNull = false
+            Me.columnItemExchangeGainLossAmount.Caption = "Realised Gain/Loss Amount"
+            Me.columnTotalItemCurrencyAppliedAmountOnPDC.Caption = "PDC Applied Amount"
+            Me.columnAcTaxIDRealizedGainLoss.Caption = "GST Code (Realized Gain/Loss)"
+            Me.columnMatchDocumentCurrencyRate.Caption = "Currency Rate (Match Document)"
+            Me.columnMatchDocumentCurrencyRate.DefaultValue = CType(1D,Decimal)
+            Me.columnAcCustomerID.Caption = "Customer ID"
+            Me.columnAcCustomerID.MaxLength = 20
+            Me.columnAcCustomerName.Caption = "Customer Name"
+            Me.columnAcCustomerName.MaxLength = 100
+            Me.columnTaxType.Caption = "Tax Type"
+            Me.columnTaxType.MaxLength = 20
+            Me.columnAcTariffID.Caption = "Tariff ID"
+            Me.columnAcTariffID.MaxLength = 20
+            Me.columnMatchDocumentAcLocationID.Caption = "Location ID (Match Document)"
+            Me.columnMatchDocumentAcLocationID.MaxLength = 20
+            Me.columnAcEInvoiceItemClassificationID.Caption = "Item Classification ID (F28) (E-Invoice)"
+            Me.columnAcEInvoiceItemClassificationID.MaxLength = 20
+            Me.columnEInvoiceItemDescription.AllowDBNull = false
+            Me.columnEInvoiceItemDescription.Caption = "Item Description (F29) (E-Invoice)"
+            Me.columnEInvoiceItemDescription.DefaultValue = CType("",String)
+            Me.columnEInvoiceItemDescription.MaxLength = 300
+            Me.columnEInvoiceItemUnitPrice.AllowDBNull = false
+            Me.columnEInvoiceItemUnitPrice.Caption = "Item Unit Price (F30) (E-Invoice)"
+            Me.columnEInvoiceItemUnitPrice.DefaultValue = CType(0D,Decimal)
+            Me.columnAcEInvoiceItemTaxTypeID.Caption = "Item Tax Type ID (F31) (E-Invoice)"
+            Me.columnAcEInvoiceItemTaxTypeID.MaxLength = 20
+            Me.columnEInvoiceItemTaxRate.AllowDBNull = false
+            Me.columnEInvoiceItemTaxRate.Caption = "Item Tax Rate (F32) (E-Invoice)"
+            Me.columnEInvoiceItemTaxRate.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemTaxAmount.AllowDBNull = false
+            Me.columnEInvoiceItemTaxAmount.Caption = "Item Tax Amount (F33) (E-Invoice)"
+            Me.columnEInvoiceItemTaxAmount.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemTaxExemptionDetails.Caption = "Item Tax Exemption Details (F34) (E-Invoice)"
+            Me.columnEInvoiceItemTaxExemptionDetails.MaxLength = 300
+            Me.columnEInvoiceItemAmountExemptedFromTax.AllowDBNull = false
+            Me.columnEInvoiceItemAmountExemptedFromTax.Caption = "Item Amount Exempted From Tax (F35) (E-Invoice)"
+            Me.columnEInvoiceItemAmountExemptedFromTax.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemSubTotal.AllowDBNull = false
+            Me.columnEInvoiceItemSubTotal.Caption = "Item Sub Total (F36) (E-Invoice)"
+            Me.columnEInvoiceItemSubTotal.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemTotalExcludingTax.AllowDBNull = false
+            Me.columnEInvoiceItemTotalExcludingTax.Caption = "Item Total Excluding Tax (F37) (E-Invoice)"
+            Me.columnEInvoiceItemTotalExcludingTax.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemQuantity.AllowDBNull = false
+            Me.columnEInvoiceItemQuantity.Caption = "Item Quantity (F43) (E-Invoice)"
+            Me.columnEInvoiceItemQuantity.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemMeasurement.Caption = "Item Measurement (F44) (E-Invoice)"
+            Me.columnEInvoiceItemMeasurement.MaxLength = 5
+            Me.columnEInvoiceItemDiscountRate.AllowDBNull = false
+            Me.columnEInvoiceItemDiscountRate.Caption = "Item Discount Rate (F45) (E-Invoice)"
+            Me.columnEInvoiceItemDiscountRate.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemDiscountAmount.AllowDBNull = false
+            Me.columnEInvoiceItemDiscountAmount.Caption = "Item Discount Amount (F46) (E-Invoice)"
+            Me.columnEInvoiceItemDiscountAmount.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemFeeChargeRate.AllowDBNull = false
+            Me.columnEInvoiceItemFeeChargeRate.Caption = "Item Fee/Charge Rate (F47) (E-Invoice)"
+            Me.columnEInvoiceItemFeeChargeRate.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemFeeChargeAmount.AllowDBNull = false
+            Me.columnEInvoiceItemFeeChargeAmount.Caption = "Item Fee/Charge Amount (F48) (E-Invoice)"
+            Me.columnEInvoiceItemFeeChargeAmount.DefaultValue = CType(0D,Decimal)
+            Me.columnEInvoiceItemProductTariffCode.Caption = "Item Product Tariff Code (Appx 2-C F1) (E-Invoice)"
+            Me.columnEInvoiceItemProductTariffCode.MaxLength = 20
+            Me.columnAcEInvoiceItemOriginCountryID.Caption = "Item Origin Country ID (Appx 2-C F5: Origin Country ID)"
+            Me.columnAcEInvoiceItemOriginCountryID.MaxLength = 20
+            Me.columnAcEInvoiceItemClassificationDesc.Caption = "Item Classification Description (F28) (E-Invoice)"
+            Me.columnAcEInvoiceItemTaxTypeDesc.Caption = "Item Tax Type Description (F31) (E-Invoice)"
+            Me.columnAcEInvoiceItemTaxTypeDesc.MaxLength = 100
+            Me.columnMatchDocumentAcLocationDesc.Caption = "Location Description (Match Document)"
+            Me.columnMatchDocumentAcLocationDesc.MaxLength = 100
+            Me.columnAcEInvoiceItemUnitTypeDesc.Caption = "Item Measurement Description (F44) (E-Invoice)"
+            Me.columnAcEInvoiceItemUnitTypeDesc.MaxLength = 100
+            Me.columnItemRemarkDate1.Caption = "Item Remark Date 1"
+            Me.columnItemRemarkDate2.Caption = "Item Remark Date 2"
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,427 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims21640AcCusReceiptMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcCusReceiptMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcCusReceiptMRow)
+        
+        Private columnEInvoiceShippingRecipientAddressCityName As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceAddressStateID_ShippingRecipient As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceAddressCountryID_ShippingRecipient As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceShippingRecipientTIN As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceShippingRecipientRegNumber As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceShippingRecipientRegType As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceCustomsFormReferenceNumber As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceIncoterms As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceFreeTradeAgreement As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceAuthorisationNumberForCertifiedExporter As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceCustomsFormNo2ReferenceNumber As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceAdditionalDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceAdditionalFeeAmount As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceOtherChargesIsEnabled As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceOtherChargesAmount As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceOtherChargesReason As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceSubmissionUUID As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceValidationUUID As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceValidationDateTime As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceValidationDate As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceValidationLink As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceProcessStamp As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceProcessName As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceProcessBy As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceProcessStartDate As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceProcessEndDate As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceProcessLog As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceTELBEBEXSelfServiceUrl As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceDocumentOverallFlowID As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceAddressStateDesc_Supplier As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceAddressStateDesc_Buyer As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceAddressStateDesc_ShippingRecipient As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceDocumentTypeDesc As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoicePaymentModeDesc As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceItemTaxTypeDesc_Document As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceMatchType As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceMatchDocumentNo As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceMatchReferenceNumber As Global.System.Data.DataColumn
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCusReceiptMRowChanging As AcCusReceiptMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCusReceiptMRowChanged As AcCusReceiptMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCusReceiptMRowDeleting As AcCusReceiptMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCusReceiptMRowDeleted As AcCusReceiptMRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceShippingRecipientAddressCityNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceShippingRecipientAddressCityName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcEInvoiceAddressStateID_ShippingRecipientColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcEInvoiceAddressStateID_ShippingRecipient
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcEInvoiceAddressCountryID_ShippingRecipientColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcEInvoiceAddressCountryID_ShippingRecipient
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceShippingRecipientTINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceShippingRecipientTIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceShippingRecipientRegNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceShippingRecipientRegNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceShippingRecipientRegTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceShippingRecipientRegType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceCustomsFormReferenceNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceCustomsFormReferenceNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceIncotermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceIncoterms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceFreeTradeAgreementColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceFreeTradeAgreement
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceAuthorisationNumberForCertifiedExporterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceAuthorisationNumberForCertifiedExporter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceCustomsFormNo2ReferenceNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceCustomsFormNo2ReferenceNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceAdditionalDiscountAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceAdditionalDiscountAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceAdditionalFeeAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceAdditionalFeeAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceOtherChargesIsEnabledColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceOtherChargesIsEnabled
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceOtherChargesAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceOtherChargesAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceOtherChargesReasonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceOtherChargesReason
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceSubmissionUUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceSubmissionUUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceValidationUUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceValidationUUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceValidationDateTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceValidationDateTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceValidationDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceValidationDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceValidationLinkColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceValidationLink
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceProcessStampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceProcessStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceProcessNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceProcessName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceProcessByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceProcessBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceProcessStartDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceProcessStartDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceProcessEndDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceProcessEndDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceProcessLogColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceProcessLog
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceTELBEBEXSelfServiceUrlColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceTELBEBEXSelfServiceUrl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcEInvoiceDocumentOverallFlowIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcEInvoiceDocumentOverallFlowID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcEInvoiceAddressStateDesc_SupplierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcEInvoiceAddressStateDesc_Supplier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcEInvoiceAddressStateDesc_BuyerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcEInvoiceAddressStateDesc_Buyer
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcEInvoiceAddressStateDesc_ShippingRecipientColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcEInvoiceAddressStateDesc_ShippingRecipient
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcEInvoiceDocumentTypeDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcEInvoiceDocumentTypeDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcEInvoicePaymentModeDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcEInvoicePaymentModeDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcEInvoiceItemTaxTypeDesc_DocumentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcEInvoiceItemTaxTypeDesc_Document
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceMatchTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceMatchType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceMatchDocumentNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceMatchDocumentNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EInvoiceMatchReferenceNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEInvoiceMatchReferenceNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AcCusReceiptMRow
+            Get
+                Return CType(Me.Rows(index),AcCusReceiptMRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcCusReceiptMRow(ByVal row As AcCusReceiptMRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims21681AcCompanyTaxAsDM
+End Class

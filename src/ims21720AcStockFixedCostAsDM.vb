@@ -1,0 +1,3 @@
+Partial Class ims21720AcStockFixedCostAsDM
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class ims21820AcAccountJobDM
+    Partial Class AcAccountJobDataTable
+
+    End Class
+
+End Class

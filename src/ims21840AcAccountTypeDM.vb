@@ -1,0 +1,3 @@
+Partial Class ims21840AcAccountTypeDM
+
+End Class

@@ -1,0 +1,360 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims21960AcCusQuickInvoiceMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcCusQuickInvoiceDDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcCusQuickInvoiceDRow)
+        
+        Private columnAcCusQuickInvoiceDID As Global.System.Data.DataColumn
+        
+        Private columnAcCusQuickInvoiceMID As Global.System.Data.DataColumn
+        
+        Private columnItemNo As Global.System.Data.DataColumn
+        
+        Private columnItemDisplaySeq As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyName As Global.System.Data.DataColumn
+        
+        Private columnAcCustomerID As Global.System.Data.DataColumn
+        
+        Private columnAcCustomerName As Global.System.Data.DataColumn
+        
+        Private columnAcLocationID As Global.System.Data.DataColumn
+        
+        Private columnAcLocationDesc As Global.System.Data.DataColumn
+        
+        Private columnInvoiceDocumentDate As Global.System.Data.DataColumn
+        
+        Private columnInvoiceDocumentNumber As Global.System.Data.DataColumn
+        
+        Private columnAcTermID As Global.System.Data.DataColumn
+        
+        Private columnAcTermDesc As Global.System.Data.DataColumn
+        
+        Private columnAcSalesmanID As Global.System.Data.DataColumn
+        
+        Private columnAcSalesmanName As Global.System.Data.DataColumn
+        
+        Private columnAcCountryID As Global.System.Data.DataColumn
+        
+        Private columnAcCountryName As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPrice As Global.System.Data.DataColumn
+        
+        Private columnItemQuantity As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountType As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnAcCurrencyID As Global.System.Data.DataColumn
+        
+        Private columnAcCurrencyDesc As Global.System.Data.DataColumn
+        
+        Private columnItemCurrencyRate As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnItemRemark1 As Global.System.Data.DataColumn
+        
+        Private columnItemRemark2 As Global.System.Data.DataColumn
+        
+        Private columnItemRemark3 As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnAcTaxID As Global.System.Data.DataColumn
+        
+        Private columnItemIsGSTInclusive As Global.System.Data.DataColumn
+        
+        Private columnItemIsCapitalGoods As Global.System.Data.DataColumn
+        
+        Private columnItemGSTPercent As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPriceInput As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotalWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotalWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmountWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotalWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotalWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmountWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnAcAccountJobID As Global.System.Data.DataColumn
+        
+        Private columnAcAccountDepartmentID As Global.System.Data.DataColumn
+        
+        Private columnAccountNoItem As Global.System.Data.DataColumn
+        
+        Private columnAccountNoGST As Global.System.Data.DataColumn
+        
+        Private columnAccountNoTrade As Global.System.Data.DataColumn
+        
+        Private columnAccountNoDiscount As Global.System.Data.DataColumn
+        
+        Private columnAccountNoTax As Global.System.Data.DataColumn
+        
+        Private columnAccountDescTrade As Global.System.Data.DataColumn
+        
+        Private columnAccountDescItem As Global.System.Data.DataColumn
+        
+        Private columnAccountDescGST As Global.System.Data.DataColumn
+        
+        Private columnAccountDescDiscount As Global.System.Data.DataColumn
+        
+        Private columnAccountDescTax As Global.System.Data.DataColumn
+        
+        Private columnAcAccountJobDesc As Global.System.Data.DataColumn
+        
+        Private columnAcAccountDepartmentDesc As Global.System.Data.DataColumn
+        
+        Private columnExportDeclarationNumber As Global.System.Data.DataColumn
+        
+        Private columnAcTariffID As Global.System.Data.DataColumn
+        
+        Private columnSSTExemptionCertNumber As Global.System.Data.DataColumn
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcCusQuickInvoiceDRowDeleted As AcCusQuickInvoiceDRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcCusQuickInvoiceDRow(ByVal row As AcCusQuickInvoiceDRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcCusQuickInvoiceDRow( _
+                    ByVal AcCusQuickInvoiceDID As String,  _
+                    ByVal AcCusQuickInvoiceMID As String,  _
+                    ByVal ItemNo As Integer,  _
+                    ByVal ItemDisplaySeq As Decimal,  _
+                    ByVal AcCompanyID As String,  _
+                    ByVal AcCompanyName As String,  _
+                    ByVal AcCustomerID As String,  _
+                    ByVal AcCustomerName As String,  _
+                    ByVal AcLocationID As String,  _
+                    ByVal AcLocationDesc As String,  _
+                    ByVal InvoiceDocumentDate As Date,  _
+                    ByVal InvoiceDocumentNumber As String,  _
+                    ByVal AcTermID As String,  _
+                    ByVal AcTermDesc As String,  _
+                    ByVal AcSalesmanID As String,  _
+                    ByVal AcSalesmanName As String,  _
+                    ByVal AcCountryID As String,  _
+                    ByVal AcCountryName As String,  _
+                    ByVal ItemUnitPrice As Decimal,  _
+                    ByVal ItemQuantity As Decimal,  _
+                    ByVal ItemGrossTotal As Decimal,  _
+                    ByVal ItemDiscountType As String,  _
+                    ByVal ItemDiscountAmount As Decimal,  _
+                    ByVal ItemTotalPrice As Decimal,  _
+                    ByVal AcCurrencyID As String,  _
+                    ByVal AcCurrencyDesc As String,  _
+                    ByVal ItemCurrencyRate As Decimal,  _
+                    ByVal ItemLocalGrossTotal As Decimal,  _
+                    ByVal ItemLocalDiscountAmount As Decimal,  _
+                    ByVal ItemLocalTotalPrice As Decimal,  _
+                    ByVal ItemRemark1 As String,  _
+                    ByVal ItemRemark2 As String,  _
+                    ByVal ItemRemark3 As String,  _
+                    ByVal CreateBy As String,  _
+                    ByVal CreateDate As Date,  _
+                    ByVal EditBy As String,  _
+                    ByVal EditDate As Date,  _
+                    ByVal Stamp As Integer,  _
+                    ByVal AcTaxID As String,  _
+                    ByVal ItemIsGSTInclusive As String,  _
+                    ByVal ItemIsCapitalGoods As String,  _
+                    ByVal ItemGSTPercent As Decimal,  _
+                    ByVal ItemUnitPriceInput As Decimal,  _
+                    ByVal ItemUnitPriceWithGST As Decimal,  _
+                    ByVal ItemUnitPriceWithoutGST As Decimal,  _
+                    ByVal ItemGrossTotalWithGST As Decimal,  _
+                    ByVal ItemGrossTotalWithoutGST As Decimal,  _
+                    ByVal ItemDiscountAmountWithGST As Decimal,  _
+                    ByVal ItemDiscountAmountWithoutGST As Decimal,  _
+                    ByVal ItemTotalPriceWithGST As Decimal,  _
+                    ByVal ItemTotalPriceWithoutGST As Decimal,  _
+                    ByVal ItemGSTAmount As Decimal,  _
+                    ByVal ItemLocalGSTAmount As Decimal,  _
+                    ByVal ItemLocalGrossTotalWithGST As Decimal,  _
+                    ByVal ItemLocalGrossTotalWithoutGST As Decimal,  _
+                    ByVal ItemLocalDiscountAmountWithGST As Decimal,  _
+                    ByVal ItemLocalDiscountAmountWithoutGST As Decimal,  _
+                    ByVal ItemLocalTotalPriceWithGST As Decimal,  _
+                    ByVal ItemLocalTotalPriceWithoutGST As Decimal,  _
+                    ByVal AcAccountJobID As String,  _
+                    ByVal AcAccountDepartmentID As String,  _
+                    ByVal AccountNoItem As String,  _
+                    ByVal AccountNoGST As String,  _
+                    ByVal AccountNoTrade As String,  _
+                    ByVal AccountNoDiscount As String,  _
+                    ByVal AccountNoTax As String,  _
+                    ByVal AccountDescTrade As String,  _
+                    ByVal AccountDescItem As String,  _
+                    ByVal AccountDescGST As String,  _
+                    ByVal AccountDescDiscount As String,  _
+                    ByVal AccountDescTax As String,  _
+                    ByVal AcAccountJobDesc As String,  _
+                    ByVal AcAccountDepartmentDesc As String,  _
+                    ByVal ExportDeclarationNumber As String,  _
+                    ByVal AcTariffID As String,  _
+                    ByVal SSTExemptionCertNumber As String) As AcCusQuickInvoiceDRow
+            Dim rowAcCusQuickInvoiceDRow As AcCusQuickInvoiceDRow = CType(Me.NewRow,AcCusQuickInvoiceDRow)
+            Dim columnValuesArray() As Object = New Object() {AcCusQuickInvoiceDID, AcCusQuickInvoiceMID, ItemNo, ItemDisplaySeq, AcCompanyID, AcCompanyName, AcCustomerID, AcCustomerName, AcLocationID, AcLocationDesc, InvoiceDocumentDate, InvoiceDocumentNumber, AcTermID, AcTermDesc, AcSalesmanID, AcSalesmanName, AcCountryID, AcCountryName, ItemUnitPrice, ItemQuantity, ItemGrossTotal, ItemDiscountType, ItemDiscountAmount, ItemTotalPrice, AcCurrencyID, AcCurrencyDesc, ItemCurrencyRate, ItemLocalGrossTotal, ItemLocalDiscountAmount, ItemLocalTotalPrice, ItemRemark1, ItemRemark2, ItemRemark3, CreateBy, CreateDate, EditBy, EditDate, Stamp, AcTaxID, ItemIsGSTInclusive, ItemIsCapitalGoods, ItemGSTPercent, ItemUnitPriceInput, ItemUnitPriceWithGST, ItemUnitPriceWithoutGST, ItemGrossTotalWithGST, ItemGrossTotalWithoutGST, ItemDiscountAmountWithGST, ItemDiscountAmountWithoutGST, ItemTotalPriceWithGST, ItemTotalPriceWithoutGST, ItemGSTAmount, ItemLocalGSTAmount, ItemLocalGrossTotalWithGST, ItemLocalGrossTotalWithoutGST, ItemLocalDiscountAmountWithGST, ItemLocalDiscountAmountWithoutGST, ItemLocalTotalPriceWithGST, ItemLocalTotalPriceWithoutGST, AcAccountJobID, AcAccountDepartmentID, AccountNoItem, AccountNoGST, AccountNoTrade, AccountNoDiscount, AccountNoTax, AccountDescTrade, AccountDescItem, AccountDescGST, AccountDescDiscount, AccountDescTax, AcAccountJobDesc, AcAccountDepartmentDesc, ExportDeclarationNumber, AcTariffID, SSTExemptionCertNumber}
+            rowAcCusQuickInvoiceDRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcCusQuickInvoiceDRow)
+            Return rowAcCusQuickInvoiceDRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcCusQuickInvoiceDID(ByVal AcCusQuickInvoiceDID As String) As AcCusQuickInvoiceDRow
+            Return CType(Me.Rows.Find(New Object() {AcCusQuickInvoiceDID}),AcCusQuickInvoiceDRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcCusQuickInvoiceDDataTable = CType(MyBase.Clone,AcCusQuickInvoiceDDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcCusQuickInvoiceDDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnAcCusQuickInvoiceDID = MyBase.Columns("AcCusQuickInvoiceDID")
+            Me.columnAcCusQuickInvoiceMID = MyBase.Columns("AcCusQuickInvoiceMID")
+            Me.columnItemNo = MyBase.Columns("ItemNo")
+            Me.columnItemDisplaySeq = MyBase.Columns("ItemDisplaySeq")
+            Me.columnAcCompanyID = MyBase.Columns("AcCompanyID")
+            Me.columnAcCompanyName = MyBase.Columns("AcCompanyName")
+            Me.columnAcCustomerID = MyBase.Columns("AcCustomerID")
+            Me.columnAcCustomerName = MyBase.Columns("AcCustomerName")
+            Me.columnAcLocationID = MyBase.Columns("AcLocationID")
+            Me.columnAcLocationDesc = MyBase.Columns("AcLocationDesc")
+            Me.columnInvoiceDocumentDate = MyBase.Columns("InvoiceDocumentDate")
+            Me.columnInvoiceDocumentNumber = MyBase.Columns("InvoiceDocumentNumber")
+            Me.columnAcTermID = MyBase.Columns("AcTermID")
+            Me.columnAcTermDesc = MyBase.Columns("AcTermDesc")
+            Me.columnAcSalesmanID = MyBase.Columns("AcSalesmanID")
+            Me.columnAcSalesmanName = MyBase.Columns("AcSalesmanName")
+            Me.columnAcCountryID = MyBase.Columns("AcCountryID")
+            Me.columnAcCountryName = MyBase.Columns("AcCountryName")
+            Me.columnItemUnitPrice = MyBase.Columns("ItemUnitPrice")
+            Me.columnItemQuantity = MyBase.Columns("ItemQuantity")
+            Me.columnItemGrossTotal = MyBase.Columns("ItemGrossTotal")
+            Me.columnItemDiscountType = MyBase.Columns("ItemDiscountType")
+            Me.columnItemDiscountAmount = MyBase.Columns("ItemDiscountAmount")
+            Me.columnItemTotalPrice = MyBase.Columns("ItemTotalPrice")
+            Me.columnAcCurrencyID = MyBase.Columns("AcCurrencyID")
+            Me.columnAcCurrencyDesc = MyBase.Columns("AcCurrencyDesc")
+            Me.columnItemCurrencyRate = MyBase.Columns("ItemCurrencyRate")
+            Me.columnItemLocalGrossTotal = MyBase.Columns("ItemLocalGrossTotal")
+            Me.columnItemLocalDiscountAmount = MyBase.Columns("ItemLocalDiscountAmount")
+            Me.columnItemLocalTotalPrice = MyBase.Columns("ItemLocalTotalPrice")
+            Me.columnItemRemark1 = MyBase.Columns("ItemRemark1")
+            Me.columnItemRemark2 = MyBase.Columns("ItemRemark2")
+            Me.columnItemRemark3 = MyBase.Columns("ItemRemark3")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+            Me.columnAcTaxID = MyBase.Columns("AcTaxID")
+            Me.columnItemIsGSTInclusive = MyBase.Columns("ItemIsGSTInclusive")
+            Me.columnItemIsCapitalGoods = MyBase.Columns("ItemIsCapitalGoods")
+            Me.columnItemGSTPercent = MyBase.Columns("ItemGSTPercent")
+            Me.columnItemUnitPriceInput = MyBase.Columns("ItemUnitPriceInput")
+            Me.columnItemUnitPriceWithGST = MyBase.Columns("ItemUnitPriceWithGST")
+            Me.columnItemUnitPriceWithoutGST = MyBase.Columns("ItemUnitPriceWithoutGST")
+            Me.columnItemGrossTotalWithGST = MyBase.Columns("ItemGrossTotalWithGST")
+            Me.columnItemGrossTotalWithoutGST = MyBase.Columns("ItemGrossTotalWithoutGST")
+            Me.columnItemDiscountAmountWithGST = MyBase.Columns("ItemDiscountAmountWithGST")
+            Me.columnItemDiscountAmountWithoutGST = MyBase.Columns("ItemDiscountAmountWithoutGST")
+            Me.columnItemTotalPriceWithGST = MyBase.Columns("ItemTotalPriceWithGST")
+            Me.columnItemTotalPriceWithoutGST = MyBase.Columns("ItemTotalPriceWithoutGST")
+            Me.columnItemGSTAmount = MyBase.Columns("ItemGSTAmount")
+            Me.columnItemLocalGSTAmount = MyBase.Columns("ItemLocalGSTAmount")
+            Me.columnItemLocalGrossTotalWithGST = MyBase.Columns("ItemLocalGrossTotalWithGST")
+            Me.columnItemLocalGrossTotalWithoutGST = MyBase.Columns("ItemLocalGrossTotalWithoutGST")
+            Me.columnItemLocalDiscountAmountWithGST = MyBase.Columns("ItemLocalDiscountAmountWithGST")
+            Me.columnItemLocalDiscountAmountWithoutGST = MyBase.Columns("ItemLocalDiscountAmountWithoutGST")
+            Me.columnItemLocalTotalPriceWithGST = MyBase.Columns("ItemLocalTotalPriceWithGST")
+            Me.columnItemLocalTotalPriceWithoutGST = MyBase.Columns("ItemLocalTotalPriceWithoutGST")
+            Me.columnAcAccountJobID = MyBase.Columns("AcAccountJobID")
+            Me.columnAcAccountDepartmentID = MyBase.Columns("AcAccountDepartmentID")
+            Me.columnAccountNoItem = MyBase.Columns("AccountNoItem")
+            Me.columnAccountNoGST = MyBase.Columns("AccountNoGST")
+            Me.columnAccountNoTrade = MyBase.Columns("AccountNoTrade")
+            Me.columnAccountNoDiscount = MyBase.Columns("AccountNoDiscount")
+            Me.columnAccountNoTax = MyBase.Columns("AccountNoTax")
+            Me.columnAccountDescTrade = MyBase.Columns("AccountDescTrade")
+            Me.columnAccountDescItem = MyBase.Columns("AccountDescItem")
+            Me.columnAccountDescGST = MyBase.Columns("AccountDescGST")
+            Me.columnAccountDescDiscount = MyBase.Columns("AccountDescDiscount")
+            Me.columnAccountDescTax = MyBase.Columns("AccountDescTax")
+            Me.columnAcAccountJobDesc = MyBase.Columns("AcAccountJobDesc")
+            Me.columnAcAccountDepartmentDesc = MyBase.Columns("AcAccountDepartmentDesc")
+            Me.columnExportDeclarationNumber = MyBase.Columns("ExportDeclarationNumber")
+            Me.columnAcTariffID = MyBase.Columns("AcTariffID")
+            Me.columnSSTExemptionCertNumber = MyBase.Columns("SSTExemptionCertNumber")
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims22130AcWeighingMachineSetupMDM
+End Class

@@ -1,0 +1,6 @@
+Partial Class ims22280AcSystemTaxDM
+    Partial Class AcSystemTaxDataTable
+
+    End Class
+
+End Class

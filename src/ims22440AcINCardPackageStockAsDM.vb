@@ -1,0 +1,3 @@
+Partial Class ims22440AcINCardPackageStockAsDM
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class ims22480AcSVTFillingProfileDM
+    Partial Class AcSVTFillingProfileDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,6 @@
+Partial Public Class ims22530AcTariffDM
+    Partial Class AcTariffDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,2543 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("ims22810AcShoppe2GoProductAsDM"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class ims22810AcShoppe2GoProductAsDM
+    Inherits Global.System.Data.DataSet
+    
+    Private tableAcShoppe2GoProductAs As AcShoppe2GoProductAsDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("AcShoppe2GoProductAs")) Is Nothing) Then
+                MyBase.Tables.Add(New AcShoppe2GoProductAsDataTable(ds.Tables("AcShoppe2GoProductAs")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcShoppe2GoProductAs() As AcShoppe2GoProductAsDataTable
+        Get
+            Return Me.tableAcShoppe2GoProductAs
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As ims22810AcShoppe2GoProductAsDM = CType(MyBase.Clone,ims22810AcShoppe2GoProductAsDM)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("AcShoppe2GoProductAs")) Is Nothing) Then
+                MyBase.Tables.Add(New AcShoppe2GoProductAsDataTable(ds.Tables("AcShoppe2GoProductAs")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableAcShoppe2GoProductAs = CType(MyBase.Tables("AcShoppe2GoProductAs"),AcShoppe2GoProductAsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcShoppe2GoProductAs) Is Nothing) Then
+                Me.tableAcShoppe2GoProductAs.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "ims22810AcShoppe2GoProductAsDM"
+        Me.Prefix = ""
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableAcShoppe2GoProductAs = New AcShoppe2GoProductAsDataTable()
+        MyBase.Tables.Add(Me.tableAcShoppe2GoProductAs)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcShoppe2GoProductAs() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As ims22810AcShoppe2GoProductAsDM = New ims22810AcShoppe2GoProductAsDM()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcShoppe2GoProductAsRowChangeEventHandler(ByVal sender As Object, ByVal e As AcShoppe2GoProductAsRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcShoppe2GoProductAsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcShoppe2GoProductAsRow)
+        
+        Private columnAcShoppe2GoProductAsID As Global.System.Data.DataColumn
+        
+        Private columnAcShoppe2GoCategoryID As Global.System.Data.DataColumn
+        
+        Private columnParentCategoryID As Global.System.Data.DataColumn
+        
+        Private columnAcShoppe2GoStoreID As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnAcStockID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMID As Global.System.Data.DataColumn
+        
+        Private columnStockDescription1 As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandID As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupID As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryID As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorID As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3Desc As Global.System.Data.DataColumn
+        
+        Private columnStockBarcode As Global.System.Data.DataColumn
+        
+        Private columnStockArticleNo As Global.System.Data.DataColumn
+        
+        Private columnStockNotes As Global.System.Data.DataColumn
+        
+        Private columnStockIsActive As Global.System.Data.DataColumn
+        
+        Private columnStockPrice1 As Global.System.Data.DataColumn
+        
+        Private columnIsUploaded As Global.System.Data.DataColumn
+        
+        Private columnIsProcessError As Global.System.Data.DataColumn
+        
+        Private columnProcessLog As Global.System.Data.DataColumn
+        
+        Private columnProcessBy As Global.System.Data.DataColumn
+        
+        Private columnProcessDate As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnAcShoppe2GoCategoryName As Global.System.Data.DataColumn
+        
+        Private columnParentCategoryName As Global.System.Data.DataColumn
+        
+        Private columnIsMissingAcShoppe2GoCategoryID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDesc As Global.System.Data.DataColumn
+        
+        Private columnCurrentStockPrice1 As Global.System.Data.DataColumn
+        
+        Private columnIsINCardRenewalStock As Global.System.Data.DataColumn
+        
+        Private columnINCardRenewalYear As Global.System.Data.DataColumn
+        
+        Private columnStockPrice2 As Global.System.Data.DataColumn
+        
+        Private columnStockPrice3 As Global.System.Data.DataColumn
+        
+        Private columnStockPrice4 As Global.System.Data.DataColumn
+        
+        Private columnStockPrice5 As Global.System.Data.DataColumn
+        
+        Private columnCurrentStockPrice2 As Global.System.Data.DataColumn
+        
+        Private columnCurrentStockPrice3 As Global.System.Data.DataColumn
+        
+        Private columnCurrentStockPrice4 As Global.System.Data.DataColumn
+        
+        Private columnCurrentStockPrice5 As Global.System.Data.DataColumn
+        
+        Private columnStockDimensionHeight As Global.System.Data.DataColumn
+        
+        Private columnStockDimensionWidth As Global.System.Data.DataColumn
+        
+        Private columnStockDimensionLength As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMIDDimension As Global.System.Data.DataColumn
+        
+        Private columnStockWeight As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMIDWeight As Global.System.Data.DataColumn
+        
+        Private columnPointRate As Global.System.Data.DataColumn
+        
+        Private columnPointAmount As Global.System.Data.DataColumn
+        
+        Private columnPrepaidValue As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcShoppe2GoProductAs"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoProductAsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoProductAsID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoCategoryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoCategoryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ParentCategoryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParentCategoryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoStoreIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoStoreID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCompanyIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCompanyID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockDescription1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockDescription1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockBrandIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockBrandID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockGroupIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockGroupID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockCategoryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockCategoryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockColorIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockColorID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockSizeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockSizeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup1IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup1ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup2IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup2ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup3IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup3ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockBrandDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockBrandDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockGroupDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockGroupDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockCategoryDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockCategoryDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockColorDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockColorDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockSizeDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockSizeDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup1DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup1Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup2DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup2Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup3DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup3Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockBarcodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockBarcode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockArticleNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockArticleNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockNotesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockNotes
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockIsActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockIsActive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockPrice1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockPrice1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsUploadedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsUploaded
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsProcessErrorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsProcessError
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ProcessLogColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProcessLog
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ProcessByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProcessBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ProcessDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProcessDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoCategoryNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoCategoryName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ParentCategoryNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParentCategoryName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsMissingAcShoppe2GoCategoryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsMissingAcShoppe2GoCategoryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CurrentStockPrice1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCurrentStockPrice1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsINCardRenewalStockColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsINCardRenewalStock
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property INCardRenewalYearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnINCardRenewalYear
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockPrice2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockPrice2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockPrice3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockPrice3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockPrice4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockPrice4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockPrice5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockPrice5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CurrentStockPrice2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCurrentStockPrice2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CurrentStockPrice3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCurrentStockPrice3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CurrentStockPrice4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCurrentStockPrice4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CurrentStockPrice5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCurrentStockPrice5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockDimensionHeightColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockDimensionHeight
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockDimensionWidthColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockDimensionWidth
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockDimensionLengthColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockDimensionLength
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMIDDimensionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMIDDimension
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockWeightColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockWeight
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMIDWeightColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMIDWeight
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PointRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPointRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PointAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPointAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PrepaidValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrepaidValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AcShoppe2GoProductAsRow
+            Get
+                Return CType(Me.Rows(index),AcShoppe2GoProductAsRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcShoppe2GoProductAsRowChanging As AcShoppe2GoProductAsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcShoppe2GoProductAsRowChanged As AcShoppe2GoProductAsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcShoppe2GoProductAsRowDeleting As AcShoppe2GoProductAsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcShoppe2GoProductAsRowDeleted As AcShoppe2GoProductAsRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcShoppe2GoProductAsRow(ByVal row As AcShoppe2GoProductAsRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcShoppe2GoProductAsRow( _
+                    ByVal AcShoppe2GoProductAsID As String,  _
+                    ByVal AcShoppe2GoCategoryID As String,  _
+                    ByVal ParentCategoryID As String,  _
+                    ByVal AcShoppe2GoStoreID As String,  _
+                    ByVal AcCompanyID As String,  _
+                    ByVal AcStockID As String,  _
+                    ByVal AcStockUOMID As String,  _
+                    ByVal StockDescription1 As String,  _
+                    ByVal AcStockBrandID As String,  _
+                    ByVal AcStockGroupID As String,  _
+                    ByVal AcStockCategoryID As String,  _
+                    ByVal AcStockColorID As String,  _
+                    ByVal AcStockSizeID As String,  _
+                    ByVal AcStockUDGroup1ID As String,  _
+                    ByVal AcStockUDGroup2ID As String,  _
+                    ByVal AcStockUDGroup3ID As String,  _
+                    ByVal AcStockBrandDesc As String,  _
+                    ByVal AcStockGroupDesc As String,  _
+                    ByVal AcStockCategoryDesc As String,  _
+                    ByVal AcStockColorDesc As String,  _
+                    ByVal AcStockSizeDesc As String,  _
+                    ByVal AcStockUDGroup1Desc As String,  _
+                    ByVal AcStockUDGroup2Desc As String,  _
+                    ByVal AcStockUDGroup3Desc As String,  _
+                    ByVal StockBarcode As String,  _
+                    ByVal StockArticleNo As String,  _
+                    ByVal StockNotes As String,  _
+                    ByVal StockIsActive As String,  _
+                    ByVal StockPrice1 As Decimal,  _
+                    ByVal IsUploaded As String,  _
+                    ByVal IsProcessError As String,  _
+                    ByVal ProcessLog As String,  _
+                    ByVal ProcessBy As String,  _
+                    ByVal ProcessDate As Date,  _
+                    ByVal CreateBy As String,  _
+                    ByVal CreateDate As Date,  _
+                    ByVal EditBy As String,  _
+                    ByVal EditDate As Date,  _
+                    ByVal Stamp As Integer,  _
+                    ByVal AcShoppe2GoCategoryName As String,  _
+                    ByVal ParentCategoryName As String,  _
+                    ByVal IsMissingAcShoppe2GoCategoryID As String,  _
+                    ByVal AcStockUOMDesc As String,  _
+                    ByVal CurrentStockPrice1 As Decimal,  _
+                    ByVal IsINCardRenewalStock As String,  _
+                    ByVal INCardRenewalYear As Integer,  _
+                    ByVal StockPrice2 As Decimal,  _
+                    ByVal StockPrice3 As Decimal,  _
+                    ByVal StockPrice4 As Decimal,  _
+                    ByVal StockPrice5 As Decimal,  _
+                    ByVal CurrentStockPrice2 As Decimal,  _
+                    ByVal CurrentStockPrice3 As Decimal,  _
+                    ByVal CurrentStockPrice4 As Decimal,  _
+                    ByVal CurrentStockPrice5 As Decimal,  _
+                    ByVal StockDimensionHeight As Decimal,  _
+                    ByVal StockDimensionWidth As Decimal,  _
+                    ByVal StockDimensionLength As Decimal,  _
+                    ByVal AcStockUOMIDDimension As String,  _
+                    ByVal StockWeight As Decimal,  _
+                    ByVal AcStockUOMIDWeight As String,  _
+                    ByVal PointRate As Decimal,  _
+                    ByVal PointAmount As Decimal,  _
+                    ByVal PrepaidValue As Decimal) As AcShoppe2GoProductAsRow
+            Dim rowAcShoppe2GoProductAsRow As AcShoppe2GoProductAsRow = CType(Me.NewRow,AcShoppe2GoProductAsRow)
+            Dim columnValuesArray() As Object = New Object() {AcShoppe2GoProductAsID, AcShoppe2GoCategoryID, ParentCategoryID, AcShoppe2GoStoreID, AcCompanyID, AcStockID, AcStockUOMID, StockDescription1, AcStockBrandID, AcStockGroupID, AcStockCategoryID, AcStockColorID, AcStockSizeID, AcStockUDGroup1ID, AcStockUDGroup2ID, AcStockUDGroup3ID, AcStockBrandDesc, AcStockGroupDesc, AcStockCategoryDesc, AcStockColorDesc, AcStockSizeDesc, AcStockUDGroup1Desc, AcStockUDGroup2Desc, AcStockUDGroup3Desc, StockBarcode, StockArticleNo, StockNotes, StockIsActive, StockPrice1, IsUploaded, IsProcessError, ProcessLog, ProcessBy, ProcessDate, CreateBy, CreateDate, EditBy, EditDate, Stamp, AcShoppe2GoCategoryName, ParentCategoryName, IsMissingAcShoppe2GoCategoryID, AcStockUOMDesc, CurrentStockPrice1, IsINCardRenewalStock, INCardRenewalYear, StockPrice2, StockPrice3, StockPrice4, StockPrice5, CurrentStockPrice2, CurrentStockPrice3, CurrentStockPrice4, CurrentStockPrice5, StockDimensionHeight, StockDimensionWidth, StockDimensionLength, AcStockUOMIDDimension, StockWeight, AcStockUOMIDWeight, PointRate, PointAmount, PrepaidValue}
+            rowAcShoppe2GoProductAsRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcShoppe2GoProductAsRow)
+            Return rowAcShoppe2GoProductAsRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcShoppe2GoProductAsID(ByVal AcShoppe2GoProductAsID As String) As AcShoppe2GoProductAsRow
+            Return CType(Me.Rows.Find(New Object() {AcShoppe2GoProductAsID}),AcShoppe2GoProductAsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcShoppe2GoProductAsDataTable = CType(MyBase.Clone,AcShoppe2GoProductAsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcShoppe2GoProductAsDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnAcShoppe2GoProductAsID = MyBase.Columns("AcShoppe2GoProductAsID")
+            Me.columnAcShoppe2GoCategoryID = MyBase.Columns("AcShoppe2GoCategoryID")
+            Me.columnParentCategoryID = MyBase.Columns("ParentCategoryID")
+            Me.columnAcShoppe2GoStoreID = MyBase.Columns("AcShoppe2GoStoreID")
+            Me.columnAcCompanyID = MyBase.Columns("AcCompanyID")
+            Me.columnAcStockID = MyBase.Columns("AcStockID")
+            Me.columnAcStockUOMID = MyBase.Columns("AcStockUOMID")
+            Me.columnStockDescription1 = MyBase.Columns("StockDescription1")
+            Me.columnAcStockBrandID = MyBase.Columns("AcStockBrandID")
+            Me.columnAcStockGroupID = MyBase.Columns("AcStockGroupID")
+            Me.columnAcStockCategoryID = MyBase.Columns("AcStockCategoryID")
+            Me.columnAcStockColorID = MyBase.Columns("AcStockColorID")
+            Me.columnAcStockSizeID = MyBase.Columns("AcStockSizeID")
+            Me.columnAcStockUDGroup1ID = MyBase.Columns("AcStockUDGroup1ID")
+            Me.columnAcStockUDGroup2ID = MyBase.Columns("AcStockUDGroup2ID")
+            Me.columnAcStockUDGroup3ID = MyBase.Columns("AcStockUDGroup3ID")
+            Me.columnAcStockBrandDesc = MyBase.Columns("AcStockBrandDesc")
+            Me.columnAcStockGroupDesc = MyBase.Columns("AcStockGroupDesc")
+            Me.columnAcStockCategoryDesc = MyBase.Columns("AcStockCategoryDesc")
+            Me.columnAcStockColorDesc = MyBase.Columns("AcStockColorDesc")
+            Me.columnAcStockSizeDesc = MyBase.Columns("AcStockSizeDesc")
+            Me.columnAcStockUDGroup1Desc = MyBase.Columns("AcStockUDGroup1Desc")
+            Me.columnAcStockUDGroup2Desc = MyBase.Columns("AcStockUDGroup2Desc")
+            Me.columnAcStockUDGroup3Desc = MyBase.Columns("AcStockUDGroup3Desc")
+            Me.columnStockBarcode = MyBase.Columns("StockBarcode")
+            Me.columnStockArticleNo = MyBase.Columns("StockArticleNo")
+            Me.columnStockNotes = MyBase.Columns("StockNotes")
+            Me.columnStockIsActive = MyBase.Columns("StockIsActive")
+            Me.columnStockPrice1 = MyBase.Columns("StockPrice1")
+            Me.columnIsUploaded = MyBase.Columns("IsUploaded")
+            Me.columnIsProcessError = MyBase.Columns("IsProcessError")
+            Me.columnProcessLog = MyBase.Columns("ProcessLog")
+            Me.columnProcessBy = MyBase.Columns("ProcessBy")
+            Me.columnProcessDate = MyBase.Columns("ProcessDate")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+            Me.columnAcShoppe2GoCategoryName = MyBase.Columns("AcShoppe2GoCategoryName")
+            Me.columnParentCategoryName = MyBase.Columns("ParentCategoryName")
+            Me.columnIsMissingAcShoppe2GoCategoryID = MyBase.Columns("IsMissingAcShoppe2GoCategoryID")
+            Me.columnAcStockUOMDesc = MyBase.Columns("AcStockUOMDesc")
+            Me.columnCurrentStockPrice1 = MyBase.Columns("CurrentStockPrice1")
+            Me.columnIsINCardRenewalStock = MyBase.Columns("IsINCardRenewalStock")
+            Me.columnINCardRenewalYear = MyBase.Columns("INCardRenewalYear")
+            Me.columnStockPrice2 = MyBase.Columns("StockPrice2")
+            Me.columnStockPrice3 = MyBase.Columns("StockPrice3")
+            Me.columnStockPrice4 = MyBase.Columns("StockPrice4")
+            Me.columnStockPrice5 = MyBase.Columns("StockPrice5")
+            Me.columnCurrentStockPrice2 = MyBase.Columns("CurrentStockPrice2")
+            Me.columnCurrentStockPrice3 = MyBase.Columns("CurrentStockPrice3")
+            Me.columnCurrentStockPrice4 = MyBase.Columns("CurrentStockPrice4")
+            Me.columnCurrentStockPrice5 = MyBase.Columns("CurrentStockPrice5")
+            Me.columnStockDimensionHeight = MyBase.Columns("StockDimensionHeight")
+            Me.columnStockDimensionWidth = MyBase.Columns("StockDimensionWidth")
+            Me.columnStockDimensionLength = MyBase.Columns("StockDimensionLength")
+            Me.columnAcStockUOMIDDimension = MyBase.Columns("AcStockUOMIDDimension")
+            Me.columnStockWeight = MyBase.Columns("StockWeight")
+            Me.columnAcStockUOMIDWeight = MyBase.Columns("AcStockUOMIDWeight")
+            Me.columnPointRate = MyBase.Columns("PointRate")
+            Me.columnPointAmount = MyBase.Columns("PointAmount")
+            Me.columnPrepaidValue = MyBase.Columns("PrepaidValue")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcShoppe2GoProductAsID = New Global.System.Data.DataColumn("AcShoppe2GoProductAsID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShoppe2GoProductAsID)
+            Me.columnAcShoppe2GoCategoryID = New Global.System.Data.DataColumn("AcShoppe2GoCategoryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShoppe2GoCategoryID)
+            Me.columnParentCategoryID = New Global.System.Data.DataColumn("ParentCategoryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParentCategoryID)
+            Me.columnAcShoppe2GoStoreID = New Global.System.Data.DataColumn("AcShoppe2GoStoreID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShoppe2GoStoreID)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcStockID = New Global.System.Data.DataColumn("AcStockID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockID)
+            Me.columnAcStockUOMID = New Global.System.Data.DataColumn("AcStockUOMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMID)
+            Me.columnStockDescription1 = New Global.System.Data.DataColumn("StockDescription1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockDescription1)
+            Me.columnAcStockBrandID = New Global.System.Data.DataColumn("AcStockBrandID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockBrandID)
+            Me.columnAcStockGroupID = New Global.System.Data.DataColumn("AcStockGroupID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockGroupID)
+            Me.columnAcStockCategoryID = New Global.System.Data.DataColumn("AcStockCategoryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockCategoryID)
+            Me.columnAcStockColorID = New Global.System.Data.DataColumn("AcStockColorID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockColorID)
+            Me.columnAcStockSizeID = New Global.System.Data.DataColumn("AcStockSizeID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockSizeID)
+            Me.columnAcStockUDGroup1ID = New Global.System.Data.DataColumn("AcStockUDGroup1ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup1ID)
+            Me.columnAcStockUDGroup2ID = New Global.System.Data.DataColumn("AcStockUDGroup2ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup2ID)
+            Me.columnAcStockUDGroup3ID = New Global.System.Data.DataColumn("AcStockUDGroup3ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup3ID)
+            Me.columnAcStockBrandDesc = New Global.System.Data.DataColumn("AcStockBrandDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockBrandDesc)
+            Me.columnAcStockGroupDesc = New Global.System.Data.DataColumn("AcStockGroupDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockGroupDesc)
+            Me.columnAcStockCategoryDesc = New Global.System.Data.DataColumn("AcStockCategoryDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockCategoryDesc)
+            Me.columnAcStockColorDesc = New Global.System.Data.DataColumn("AcStockColorDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockColorDesc)
+            Me.columnAcStockSizeDesc = New Global.System.Data.DataColumn("AcStockSizeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockSizeDesc)
+            Me.columnAcStockUDGroup1Desc = New Global.System.Data.DataColumn("AcStockUDGroup1Desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup1Desc)
+            Me.columnAcStockUDGroup2Desc = New Global.System.Data.DataColumn("AcStockUDGroup2Desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup2Desc)
+            Me.columnAcStockUDGroup3Desc = New Global.System.Data.DataColumn("AcStockUDGroup3Desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup3Desc)
+            Me.columnStockBarcode = New Global.System.Data.DataColumn("StockBarcode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockBarcode)
+            Me.columnStockArticleNo = New Global.System.Data.DataColumn("StockArticleNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockArticleNo)
+            Me.columnStockNotes = New Global.System.Data.DataColumn("StockNotes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockNotes)
+            Me.columnStockIsActive = New Global.System.Data.DataColumn("StockIsActive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockIsActive)
+            Me.columnStockPrice1 = New Global.System.Data.DataColumn("StockPrice1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice1)
+            Me.columnIsUploaded = New Global.System.Data.DataColumn("IsUploaded", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsUploaded)
+            Me.columnIsProcessError = New Global.System.Data.DataColumn("IsProcessError", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsProcessError)
+            Me.columnProcessLog = New Global.System.Data.DataColumn("ProcessLog", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProcessLog)
+            Me.columnProcessBy = New Global.System.Data.DataColumn("ProcessBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProcessBy)
+            Me.columnProcessDate = New Global.System.Data.DataColumn("ProcessDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProcessDate)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnAcShoppe2GoCategoryName = New Global.System.Data.DataColumn("AcShoppe2GoCategoryName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShoppe2GoCategoryName)
+            Me.columnParentCategoryName = New Global.System.Data.DataColumn("ParentCategoryName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParentCategoryName)
+            Me.columnIsMissingAcShoppe2GoCategoryID = New Global.System.Data.DataColumn("IsMissingAcShoppe2GoCategoryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsMissingAcShoppe2GoCategoryID)
+            Me.columnAcStockUOMDesc = New Global.System.Data.DataColumn("AcStockUOMDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMDesc)
+            Me.columnCurrentStockPrice1 = New Global.System.Data.DataColumn("CurrentStockPrice1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrentStockPrice1)
+            Me.columnIsINCardRenewalStock = New Global.System.Data.DataColumn("IsINCardRenewalStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsINCardRenewalStock)
+            Me.columnINCardRenewalYear = New Global.System.Data.DataColumn("INCardRenewalYear", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnINCardRenewalYear)
+            Me.columnStockPrice2 = New Global.System.Data.DataColumn("StockPrice2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice2)
+            Me.columnStockPrice3 = New Global.System.Data.DataColumn("StockPrice3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice3)
+            Me.columnStockPrice4 = New Global.System.Data.DataColumn("StockPrice4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice4)
+            Me.columnStockPrice5 = New Global.System.Data.DataColumn("StockPrice5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice5)
+            Me.columnCurrentStockPrice2 = New Global.System.Data.DataColumn("CurrentStockPrice2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrentStockPrice2)
+            Me.columnCurrentStockPrice3 = New Global.System.Data.DataColumn("CurrentStockPrice3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrentStockPrice3)
+            Me.columnCurrentStockPrice4 = New Global.System.Data.DataColumn("CurrentStockPrice4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrentStockPrice4)
+            Me.columnCurrentStockPrice5 = New Global.System.Data.DataColumn("CurrentStockPrice5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrentStockPrice5)
+            Me.columnStockDimensionHeight = New Global.System.Data.DataColumn("StockDimensionHeight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockDimensionHeight)
+            Me.columnStockDimensionWidth = New Global.System.Data.DataColumn("StockDimensionWidth", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockDimensionWidth)
+            Me.columnStockDimensionLength = New Global.System.Data.DataColumn("StockDimensionLength", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockDimensionLength)
+            Me.columnAcStockUOMIDDimension = New Global.System.Data.DataColumn("AcStockUOMIDDimension", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMIDDimension)
+            Me.columnStockWeight = New Global.System.Data.DataColumn("StockWeight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockWeight)
+            Me.columnAcStockUOMIDWeight = New Global.System.Data.DataColumn("AcStockUOMIDWeight", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMIDWeight)
+            Me.columnPointRate = New Global.System.Data.DataColumn("PointRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPointRate)
+            Me.columnPointAmount = New Global.System.Data.DataColumn("PointAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPointAmount)
+            Me.columnPrepaidValue = New Global.System.Data.DataColumn("PrepaidValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrepaidValue)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcShoppe2GoProductAs", New Global.System.Data.DataColumn() {Me.columnAcShoppe2GoProductAsID}, true))
+            Me.columnAcShoppe2GoProductAsID.AllowDBNull = false
+            Me.columnAcShoppe2GoProductAsID.Unique = true
+            Me.columnAcShoppe2GoProductAsID.Caption = "Record ID"
+            Me.columnAcShoppe2GoProductAsID.MaxLength = 40
+            Me.columnAcShoppe2GoCategoryID.AllowDBNull = false
+            Me.columnAcShoppe2GoCategoryID.Caption = "Category ID"
+            Me.columnAcShoppe2GoCategoryID.MaxLength = 40
+            Me.columnParentCategoryID.AllowDBNull = false
+            Me.columnParentCategoryID.Caption = "Parent Category ID"
+            Me.columnParentCategoryID.MaxLength = 40
+            Me.columnAcShoppe2GoStoreID.AllowDBNull = false
+            Me.columnAcShoppe2GoStoreID.Caption = "Store ID"
+            Me.columnAcShoppe2GoStoreID.MaxLength = 20
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.Caption = "Company ID"
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcStockID.AllowDBNull = false
+            Me.columnAcStockID.Caption = "Stock ID"
+            Me.columnAcStockID.MaxLength = 40
+            Me.columnAcStockUOMID.AllowDBNull = false
+            Me.columnAcStockUOMID.Caption = "UOM ID"
+            Me.columnAcStockUOMID.MaxLength = 20
+            Me.columnStockDescription1.AllowDBNull = false
+            Me.columnStockDescription1.Caption = "Stock Description 1"
+            Me.columnStockDescription1.MaxLength = 100
+            Me.columnAcStockBrandID.AllowDBNull = false
+            Me.columnAcStockBrandID.Caption = "Stock Brand ID"
+            Me.columnAcStockBrandID.MaxLength = 20
+            Me.columnAcStockGroupID.AllowDBNull = false
+            Me.columnAcStockGroupID.Caption = "Stock Group ID"
+            Me.columnAcStockGroupID.MaxLength = 20
+            Me.columnAcStockCategoryID.AllowDBNull = false
+            Me.columnAcStockCategoryID.Caption = "Stock Category ID"
+            Me.columnAcStockCategoryID.MaxLength = 20
+            Me.columnAcStockColorID.AllowDBNull = false
+            Me.columnAcStockColorID.Caption = "Stock Color ID"
+            Me.columnAcStockColorID.MaxLength = 20
+            Me.columnAcStockSizeID.AllowDBNull = false
+            Me.columnAcStockSizeID.Caption = "Stock Size ID"
+            Me.columnAcStockSizeID.MaxLength = 20
+            Me.columnAcStockUDGroup1ID.AllowDBNull = false
+            Me.columnAcStockUDGroup1ID.Caption = "Stock UD Group 1 ID"
+            Me.columnAcStockUDGroup1ID.MaxLength = 20
+            Me.columnAcStockUDGroup2ID.AllowDBNull = false
+            Me.columnAcStockUDGroup2ID.Caption = "Stock UD Group 2 ID"
+            Me.columnAcStockUDGroup2ID.MaxLength = 20
+            Me.columnAcStockUDGroup3ID.AllowDBNull = false
+            Me.columnAcStockUDGroup3ID.Caption = "Stock UD Group 3 ID"
+            Me.columnAcStockUDGroup3ID.MaxLength = 20
+            Me.columnAcStockBrandDesc.AllowDBNull = false
+            Me.columnAcStockBrandDesc.Caption = "Stock Brand Description"
+            Me.columnAcStockBrandDesc.MaxLength = 100
+            Me.columnAcStockGroupDesc.AllowDBNull = false
+            Me.columnAcStockGroupDesc.Caption = "Stock Group Description"
+            Me.columnAcStockGroupDesc.MaxLength = 100
+            Me.columnAcStockCategoryDesc.AllowDBNull = false
+            Me.columnAcStockCategoryDesc.Caption = "Stock Category Description"
+            Me.columnAcStockCategoryDesc.MaxLength = 100
+            Me.columnAcStockColorDesc.AllowDBNull = false
+            Me.columnAcStockColorDesc.Caption = "Stock Color Description"
+            Me.columnAcStockColorDesc.MaxLength = 100
+            Me.columnAcStockSizeDesc.AllowDBNull = false
+            Me.columnAcStockSizeDesc.Caption = "Stock Size Description"
+            Me.columnAcStockSizeDesc.MaxLength = 100
+            Me.columnAcStockUDGroup1Desc.AllowDBNull = false
+            Me.columnAcStockUDGroup1Desc.Caption = "Stock UD Group 1 Description"
+            Me.columnAcStockUDGroup1Desc.MaxLength = 100
+            Me.columnAcStockUDGroup2Desc.AllowDBNull = false
+            Me.columnAcStockUDGroup2Desc.Caption = "Stock UD Group 2 Description"
+            Me.columnAcStockUDGroup2Desc.MaxLength = 100
+            Me.columnAcStockUDGroup3Desc.AllowDBNull = false
+            Me.columnAcStockUDGroup3Desc.Caption = "Stock UD Group 3 Description"
+            Me.columnAcStockUDGroup3Desc.MaxLength = 100
+            Me.columnStockBarcode.AllowDBNull = false
+            Me.columnStockBarcode.Caption = "Barcode"
+            Me.columnStockBarcode.MaxLength = 40
+            Me.columnStockArticleNo.AllowDBNull = false
+            Me.columnStockArticleNo.Caption = "Article Number"
+            Me.columnStockArticleNo.MaxLength = 40
+            Me.columnStockNotes.AllowDBNull = false
+            Me.columnStockNotes.Caption = "Stock Notes"
+            Me.columnStockIsActive.AllowDBNull = false
+            Me.columnStockIsActive.Caption = "Stock Is Active"
+            Me.columnStockIsActive.MaxLength = 1
+            Me.columnStockPrice1.AllowDBNull = false
+            Me.columnStockPrice1.Caption = "Online Price 1"
+            Me.columnIsUploaded.AllowDBNull = false
+            Me.columnIsUploaded.Caption = "Is Uploaded"
+            Me.columnIsUploaded.MaxLength = 1
+            Me.columnIsProcessError.AllowDBNull = false
+            Me.columnIsProcessError.Caption = "Is Process Error"
+            Me.columnIsProcessError.MaxLength = 1
+            Me.columnProcessLog.Caption = "Process Log"
+            Me.columnProcessBy.Caption = "Process By"
+            Me.columnProcessBy.MaxLength = 20
+            Me.columnProcessDate.Caption = "Process Date"
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+            Me.columnAcShoppe2GoCategoryName.Caption = "Category Name"
+            Me.columnParentCategoryName.Caption = "Parent Category Name"
+            Me.columnParentCategoryName.MaxLength = 100
+            Me.columnIsMissingAcShoppe2GoCategoryID.Caption = "Is Missing Category ID"
+            Me.columnIsMissingAcShoppe2GoCategoryID.MaxLength = 1
+            Me.columnAcStockUOMDesc.Caption = "UOM  Description"
+            Me.columnAcStockUOMDesc.MaxLength = 100
+            Me.columnCurrentStockPrice1.AllowDBNull = false
+            Me.columnCurrentStockPrice1.Caption = "Current Stock Price 1"
+            Me.columnCurrentStockPrice1.DefaultValue = CType(0,Decimal)
+            Me.columnIsINCardRenewalStock.Caption = "Is INCard Renewal Stock"
+            Me.columnIsINCardRenewalStock.DefaultValue = CType("N",String)
+            Me.columnIsINCardRenewalStock.MaxLength = 1
+            Me.columnINCardRenewalYear.Caption = "INCard Renewal Year"
+            Me.columnINCardRenewalYear.DefaultValue = CType(0,Integer)
+            Me.columnStockPrice2.AllowDBNull = false
+            Me.columnStockPrice2.Caption = "Online Price 2"
+            Me.columnStockPrice2.DefaultValue = CType(0,Decimal)
+            Me.columnStockPrice3.AllowDBNull = false
+            Me.columnStockPrice3.Caption = "Online Price 3"
+            Me.columnStockPrice3.DefaultValue = CType(0,Decimal)
+            Me.columnStockPrice4.AllowDBNull = false
+            Me.columnStockPrice4.Caption = "Online Price 4"
+            Me.columnStockPrice4.DefaultValue = CType(0,Decimal)
+            Me.columnStockPrice5.AllowDBNull = false
+            Me.columnStockPrice5.Caption = "Online Price 5"
+            Me.columnStockPrice5.DefaultValue = CType(0,Decimal)
+            Me.columnCurrentStockPrice2.AllowDBNull = false
+            Me.columnCurrentStockPrice2.Caption = "Current Stock Price 2"
+            Me.columnCurrentStockPrice2.DefaultValue = CType(0,Decimal)
+            Me.columnCurrentStockPrice3.AllowDBNull = false
+            Me.columnCurrentStockPrice3.Caption = "Current Stock Price 3"
+            Me.columnCurrentStockPrice3.DefaultValue = CType(0,Decimal)
+            Me.columnCurrentStockPrice4.AllowDBNull = false
+            Me.columnCurrentStockPrice4.Caption = "Current Stock Price 4"
+            Me.columnCurrentStockPrice4.DefaultValue = CType(0,Decimal)
+            Me.columnCurrentStockPrice5.AllowDBNull = false
+            Me.columnCurrentStockPrice5.Caption = "Current Stock Price 5"
+            Me.columnCurrentStockPrice5.DefaultValue = CType(0,Decimal)
+            Me.columnStockDimensionHeight.AllowDBNull = false
+            Me.columnStockDimensionHeight.Caption = "Stock Height (cm)"
+            Me.columnStockDimensionHeight.DefaultValue = CType(0,Decimal)
+            Me.columnStockDimensionWidth.AllowDBNull = false
+            Me.columnStockDimensionWidth.Caption = "Stock Width (cm)"
+            Me.columnStockDimensionWidth.DefaultValue = CType(0,Decimal)
+            Me.columnStockDimensionLength.AllowDBNull = false
+            Me.columnStockDimensionLength.Caption = "Stock Length (cm)"
+            Me.columnStockDimensionLength.DefaultValue = CType(0,Decimal)
+            Me.columnAcStockUOMIDDimension.Caption = "Dimension UOM"
+            Me.columnAcStockUOMIDDimension.MaxLength = 20
+            Me.columnStockWeight.AllowDBNull = false
+            Me.columnStockWeight.Caption = "Stock Weight (kg)"
+            Me.columnStockWeight.DefaultValue = CType(0,Decimal)
+            Me.columnAcStockUOMIDWeight.Caption = "Weight UOM"
+            Me.columnAcStockUOMIDWeight.MaxLength = 20
+            Me.columnPointRate.AllowDBNull = false
+            Me.columnPointRate.Caption = "Point Rate (Stock Group)"
+            Me.columnPointRate.DefaultValue = CType(0,Decimal)
+            Me.columnPointAmount.AllowDBNull = false
+            Me.columnPointAmount.Caption = "Point Amount (Stock Group)"
+            Me.columnPointAmount.DefaultValue = CType(0,Decimal)
+            Me.columnPrepaidValue.AllowDBNull = false
+            Me.columnPrepaidValue.Caption = "Prepaid Value"
+            Me.columnPrepaidValue.DefaultValue = CType(0,Decimal)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewAcShoppe2GoProductAsRow() As AcShoppe2GoProductAsRow
+            Return CType(Me.NewRow,AcShoppe2GoProductAsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AcShoppe2GoProductAsRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AcShoppe2GoProductAsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent AcShoppe2GoProductAsRowChanged(Me, New AcShoppe2GoProductAsRowChangeEvent(CType(e.Row,AcShoppe2GoProductAsRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent AcShoppe2GoProductAsRowChanging(Me, New AcShoppe2GoProductAsRowChangeEvent(CType(e.Row,AcShoppe2GoProductAsRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent AcShoppe2GoProductAsRowDeleted(Me, New AcShoppe2GoProductAsRowChangeEvent(CType(e.Row,AcShoppe2GoProductAsRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent AcShoppe2GoProductAsRowDeleting(Me, New AcShoppe2GoProductAsRowChangeEvent(CType(e.Row,AcShoppe2GoProductAsRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcShoppe2GoProductAsRow(ByVal row As AcShoppe2GoProductAsRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims22810AcShoppe2GoProductAsDM = New ims22810AcShoppe2GoProductAsDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcShoppe2GoProductAsDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class AcShoppe2GoProductAsRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableAcShoppe2GoProductAs As AcShoppe2GoProductAsDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableAcShoppe2GoProductAs = CType(Me.Table,AcShoppe2GoProductAsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoProductAsID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcShoppe2GoProductAsIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcShoppe2GoProductAsIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoCategoryID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcShoppe2GoCategoryIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcShoppe2GoCategoryIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParentCategoryID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.ParentCategoryIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.ParentCategoryIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoStoreID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcShoppe2GoStoreIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcShoppe2GoStoreIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcCompanyID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcCompanyIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcCompanyIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUOMID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUOMIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUOMIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockDescription1() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockDescription1Column),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockDescription1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockBrandID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockBrandIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockBrandIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockGroupID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockGroupIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockGroupIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockCategoryID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockCategoryIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockCategoryIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockColorID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockColorIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockColorIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockSizeID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockSizeIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockSizeIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup1ID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup1IDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup1IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup2ID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup2IDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup2IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup3ID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup3IDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup3IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockBrandDesc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockBrandDescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockBrandDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockGroupDesc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockGroupDescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockGroupDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockCategoryDesc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockCategoryDescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockCategoryDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockColorDesc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockColorDescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockColorDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockSizeDesc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockSizeDescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockSizeDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup1Desc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup1DescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup1DescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup2Desc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup2DescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup2DescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup3Desc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup3DescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUDGroup3DescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockBarcode() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockBarcodeColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockBarcodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockArticleNo() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockArticleNoColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockArticleNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockNotes() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockNotesColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockNotesColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockIsActive() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockIsActiveColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockIsActiveColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockPrice1() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockPrice1Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockPrice1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IsUploaded() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.IsUploadedColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.IsUploadedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IsProcessError() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.IsProcessErrorColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.IsProcessErrorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ProcessLog() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.ProcessLogColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProcessLog' in table 'AcShoppe2GoProductAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.ProcessLogColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ProcessBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.ProcessByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProcessBy' in table 'AcShoppe2GoProductAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.ProcessByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ProcessDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.ProcessDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProcessDate' in table 'AcShoppe2GoProductAs' is DBNull"& _ 
+                            ".", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.ProcessDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CreateBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.CreateByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CreateBy' in table 'AcShoppe2GoProductAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.CreateByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CreateDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.CreateDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CreateDate' in table 'AcShoppe2GoProductAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.CreateDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property EditBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.EditByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EditBy' in table 'AcShoppe2GoProductAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.EditByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property EditDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.EditDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EditDate' in table 'AcShoppe2GoProductAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.EditDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Stamp() As Integer
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StampColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StampColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoCategoryName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.AcShoppe2GoCategoryNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcShoppe2GoCategoryName' in table 'AcShoppe2GoProductAs"& _ 
+                            "' is DBNull."& _ 
+                            "", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcShoppe2GoCategoryNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParentCategoryName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.ParentCategoryNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ParentCategoryName' in table 'AcShoppe2GoProductAs' is DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.ParentCategoryNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IsMissingAcShoppe2GoCategoryID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.IsMissingAcShoppe2GoCategoryIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IsMissingAcShoppe2GoCategoryID' in table 'AcShoppe2GoProdu"& _ 
+                            "ctAs' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.IsMissingAcShoppe2GoCategoryIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUOMDesc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUOMDescColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcStockUOMDesc' in table 'AcShoppe2GoProductAs' is DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUOMDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CurrentStockPrice1() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice1Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IsINCardRenewalStock() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.IsINCardRenewalStockColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IsINCardRenewalStock' in table 'AcShoppe2GoProductAs' is D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.IsINCardRenewalStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property INCardRenewalYear() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.INCardRenewalYearColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'INCardRenewalYear' in table 'AcShoppe2GoProductAs' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.INCardRenewalYearColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockPrice2() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockPrice2Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockPrice2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockPrice3() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockPrice3Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockPrice3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockPrice4() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockPrice4Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockPrice4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockPrice5() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockPrice5Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockPrice5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CurrentStockPrice2() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice2Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CurrentStockPrice3() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice3Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CurrentStockPrice4() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice4Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CurrentStockPrice5() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice5Column),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.CurrentStockPrice5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockDimensionHeight() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockDimensionHeightColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockDimensionHeightColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockDimensionWidth() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockDimensionWidthColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockDimensionWidthColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockDimensionLength() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockDimensionLengthColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockDimensionLengthColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUOMIDDimension() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUOMIDDimensionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcStockUOMIDDimension' in table 'AcShoppe2GoProductAs' is "& _ 
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUOMIDDimensionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockWeight() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.StockWeightColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.StockWeightColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUOMIDWeight() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoProductAs.AcStockUOMIDWeightColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcStockUOMIDWeight' in table 'AcShoppe2GoProductAs' is DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.AcStockUOMIDWeightColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PointRate() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.PointRateColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.PointRateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PointAmount() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.PointAmountColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.PointAmountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PrepaidValue() As Decimal
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoProductAs.PrepaidValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoProductAs.PrepaidValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsProcessLogNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.ProcessLogColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetProcessLogNull()
+            Me(Me.tableAcShoppe2GoProductAs.ProcessLogColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsProcessByNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.ProcessByColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetProcessByNull()
+            Me(Me.tableAcShoppe2GoProductAs.ProcessByColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsProcessDateNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.ProcessDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetProcessDateNull()
+            Me(Me.tableAcShoppe2GoProductAs.ProcessDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCreateByNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.CreateByColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCreateByNull()
+            Me(Me.tableAcShoppe2GoProductAs.CreateByColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCreateDateNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.CreateDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCreateDateNull()
+            Me(Me.tableAcShoppe2GoProductAs.CreateDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsEditByNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.EditByColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetEditByNull()
+            Me(Me.tableAcShoppe2GoProductAs.EditByColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsEditDateNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.EditDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetEditDateNull()
+            Me(Me.tableAcShoppe2GoProductAs.EditDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcShoppe2GoCategoryNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.AcShoppe2GoCategoryNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcShoppe2GoCategoryNameNull()
+            Me(Me.tableAcShoppe2GoProductAs.AcShoppe2GoCategoryNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsParentCategoryNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.ParentCategoryNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetParentCategoryNameNull()
+            Me(Me.tableAcShoppe2GoProductAs.ParentCategoryNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsIsMissingAcShoppe2GoCategoryIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.IsMissingAcShoppe2GoCategoryIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetIsMissingAcShoppe2GoCategoryIDNull()
+            Me(Me.tableAcShoppe2GoProductAs.IsMissingAcShoppe2GoCategoryIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcStockUOMDescNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.AcStockUOMDescColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcStockUOMDescNull()
+            Me(Me.tableAcShoppe2GoProductAs.AcStockUOMDescColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsIsINCardRenewalStockNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.IsINCardRenewalStockColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetIsINCardRenewalStockNull()
+            Me(Me.tableAcShoppe2GoProductAs.IsINCardRenewalStockColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsINCardRenewalYearNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.INCardRenewalYearColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetINCardRenewalYearNull()
+            Me(Me.tableAcShoppe2GoProductAs.INCardRenewalYearColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcStockUOMIDDimensionNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.AcStockUOMIDDimensionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcStockUOMIDDimensionNull()
+            Me(Me.tableAcShoppe2GoProductAs.AcStockUOMIDDimensionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcStockUOMIDWeightNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoProductAs.AcStockUOMIDWeightColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcStockUOMIDWeightNull()
+            Me(Me.tableAcShoppe2GoProductAs.AcStockUOMIDWeightColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Class AcShoppe2GoProductAsRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As AcShoppe2GoProductAsRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New(ByVal row As AcShoppe2GoProductAsRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Row() As AcShoppe2GoProductAsRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims22820AcWMSBCSGoodsIssueMappingMDM
+End Class

@@ -1,0 +1,4 @@
+Partial Class ims22830AcWMSBCSPRReceivableMDM
+    Partial Public Class AcWMSBCSPRReceivableMDataTable
+    End Class
+End Class

@@ -1,0 +1,424 @@
+Partial Public Class ims22850AcStockQuickAssemblyMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcStockQuickAssemblyMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcStockQuickAssemblyMRow)
+        
+        Private columnAcStockQuickAssemblyMID As Global.System.Data.DataColumn
+        
+        Private columnDocumentDate As Global.System.Data.DataColumn
+        
+        Private columnRefDocumentNo As Global.System.Data.DataColumn
+        
+        Private columnDocumentRemark As Global.System.Data.DataColumn
+        
+        Private columnExtraRemark1 As Global.System.Data.DataColumn
+        
+        Private columnExtraRemark2 As Global.System.Data.DataColumn
+        
+        Private columnExtraRemark3 As Global.System.Data.DataColumn
+        
+        Private columnExtraRemark4 As Global.System.Data.DataColumn
+        
+        Private columnDocumentNote As Global.System.Data.DataColumn
+        
+        Private columnIsCancel As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnAcLocationID As Global.System.Data.DataColumn
+        
+        Private columnAcLocationDesc As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyName As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcLocationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcLocationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcLocationDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcLocationDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCompanyIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCompanyID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCompanyNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCompanyName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AcStockQuickAssemblyMRow
+            Get
+                Return CType(Me.Rows(index),AcStockQuickAssemblyMRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcStockQuickAssemblyMRowChanging As AcStockQuickAssemblyMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcStockQuickAssemblyMRowChanged As AcStockQuickAssemblyMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcStockQuickAssemblyMRowDeleting As AcStockQuickAssemblyMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcStockQuickAssemblyMRowDeleted As AcStockQuickAssemblyMRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcStockQuickAssemblyMRow(ByVal row As AcStockQuickAssemblyMRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcStockQuickAssemblyMRow( _
+                    ByVal AcStockQuickAssemblyMID As String,  _
+                    ByVal DocumentDate As Date,  _
+                    ByVal RefDocumentNo As String,  _
+                    ByVal DocumentRemark As String,  _
+                    ByVal ExtraRemark1 As String,  _
+                    ByVal ExtraRemark2 As String,  _
+                    ByVal ExtraRemark3 As String,  _
+                    ByVal ExtraRemark4 As String,  _
+                    ByVal DocumentNote As String,  _
+                    ByVal IsCancel As String,  _
+                    ByVal CreateBy As String,  _
+                    ByVal CreateDate As Date,  _
+                    ByVal EditBy As String,  _
+                    ByVal EditDate As Date,  _
+                    ByVal Stamp As Integer,  _
+                    ByVal AcLocationID As String,  _
+                    ByVal AcLocationDesc As String,  _
+                    ByVal AcCompanyID As String,  _
+                    ByVal AcCompanyName As String) As AcStockQuickAssemblyMRow
+            Dim rowAcStockQuickAssemblyMRow As AcStockQuickAssemblyMRow = CType(Me.NewRow,AcStockQuickAssemblyMRow)
+            Dim columnValuesArray() As Object = New Object() {AcStockQuickAssemblyMID, DocumentDate, RefDocumentNo, DocumentRemark, ExtraRemark1, ExtraRemark2, ExtraRemark3, ExtraRemark4, DocumentNote, IsCancel, CreateBy, CreateDate, EditBy, EditDate, Stamp, AcLocationID, AcLocationDesc, AcCompanyID, AcCompanyName}
+            rowAcStockQuickAssemblyMRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcStockQuickAssemblyMRow)
+            Return rowAcStockQuickAssemblyMRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcStockQuickAssemblyMID(ByVal AcStockQuickAssemblyMID As String) As AcStockQuickAssemblyMRow
+            Return CType(Me.Rows.Find(New Object() {AcStockQuickAssemblyMID}),AcStockQuickAssemblyMRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcStockQuickAssemblyMDataTable = CType(MyBase.Clone,AcStockQuickAssemblyMDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcStockQuickAssemblyMDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnAcStockQuickAssemblyMID = MyBase.Columns("AcStockQuickAssemblyMID")
+            Me.columnDocumentDate = MyBase.Columns("DocumentDate")
+            Me.columnRefDocumentNo = MyBase.Columns("RefDocumentNo")
+            Me.columnDocumentRemark = MyBase.Columns("DocumentRemark")
+            Me.columnExtraRemark1 = MyBase.Columns("ExtraRemark1")
+            Me.columnExtraRemark2 = MyBase.Columns("ExtraRemark2")
+            Me.columnExtraRemark3 = MyBase.Columns("ExtraRemark3")
+            Me.columnExtraRemark4 = MyBase.Columns("ExtraRemark4")
+            Me.columnDocumentNote = MyBase.Columns("DocumentNote")
+            Me.columnIsCancel = MyBase.Columns("IsCancel")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+            Me.columnAcLocationID = MyBase.Columns("AcLocationID")
+            Me.columnAcLocationDesc = MyBase.Columns("AcLocationDesc")
+            Me.columnAcCompanyID = MyBase.Columns("AcCompanyID")
+            Me.columnAcCompanyName = MyBase.Columns("AcCompanyName")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcStockQuickAssemblyMID = New Global.System.Data.DataColumn("AcStockQuickAssemblyMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockQuickAssemblyMID)
+            Me.columnDocumentDate = New Global.System.Data.DataColumn("DocumentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDate)
+            Me.columnRefDocumentNo = New Global.System.Data.DataColumn("RefDocumentNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefDocumentNo)
+            Me.columnDocumentRemark = New Global.System.Data.DataColumn("DocumentRemark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentRemark)
+            Me.columnExtraRemark1 = New Global.System.Data.DataColumn("ExtraRemark1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark1)
+            Me.columnExtraRemark2 = New Global.System.Data.DataColumn("ExtraRemark2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark2)
+            Me.columnExtraRemark3 = New Global.System.Data.DataColumn("ExtraRemark3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark3)
+            Me.columnExtraRemark4 = New Global.System.Data.DataColumn("ExtraRemark4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark4)
+            Me.columnDocumentNote = New Global.System.Data.DataColumn("DocumentNote", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentNote)
+            Me.columnIsCancel = New Global.System.Data.DataColumn("IsCancel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsCancel)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnAcLocationID = New Global.System.Data.DataColumn("AcLocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationID)
+            Me.columnAcLocationDesc = New Global.System.Data.DataColumn("AcLocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationDesc)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcCompanyName = New Global.System.Data.DataColumn("AcCompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyName)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcCusQuotationM", New Global.System.Data.DataColumn() {Me.columnAcStockQuickAssemblyMID}, true))
+            Me.columnAcStockQuickAssemblyMID.AllowDBNull = false
+            Me.columnAcStockQuickAssemblyMID.Unique = true
+            Me.columnAcStockQuickAssemblyMID.Caption = "Document Number"
+            Me.columnAcStockQuickAssemblyMID.MaxLength = 20
+            Me.columnDocumentDate.AllowDBNull = false
+            Me.columnDocumentDate.Caption = "Document Date"
+            Me.columnRefDocumentNo.Caption = "Reference"
+            Me.columnRefDocumentNo.MaxLength = 20
+            Me.columnDocumentRemark.Caption = "Remark"
+            Me.columnExtraRemark1.Caption = "Extra Remark 1"
+            Me.columnExtraRemark1.MaxLength = 100
+            Me.columnExtraRemark2.Caption = "Extra Remark 2"
+            Me.columnExtraRemark2.MaxLength = 100
+            Me.columnExtraRemark3.Caption = "Extra Remark 3"
+            Me.columnExtraRemark3.MaxLength = 100
+            Me.columnExtraRemark4.Caption = "Extra Remark 4"
+            Me.columnExtraRemark4.MaxLength = 100
+            Me.columnDocumentNote.Caption = "Note"
+            Me.columnIsCancel.AllowDBNull = false
+            Me.columnIsCancel.Caption = "Is Cancelled"
+            Me.columnIsCancel.MaxLength = 1
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+            Me.columnAcLocationID.AllowDBNull = false
+            Me.columnAcLocationID.Caption = "Location ID"
+            Me.columnAcLocationID.MaxLength = 20
+            Me.columnAcLocationDesc.AllowDBNull = false
+            Me.columnAcLocationDesc.Caption = "Location Description"
+            Me.columnAcLocationDesc.MaxLength = 100
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.Caption = "Company ID"
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcCompanyName.AllowDBNull = false
+            Me.columnAcCompanyName.Caption = "Company Name"
+            Me.columnAcCompanyName.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewAcStockQuickAssemblyMRow() As AcStockQuickAssemblyMRow
+            Return CType(Me.NewRow,AcStockQuickAssemblyMRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AcStockQuickAssemblyMRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AcStockQuickAssemblyMRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.AcStockQuickAssemblyMRowChangedEvent) Is Nothing) Then
+                RaiseEvent AcStockQuickAssemblyMRowChanged(Me, New AcStockQuickAssemblyMRowChangeEvent(CType(e.Row,AcStockQuickAssemblyMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.AcStockQuickAssemblyMRowChangingEvent) Is Nothing) Then
+                RaiseEvent AcStockQuickAssemblyMRowChanging(Me, New AcStockQuickAssemblyMRowChangeEvent(CType(e.Row,AcStockQuickAssemblyMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.AcStockQuickAssemblyMRowDeletedEvent) Is Nothing) Then
+                RaiseEvent AcStockQuickAssemblyMRowDeleted(Me, New AcStockQuickAssemblyMRowChangeEvent(CType(e.Row,AcStockQuickAssemblyMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.AcStockQuickAssemblyMRowDeletingEvent) Is Nothing) Then
+                RaiseEvent AcStockQuickAssemblyMRowDeleting(Me, New AcStockQuickAssemblyMRowChangeEvent(CType(e.Row,AcStockQuickAssemblyMRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcStockQuickAssemblyMRow(ByVal row As AcStockQuickAssemblyMRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims22850AcStockQuickAssemblyMDM = New ims22850AcStockQuickAssemblyMDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcStockQuickAssemblyMDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+End Class

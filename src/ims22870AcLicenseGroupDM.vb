@@ -1,0 +1,2 @@
+Partial Class ims22870AcLicenseGroupDM
+End Class

@@ -1,0 +1,488 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims22990AcStockPriceBookMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcStockPriceBookDDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcStockPriceBookDRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcStockPriceBookDID = New Global.System.Data.DataColumn("AcStockPriceBookDID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockPriceBookDID)
+            Me.columnAcStockPriceBookMID = New Global.System.Data.DataColumn("AcStockPriceBookMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockPriceBookMID)
+            Me.columnItemNo = New Global.System.Data.DataColumn("ItemNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemNo)
+            Me.columnItemDisplaySeq = New Global.System.Data.DataColumn("ItemDisplaySeq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemDisplaySeq)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcStockID = New Global.System.Data.DataColumn("AcStockID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockID)
+            Me.columnAcStockUOMID = New Global.System.Data.DataColumn("AcStockUOMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMID)
+            Me.columnStockPrice1 = New Global.System.Data.DataColumn("StockPrice1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice1)
+            Me.columnStockPrice2 = New Global.System.Data.DataColumn("StockPrice2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice2)
+            Me.columnStockPrice3 = New Global.System.Data.DataColumn("StockPrice3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice3)
+            Me.columnStockPrice4 = New Global.System.Data.DataColumn("StockPrice4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice4)
+            Me.columnStockPrice5 = New Global.System.Data.DataColumn("StockPrice5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice5)
+            Me.columnPriceBookPrice = New Global.System.Data.DataColumn("PriceBookPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriceBookPrice)
+            Me.columnPriceBookIsTaxInclusive = New Global.System.Data.DataColumn("PriceBookIsTaxInclusive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriceBookIsTaxInclusive)
+            Me.columnItemRemark1 = New Global.System.Data.DataColumn("ItemRemark1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemRemark1)
+            Me.columnItemRemark2 = New Global.System.Data.DataColumn("ItemRemark2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemRemark2)
+            Me.columnItemRemark3 = New Global.System.Data.DataColumn("ItemRemark3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItemRemark3)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnStockDescription1 = New Global.System.Data.DataColumn("StockDescription1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockDescription1)
+            Me.columnStockDescription2 = New Global.System.Data.DataColumn("StockDescription2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockDescription2)
+            Me.columnStockUOMRate = New Global.System.Data.DataColumn("StockUOMRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockUOMRate)
+            Me.columnStockBarcode = New Global.System.Data.DataColumn("StockBarcode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockBarcode)
+            Me.columnAcStockBrandID = New Global.System.Data.DataColumn("AcStockBrandID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockBrandID)
+            Me.columnAcStockCategoryID = New Global.System.Data.DataColumn("AcStockCategoryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockCategoryID)
+            Me.columnAcStockGroupID = New Global.System.Data.DataColumn("AcStockGroupID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockGroupID)
+            Me.columnAcStockColorID = New Global.System.Data.DataColumn("AcStockColorID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockColorID)
+            Me.columnAcStockSizeID = New Global.System.Data.DataColumn("AcStockSizeID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockSizeID)
+            Me.columnAcStockUDGroup1ID = New Global.System.Data.DataColumn("AcStockUDGroup1ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup1ID)
+            Me.columnAcStockUDGroup2ID = New Global.System.Data.DataColumn("AcStockUDGroup2ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup2ID)
+            Me.columnAcStockUDGroup3ID = New Global.System.Data.DataColumn("AcStockUDGroup3ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup3ID)
+            Me.columnStockArticleNo = New Global.System.Data.DataColumn("StockArticleNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockArticleNo)
+            Me.columnStockISBN = New Global.System.Data.DataColumn("StockISBN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockISBN)
+            Me.columnAcStockUOMIDBaseID = New Global.System.Data.DataColumn("AcStockUOMIDBaseID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMIDBaseID)
+            Me.columnAcStockUOMDesc = New Global.System.Data.DataColumn("AcStockUOMDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMDesc)
+            Me.columnAcStockUOMDescBase = New Global.System.Data.DataColumn("AcStockUOMDescBase", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUOMDescBase)
+            Me.columnAcStockBrandDesc = New Global.System.Data.DataColumn("AcStockBrandDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockBrandDesc)
+            Me.columnAcStockCategoryDesc = New Global.System.Data.DataColumn("AcStockCategoryDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockCategoryDesc)
+            Me.columnAcStockGroupDesc = New Global.System.Data.DataColumn("AcStockGroupDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockGroupDesc)
+            Me.columnAcStockColorDesc = New Global.System.Data.DataColumn("AcStockColorDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockColorDesc)
+            Me.columnAcStockSizeDesc = New Global.System.Data.DataColumn("AcStockSizeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockSizeDesc)
+            Me.columnAcStockUDGroup1Desc = New Global.System.Data.DataColumn("AcStockUDGroup1Desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup1Desc)
+            Me.columnAcStockUDGroup2Desc = New Global.System.Data.DataColumn("AcStockUDGroup2Desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup2Desc)
+            Me.columnAcStockUDGroup3Desc = New Global.System.Data.DataColumn("AcStockUDGroup3Desc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockUDGroup3Desc)
+            Me.columnStockIsGSTInclusive = New Global.System.Data.DataColumn("StockIsGSTInclusive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockIsGSTInclusive)
+            Me.columnStockPrice2IsGSTInclusive = New Global.System.Data.DataColumn("StockPrice2IsGSTInclusive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice2IsGSTInclusive)
+            Me.columnStockPrice3IsGSTInclusive = New Global.System.Data.DataColumn("StockPrice3IsGSTInclusive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice3IsGSTInclusive)
+            Me.columnStockPrice4IsGSTInclusive = New Global.System.Data.DataColumn("StockPrice4IsGSTInclusive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice4IsGSTInclusive)
+            Me.columnStockPrice5IsGSTInclusive = New Global.System.Data.DataColumn("StockPrice5IsGSTInclusive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockPrice5IsGSTInclusive)
+            Me.columnAcTaxIDSupply = New Global.System.Data.DataColumn("AcTaxIDSupply", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTaxIDSupply)
+            Me.columnAcTaxIDPurchase = New Global.System.Data.DataColumn("AcTaxIDPurchase", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTaxIDPurchase)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcStockPriceUpdaterD", New Global.System.Data.DataColumn() {Me.columnAcStockPriceBookDID}, true))
+            Me.columnAcStockPriceBookDID.AllowDBNull = false
+            Me.columnAcStockPriceBookDID.Unique = true
+            Me.columnAcStockPriceBookDID.Caption = "Record ID"
+            Me.columnAcStockPriceBookDID.MaxLength = 40
+            Me.columnAcStockPriceBookMID.AllowDBNull = false
+            Me.columnAcStockPriceBookMID.Caption = "Price Book ID"
+            Me.columnAcStockPriceBookMID.MaxLength = 20
+            Me.columnItemNo.AllowDBNull = false
+            Me.columnItemNo.Caption = "Item Number"
+            Me.columnItemDisplaySeq.AllowDBNull = false
+            Me.columnItemDisplaySeq.Caption = "Seq"
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.Caption = "Company ID"
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcStockID.AllowDBNull = false
+            Me.columnAcStockID.Caption = "Stock ID"
+            Me.columnAcStockID.MaxLength = 40
+            Me.columnAcStockUOMID.AllowDBNull = false
+            Me.columnAcStockUOMID.Caption = "UOM ID"
+            Me.columnAcStockUOMID.MaxLength = 20
+            Me.columnStockPrice1.AllowDBNull = false
+            Me.columnStockPrice1.Caption = "Price 1"
+            Me.columnStockPrice2.AllowDBNull = false
+            Me.columnStockPrice2.Caption = "Price 2"
+            Me.columnStockPrice3.AllowDBNull = false
+            Me.columnStockPrice3.Caption = "Price 3"
+            Me.columnStockPrice4.AllowDBNull = false
+            Me.columnStockPrice4.Caption = "Price 4"
+            Me.columnStockPrice5.AllowDBNull = false
+            Me.columnStockPrice5.Caption = "Price 5"
+            Me.columnPriceBookPrice.AllowDBNull = false
+            Me.columnPriceBookPrice.Caption = "Price Book Price"
+            Me.columnPriceBookIsTaxInclusive.AllowDBNull = false
+            Me.columnPriceBookIsTaxInclusive.Caption = "Price Book Is Tax Inclusive"
+            Me.columnPriceBookIsTaxInclusive.MaxLength = 1
+            Me.columnItemRemark1.Caption = "Remark 1"
+            Me.columnItemRemark1.MaxLength = 100
+            Me.columnItemRemark2.Caption = "Remark 2"
+            Me.columnItemRemark3.Caption = "Remark 3"
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+            Me.columnStockDescription1.Caption = "Stock Description 1"
+            Me.columnStockDescription1.MaxLength = 100
+            Me.columnStockDescription2.Caption = "Stock Description 2"
+            Me.columnStockDescription2.MaxLength = 100
+            Me.columnStockUOMRate.Caption = "Stock UOM Rate"
+            Me.columnStockBarcode.Caption = "Stock Barcode"
+            Me.columnStockBarcode.MaxLength = 40
+            Me.columnAcStockBrandID.Caption = "Stock Brand ID"
+            Me.columnAcStockBrandID.MaxLength = 20
+            Me.columnAcStockCategoryID.Caption = "Stock Category ID"
+            Me.columnAcStockCategoryID.MaxLength = 20
+            Me.columnAcStockGroupID.Caption = "Stock Group ID"
+            Me.columnAcStockGroupID.MaxLength = 20
+            Me.columnAcStockColorID.Caption = "Stock Color ID"
+            Me.columnAcStockColorID.MaxLength = 20
+            Me.columnAcStockSizeID.Caption = "Stock Size ID"
+            Me.columnAcStockSizeID.MaxLength = 20
+            Me.columnAcStockUDGroup1ID.Caption = "Stock UD Group 1 ID"
+            Me.columnAcStockUDGroup1ID.MaxLength = 20
+            Me.columnAcStockUDGroup2ID.Caption = "Stock UD Group 2 ID"
+            Me.columnAcStockUDGroup2ID.MaxLength = 20
+            Me.columnAcStockUDGroup3ID.Caption = "Stock UD Group 3 ID"
+            Me.columnAcStockUDGroup3ID.MaxLength = 20
+            Me.columnStockArticleNo.Caption = "Stock Article Number"
+            Me.columnStockArticleNo.MaxLength = 40
+            Me.columnStockISBN.Caption = "Stock ISBN"
+            Me.columnStockISBN.MaxLength = 30
+            Me.columnAcStockUOMIDBaseID.Caption = "Based UOM ID"
+            Me.columnAcStockUOMIDBaseID.MaxLength = 20
+            Me.columnAcStockUOMDesc.Caption = "UOM Description"
+            Me.columnAcStockUOMDesc.MaxLength = 100
+            Me.columnAcStockUOMDescBase.Caption = "Based UOM Description"
+            Me.columnAcStockUOMDescBase.MaxLength = 100
+            Me.columnAcStockBrandDesc.Caption = "Stock Brand Description"
+            Me.columnAcStockBrandDesc.MaxLength = 100
+            Me.columnAcStockCategoryDesc.Caption = "Stock Category Description"
+            Me.columnAcStockCategoryDesc.MaxLength = 100
+            Me.columnAcStockGroupDesc.Caption = "Stock Group Description"
+            Me.columnAcStockGroupDesc.MaxLength = 100
+            Me.columnAcStockColorDesc.Caption = "Stock Color Description"
+            Me.columnAcStockColorDesc.MaxLength = 100
+            Me.columnAcStockSizeDesc.Caption = "Stock Size Description"
+            Me.columnAcStockSizeDesc.MaxLength = 100
+            Me.columnAcStockUDGroup1Desc.Caption = "Stock UD Group 1 Description"
+            Me.columnAcStockUDGroup1Desc.MaxLength = 100
+            Me.columnAcStockUDGroup2Desc.Caption = "Stock UD Group 2 Description"
+            Me.columnAcStockUDGroup2Desc.MaxLength = 100
+            Me.columnAcStockUDGroup3Desc.Caption = "Stock UD Group 3 Description"
+            Me.columnAcStockUDGroup3Desc.MaxLength = 100
+            Me.columnStockIsGSTInclusive.Caption = "Price 1 Is Tax Inclusive"
+            Me.columnStockPrice2IsGSTInclusive.Caption = "Price 2 Is Tax Inclusive"
+            Me.columnStockPrice3IsGSTInclusive.Caption = "Price 3 Is Tax Inclusive"
+            Me.columnStockPrice4IsGSTInclusive.Caption = "Price 4 Is Tax Inclusive"
+            Me.columnStockPrice5IsGSTInclusive.Caption = "Price 5 Is Tax Inclusive"
+            Me.columnAcTaxIDSupply.Caption = "Tax ID Supply"
+            Me.columnAcTaxIDSupply.MaxLength = 20
+            Me.columnAcTaxIDPurchase.Caption = "Tax ID Purchase"
+            Me.columnAcTaxIDPurchase.MaxLength = 20
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewAcStockPriceBookDRow() As AcStockPriceBookDRow
+            Return CType(Me.NewRow,AcStockPriceBookDRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AcStockPriceBookDRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AcStockPriceBookDRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent AcStockPriceBookDRowChanged(Me, New AcStockPriceBookDRowChangeEvent(CType(e.Row,AcStockPriceBookDRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent AcStockPriceBookDRowChanging(Me, New AcStockPriceBookDRowChangeEvent(CType(e.Row,AcStockPriceBookDRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent AcStockPriceBookDRowDeleted(Me, New AcStockPriceBookDRowChangeEvent(CType(e.Row,AcStockPriceBookDRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent AcStockPriceBookDRowDeleting(Me, New AcStockPriceBookDRowChangeEvent(CType(e.Row,AcStockPriceBookDRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcStockPriceBookDRow(ByVal row As AcStockPriceBookDRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims22990AcStockPriceBookMDM = New ims22990AcStockPriceBookMDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcStockPriceBookDDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcStockPriceBookMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcStockPriceBookMRow)
+        
+        Private columnAcStockPriceBookMID As Global.System.Data.DataColumn
+        
+        Private columnAcStockPriceBookMDesc As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnPriceUpdateMethod As Global.System.Data.DataColumn
+        
+        Private columnPriceUpdateFactor As Global.System.Data.DataColumn
+        
+        Private columnPriceCode As Global.System.Data.DataColumn
+        
+        Private columnExtraRemark1 As Global.System.Data.DataColumn
+        
+        Private columnExtraRemark2 As Global.System.Data.DataColumn
+        
+        Private columnExtraRemark3 As Global.System.Data.DataColumn
+        
+        Private columnExtraRemark4 As Global.System.Data.DataColumn
+        
+        Private columnDocumentNote As Global.System.Data.DataColumn
+        
+        Private columnIsCancel As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnIsApplyToAllCustomer As Global.System.Data.DataColumn
+        
+        Private columnIsApplyToAllLocation As Global.System.Data.DataColumn
+        
+        Private columnTaxInclusiveMethod As Global.System.Data.DataColumn
+        
+        Private columnIsActive As Global.System.Data.DataColumn
+        
+        Private columnIsPriceExclusive As Global.System.Data.DataColumn
+        
+        Private columnRoundingMethod As Global.System.Data.DataColumn
+        
+        Private columnRoundingDecimalPlace As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcStockPriceBookM"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockPriceBookMIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockPriceBookMID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockPriceBookMDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockPriceBookMDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCompanyIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCompanyID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PriceUpdateMethodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPriceUpdateMethod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PriceUpdateFactorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPriceUpdateFactor
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcStockPriceBookMRowChanging As AcStockPriceBookMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcStockPriceBookMRowChanged As AcStockPriceBookMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcStockPriceBookMRowDeleting As AcStockPriceBookMRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcStockPriceBookMRowDeleted As AcStockPriceBookMRowChangeEventHandler
+        
+    End Class
+    
+End Class

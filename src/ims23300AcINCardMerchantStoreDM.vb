@@ -1,0 +1,2 @@
+Partial Class ims23300AcINCardMerchantStoreDM
+End Class

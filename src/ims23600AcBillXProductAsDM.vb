@@ -1,0 +1,2 @@
+Partial Class ims23600AcBillXProductAsDM
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class ims23930AcStockExtraGroup09DM
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class ims23960AcGalsaRoUpdateMDM
+    Partial Public Class AcGalsaRoUpdateDRow
+
+    End Class
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims23970AcLocationZoneDM
+End Class

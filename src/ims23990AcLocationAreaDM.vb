@@ -1,0 +1,7 @@
+Partial Class ims23990AcLocationAreaDM
+
+    Partial Public Class AcLocationAreaDataTable
+
+    End Class
+
+End Class

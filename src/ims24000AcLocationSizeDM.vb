@@ -1,0 +1,2 @@
+Partial Class ims24000AcLocationSizeDM
+End Class

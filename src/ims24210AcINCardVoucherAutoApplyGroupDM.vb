@@ -1,0 +1,2 @@
+Partial Class ims24210AcINCardVoucherAutoApplyGroupDM
+End Class

@@ -1,0 +1,3 @@
+Partial Class ims24230AcBIKPISalesTargetYearMonthStockCompanyAsDM
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims24260AcBIKPISalesTargetYearMonthStockCategoryAsDM
+End Class

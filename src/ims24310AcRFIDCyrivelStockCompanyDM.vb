@@ -1,0 +1,2 @@
+Partial Class ims24310AcRFIDCyrivelStockCompanyDM
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims24330AcRFIDCyrivelTaskMDM
+End Class

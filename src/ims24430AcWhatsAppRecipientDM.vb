@@ -1,0 +1,3 @@
+Partial Class ims24430AcWhatsAppRecipientDM
+
+End Class

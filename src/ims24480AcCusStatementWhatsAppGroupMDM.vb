@@ -1,0 +1,2 @@
+Partial Class ims24480AcCusStatementWhatsAppGroupMDM
+End Class

@@ -1,0 +1,3 @@
+Partial Class ims24490AcPOSEReceiptEmailStoreDM
+
+End Class

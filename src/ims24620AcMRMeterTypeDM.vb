@@ -1,0 +1,6 @@
+Partial Class ims24620AcMRMeterTypeDM
+    Partial Class AcMRMeterTypeDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class ims24670AcWhatsappLogDM
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class ims25250AcEInvoiceItemUnitTypeDM
+
+End Class

@@ -1,0 +1,561 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+
+Partial Public Class ims25270AcCusRefundNoteMDM
+    Inherits DataSet
+    
+    Partial Public Class AcCusRefundNoteDDataTable
+        Inherits TypedTableBase(Of AcCusRefundNoteDRow)
+        
+        Private columnAcCusRefundNoteDID As DataColumn
+        
+        Private columnAcCusRefundNoteMID As DataColumn
+        
+        Private columnItemNo As DataColumn
+        
+        Private columnItemDisplaySeq As DataColumn
+        
+        Private columnAcCompanyID As DataColumn
+        
+        Private columnAcStockID As DataColumn
+        
+        Private columnAcStockUOMID As DataColumn
+        
+        Private columnItemUnitPrice As DataColumn
+        
+        Private columnItemQuantity As DataColumn
+        
+        Private columnItemGrossTotal As DataColumn
+        
+        Private columnItemDiscountType As DataColumn
+        
+        Private columnItemDiscountAmount As DataColumn
+        
+        Private columnItemTotalPrice As DataColumn
+        
+        Private columnItemCurrencyRate As DataColumn
+        
+        Private columnItemLocalGrossTotal As DataColumn
+        
+        Private columnItemLocalDiscountAmount As DataColumn
+        
+        Private columnItemLocalTotalPrice As DataColumn
+        
+        Private columnItemRemark1 As DataColumn
+        
+        Private columnItemRemark2 As DataColumn
+        
+        Private columnItemRemark3 As DataColumn
+        
+        Private columnMatchIsActive As DataColumn
+        
+        Private columnMatchType As DataColumn
+        
+        Private columnMatchDocumentNo As DataColumn
+        
+        Private columnMatchItemNo As DataColumn
+        
+        Private columnCreateBy As DataColumn
+        
+        Private columnCreateDate As DataColumn
+        
+        Private columnEditBy As DataColumn
+        
+        Private columnEditDate As DataColumn
+        
+        Private columnStamp As DataColumn
+        
+        Private columnAcTaxID As DataColumn
+        
+        Private columnItemIsGSTInclusive As DataColumn
+        
+        Private columnItemIsCapitalGoods As DataColumn
+        
+        Private columnItemGSTPercent As DataColumn
+        
+        Private columnItemUnitPriceInput As DataColumn
+        
+        Private columnItemUnitPriceWithGST As DataColumn
+        
+        Private columnItemUnitPriceWithoutGST As DataColumn
+        
+        Private columnItemGrossTotalWithGST As DataColumn
+        
+        Private columnItemGrossTotalWithoutGST As DataColumn
+        
+        Private columnItemDiscountAmountWithGST As DataColumn
+        
+        Private columnItemDiscountAmountWithoutGST As DataColumn
+        
+        Private columnItemTotalPriceWithGST As DataColumn
+        
+        Private columnItemTotalPriceWithoutGST As DataColumn
+        
+        Private columnItemGSTAmount As DataColumn
+        
+        Private columnItemLocalGSTAmount As DataColumn
+        
+        Private columnItemLocalGrossTotalWithGST As DataColumn
+        
+        Private columnItemLocalGrossTotalWithoutGST As DataColumn
+        
+        Private columnItemLocalDiscountAmountWithGST As DataColumn
+        
+        Private columnItemLocalDiscountAmountWithoutGST As DataColumn
+        
+        Private columnItemLocalTotalPriceWithGST As DataColumn
+        
+        Private columnItemLocalTotalPriceWithoutGST As DataColumn
+        
+        Private columnAccountNoItem As DataColumn
+        
+        Private columnAccountNoGST As DataColumn
+        
+        Private columnAccountDescItem As DataColumn
+        
+        Private columnAccountDescGST As DataColumn
+        
+        Private columnStockDescription1 As DataColumn
+        
+        Private columnStockDescription2 As DataColumn
+        
+        Private columnStockUOMRate As DataColumn
+        
+        Private columnStockBarcode As DataColumn
+        
+        Private columnAcStockBrandID As DataColumn
+        
+        Private columnAcStockCategoryID As DataColumn
+        
+        Private columnAcStockGroupID As DataColumn
+        
+        Private columnAcStockColorID As DataColumn
+        
+        Private columnAcStockSizeID As DataColumn
+        
+        Private columnAcStockUDGroup1ID As DataColumn
+        
+        Private columnAcStockUDGroup2ID As DataColumn
+        
+        Private columnAcStockUDGroup3ID As DataColumn
+        
+        Private columnStockArticleNo As DataColumn
+        
+        Private columnStockISBN As DataColumn
+        
+        Private columnAcStockUOMIDBaseID As DataColumn
+        
+        Private columnAcStockUOMDesc As DataColumn
+        
+        Private columnAcStockUOMDescBase As DataColumn
+        
+        Private columnAcStockBrandDesc As DataColumn
+        
+        Private columnAcStockCategoryDesc As DataColumn
+        
+        Private columnAcStockGroupDesc As DataColumn
+        
+        Private columnAcStockColorDesc As DataColumn
+        
+        Private columnAcStockSizeDesc As DataColumn
+        
+        Private columnAcStockUDGroup1Desc As DataColumn
+        
+        Private columnAcStockUDGroup2Desc As DataColumn
+        
+        Private columnAcStockUDGroup3Desc As DataColumn
+        
+        Private columnAcAccountJobID As DataColumn
+        
+        Private columnAcAccountDepartmentID As DataColumn
+        
+        Private columnAcAccountJobDesc As DataColumn
+        
+        Private columnAcAccountDepartmentDesc As DataColumn
+        
+        Private columnStockIsSerialNumber As DataColumn
+        
+        Private columnTaxType As DataColumn
+        
+        Private columnAcTariffID As DataColumn
+        
+        Private columnStockDimensionHeight As DataColumn
+        
+        Private columnStockDimensionWidth As DataColumn
+        
+        Private columnStockDimensionLength As DataColumn
+        
+        Private columnStockWeight As DataColumn
+        
+        Private columnAcStockUOMIDDimension As DataColumn
+        
+        Private columnAcStockUOMIDWeight As DataColumn
+        
+        Private columnStockExtraRemark1 As DataColumn
+        
+        Private columnStockExtraRemark2 As DataColumn
+        
+        Private columnStockExtraRemark3 As DataColumn
+        
+        Private columnStockExtraRemark4 As DataColumn
+        
+        Private columnAcEInvoiceItemClassificationID As DataColumn
+        
+        Private columnEInvoiceItemDescription As DataColumn
+        
+        Private columnEInvoiceItemUnitPrice As DataColumn
+        
+        Private columnAcEInvoiceItemTaxTypeID As DataColumn
+        
+        Private columnEInvoiceItemTaxRate As DataColumn
+        
+        Private columnEInvoiceItemTaxAmount As DataColumn
+        
+        Private columnEInvoiceItemTaxExemptionDetails As DataColumn
+        
+        Private columnEInvoiceItemAmountExemptedFromTax As DataColumn
+        
+        Private columnEInvoiceItemSubTotal As DataColumn
+        
+        Private columnEInvoiceItemTotalExcludingTax As DataColumn
+        
+        Private columnEInvoiceItemQuantity As DataColumn
+        
+        Private columnEInvoiceItemMeasurement As DataColumn
+        
+        Private columnEInvoiceItemDiscountRate As DataColumn
+        
+        Private columnEInvoiceItemDiscountAmount As DataColumn
+        
+        Private columnEInvoiceItemFeeChargeRate As DataColumn
+        
+        Private columnEInvoiceItemFeeChargeAmount As DataColumn
+        
+        Private columnEInvoiceItemProductTariffCode As DataColumn
+        
+        Private columnAcEInvoiceItemOriginCountryID As DataColumn
+        
+        Private columnAcEInvoiceItemClassificationDesc As DataColumn
+        
+        Private columnAcEInvoiceItemTaxTypeDesc As DataColumn
+        
+        Private columnStockIsBatchControl As DataColumn
+        
+        Private columnAcEInvoiceItemUnitTypeDesc As DataColumn
+        
+        Private columnAcPeppolTransactionDID As DataColumn
+        
+        Private columnAcPeppolTransactionMID As DataColumn
+        
+        Private columnPeppolOriginalInvoiceNo As DataColumn
+        
+        Private columnPeppolSellerItemName As DataColumn
+        
+        Private columnPeppolSellerItemID As DataColumn
+        
+        Private columnPeppolPurchaseOrderLineReference As DataColumn
+        
+        Private columnEInvoiceItemTotalIncludingTax As DataColumn
+        
+        Private columnItemRemarkDate1 As DataColumn
+        
+        Private columnItemRemarkDate2 As DataColumn
+        
+        Private columnPeppolInvoiceID As DataColumn
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcCusRefundNoteDRow( _
+                    ByVal AcCusRefundNoteDID As String,  _
+                    ByVal AcCusRefundNoteMID As String,  _
+                    ByVal ItemNo As Integer,  _
+                    ByVal ItemDisplaySeq As Decimal,  _
+                    ByVal AcCompanyID As String,  _
+                    ByVal AcStockID As String,  _
+                    ByVal AcStockUOMID As String,  _
+                    ByVal ItemUnitPrice As Decimal,  _
+                    ByVal ItemQuantity As Decimal,  _
+                    ByVal ItemGrossTotal As Decimal,  _
+                    ByVal ItemDiscountType As String,  _
+                    ByVal ItemDiscountAmount As Decimal,  _
+                    ByVal ItemTotalPrice As Decimal,  _
+                    ByVal ItemCurrencyRate As Decimal,  _
+                    ByVal ItemLocalGrossTotal As Decimal,  _
+                    ByVal ItemLocalDiscountAmount As Decimal,  _
+                    ByVal ItemLocalTotalPrice As Decimal,  _
+                    ByVal ItemRemark1 As String,  _
+                    ByVal ItemRemark2 As String,  _
+                    ByVal ItemRemark3 As String,  _
+                    ByVal MatchIsActive As String,  _
+                    ByVal MatchType As String,  _
+                    ByVal MatchDocumentNo As String,  _
+                    ByVal MatchItemNo As Integer,  _
+                    ByVal CreateBy As String,  _
+                    ByVal CreateDate As Date,  _
+                    ByVal EditBy As String,  _
+                    ByVal EditDate As Date,  _
+                    ByVal Stamp As Integer,  _
+                    ByVal AcTaxID As String,  _
+                    ByVal ItemIsGSTInclusive As String,  _
+                    ByVal ItemIsCapitalGoods As String,  _
+                    ByVal ItemGSTPercent As Decimal,  _
+                    ByVal ItemUnitPriceInput As Decimal,  _
+                    ByVal ItemUnitPriceWithGST As Decimal,  _
+                    ByVal ItemUnitPriceWithoutGST As Decimal,  _
+                    ByVal ItemGrossTotalWithGST As Decimal,  _
+                    ByVal ItemGrossTotalWithoutGST As Decimal,  _
+                    ByVal ItemDiscountAmountWithGST As Decimal,  _
+                    ByVal ItemDiscountAmountWithoutGST As Decimal,  _
+                    ByVal ItemTotalPriceWithGST As Decimal,  _
+                    ByVal ItemTotalPriceWithoutGST As Decimal,  _
+                    ByVal ItemGSTAmount As Decimal,  _
+                    ByVal ItemLocalGSTAmount As Decimal,  _
+                    ByVal ItemLocalGrossTotalWithGST As Decimal,  _
+                    ByVal ItemLocalGrossTotalWithoutGST As Decimal,  _
+                    ByVal ItemLocalDiscountAmountWithGST As Decimal,  _
+                    ByVal ItemLocalDiscountAmountWithoutGST As Decimal,  _
+                    ByVal ItemLocalTotalPriceWithGST As Decimal,  _
+                    ByVal ItemLocalTotalPriceWithoutGST As Decimal,  _
+                    ByVal AccountNoItem As String,  _
+                    ByVal AccountNoGST As String,  _
+                    ByVal AccountDescItem As String,  _
+                    ByVal AccountDescGST As String,  _
+                    ByVal StockDescription1 As String,  _
+                    ByVal StockDescription2 As String,  _
+                    ByVal StockUOMRate As Decimal,  _
+                    ByVal StockBarcode As String,  _
+                    ByVal AcStockBrandID As String,  _
+                    ByVal AcStockCategoryID As String,  _
+                    ByVal AcStockGroupID As String,  _
+                    ByVal AcStockColorID As String,  _
+                    ByVal AcStockSizeID As String,  _
+                    ByVal AcStockUDGroup1ID As String,  _
+                    ByVal AcStockUDGroup2ID As String,  _
+                    ByVal AcStockUDGroup3ID As String,  _
+                    ByVal StockArticleNo As String,  _
+                    ByVal StockISBN As String,  _
+                    ByVal AcStockUOMIDBaseID As String,  _
+                    ByVal AcStockUOMDesc As String,  _
+                    ByVal AcStockUOMDescBase As String,  _
+                    ByVal AcStockBrandDesc As String,  _
+                    ByVal AcStockCategoryDesc As String,  _
+                    ByVal AcStockGroupDesc As String,  _
+                    ByVal AcStockColorDesc As String,  _
+                    ByVal AcStockSizeDesc As String,  _
+                    ByVal AcStockUDGroup1Desc As String,  _
+                    ByVal AcStockUDGroup2Desc As String,  _
+                    ByVal AcStockUDGroup3Desc As String,  _
+                    ByVal AcAccountJobID As String,  _
+                    ByVal AcAccountDepartmentID As String,  _
+                    ByVal AcAccountJobDesc As String,  _
+                    ByVal AcAccountDepartmentDesc As String,  _
+                    ByVal StockIsSerialNumber As String,  _
+                    ByVal TaxType As String,  _
+                    ByVal AcTariffID As String,  _
+                    ByVal StockDimensionHeight As Decimal,  _
+                    ByVal StockDimensionWidth As Decimal,  _
+                    ByVal StockDimensionLength As Decimal,  _
+                    ByVal StockWeight As Decimal,  _
+                    ByVal AcStockUOMIDDimension As String,  _
+                    ByVal AcStockUOMIDWeight As String,  _
+                    ByVal StockExtraRemark1 As String,  _
+                    ByVal StockExtraRemark2 As String,  _
+                    ByVal StockExtraRemark3 As String,  _
+                    ByVal StockExtraRemark4 As String,  _
+                    ByVal AcEInvoiceItemClassificationID As String,  _
+                    ByVal EInvoiceItemDescription As String,  _
+                    ByVal EInvoiceItemUnitPrice As Decimal,  _
+                    ByVal AcEInvoiceItemTaxTypeID As String,  _
+                    ByVal EInvoiceItemTaxRate As Decimal,  _
+                    ByVal EInvoiceItemTaxAmount As Decimal,  _
+                    ByVal EInvoiceItemTaxExemptionDetails As String,  _
+                    ByVal EInvoiceItemAmountExemptedFromTax As Decimal,  _
+                    ByVal EInvoiceItemSubTotal As Decimal,  _
+                    ByVal EInvoiceItemTotalExcludingTax As Decimal,  _
+                    ByVal EInvoiceItemQuantity As Decimal,  _
+                    ByVal EInvoiceItemMeasurement As String,  _
+                    ByVal EInvoiceItemDiscountRate As Decimal,  _
+                    ByVal EInvoiceItemDiscountAmount As Decimal,  _
+                    ByVal EInvoiceItemFeeChargeRate As Decimal,  _
+                    ByVal EInvoiceItemFeeChargeAmount As Decimal,  _
+                    ByVal EInvoiceItemProductTariffCode As String,  _
+                    ByVal AcEInvoiceItemOriginCountryID As String,  _
+                    ByVal AcEInvoiceItemClassificationDesc As String,  _
+                    ByVal AcEInvoiceItemTaxTypeDesc As String,  _
+                    ByVal StockIsBatchControl As String,  _
+                    ByVal AcEInvoiceItemUnitTypeDesc As String,  _
+                    ByVal AcPeppolTransactionDID As String,  _
+                    ByVal AcPeppolTransactionMID As String,  _
+                    ByVal PeppolOriginalInvoiceNo As String,  _
+                    ByVal PeppolSellerItemName As String,  _
+                    ByVal PeppolSellerItemID As String,  _
+                    ByVal PeppolPurchaseOrderLineReference As String,  _
+                    ByVal EInvoiceItemTotalIncludingTax As Decimal,  _
+                    ByVal ItemRemarkDate1 As Date,  _
+                    ByVal ItemRemarkDate2 As Date,  _
+                    ByVal PeppolInvoiceID As String) As AcCusRefundNoteDRow
+            Dim rowAcCusRefundNoteDRow As AcCusRefundNoteDRow = CType(Me.NewRow,AcCusRefundNoteDRow)
+            Dim columnValuesArray() As Object = New Object() {AcCusRefundNoteDID, AcCusRefundNoteMID, ItemNo, ItemDisplaySeq, AcCompanyID, AcStockID, AcStockUOMID, ItemUnitPrice, ItemQuantity, ItemGrossTotal, ItemDiscountType, ItemDiscountAmount, ItemTotalPrice, ItemCurrencyRate, ItemLocalGrossTotal, ItemLocalDiscountAmount, ItemLocalTotalPrice, ItemRemark1, ItemRemark2, ItemRemark3, MatchIsActive, MatchType, MatchDocumentNo, MatchItemNo, CreateBy, CreateDate, EditBy, EditDate, Stamp, AcTaxID, ItemIsGSTInclusive, ItemIsCapitalGoods, ItemGSTPercent, ItemUnitPriceInput, ItemUnitPriceWithGST, ItemUnitPriceWithoutGST, ItemGrossTotalWithGST, ItemGrossTotalWithoutGST, ItemDiscountAmountWithGST, ItemDiscountAmountWithoutGST, ItemTotalPriceWithGST, ItemTotalPriceWithoutGST, ItemGSTAmount, ItemLocalGSTAmount, ItemLocalGrossTotalWithGST, ItemLocalGrossTotalWithoutGST, ItemLocalDiscountAmountWithGST, ItemLocalDiscountAmountWithoutGST, ItemLocalTotalPriceWithGST, ItemLocalTotalPriceWithoutGST, AccountNoItem, AccountNoGST, AccountDescItem, AccountDescGST, StockDescription1, StockDescription2, StockUOMRate, StockBarcode, AcStockBrandID, AcStockCategoryID, AcStockGroupID, AcStockColorID, AcStockSizeID, AcStockUDGroup1ID, AcStockUDGroup2ID, AcStockUDGroup3ID, StockArticleNo, StockISBN, AcStockUOMIDBaseID, AcStockUOMDesc, AcStockUOMDescBase, AcStockBrandDesc, AcStockCategoryDesc, AcStockGroupDesc, AcStockColorDesc, AcStockSizeDesc, AcStockUDGroup1Desc, AcStockUDGroup2Desc, AcStockUDGroup3Desc, AcAccountJobID, AcAccountDepartmentID, AcAccountJobDesc, AcAccountDepartmentDesc, StockIsSerialNumber, TaxType, AcTariffID, StockDimensionHeight, StockDimensionWidth, StockDimensionLength, StockWeight, AcStockUOMIDDimension, AcStockUOMIDWeight, StockExtraRemark1, StockExtraRemark2, StockExtraRemark3, StockExtraRemark4, AcEInvoiceItemClassificationID, EInvoiceItemDescription, EInvoiceItemUnitPrice, AcEInvoiceItemTaxTypeID, EInvoiceItemTaxRate, EInvoiceItemTaxAmount, EInvoiceItemTaxExemptionDetails, EInvoiceItemAmountExemptedFromTax, EInvoiceItemSubTotal, EInvoiceItemTotalExcludingTax, EInvoiceItemQuantity, EInvoiceItemMeasurement, EInvoiceItemDiscountRate, EInvoiceItemDiscountAmount, EInvoiceItemFeeChargeRate, EInvoiceItemFeeChargeAmount, EInvoiceItemProductTariffCode, AcEInvoiceItemOriginCountryID, AcEInvoiceItemClassificationDesc, AcEInvoiceItemTaxTypeDesc, StockIsBatchControl, AcEInvoiceItemUnitTypeDesc, AcPeppolTransactionDID, AcPeppolTransactionMID, PeppolOriginalInvoiceNo, PeppolSellerItemName, PeppolSellerItemID, PeppolPurchaseOrderLineReference, EInvoiceItemTotalIncludingTax, ItemRemarkDate1, ItemRemarkDate2, PeppolInvoiceID}
+            rowAcCusRefundNoteDRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcCusRefundNoteDRow)
+            Return rowAcCusRefundNoteDRow
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcCusRefundNoteDID(ByVal AcCusRefundNoteDID As String) As AcCusRefundNoteDRow
+            Return CType(Me.Rows.Find(New Object() {AcCusRefundNoteDID}),AcCusRefundNoteDRow)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As DataTable
+            Dim cln As AcCusRefundNoteDDataTable = CType(MyBase.Clone,AcCusRefundNoteDDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As DataTable
+            Return New AcCusRefundNoteDDataTable()
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnAcCusRefundNoteDID = MyBase.Columns("AcCusRefundNoteDID")
+            Me.columnAcCusRefundNoteMID = MyBase.Columns("AcCusRefundNoteMID")
+            Me.columnItemNo = MyBase.Columns("ItemNo")
+            Me.columnItemDisplaySeq = MyBase.Columns("ItemDisplaySeq")
+            Me.columnAcCompanyID = MyBase.Columns("AcCompanyID")
+            Me.columnAcStockID = MyBase.Columns("AcStockID")
+            Me.columnAcStockUOMID = MyBase.Columns("AcStockUOMID")
+            Me.columnItemUnitPrice = MyBase.Columns("ItemUnitPrice")
+            Me.columnItemQuantity = MyBase.Columns("ItemQuantity")
+            Me.columnItemGrossTotal = MyBase.Columns("ItemGrossTotal")
+            Me.columnItemDiscountType = MyBase.Columns("ItemDiscountType")
+            Me.columnItemDiscountAmount = MyBase.Columns("ItemDiscountAmount")
+            Me.columnItemTotalPrice = MyBase.Columns("ItemTotalPrice")
+            Me.columnItemCurrencyRate = MyBase.Columns("ItemCurrencyRate")
+            Me.columnItemLocalGrossTotal = MyBase.Columns("ItemLocalGrossTotal")
+            Me.columnItemLocalDiscountAmount = MyBase.Columns("ItemLocalDiscountAmount")
+            Me.columnItemLocalTotalPrice = MyBase.Columns("ItemLocalTotalPrice")
+            Me.columnItemRemark1 = MyBase.Columns("ItemRemark1")
+            Me.columnItemRemark2 = MyBase.Columns("ItemRemark2")
+            Me.columnItemRemark3 = MyBase.Columns("ItemRemark3")
+            Me.columnMatchIsActive = MyBase.Columns("MatchIsActive")
+            Me.columnMatchType = MyBase.Columns("MatchType")
+            Me.columnMatchDocumentNo = MyBase.Columns("MatchDocumentNo")
+            Me.columnMatchItemNo = MyBase.Columns("MatchItemNo")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+            Me.columnAcTaxID = MyBase.Columns("AcTaxID")
+            Me.columnItemIsGSTInclusive = MyBase.Columns("ItemIsGSTInclusive")
+            Me.columnItemIsCapitalGoods = MyBase.Columns("ItemIsCapitalGoods")
+            Me.columnItemGSTPercent = MyBase.Columns("ItemGSTPercent")
+            Me.columnItemUnitPriceInput = MyBase.Columns("ItemUnitPriceInput")
+            Me.columnItemUnitPriceWithGST = MyBase.Columns("ItemUnitPriceWithGST")
+            Me.columnItemUnitPriceWithoutGST = MyBase.Columns("ItemUnitPriceWithoutGST")
+            Me.columnItemGrossTotalWithGST = MyBase.Columns("ItemGrossTotalWithGST")
+            Me.columnItemGrossTotalWithoutGST = MyBase.Columns("ItemGrossTotalWithoutGST")
+            Me.columnItemDiscountAmountWithGST = MyBase.Columns("ItemDiscountAmountWithGST")
+            Me.columnItemDiscountAmountWithoutGST = MyBase.Columns("ItemDiscountAmountWithoutGST")
+            Me.columnItemTotalPriceWithGST = MyBase.Columns("ItemTotalPriceWithGST")
+            Me.columnItemTotalPriceWithoutGST = MyBase.Columns("ItemTotalPriceWithoutGST")
+            Me.columnItemGSTAmount = MyBase.Columns("ItemGSTAmount")
+            Me.columnItemLocalGSTAmount = MyBase.Columns("ItemLocalGSTAmount")
+            Me.columnItemLocalGrossTotalWithGST = MyBase.Columns("ItemLocalGrossTotalWithGST")
+            Me.columnItemLocalGrossTotalWithoutGST = MyBase.Columns("ItemLocalGrossTotalWithoutGST")
+            Me.columnItemLocalDiscountAmountWithGST = MyBase.Columns("ItemLocalDiscountAmountWithGST")
+            Me.columnItemLocalDiscountAmountWithoutGST = MyBase.Columns("ItemLocalDiscountAmountWithoutGST")
+            Me.columnItemLocalTotalPriceWithGST = MyBase.Columns("ItemLocalTotalPriceWithGST")
+            Me.columnItemLocalTotalPriceWithoutGST = MyBase.Columns("ItemLocalTotalPriceWithoutGST")
+            Me.columnAccountNoItem = MyBase.Columns("AccountNoItem")
+            Me.columnAccountNoGST = MyBase.Columns("AccountNoGST")
+            Me.columnAccountDescItem = MyBase.Columns("AccountDescItem")
+            Me.columnAccountDescGST = MyBase.Columns("AccountDescGST")
+            Me.columnStockDescription1 = MyBase.Columns("StockDescription1")
+            Me.columnStockDescription2 = MyBase.Columns("StockDescription2")
+            Me.columnStockUOMRate = MyBase.Columns("StockUOMRate")
+            Me.columnStockBarcode = MyBase.Columns("StockBarcode")
+            Me.columnAcStockBrandID = MyBase.Columns("AcStockBrandID")
+            Me.columnAcStockCategoryID = MyBase.Columns("AcStockCategoryID")
+            Me.columnAcStockGroupID = MyBase.Columns("AcStockGroupID")
+            Me.columnAcStockColorID = MyBase.Columns("AcStockColorID")
+            Me.columnAcStockSizeID = MyBase.Columns("AcStockSizeID")
+            Me.columnAcStockUDGroup1ID = MyBase.Columns("AcStockUDGroup1ID")
+            Me.columnAcStockUDGroup2ID = MyBase.Columns("AcStockUDGroup2ID")
+            Me.columnAcStockUDGroup3ID = MyBase.Columns("AcStockUDGroup3ID")
+            Me.columnStockArticleNo = MyBase.Columns("StockArticleNo")
+            Me.columnStockISBN = MyBase.Columns("StockISBN")
+            Me.columnAcStockUOMIDBaseID = MyBase.Columns("AcStockUOMIDBaseID")
+            Me.columnAcStockUOMDesc = MyBase.Columns("AcStockUOMDesc")
+            Me.columnAcStockUOMDescBase = MyBase.Columns("AcStockUOMDescBase")
+            Me.columnAcStockBrandDesc = MyBase.Columns("AcStockBrandDesc")
+            Me.columnAcStockCategoryDesc = MyBase.Columns("AcStockCategoryDesc")
+            Me.columnAcStockGroupDesc = MyBase.Columns("AcStockGroupDesc")
+            Me.columnAcStockColorDesc = MyBase.Columns("AcStockColorDesc")
+            Me.columnAcStockSizeDesc = MyBase.Columns("AcStockSizeDesc")
+            Me.columnAcStockUDGroup1Desc = MyBase.Columns("AcStockUDGroup1Desc")
+            Me.columnAcStockUDGroup2Desc = MyBase.Columns("AcStockUDGroup2Desc")
+            Me.columnAcStockUDGroup3Desc = MyBase.Columns("AcStockUDGroup3Desc")
+            Me.columnAcAccountJobID = MyBase.Columns("AcAccountJobID")
+            Me.columnAcAccountDepartmentID = MyBase.Columns("AcAccountDepartmentID")
+            Me.columnAcAccountJobDesc = MyBase.Columns("AcAccountJobDesc")
+            Me.columnAcAccountDepartmentDesc = MyBase.Columns("AcAccountDepartmentDesc")
+            Me.columnStockIsSerialNumber = MyBase.Columns("StockIsSerialNumber")
+            Me.columnTaxType = MyBase.Columns("TaxType")
+            Me.columnAcTariffID = MyBase.Columns("AcTariffID")
+            Me.columnStockDimensionHeight = MyBase.Columns("StockDimensionHeight")
+            Me.columnStockDimensionWidth = MyBase.Columns("StockDimensionWidth")
+            Me.columnStockDimensionLength = MyBase.Columns("StockDimensionLength")
+            Me.columnStockWeight = MyBase.Columns("StockWeight")
+            Me.columnAcStockUOMIDDimension = MyBase.Columns("AcStockUOMIDDimension")
+            Me.columnAcStockUOMIDWeight = MyBase.Columns("AcStockUOMIDWeight")
+            Me.columnStockExtraRemark1 = MyBase.Columns("StockExtraRemark1")
+            Me.columnStockExtraRemark2 = MyBase.Columns("StockExtraRemark2")
+            Me.columnStockExtraRemark3 = MyBase.Columns("StockExtraRemark3")
+            Me.columnStockExtraRemark4 = MyBase.Columns("StockExtraRemark4")
+            Me.columnAcEInvoiceItemClassificationID = MyBase.Columns("AcEInvoiceItemClassificationID")
+            Me.columnEInvoiceItemDescription = MyBase.Columns("EInvoiceItemDescription")
+            Me.columnEInvoiceItemUnitPrice = MyBase.Columns("EInvoiceItemUnitPrice")
+            Me.columnAcEInvoiceItemTaxTypeID = MyBase.Columns("AcEInvoiceItemTaxTypeID")
+            Me.columnEInvoiceItemTaxRate = MyBase.Columns("EInvoiceItemTaxRate")
+            Me.columnEInvoiceItemTaxAmount = MyBase.Columns("EInvoiceItemTaxAmount")
+            Me.columnEInvoiceItemTaxExemptionDetails = MyBase.Columns("EInvoiceItemTaxExemptionDetails")
+            Me.columnEInvoiceItemAmountExemptedFromTax = MyBase.Columns("EInvoiceItemAmountExemptedFromTax")
+            Me.columnEInvoiceItemSubTotal = MyBase.Columns("EInvoiceItemSubTotal")
+            Me.columnEInvoiceItemTotalExcludingTax = MyBase.Columns("EInvoiceItemTotalExcludingTax")
+            Me.columnEInvoiceItemQuantity = MyBase.Columns("EInvoiceItemQuantity")
+            Me.columnEInvoiceItemMeasurement = MyBase.Columns("EInvoiceItemMeasurement")
+            Me.columnEInvoiceItemDiscountRate = MyBase.Columns("EInvoiceItemDiscountRate")
+            Me.columnEInvoiceItemDiscountAmount = MyBase.Columns("EInvoiceItemDiscountAmount")
+            Me.columnEInvoiceItemFeeChargeRate = MyBase.Columns("EInvoiceItemFeeChargeRate")
+            Me.columnEInvoiceItemFeeChargeAmount = MyBase.Columns("EInvoiceItemFeeChargeAmount")
+            Me.columnEInvoiceItemProductTariffCode = MyBase.Columns("EInvoiceItemProductTariffCode")
+            Me.columnAcEInvoiceItemOriginCountryID = MyBase.Columns("AcEInvoiceItemOriginCountryID")
+            Me.columnAcEInvoiceItemClassificationDesc = MyBase.Columns("AcEInvoiceItemClassificationDesc")
+            Me.columnAcEInvoiceItemTaxTypeDesc = MyBase.Columns("AcEInvoiceItemTaxTypeDesc")
+            Me.columnStockIsBatchControl = MyBase.Columns("StockIsBatchControl")
+            Me.columnAcEInvoiceItemUnitTypeDesc = MyBase.Columns("AcEInvoiceItemUnitTypeDesc")
+            Me.columnAcPeppolTransactionDID = MyBase.Columns("AcPeppolTransactionDID")
+            Me.columnAcPeppolTransactionMID = MyBase.Columns("AcPeppolTransactionMID")
+            Me.columnPeppolOriginalInvoiceNo = MyBase.Columns("PeppolOriginalInvoiceNo")
+            Me.columnPeppolSellerItemName = MyBase.Columns("PeppolSellerItemName")
+            Me.columnPeppolSellerItemID = MyBase.Columns("PeppolSellerItemID")
+            Me.columnPeppolPurchaseOrderLineReference = MyBase.Columns("PeppolPurchaseOrderLineReference")
+            Me.columnEInvoiceItemTotalIncludingTax = MyBase.Columns("EInvoiceItemTotalIncludingTax")
+            Me.columnItemRemarkDate1 = MyBase.Columns("ItemRemarkDate1")
+            Me.columnItemRemarkDate2 = MyBase.Columns("ItemRemarkDate2")
+            Me.columnPeppolInvoiceID = MyBase.Columns("PeppolInvoiceID")
+        End Sub
+        
+    End Class
+    
+End Class

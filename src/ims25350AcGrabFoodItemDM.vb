@@ -1,0 +1,3 @@
+Partial Class ims25350AcGrabFoodItemDM
+
+End Class

@@ -1,0 +1,648 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("ims25400AcEInvoiceConsolidateInvoiceMDM"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class ims25400AcEInvoiceConsolidateInvoiceMDM
+    Inherits Global.System.Data.DataSet
+    
+    Private tableAcEInvoiceConsolidateInvoiceD As AcEInvoiceConsolidateInvoiceDDataTable
+    
+    Private tableAcEInvoiceConsolidateInvoiceFile As AcEInvoiceConsolidateInvoiceFileDataTable
+    
+    Private tableAcEInvoiceConsolidateInvoiceM As AcEInvoiceConsolidateInvoiceMDataTable
+    
+    Private tableAcPostingEInvoiceConsolidateInvoice As AcPostingEInvoiceConsolidateInvoiceDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("AcEInvoiceConsolidateInvoiceD")) Is Nothing) Then
+                MyBase.Tables.Add(New AcEInvoiceConsolidateInvoiceDDataTable(ds.Tables("AcEInvoiceConsolidateInvoiceD")))
+            End If
+            If (Not (ds.Tables("AcEInvoiceConsolidateInvoiceFile")) Is Nothing) Then
+                MyBase.Tables.Add(New AcEInvoiceConsolidateInvoiceFileDataTable(ds.Tables("AcEInvoiceConsolidateInvoiceFile")))
+            End If
+            If (Not (ds.Tables("AcEInvoiceConsolidateInvoiceM")) Is Nothing) Then
+                MyBase.Tables.Add(New AcEInvoiceConsolidateInvoiceMDataTable(ds.Tables("AcEInvoiceConsolidateInvoiceM")))
+            End If
+            If (Not (ds.Tables("AcPostingEInvoiceConsolidateInvoice")) Is Nothing) Then
+                MyBase.Tables.Add(New AcPostingEInvoiceConsolidateInvoiceDataTable(ds.Tables("AcPostingEInvoiceConsolidateInvoice")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcEInvoiceConsolidateInvoiceD() As AcEInvoiceConsolidateInvoiceDDataTable
+        Get
+            Return Me.tableAcEInvoiceConsolidateInvoiceD
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcEInvoiceConsolidateInvoiceFile() As AcEInvoiceConsolidateInvoiceFileDataTable
+        Get
+            Return Me.tableAcEInvoiceConsolidateInvoiceFile
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcEInvoiceConsolidateInvoiceM() As AcEInvoiceConsolidateInvoiceMDataTable
+        Get
+            Return Me.tableAcEInvoiceConsolidateInvoiceM
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcPostingEInvoiceConsolidateInvoice() As AcPostingEInvoiceConsolidateInvoiceDataTable
+        Get
+            Return Me.tableAcPostingEInvoiceConsolidateInvoice
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As ims25400AcEInvoiceConsolidateInvoiceMDM = CType(MyBase.Clone,ims25400AcEInvoiceConsolidateInvoiceMDM)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("AcEInvoiceConsolidateInvoiceD")) Is Nothing) Then
+                MyBase.Tables.Add(New AcEInvoiceConsolidateInvoiceDDataTable(ds.Tables("AcEInvoiceConsolidateInvoiceD")))
+            End If
+            If (Not (ds.Tables("AcEInvoiceConsolidateInvoiceFile")) Is Nothing) Then
+                MyBase.Tables.Add(New AcEInvoiceConsolidateInvoiceFileDataTable(ds.Tables("AcEInvoiceConsolidateInvoiceFile")))
+            End If
+            If (Not (ds.Tables("AcEInvoiceConsolidateInvoiceM")) Is Nothing) Then
+                MyBase.Tables.Add(New AcEInvoiceConsolidateInvoiceMDataTable(ds.Tables("AcEInvoiceConsolidateInvoiceM")))
+            End If
+            If (Not (ds.Tables("AcPostingEInvoiceConsolidateInvoice")) Is Nothing) Then
+                MyBase.Tables.Add(New AcPostingEInvoiceConsolidateInvoiceDataTable(ds.Tables("AcPostingEInvoiceConsolidateInvoice")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableAcEInvoiceConsolidateInvoiceD = CType(MyBase.Tables("AcEInvoiceConsolidateInvoiceD"),AcEInvoiceConsolidateInvoiceDDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcEInvoiceConsolidateInvoiceD) Is Nothing) Then
+                Me.tableAcEInvoiceConsolidateInvoiceD.InitVars
+            End If
+        End If
+        Me.tableAcEInvoiceConsolidateInvoiceFile = CType(MyBase.Tables("AcEInvoiceConsolidateInvoiceFile"),AcEInvoiceConsolidateInvoiceFileDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcEInvoiceConsolidateInvoiceFile) Is Nothing) Then
+                Me.tableAcEInvoiceConsolidateInvoiceFile.InitVars
+            End If
+        End If
+        Me.tableAcEInvoiceConsolidateInvoiceM = CType(MyBase.Tables("AcEInvoiceConsolidateInvoiceM"),AcEInvoiceConsolidateInvoiceMDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcEInvoiceConsolidateInvoiceM) Is Nothing) Then
+                Me.tableAcEInvoiceConsolidateInvoiceM.InitVars
+            End If
+        End If
+        Me.tableAcPostingEInvoiceConsolidateInvoice = CType(MyBase.Tables("AcPostingEInvoiceConsolidateInvoice"),AcPostingEInvoiceConsolidateInvoiceDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcPostingEInvoiceConsolidateInvoice) Is Nothing) Then
+                Me.tableAcPostingEInvoiceConsolidateInvoice.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "ims25400AcEInvoiceConsolidateInvoiceMDM"
+        Me.Prefix = ""
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableAcEInvoiceConsolidateInvoiceD = New AcEInvoiceConsolidateInvoiceDDataTable()
+        MyBase.Tables.Add(Me.tableAcEInvoiceConsolidateInvoiceD)
+        Me.tableAcEInvoiceConsolidateInvoiceFile = New AcEInvoiceConsolidateInvoiceFileDataTable()
+        MyBase.Tables.Add(Me.tableAcEInvoiceConsolidateInvoiceFile)
+        Me.tableAcEInvoiceConsolidateInvoiceM = New AcEInvoiceConsolidateInvoiceMDataTable()
+        MyBase.Tables.Add(Me.tableAcEInvoiceConsolidateInvoiceM)
+        Me.tableAcPostingEInvoiceConsolidateInvoice = New AcPostingEInvoiceConsolidateInvoiceDataTable()
+        MyBase.Tables.Add(Me.tableAcPostingEInvoiceConsolidateInvoice)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcEInvoiceConsolidateInvoiceD() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcEInvoiceConsolidateInvoiceFile() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcEInvoiceConsolidateInvoiceM() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcPostingEInvoiceConsolidateInvoice() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As ims25400AcEInvoiceConsolidateInvoiceMDM = New ims25400AcEInvoiceConsolidateInvoiceMDM()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcEInvoiceConsolidateInvoiceDDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcEInvoiceConsolidateInvoiceDRow)
+        
+        Private columnAcEInvoiceConsolidateInvoiceDID As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceConsolidateInvoiceMID As Global.System.Data.DataColumn
+        
+        Private columnItemNo As Global.System.Data.DataColumn
+        
+        Private columnItemDisplaySeq As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnAcStockID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMID As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPrice As Global.System.Data.DataColumn
+        
+        Private columnItemQuantity As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountType As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnItemCurrencyRate As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnItemRemark1 As Global.System.Data.DataColumn
+        
+        Private columnItemRemark2 As Global.System.Data.DataColumn
+        
+        Private columnItemRemark3 As Global.System.Data.DataColumn
+        
+        Private columnMatchIsActive As Global.System.Data.DataColumn
+        
+        Private columnMatchType As Global.System.Data.DataColumn
+        
+        Private columnMatchDocumentNo As Global.System.Data.DataColumn
+        
+        Private columnMatchItemNo As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnAcTaxID As Global.System.Data.DataColumn
+        
+        Private columnItemIsGSTInclusive As Global.System.Data.DataColumn
+        
+        Private columnItemIsCapitalGoods As Global.System.Data.DataColumn
+        
+        Private columnItemGSTPercent As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPriceInput As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotalWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotalWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmountWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotalWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotalWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmountWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnAccountNoItem As Global.System.Data.DataColumn
+        
+        Private columnAccountNoGST As Global.System.Data.DataColumn
+        
+        Private columnAccountDescItem As Global.System.Data.DataColumn
+        
+        Private columnAccountDescGST As Global.System.Data.DataColumn
+        
+        Private columnStockDescription1 As Global.System.Data.DataColumn
+        
+        Private columnStockDescription2 As Global.System.Data.DataColumn
+        
+        Private columnStockUOMRate As Global.System.Data.DataColumn
+        
+        Private columnStockBarcode As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandID As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryID As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupID As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorID As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3ID As Global.System.Data.DataColumn
+        
+        Private columnStockArticleNo As Global.System.Data.DataColumn
+        
+        Private columnStockISBN As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMIDBaseID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDescBase As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3Desc As Global.System.Data.DataColumn
+        
+        Private columnAcAccountJobID As Global.System.Data.DataColumn
+        
+        Private columnAcAccountDepartmentID As Global.System.Data.DataColumn
+        
+        Private columnAcAccountJobDesc As Global.System.Data.DataColumn
+        
+        Private columnAcAccountDepartmentDesc As Global.System.Data.DataColumn
+        
+        Private columnStockIsSerialNumber As Global.System.Data.DataColumn
+        
+        Private columnAcDocumentChannelID As Global.System.Data.DataColumn
+        
+        Private columnAcDocumentMarketplaceChannelName As Global.System.Data.DataColumn
+        
+        Private columnAcDocumentMarketPlaceOrderID As Global.System.Data.DataColumn
+        
+        Private columnAcDocumentChannelStoreID As Global.System.Data.DataColumn
+        
+        Private columnAcDocumentChannelOrderID As Global.System.Data.DataColumn
+        
+        Private columnAcDocumentChannelOrderItemID As Global.System.Data.DataColumn
+        
+        Private columnAcSalesmanID As Global.System.Data.DataColumn
+        
+        Private columnAcSalesmanID02 As Global.System.Data.DataColumn
+        
+        Private columnSalesmanCommissionAmount As Global.System.Data.DataColumn
+        
+        Private columnSalesmanCommissionAmount02 As Global.System.Data.DataColumn
+        
+        Private columnAcSalesmanName As Global.System.Data.DataColumn
+        
+        Private columnAcSalesmanName02 As Global.System.Data.DataColumn
+        
+        Private columnTaxType As Global.System.Data.DataColumn
+        
+        Private columnAcTariffID As Global.System.Data.DataColumn
+        
+        Private columnStockDimensionHeight As Global.System.Data.DataColumn
+        
+        Private columnStockDimensionWidth As Global.System.Data.DataColumn
+        
+        Private columnStockDimensionLength As Global.System.Data.DataColumn
+        
+        Private columnStockWeight As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMIDDimension As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMIDWeight As Global.System.Data.DataColumn
+        
+        Private columnStockExtraRemark1 As Global.System.Data.DataColumn
+        
+        Private columnStockExtraRemark2 As Global.System.Data.DataColumn
+        
+        Private columnStockExtraRemark3 As Global.System.Data.DataColumn
+        
+        Private columnStockExtraRemark4 As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceItemClassificationID As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemDescription As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemUnitPrice As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceItemTaxTypeID As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemTaxRate As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemTaxAmount As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemTaxExemptionDetails As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemAmountExemptedFromTax As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemSubTotal As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemTotalExcludingTax As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemQuantity As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemMeasurement As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemDiscountRate As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemFeeChargeRate As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemFeeChargeAmount As Global.System.Data.DataColumn
+        
+        Private columnEInvoiceItemProductTariffCode As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceItemOriginCountryID As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceItemClassificationDesc As Global.System.Data.DataColumn
+        
+        Private columnAcEInvoiceItemTaxTypeDesc As Global.System.Data.DataColumn
+        
+        Private columnAcINCardPointExemptID As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcEInvoiceConsolidateInvoiceD"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcEInvoiceConsolidateInvoiceDRowChanging As AcEInvoiceConsolidateInvoiceDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcEInvoiceConsolidateInvoiceDRowChanged As AcEInvoiceConsolidateInvoiceDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcEInvoiceConsolidateInvoiceDRowDeleting As AcEInvoiceConsolidateInvoiceDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcEInvoiceConsolidateInvoiceDRowDeleted As AcEInvoiceConsolidateInvoiceDRowChangeEventHandler
+        
+    End Class
+    
+End Class

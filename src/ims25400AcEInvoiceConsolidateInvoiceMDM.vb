@@ -1,0 +1,1093 @@
+Imports System
+Imports System.Data
+Imports System.ComponentModel
+
+Partial Public Class ims25400AcEInvoiceConsolidateInvoiceMDM
+    Inherits System.Data.DataSet
+    
+    Partial Public Class AcEInvoiceConsolidateInvoiceMDataTable
+        Inherits System.Data.TypedTableBase(Of AcEInvoiceConsolidateInvoiceMRow)
+        
+        ''' <summary>
+        ''' Builds the table's schema. Each column's ordinal follows the order of the Add calls, so
+        ''' moving an Add shifts the position of every later column for code that works by index or
+        ''' by ItemArray. Null rules, captions, length caps and defaults are applied only after the
+        ''' columns are added. IsSVDP is the exception and is set up completely at the end.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            ' The document number column is added first, so it holds ordinal 0. It is also the
+            ' only column in the primary key declared below.
+            Me.columnAcEInvoiceConsolidateInvoiceMID = New Global.System.Data.DataColumn("AcEInvoiceConsolidateInvoiceMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            ' Adding a column whose name already exists in the collection throws
+            ' DuplicateNameException, so every column name in this method must stay distinct.
+            MyBase.Columns.Add(Me.columnAcEInvoiceConsolidateInvoiceMID)
+            ' With MappingType.Element, this column and the others set up the same way are written
+            ' as child elements, not attributes, when the dataset is serialized to XML.
+            Me.columnAcCustomerID = New Global.System.Data.DataColumn("AcCustomerID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCustomerID)
+            Me.columnAcLocationID = New Global.System.Data.DataColumn("AcLocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationID)
+            Me.columnDocumentDate = New Global.System.Data.DataColumn("DocumentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDate)
+            Me.columnAcTermID = New Global.System.Data.DataColumn("AcTermID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTermID)
+            Me.columnAcSalesmanID = New Global.System.Data.DataColumn("AcSalesmanID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSalesmanID)
+            Me.columnDocumentItemGrossTotal = New Global.System.Data.DataColumn("DocumentItemGrossTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemGrossTotal)
+            Me.columnDocumentItemDiscountTotal = New Global.System.Data.DataColumn("DocumentItemDiscountTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemDiscountTotal)
+            Me.columnDocumentItemTotalPrice = New Global.System.Data.DataColumn("DocumentItemTotalPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTotalPrice)
+            Me.columnDocumentDiscountType = New Global.System.Data.DataColumn("DocumentDiscountType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDiscountType)
+            Me.columnDocumentDiscountAmount = New Global.System.Data.DataColumn("DocumentDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDiscountAmount)
+            Me.columnDocumentNetAmount = New Global.System.Data.DataColumn("DocumentNetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentNetAmount)
+            Me.columnDocumentCentBalance = New Global.System.Data.DataColumn("DocumentCentBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentCentBalance)
+            Me.columnDocumentFinalAmount = New Global.System.Data.DataColumn("DocumentFinalAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentFinalAmount)
+            Me.columnAcCurrencyID = New Global.System.Data.DataColumn("AcCurrencyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCurrencyID)
+            Me.columnCurrencyRate = New Global.System.Data.DataColumn("CurrencyRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrencyRate)
+            Me.columnDocumentLocalItemTotalPrice = New Global.System.Data.DataColumn("DocumentLocalItemTotalPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemTotalPrice)
+            Me.columnDocumentLocalDiscountAmount = New Global.System.Data.DataColumn("DocumentLocalDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalDiscountAmount)
+            Me.columnDocumentLocalNetAmount = New Global.System.Data.DataColumn("DocumentLocalNetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalNetAmount)
+            Me.columnDocumentLocalCentBalance = New Global.System.Data.DataColumn("DocumentLocalCentBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalCentBalance)
+            Me.columnDocumentLocalFinalAmount = New Global.System.Data.DataColumn("DocumentLocalFinalAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalFinalAmount)
+            Me.columnRefDocumentNo = New Global.System.Data.DataColumn("RefDocumentNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefDocumentNo)
+            Me.columnDocumentRemark = New Global.System.Data.DataColumn("DocumentRemark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentRemark)
+            Me.columnExtraRemark1 = New Global.System.Data.DataColumn("ExtraRemark1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark1)
+            Me.columnExtraRemark2 = New Global.System.Data.DataColumn("ExtraRemark2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark2)
+            Me.columnExtraRemark3 = New Global.System.Data.DataColumn("ExtraRemark3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark3)
+            Me.columnExtraRemark4 = New Global.System.Data.DataColumn("ExtraRemark4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark4)
+            Me.columnDocumentNote = New Global.System.Data.DataColumn("DocumentNote", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentNote)
+            Me.columnIsCancel = New Global.System.Data.DataColumn("IsCancel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsCancel)
+            Me.columnDocumentYourReference = New Global.System.Data.DataColumn("DocumentYourReference", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentYourReference)
+            Me.columnShipToRemark = New Global.System.Data.DataColumn("ShipToRemark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToRemark)
+            Me.columnShipToShipVia = New Global.System.Data.DataColumn("ShipToShipVia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToShipVia)
+            Me.columnShipToAddress1 = New Global.System.Data.DataColumn("ShipToAddress1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress1)
+            Me.columnShipToAddress2 = New Global.System.Data.DataColumn("ShipToAddress2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress2)
+            Me.columnShipToAddress3 = New Global.System.Data.DataColumn("ShipToAddress3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress3)
+            Me.columnShipToAddress4 = New Global.System.Data.DataColumn("ShipToAddress4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress4)
+            Me.columnShipToPhone1 = New Global.System.Data.DataColumn("ShipToPhone1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToPhone1)
+            Me.columnShipToPhone2 = New Global.System.Data.DataColumn("ShipToPhone2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToPhone2)
+            Me.columnShipToFax = New Global.System.Data.DataColumn("ShipToFax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToFax)
+            Me.columnShipToContact1 = New Global.System.Data.DataColumn("ShipToContact1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToContact1)
+            Me.columnShipToContact2 = New Global.System.Data.DataColumn("ShipToContact2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToContact2)
+            Me.columnShipToAttention = New Global.System.Data.DataColumn("ShipToAttention", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAttention)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnAcCustomerName = New Global.System.Data.DataColumn("AcCustomerName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCustomerName)
+            Me.columnAcTermDesc = New Global.System.Data.DataColumn("AcTermDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTermDesc)
+            Me.columnAcSalesmanName = New Global.System.Data.DataColumn("AcSalesmanName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSalesmanName)
+            Me.columnAcLocationDesc = New Global.System.Data.DataColumn("AcLocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationDesc)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcCompanyName = New Global.System.Data.DataColumn("AcCompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyName)
+            Me.columnIsEnableGST = New Global.System.Data.DataColumn("IsEnableGST", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableGST)
+            Me.columnDocumentItemGrossTotalWithGST = New Global.System.Data.DataColumn("DocumentItemGrossTotalWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemGrossTotalWithGST)
+            Me.columnDocumentItemGrossTotalWithoutGST = New Global.System.Data.DataColumn("DocumentItemGrossTotalWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemGrossTotalWithoutGST)
+            Me.columnDocumentItemDiscountAmountWithGST = New Global.System.Data.DataColumn("DocumentItemDiscountAmountWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemDiscountAmountWithGST)
+            Me.columnDocumentItemDiscountAmountWithoutGST = New Global.System.Data.DataColumn("DocumentItemDiscountAmountWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemDiscountAmountWithoutGST)
+            Me.columnDocumentItemTotalPriceWithGST = New Global.System.Data.DataColumn("DocumentItemTotalPriceWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTotalPriceWithGST)
+            Me.columnDocumentItemTotalPriceWithoutGST = New Global.System.Data.DataColumn("DocumentItemTotalPriceWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTotalPriceWithoutGST)
+            Me.columnDocumentItemGSTAmount = New Global.System.Data.DataColumn("DocumentItemGSTAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemGSTAmount)
+            Me.columnDocumentItemLocalGSTAmount = New Global.System.Data.DataColumn("DocumentItemLocalGSTAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemLocalGSTAmount)
+            Me.columnDocumentLocalItemGrossTotal = New Global.System.Data.DataColumn("DocumentLocalItemGrossTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemGrossTotal)
+            Me.columnDocumentLocalItemGrossTotalWithGST = New Global.System.Data.DataColumn("DocumentLocalItemGrossTotalWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemGrossTotalWithGST)
+            Me.columnDocumentLocalItemGrossTotalWithoutGST = New Global.System.Data.DataColumn("DocumentLocalItemGrossTotalWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemGrossTotalWithoutGST)
+            Me.columnDocumentLocalItemDiscountTotalWithGST = New Global.System.Data.DataColumn("DocumentLocalItemDiscountTotalWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemDiscountTotalWithGST)
+            Me.columnDocumentLocalItemDiscountTotalWithoutGST = New Global.System.Data.DataColumn("DocumentLocalItemDiscountTotalWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemDiscountTotalWithoutGST)
+            Me.columnAccountNoTrade = New Global.System.Data.DataColumn("AccountNoTrade", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoTrade)
+            Me.columnAccountNoDiscount = New Global.System.Data.DataColumn("AccountNoDiscount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoDiscount)
+            Me.columnAccountNoTax = New Global.System.Data.DataColumn("AccountNoTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoTax)
+            Me.columnAccountDescTrade = New Global.System.Data.DataColumn("AccountDescTrade", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescTrade)
+            Me.columnAccountDescTax = New Global.System.Data.DataColumn("AccountDescTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescTax)
+            Me.columnAccountDescDiscount = New Global.System.Data.DataColumn("AccountDescDiscount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescDiscount)
+            Me.columnAcCountryID = New Global.System.Data.DataColumn("AcCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCountryID)
+            Me.columnAcCountryName = New Global.System.Data.DataColumn("AcCountryName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCountryName)
+            Me.columnAcAccountJobID = New Global.System.Data.DataColumn("AcAccountJobID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountJobID)
+            Me.columnAcAccountDepartmentID = New Global.System.Data.DataColumn("AcAccountDepartmentID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountDepartmentID)
+            Me.columnAcAccountJobDesc = New Global.System.Data.DataColumn("AcAccountJobDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountJobDesc)
+            Me.columnAcAccountDepartmentDesc = New Global.System.Data.DataColumn("AcAccountDepartmentDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountDepartmentDesc)
+            Me.columnIsDepositTransaction = New Global.System.Data.DataColumn("IsDepositTransaction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsDepositTransaction)
+            Me.columnAcCusSalesOrderMID = New Global.System.Data.DataColumn("AcCusSalesOrderMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCusSalesOrderMID)
+            Me.columnIsRoundCent = New Global.System.Data.DataColumn("IsRoundCent", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsRoundCent)
+            Me.columnIsAllowExceedCreditLimit = New Global.System.Data.DataColumn("IsAllowExceedCreditLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsAllowExceedCreditLimit)
+            Me.columnIsAllowExceedCreditTerm = New Global.System.Data.DataColumn("IsAllowExceedCreditTerm", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsAllowExceedCreditTerm)
+            Me.columnTermDays = New Global.System.Data.DataColumn("TermDays", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTermDays)
+            Me.columnAcCustomerNickName = New Global.System.Data.DataColumn("AcCustomerNickName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCustomerNickName)
+            Me.columnExportDeclarationNumber = New Global.System.Data.DataColumn("ExportDeclarationNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExportDeclarationNumber)
+            Me.columnSubCompanyIsImport = New Global.System.Data.DataColumn("SubCompanyIsImport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubCompanyIsImport)
+            Me.columnSubCompanyActionBy = New Global.System.Data.DataColumn("SubCompanyActionBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubCompanyActionBy)
+            Me.columnSubCompanyActionDate = New Global.System.Data.DataColumn("SubCompanyActionDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubCompanyActionDate)
+            Me.columnIsEnableSLT = New Global.System.Data.DataColumn("IsEnableSLT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableSLT)
+            Me.columnIsEnableSVT = New Global.System.Data.DataColumn("IsEnableSVT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableSVT)
+            Me.columnSSTExemptionCertNumber = New Global.System.Data.DataColumn("SSTExemptionCertNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSSTExemptionCertNumber)
+            Me.columnAcShippingMethodID = New Global.System.Data.DataColumn("AcShippingMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShippingMethodID)
+            Me.columnAcShippingMethodDesc = New Global.System.Data.DataColumn("AcShippingMethodDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShippingMethodDesc)
+            Me.columnIsEnableEInvoiceMYS = New Global.System.Data.DataColumn("IsEnableEInvoiceMYS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableEInvoiceMYS)
+            Me.columnAcEInvoiceDocumentFlowID = New Global.System.Data.DataColumn("AcEInvoiceDocumentFlowID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentFlowID)
+            Me.columnAcEInvoiceDocumentStatusID = New Global.System.Data.DataColumn("AcEInvoiceDocumentStatusID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentStatusID)
+            Me.columnAcEInvoiceDocumentOverallStatusID = New Global.System.Data.DataColumn("AcEInvoiceDocumentOverallStatusID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentOverallStatusID)
+            Me.columnConsolidatedEInvoiceEligibleSubmitDateFrom = New Global.System.Data.DataColumn("ConsolidatedEInvoiceEligibleSubmitDateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConsolidatedEInvoiceEligibleSubmitDateFrom)
+            Me.columnConsolidatedEInvoiceEligibleSubmitDateTo = New Global.System.Data.DataColumn("ConsolidatedEInvoiceEligibleSubmitDateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConsolidatedEInvoiceEligibleSubmitDateTo)
+            Me.columnConsolidatedEInvoiceScheduledSubmitDate = New Global.System.Data.DataColumn("ConsolidatedEInvoiceScheduledSubmitDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConsolidatedEInvoiceScheduledSubmitDate)
+            Me.columnEInvoiceEligibleSubmitDateFrom = New Global.System.Data.DataColumn("EInvoiceEligibleSubmitDateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleSubmitDateFrom)
+            Me.columnEInvoiceEligibleSubmitDateTo = New Global.System.Data.DataColumn("EInvoiceEligibleSubmitDateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleSubmitDateTo)
+            Me.columnEInvoiceEligibleScheduledSubmitDate = New Global.System.Data.DataColumn("EInvoiceEligibleScheduledSubmitDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleScheduledSubmitDate)
+            Me.columnEInvoiceEligibleRequestRejectDateFrom = New Global.System.Data.DataColumn("EInvoiceEligibleRequestRejectDateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleRequestRejectDateFrom)
+            Me.columnEInvoiceEligibleRequestRejectDateTo = New Global.System.Data.DataColumn("EInvoiceEligibleRequestRejectDateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleRequestRejectDateTo)
+            Me.columnEInvoiceEligibleCancelDateFrom = New Global.System.Data.DataColumn("EInvoiceEligibleCancelDateFrom", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleCancelDateFrom)
+            Me.columnEInvoiceEligibleCancelDateTo = New Global.System.Data.DataColumn("EInvoiceEligibleCancelDateTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceEligibleCancelDateTo)
+            Me.columnIsConsolidatedEInvoice = New Global.System.Data.DataColumn("IsConsolidatedEInvoice", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsConsolidatedEInvoice)
+            Me.columnEInvoiceDocumentNumber_Consolidated = New Global.System.Data.DataColumn("EInvoiceDocumentNumber_Consolidated", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentNumber_Consolidated)
+            Me.columnEInvoiceRegName_Supplier = New Global.System.Data.DataColumn("EInvoiceRegName_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegName_Supplier)
+            Me.columnEInvoiceRegName_Buyer = New Global.System.Data.DataColumn("EInvoiceRegName_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegName_Buyer)
+            Me.columnEInvoiceRegTIN_Supplier = New Global.System.Data.DataColumn("EInvoiceRegTIN_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegTIN_Supplier)
+            Me.columnEInvoiceRegNumber_Supplier = New Global.System.Data.DataColumn("EInvoiceRegNumber_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegNumber_Supplier)
+            Me.columnEInvoiceSupplierRegType = New Global.System.Data.DataColumn("EInvoiceSupplierRegType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceSupplierRegType)
+            Me.columnEInvoiceRegSSTNumber_Supplier = New Global.System.Data.DataColumn("EInvoiceRegSSTNumber_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegSSTNumber_Supplier)
+            Me.columnEInvoiceRegTourismTaxRegNumber_Supplier = New Global.System.Data.DataColumn("EInvoiceRegTourismTaxRegNumber_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegTourismTaxRegNumber_Supplier)
+            Me.columnEInvoiceRegEmail_Supplier = New Global.System.Data.DataColumn("EInvoiceRegEmail_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegEmail_Supplier)
+            Me.columnAcEInvoiceSupplierMSICID_Supplier = New Global.System.Data.DataColumn("AcEInvoiceSupplierMSICID_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceSupplierMSICID_Supplier)
+            Me.columnEInvoiceRegBusinessActivityDescription_Supplier = New Global.System.Data.DataColumn("EInvoiceRegBusinessActivityDescription_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegBusinessActivityDescription_Supplier)
+            Me.columnEInvoiceRegTIN_Buyer = New Global.System.Data.DataColumn("EInvoiceRegTIN_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegTIN_Buyer)
+            Me.columnEInvoiceRegNumber_Buyer = New Global.System.Data.DataColumn("EInvoiceRegNumber_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegNumber_Buyer)
+            Me.columnEInvoiceBuyerRegType = New Global.System.Data.DataColumn("EInvoiceBuyerRegType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceBuyerRegType)
+            Me.columnEInvoiceRegSSTNumber_Buyer = New Global.System.Data.DataColumn("EInvoiceRegSSTNumber_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegSSTNumber_Buyer)
+            Me.columnEInvoiceRegEmail_Buyer = New Global.System.Data.DataColumn("EInvoiceRegEmail_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegEmail_Buyer)
+            Me.columnEInvoiceAddressLine0_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressLine0_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine0_Supplier)
+            Me.columnEInvoiceAddressLine1_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressLine1_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine1_Supplier)
+            Me.columnEInvoiceAddressLine2_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressLine2_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine2_Supplier)
+            Me.columnEInvoiceAddressPostalZone_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressPostalZone_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressPostalZone_Supplier)
+            Me.columnEInvoiceAddressCityName_Supplier = New Global.System.Data.DataColumn("EInvoiceAddressCityName_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressCityName_Supplier)
+            Me.columnAcEInvoiceAddressStateID_Supplier = New Global.System.Data.DataColumn("AcEInvoiceAddressStateID_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateID_Supplier)
+            Me.columnAcEInvoiceAddressCountryID_Supplier = New Global.System.Data.DataColumn("AcEInvoiceAddressCountryID_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressCountryID_Supplier)
+            Me.columnEInvoiceAddressLine0_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressLine0_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine0_Buyer)
+            Me.columnEInvoiceAddressLine1_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressLine1_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine1_Buyer)
+            Me.columnEInvoiceAddressLine2_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressLine2_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressLine2_Buyer)
+            Me.columnEInvoiceAddressPostalZone_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressPostalZone_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressPostalZone_Buyer)
+            Me.columnEInvoiceAddressCityName_Buyer = New Global.System.Data.DataColumn("EInvoiceAddressCityName_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAddressCityName_Buyer)
+            Me.columnAcEInvoiceAddressStateID_Buyer = New Global.System.Data.DataColumn("AcEInvoiceAddressStateID_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateID_Buyer)
+            Me.columnAcEInvoiceAddressCountryID_Buyer = New Global.System.Data.DataColumn("AcEInvoiceAddressCountryID_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressCountryID_Buyer)
+            Me.columnEInvoiceRegContactNumber_Supplier = New Global.System.Data.DataColumn("EInvoiceRegContactNumber_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegContactNumber_Supplier)
+            Me.columnEInvoiceRegContactNumber_Buyer = New Global.System.Data.DataColumn("EInvoiceRegContactNumber_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRegContactNumber_Buyer)
+            Me.columnEInvoiceVersion = New Global.System.Data.DataColumn("EInvoiceVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceVersion)
+            Me.columnAcEInvoiceDocumentTypeID = New Global.System.Data.DataColumn("AcEInvoiceDocumentTypeID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentTypeID)
+            Me.columnEInvoiceDocumentNumber = New Global.System.Data.DataColumn("EInvoiceDocumentNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentNumber)
+            Me.columnEInvoiceValidationUUID_Original = New Global.System.Data.DataColumn("EInvoiceValidationUUID_Original", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationUUID_Original)
+            Me.columnEInvoiceCancelReason = New Global.System.Data.DataColumn("EInvoiceCancelReason", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceCancelReason)
+            Me.columnEInvoiceDate = New Global.System.Data.DataColumn("EInvoiceDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDate)
+            Me.columnEInvoiceDateTime = New Global.System.Data.DataColumn("EInvoiceDateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDateTime)
+            Me.columnEInvoiceIssuerDigitalSignature = New Global.System.Data.DataColumn("EInvoiceIssuerDigitalSignature", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceIssuerDigitalSignature)
+            Me.columnAcEInvoiceCurrencyID = New Global.System.Data.DataColumn("AcEInvoiceCurrencyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceCurrencyID)
+            Me.columnEInvoiceCurrencyRate = New Global.System.Data.DataColumn("EInvoiceCurrencyRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceCurrencyRate)
+            Me.columnAcEInvoiceBillingFrequencyID = New Global.System.Data.DataColumn("AcEInvoiceBillingFrequencyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceBillingFrequencyID)
+            Me.columnEInvoiceBillingPeriodStartDate = New Global.System.Data.DataColumn("EInvoiceBillingPeriodStartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceBillingPeriodStartDate)
+            Me.columnEInvoiceBillingPeriodEndDate = New Global.System.Data.DataColumn("EInvoiceBillingPeriodEndDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceBillingPeriodEndDate)
+            Me.columnAcEInvoiceItemTaxTypeID_Document = New Global.System.Data.DataColumn("AcEInvoiceItemTaxTypeID_Document", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemTaxTypeID_Document)
+            Me.columnEInvoiceDocumentTaxAmountPerTaxType = New Global.System.Data.DataColumn("EInvoiceDocumentTaxAmountPerTaxType", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentTaxAmountPerTaxType)
+            Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType = New Global.System.Data.DataColumn("EInvoiceDocumentTotalTaxableAmountPerTaxType", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType)
+            Me.columnEInvoiceDocumentTaxExemptionDetails = New Global.System.Data.DataColumn("EInvoiceDocumentTaxExemptionDetails", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentTaxExemptionDetails)
+            Me.columnEInvoiceDocumentAmountExemptedFromTax = New Global.System.Data.DataColumn("EInvoiceDocumentAmountExemptedFromTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceDocumentAmountExemptedFromTax)
+            Me.columnEInvoiceTotalExcludingTax = New Global.System.Data.DataColumn("EInvoiceTotalExcludingTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalExcludingTax)
+            Me.columnEInvoiceTotalIncludingTax = New Global.System.Data.DataColumn("EInvoiceTotalIncludingTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalIncludingTax)
+            Me.columnEInvoiceTotalNetAmount = New Global.System.Data.DataColumn("EInvoiceTotalNetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalNetAmount)
+            Me.columnEInvoiceTotalDiscountValue = New Global.System.Data.DataColumn("EInvoiceTotalDiscountValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalDiscountValue)
+            Me.columnEInvoiceTotalFeeChargeAmount = New Global.System.Data.DataColumn("EInvoiceTotalFeeChargeAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalFeeChargeAmount)
+            Me.columnEInvoiceTotalTaxAmount = New Global.System.Data.DataColumn("EInvoiceTotalTaxAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalTaxAmount)
+            Me.columnEInvoiceTotalPayableAmount = New Global.System.Data.DataColumn("EInvoiceTotalPayableAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTotalPayableAmount)
+            Me.columnEInvoiceRoundingAmount = New Global.System.Data.DataColumn("EInvoiceRoundingAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceRoundingAmount)
+            Me.columnAcEInvoicePaymentModeID = New Global.System.Data.DataColumn("AcEInvoicePaymentModeID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoicePaymentModeID)
+            Me.columnEInvoiceSupplierBankAccountNumber = New Global.System.Data.DataColumn("EInvoiceSupplierBankAccountNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceSupplierBankAccountNumber)
+            Me.columnEInvoicePaymentTerms = New Global.System.Data.DataColumn("EInvoicePaymentTerms", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePaymentTerms)
+            Me.columnEInvoicePrePaymentAmount = New Global.System.Data.DataColumn("EInvoicePrePaymentAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePrePaymentAmount)
+            Me.columnEInvoicePrePaymentDate = New Global.System.Data.DataColumn("EInvoicePrePaymentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePrePaymentDate)
+            Me.columnEInvoicePrePaymentDateTime = New Global.System.Data.DataColumn("EInvoicePrePaymentDateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePrePaymentDateTime)
+            Me.columnEInvoicePrePaymentReferenceNumber = New Global.System.Data.DataColumn("EInvoicePrePaymentReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoicePrePaymentReferenceNumber)
+            Me.columnEInvoiceBillReferenceNumber = New Global.System.Data.DataColumn("EInvoiceBillReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceBillReferenceNumber)
+            Me.columnEInvoiceIsShippingRecipientApplicable = New Global.System.Data.DataColumn("EInvoiceIsShippingRecipientApplicable", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceIsShippingRecipientApplicable)
+            Me.columnEInvoiceIsBillingSameAsShipping = New Global.System.Data.DataColumn("EInvoiceIsBillingSameAsShipping", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceIsBillingSameAsShipping)
+            Me.columnEInvoiceShippingRecipientName = New Global.System.Data.DataColumn("EInvoiceShippingRecipientName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientName)
+            Me.columnEInvoiceShippingRecipientAddressLine0 = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressLine0", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressLine0)
+            Me.columnEInvoiceShippingRecipientAddressLine1 = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressLine1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressLine1)
+            Me.columnEInvoiceShippingRecipientAddressLine2 = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressLine2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressLine2)
+            Me.columnEInvoiceShippingRecipientAddressPostalZone = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressPostalZone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressPostalZone)
+            Me.columnEInvoiceShippingRecipientAddressCityName = New Global.System.Data.DataColumn("EInvoiceShippingRecipientAddressCityName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientAddressCityName)
+            Me.columnAcEInvoiceAddressStateID_ShippingRecipient = New Global.System.Data.DataColumn("AcEInvoiceAddressStateID_ShippingRecipient", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateID_ShippingRecipient)
+            Me.columnAcEInvoiceAddressCountryID_ShippingRecipient = New Global.System.Data.DataColumn("AcEInvoiceAddressCountryID_ShippingRecipient", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressCountryID_ShippingRecipient)
+            Me.columnEInvoiceShippingRecipientTIN = New Global.System.Data.DataColumn("EInvoiceShippingRecipientTIN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientTIN)
+            Me.columnEInvoiceShippingRecipientRegNumber = New Global.System.Data.DataColumn("EInvoiceShippingRecipientRegNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientRegNumber)
+            Me.columnEInvoiceShippingRecipientRegType = New Global.System.Data.DataColumn("EInvoiceShippingRecipientRegType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceShippingRecipientRegType)
+            Me.columnEInvoiceCustomsFormReferenceNumber = New Global.System.Data.DataColumn("EInvoiceCustomsFormReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceCustomsFormReferenceNumber)
+            Me.columnEInvoiceIncoterms = New Global.System.Data.DataColumn("EInvoiceIncoterms", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceIncoterms)
+            Me.columnEInvoiceFreeTradeAgreement = New Global.System.Data.DataColumn("EInvoiceFreeTradeAgreement", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceFreeTradeAgreement)
+            Me.columnEInvoiceAuthorisationNumberForCertifiedExporter = New Global.System.Data.DataColumn("EInvoiceAuthorisationNumberForCertifiedExporter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAuthorisationNumberForCertifiedExporter)
+            Me.columnEInvoiceCustomsFormNo2ReferenceNumber = New Global.System.Data.DataColumn("EInvoiceCustomsFormNo2ReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceCustomsFormNo2ReferenceNumber)
+            Me.columnEInvoiceAdditionalDiscountAmount = New Global.System.Data.DataColumn("EInvoiceAdditionalDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAdditionalDiscountAmount)
+            Me.columnEInvoiceAdditionalFeeAmount = New Global.System.Data.DataColumn("EInvoiceAdditionalFeeAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceAdditionalFeeAmount)
+            Me.columnEInvoiceOtherChargesIsEnabled = New Global.System.Data.DataColumn("EInvoiceOtherChargesIsEnabled", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceOtherChargesIsEnabled)
+            Me.columnEInvoiceOtherChargesAmount = New Global.System.Data.DataColumn("EInvoiceOtherChargesAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceOtherChargesAmount)
+            Me.columnEInvoiceOtherChargesReason = New Global.System.Data.DataColumn("EInvoiceOtherChargesReason", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceOtherChargesReason)
+            Me.columnEInvoiceSubmissionUUID = New Global.System.Data.DataColumn("EInvoiceSubmissionUUID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceSubmissionUUID)
+            Me.columnEInvoiceValidationUUID = New Global.System.Data.DataColumn("EInvoiceValidationUUID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationUUID)
+            Me.columnEInvoiceValidationDateTime = New Global.System.Data.DataColumn("EInvoiceValidationDateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationDateTime)
+            Me.columnEInvoiceValidationDate = New Global.System.Data.DataColumn("EInvoiceValidationDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationDate)
+            Me.columnEInvoiceValidationLink = New Global.System.Data.DataColumn("EInvoiceValidationLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceValidationLink)
+            Me.columnEInvoiceProcessStamp = New Global.System.Data.DataColumn("EInvoiceProcessStamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessStamp)
+            Me.columnEInvoiceProcessName = New Global.System.Data.DataColumn("EInvoiceProcessName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessName)
+            Me.columnEInvoiceProcessBy = New Global.System.Data.DataColumn("EInvoiceProcessBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessBy)
+            Me.columnEInvoiceProcessStartDate = New Global.System.Data.DataColumn("EInvoiceProcessStartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessStartDate)
+            Me.columnEInvoiceProcessEndDate = New Global.System.Data.DataColumn("EInvoiceProcessEndDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessEndDate)
+            Me.columnEInvoiceProcessLog = New Global.System.Data.DataColumn("EInvoiceProcessLog", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceProcessLog)
+            Me.columnEInvoiceTELBEBEXSelfServiceUrl = New Global.System.Data.DataColumn("EInvoiceTELBEBEXSelfServiceUrl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceTELBEBEXSelfServiceUrl)
+            Me.columnAcEInvoiceDocumentOverallFlowID = New Global.System.Data.DataColumn("AcEInvoiceDocumentOverallFlowID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentOverallFlowID)
+            Me.columnAcEInvoiceAddressStateDesc_Supplier = New Global.System.Data.DataColumn("AcEInvoiceAddressStateDesc_Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateDesc_Supplier)
+            Me.columnAcEInvoiceAddressStateDesc_Buyer = New Global.System.Data.DataColumn("AcEInvoiceAddressStateDesc_Buyer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateDesc_Buyer)
+            Me.columnAcEInvoiceAddressStateDesc_ShippingRecipient = New Global.System.Data.DataColumn("AcEInvoiceAddressStateDesc_ShippingRecipient", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceAddressStateDesc_ShippingRecipient)
+            Me.columnAcEInvoiceDocumentTypeDesc = New Global.System.Data.DataColumn("AcEInvoiceDocumentTypeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceDocumentTypeDesc)
+            Me.columnAcEInvoicePaymentModeDesc = New Global.System.Data.DataColumn("AcEInvoicePaymentModeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoicePaymentModeDesc)
+            Me.columnAcEInvoiceItemTaxTypeDesc_Document = New Global.System.Data.DataColumn("AcEInvoiceItemTaxTypeDesc_Document", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceItemTaxTypeDesc_Document)
+            Me.columnEInvoiceMatchType = New Global.System.Data.DataColumn("EInvoiceMatchType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceMatchType)
+            Me.columnEInvoiceMatchDocumentNo = New Global.System.Data.DataColumn("EInvoiceMatchDocumentNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceMatchDocumentNo)
+            Me.columnEInvoiceMatchReferenceNumber = New Global.System.Data.DataColumn("EInvoiceMatchReferenceNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEInvoiceMatchReferenceNumber)
+            ' Passing true makes this unique constraint the table's primary key, so rows can be
+            ' looked up with Rows.Find by document number. A second row with the same number
+            ' raises a ConstraintException whenever the dataset enforces constraints. The
+            ' constraint is created only after every column it names has been added to the table.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcEInvoiceConsolidateInvoiceM", New Global.System.Data.DataColumn() {Me.columnAcEInvoiceConsolidateInvoiceMID}, true))
+            ' Making the column the primary key already rules out nulls. Setting the flag here
+            ' keeps the rule visible on the column itself. A row added without a document number
+            ' fails with NoNullAllowedException.
+            Me.columnAcEInvoiceConsolidateInvoiceMID.AllowDBNull = false
+            ' The constraint above already makes this column unique, so setting the flag again
+            ' adds no second constraint. It only keeps the column's own flag consistent with the
+            ' table key.
+            Me.columnAcEInvoiceConsolidateInvoiceMID.Unique = true
+            Me.columnAcEInvoiceConsolidateInvoiceMID.Caption = "Document Number"
+            ' IDs in this table are capped at 20 characters. A longer string, such as a
+            ' 21-character document number, is rejected with an exception when it is assigned. It
+            ' is not truncated.
+            Me.columnAcEInvoiceConsolidateInvoiceMID.MaxLength = 20
+            ' Required columns with no default start as DBNull in a new row. A customer ID must be
+            ' assigned before the row is added, or the add fails with NoNullAllowedException.
+            Me.columnAcCustomerID.AllowDBNull = false
+            Me.columnAcCustomerID.Caption = "Customer ID"
+            Me.columnAcCustomerID.MaxLength = 20
+            Me.columnAcLocationID.AllowDBNull = false
+            Me.columnAcLocationID.Caption = "Location ID"
+            Me.columnAcLocationID.MaxLength = 20
+            ' The document date is required and has no default, so every new row needs an explicit
+            ' date before it is added. The Date type also keeps any time of day written here.
+            Me.columnDocumentDate.AllowDBNull = false
+            Me.columnDocumentDate.Caption = "Document Date"
+            Me.columnAcTermID.AllowDBNull = false
+            Me.columnAcTermID.Caption = "Term ID"
+            Me.columnAcTermID.MaxLength = 20
+            Me.columnAcSalesmanID.AllowDBNull = false
+            Me.columnAcSalesmanID.Caption = "Salesman ID"
+            Me.columnAcSalesmanID.MaxLength = 20
+            ' The required document totals from here on have no default value, unlike the
+            ' e-invoice totals further down. Each one must be given a number, zero included,
+            ' before the row is added, or the add fails with NoNullAllowedException.
+            Me.columnDocumentItemGrossTotal.AllowDBNull = false
+            Me.columnDocumentItemGrossTotal.Caption = "Item Gross Total"
+            Me.columnDocumentItemDiscountTotal.AllowDBNull = false
+            Me.columnDocumentItemDiscountTotal.Caption = "Item Discount Total"
+            Me.columnDocumentItemTotalPrice.AllowDBNull = false
+            Me.columnDocumentItemTotalPrice.Caption = "Item Total Price"
+            ' The discount type is nullable, while the discount amount beside it is required. A
+            ' row can carry a discount amount with no type recorded.
+            Me.columnDocumentDiscountType.Caption = "Discount"
+            Me.columnDocumentDiscountType.MaxLength = 20
+            Me.columnDocumentDiscountAmount.AllowDBNull = false
+            Me.columnDocumentDiscountAmount.Caption = "Discount Amount"
+            Me.columnDocumentNetAmount.AllowDBNull = false
+            Me.columnDocumentNetAmount.Caption = "Net Amount"
+            Me.columnDocumentCentBalance.AllowDBNull = false
+            Me.columnDocumentCentBalance.Caption = "Cent Balance"
+            Me.columnDocumentFinalAmount.AllowDBNull = false
+            Me.columnDocumentFinalAmount.Caption = "Final Amount"
+            ' Currency IDs are capped at 5 characters, the same cap as AcEInvoiceCurrencyID. A
+            ' value copied from one of these columns to the other always fits.
+            Me.columnAcCurrencyID.AllowDBNull = false
+            Me.columnAcCurrencyID.Caption = "Currency ID"
+            Me.columnAcCurrencyID.MaxLength = 5
+            ' CurrencyRate is required and has no default. Unlike EInvoiceCurrencyRate, it never
+            ' starts at 0, so a row cannot be added until a rate is supplied.
+            Me.columnCurrencyRate.AllowDBNull = false
+            Me.columnCurrencyRate.Caption = "Currency Rate"
+            ' Each of the Local amount columns is required and has no default. All of them must be
+            ' filled, alongside the document-currency amounts above, before the row is added.
+            Me.columnDocumentLocalItemTotalPrice.AllowDBNull = false
+            Me.columnDocumentLocalItemTotalPrice.Caption = "Local Item Total Price"
+            Me.columnDocumentLocalDiscountAmount.AllowDBNull = false
+            Me.columnDocumentLocalDiscountAmount.Caption = "Local Discount Amount"
+            Me.columnDocumentLocalNetAmount.AllowDBNull = false
+            Me.columnDocumentLocalNetAmount.Caption = "Local Net Amount"
+            Me.columnDocumentLocalCentBalance.AllowDBNull = false
+            Me.columnDocumentLocalCentBalance.Caption = "Local Cent Balance"
+            Me.columnDocumentLocalFinalAmount.AllowDBNull = false
+            Me.columnDocumentLocalFinalAmount.Caption = "Local Final Amount"
+            ' The reference and remark columns from here on are nullable. Readers must handle
+            ' DBNull as well as empty strings.
+            Me.columnRefDocumentNo.Caption = "Reference"
+            Me.columnRefDocumentNo.MaxLength = 50
+            Me.columnDocumentRemark.Caption = "Remark"
+            Me.columnDocumentRemark.MaxLength = 100
+            Me.columnExtraRemark1.Caption = "Extra Remark 1"
+            Me.columnExtraRemark1.MaxLength = 100
+            Me.columnExtraRemark2.Caption = "Extra Remark 2"
+            Me.columnExtraRemark2.MaxLength = 100
+            Me.columnExtraRemark3.Caption = "Extra Remark 3"
+            Me.columnExtraRemark3.MaxLength = 100
+            Me.columnExtraRemark4.Caption = "Extra Remark 4"
+            Me.columnExtraRemark4.MaxLength = 100
+            ' DocumentNote sets no MaxLength, so its length is unlimited at this level, unlike the
+            ' 100-character remarks above it.
+            Me.columnDocumentNote.Caption = "Note"
+            ' IsCancel is a required flag of one character with no default. A new row must be
+            ' given a value before it is added. The column is typed String, so tests compare
+            ' characters, not Booleans.
+            Me.columnIsCancel.AllowDBNull = false
+            Me.columnIsCancel.Caption = "Is Cancelled"
+            Me.columnIsCancel.MaxLength = 1
+            Me.columnDocumentYourReference.Caption = "Your Reference"
+            Me.columnDocumentYourReference.MaxLength = 100
+            Me.columnShipToRemark.Caption = "Ship To Remark"
+            Me.columnShipToRemark.MaxLength = 100
+            Me.columnShipToShipVia.Caption = "Ship To Ship Via"
+            Me.columnShipToShipVia.MaxLength = 20
+            ' ShipToAddress1 sets no MaxLength, so it accepts any length, while Address2 to
+            ' Address4 stop at 100 characters.
+            Me.columnShipToAddress1.Caption = "Ship To Address 1"
+            Me.columnShipToAddress2.Caption = "Ship To Address 2"
+            Me.columnShipToAddress2.MaxLength = 100
+            Me.columnShipToAddress3.Caption = "Ship To Address 3"
+            Me.columnShipToAddress3.MaxLength = 100
+            Me.columnShipToAddress4.Caption = "Ship To Address 4"
+            Me.columnShipToAddress4.MaxLength = 100
+            Me.columnShipToPhone1.Caption = "Ship To Phone 1"
+            Me.columnShipToPhone1.MaxLength = 100
+            Me.columnShipToPhone2.Caption = "Ship To Phone 2"
+            Me.columnShipToPhone2.MaxLength = 100
+            Me.columnShipToFax.Caption = "Ship To Fax"
+            Me.columnShipToFax.MaxLength = 100
+            Me.columnShipToContact1.Caption = "Ship To Contact 1"
+            Me.columnShipToContact1.MaxLength = 100
+            Me.columnShipToContact2.Caption = "Ship To Contact 2"
+            Me.columnShipToContact2.MaxLength = 100
+            Me.columnShipToAttention.Caption = "Ship To Attention"
+            Me.columnShipToAttention.MaxLength = 100
+            ' CreateBy and EditBy get a length cap but no caption, so their Caption falls back to
+            ' the column name. Both are nullable, as are CreateDate and EditDate.
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            ' Stamp is a required Integer with no default. Every new row needs an explicit stamp
+            ' before it can be added.
+            Me.columnStamp.AllowDBNull = false
+            ' The name and description columns here are required just like the IDs they sit
+            ' beside. A row with a customer ID but no customer name cannot be added.
+            Me.columnAcCustomerName.AllowDBNull = false
+            Me.columnAcCustomerName.Caption = "Customer Name"
+            Me.columnAcCustomerName.MaxLength = 100
+            Me.columnAcTermDesc.AllowDBNull = false
+            Me.columnAcTermDesc.Caption = "Term Description"
+            Me.columnAcTermDesc.MaxLength = 100
+            Me.columnAcSalesmanName.AllowDBNull = false
+            Me.columnAcSalesmanName.Caption = "Salesman Name"
+            Me.columnAcSalesmanName.MaxLength = 100
+            Me.columnAcLocationDesc.AllowDBNull = false
+            Me.columnAcLocationDesc.Caption = "Location Description"
+            Me.columnAcLocationDesc.MaxLength = 100
+            ' The company ID and company name are both required. A row must carry both before it
+            ' is added.
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.Caption = "Company ID"
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcCompanyName.AllowDBNull = false
+            Me.columnAcCompanyName.Caption = "Company Name"
+            Me.columnAcCompanyName.MaxLength = 100
+            ' The GST flag, like the SLT and SVT flags below, is a required one-character string
+            ' with no default. It must be set on every new row.
+            Me.columnIsEnableGST.AllowDBNull = false
+            Me.columnIsEnableGST.Caption = "Is Enable GST"
+            Me.columnIsEnableGST.MaxLength = 1
+            ' The with-tax and without-tax amounts are stored as separate required columns. None
+            ' of them has an Expression, so none is computed from another. The caller must write
+            ' each one and keep them consistent.
+            Me.columnDocumentItemGrossTotalWithGST.AllowDBNull = false
+            Me.columnDocumentItemGrossTotalWithGST.Caption = "Item Gross Total (With Tax)"
+            Me.columnDocumentItemGrossTotalWithoutGST.AllowDBNull = false
+            Me.columnDocumentItemGrossTotalWithoutGST.Caption = "Item Gross Total (Without Tax)"
+            Me.columnDocumentItemDiscountAmountWithGST.AllowDBNull = false
+            Me.columnDocumentItemDiscountAmountWithGST.Caption = "Item Discount Total (With Tax)"
+            Me.columnDocumentItemDiscountAmountWithoutGST.AllowDBNull = false
+            Me.columnDocumentItemDiscountAmountWithoutGST.Caption = "Item Discount Total (Without Tax)"
+            Me.columnDocumentItemTotalPriceWithGST.AllowDBNull = false
+            Me.columnDocumentItemTotalPriceWithGST.Caption = "Item Total Price (With Tax)"
+            Me.columnDocumentItemTotalPriceWithoutGST.AllowDBNull = false
+            Me.columnDocumentItemTotalPriceWithoutGST.Caption = "Item Total Price (Without Tax)"
+            Me.columnDocumentItemGSTAmount.AllowDBNull = false
+            Me.columnDocumentItemGSTAmount.Caption = "Total Tax Amount"
+            Me.columnDocumentItemLocalGSTAmount.AllowDBNull = false
+            Me.columnDocumentItemLocalGSTAmount.Caption = "Total Tax Amount (Local)"
+            ' The local gross and discount totals, with and without tax, are required and have no
+            ' default. Each must be supplied before the row can be added.
+            Me.columnDocumentLocalItemGrossTotal.AllowDBNull = false
+            Me.columnDocumentLocalItemGrossTotal.Caption = "Local Item Gross Total"
+            Me.columnDocumentLocalItemGrossTotalWithGST.AllowDBNull = false
+            Me.columnDocumentLocalItemGrossTotalWithGST.Caption = "Local Item Gross Total (With Tax)"
+            Me.columnDocumentLocalItemGrossTotalWithoutGST.AllowDBNull = false
+            Me.columnDocumentLocalItemGrossTotalWithoutGST.Caption = "Local Item Gross Total (Without Tax)"
+            Me.columnDocumentLocalItemDiscountTotalWithGST.AllowDBNull = false
+            Me.columnDocumentLocalItemDiscountTotalWithGST.Caption = "Local Item Discount Total (With Tax)"
+            Me.columnDocumentLocalItemDiscountTotalWithoutGST.AllowDBNull = false
+            Me.columnDocumentLocalItemDiscountTotalWithoutGST.Caption = "Local Item Discount Total (Without Tax)"
+            ' The trade, discount and tax account numbers are all required, and so are their three
+            ' descriptions. A row lacking any of the six cannot be added.
+            Me.columnAccountNoTrade.AllowDBNull = false
+            Me.columnAccountNoTrade.Caption = "Account Number (Trade Debtor Control)"
+            Me.columnAccountNoTrade.MaxLength = 20
+            Me.columnAccountNoDiscount.AllowDBNull = false
+            Me.columnAccountNoDiscount.Caption = "Account Number (Sales Discount)"
+            Me.columnAccountNoDiscount.MaxLength = 20
+            Me.columnAccountNoTax.AllowDBNull = false
+            Me.columnAccountNoTax.Caption = "Account Number (Sales Tax)"
+            Me.columnAccountNoTax.MaxLength = 20
+            Me.columnAccountDescTrade.AllowDBNull = false
+            Me.columnAccountDescTrade.Caption = "Account Description (Trade Debtor Control)"
+            Me.columnAccountDescTrade.MaxLength = 100
+            Me.columnAccountDescTax.AllowDBNull = false
+            Me.columnAccountDescTax.Caption = "Account Description (Sales Tax)"
+            Me.columnAccountDescTax.MaxLength = 100
+            Me.columnAccountDescDiscount.AllowDBNull = false
+            Me.columnAccountDescDiscount.Caption = "Account Description (Sales Discount)"
+            Me.columnAccountDescDiscount.MaxLength = 100
+            ' The export country ID and name are optional, unlike the job and department columns
+            ' that follow, which are all required.
+            Me.columnAcCountryID.Caption = "Export To Country"
+            Me.columnAcCountryID.MaxLength = 20
+            Me.columnAcCountryName.Caption = "Country Name"
+            Me.columnAcCountryName.MaxLength = 100
+            ' The job and department IDs, and their descriptions, are required and have no
+            ' default. All four must be set before the row is added.
+            Me.columnAcAccountJobID.AllowDBNull = false
+            Me.columnAcAccountJobID.Caption = "Account Job ID"
+            Me.columnAcAccountJobID.MaxLength = 20
+            Me.columnAcAccountDepartmentID.AllowDBNull = false
+            Me.columnAcAccountDepartmentID.Caption = "Account Department ID"
+            Me.columnAcAccountDepartmentID.MaxLength = 20
+            Me.columnAcAccountJobDesc.AllowDBNull = false
+            Me.columnAcAccountJobDesc.Caption = "Account Job Description"
+            Me.columnAcAccountJobDesc.MaxLength = 100
+            Me.columnAcAccountDepartmentDesc.AllowDBNull = false
+            Me.columnAcAccountDepartmentDesc.Caption = "Account Department Description"
+            Me.columnAcAccountDepartmentDesc.MaxLength = 100
+            ' IsDepositTransaction, like IsRoundCent below, is a required one-character flag with
+            ' no default.
+            Me.columnIsDepositTransaction.AllowDBNull = false
+            Me.columnIsDepositTransaction.Caption = "Is Deposit Transaction"
+            Me.columnIsDepositTransaction.MaxLength = 1
+            ' The sales order document number is optional and shares the 20-character cap of the
+            ' table's own document number.
+            Me.columnAcCusSalesOrderMID.Caption = "Sales Order Document Number"
+            Me.columnAcCusSalesOrderMID.MaxLength = 20
+            Me.columnIsRoundCent.AllowDBNull = false
+            Me.columnIsRoundCent.Caption = "Round Cent"
+            Me.columnIsRoundCent.MaxLength = 1
+            ' The credit limit and credit term override flags are nullable and have no default. A
+            ' missing value stays DBNull, and readers must decide how to treat it.
+            Me.columnIsAllowExceedCreditLimit.Caption = "Allowed Exceed Credit Limit"
+            Me.columnIsAllowExceedCreditLimit.MaxLength = 1
+            Me.columnIsAllowExceedCreditTerm.Caption = "Allowed Exceed Credit Term"
+            Me.columnIsAllowExceedCreditTerm.MaxLength = 1
+            ' TermDays is a nullable Integer. Nothing here ties it to AcTermID or AcTermDesc.
+            Me.columnTermDays.Caption = "Term Days"
+            Me.columnAcCustomerNickName.Caption = "Nick Name"
+            Me.columnAcCustomerNickName.MaxLength = 100
+            Me.columnExportDeclarationNumber.Caption = "Export Declaration Number"
+            Me.columnExportDeclarationNumber.MaxLength = 30
+            ' The sub-company columns are all nullable. The action date stays DBNull until it is
+            ' set.
+            Me.columnSubCompanyIsImport.Caption = "Sub Company - Imported"
+            Me.columnSubCompanyIsImport.MaxLength = 1
+            Me.columnSubCompanyActionBy.Caption = "Sub Company - Action By"
+            Me.columnSubCompanyActionBy.MaxLength = 100
+            Me.columnSubCompanyActionDate.Caption = "Sub Company - Action Date"
+            Me.columnIsEnableSLT.AllowDBNull = false
+            Me.columnIsEnableSLT.Caption = "Is Enable SLT"
+            Me.columnIsEnableSLT.MaxLength = 1
+            Me.columnIsEnableSVT.AllowDBNull = false
+            Me.columnIsEnableSVT.Caption = "Is Enable SVT"
+            Me.columnIsEnableSVT.MaxLength = 1
+            ' The SST exemption certificate number is optional and capped at 30 characters, the
+            ' same cap as ExportDeclarationNumber.
+            Me.columnSSTExemptionCertNumber.Caption = "SST Exemption Cert Number"
+            Me.columnSSTExemptionCertNumber.MaxLength = 30
+            Me.columnAcShippingMethodID.Caption = "Shipping Method ID"
+            Me.columnAcShippingMethodID.MaxLength = 20
+            Me.columnAcShippingMethodDesc.Caption = "Shipping Method Description"
+            Me.columnAcShippingMethodDesc.MaxLength = 100
+            ' This flag is required and defaults to "N". A fresh row starts with the flag off and
+            ' can be added without the caller touching this column.
+            Me.columnIsEnableEInvoiceMYS.AllowDBNull = false
+            Me.columnIsEnableEInvoiceMYS.Caption = "Enabled E-Invoice"
+            Me.columnIsEnableEInvoiceMYS.DefaultValue = CType("N",String)
+            Me.columnIsEnableEInvoiceMYS.MaxLength = 1
+            ' The flow ID is required and defaults to "Open", so every new row starts in that flow
+            ' state without the caller setting it. The 100-character cap is much wider than the 40
+            ' allowed for the status IDs below.
+            Me.columnAcEInvoiceDocumentFlowID.AllowDBNull = false
+            Me.columnAcEInvoiceDocumentFlowID.Caption = "Document Flow ID (E-Invoice)"
+            Me.columnAcEInvoiceDocumentFlowID.DefaultValue = CType("Open",String)
+            Me.columnAcEInvoiceDocumentFlowID.MaxLength = 100
+            ' The status IDs are nullable and have no default. A new row has a flow value but no
+            ' status until one is assigned.
+            Me.columnAcEInvoiceDocumentStatusID.Caption = "Document Status ID (E-Invoice)"
+            Me.columnAcEInvoiceDocumentStatusID.MaxLength = 40
+            Me.columnAcEInvoiceDocumentOverallStatusID.Caption = "Document Overall Status ID (E-Invoice)"
+            Me.columnAcEInvoiceDocumentOverallStatusID.MaxLength = 40
+            ' The eligibility window dates, for submit, request reject and cancel, are all
+            ' nullable Date columns with no default. A missing bound is DBNull, and no rule here
+            ' keeps From before To.
+            Me.columnConsolidatedEInvoiceEligibleSubmitDateFrom.Caption = "Consolidated E-Invoice Eligible Submit Date From"
+            Me.columnConsolidatedEInvoiceEligibleSubmitDateTo.Caption = "Consolidated E-Invoice Eligible Submit Date To"
+            Me.columnConsolidatedEInvoiceScheduledSubmitDate.Caption = "Consolidated E-Invoice Eligible Submit Date"
+            Me.columnEInvoiceEligibleSubmitDateFrom.Caption = "E-Invoice Eligible Submit Date From"
+            Me.columnEInvoiceEligibleSubmitDateTo.Caption = "E-Invoice Eligible Submit Date To"
+            Me.columnEInvoiceEligibleScheduledSubmitDate.Caption = "E-Invoice Eligible Submit Date"
+            Me.columnEInvoiceEligibleRequestRejectDateFrom.Caption = "E-Invoice Eligible Request Reject Date From"
+            Me.columnEInvoiceEligibleRequestRejectDateTo.Caption = "E-Invoice Eligible Request Reject Date To"
+            Me.columnEInvoiceEligibleCancelDateFrom.Caption = "E-Invoice Eligible Cancel Date From"
+            Me.columnEInvoiceEligibleCancelDateTo.Caption = "E-Invoice Eligible Cancel Date To"
+            ' This flag defaults to "N" but is still nullable. New rows get "N", yet an explicit
+            ' DBNull assigned later is accepted and must be handled by readers.
+            Me.columnIsConsolidatedEInvoice.Caption = "Is Consolidated E-Invoice"
+            Me.columnIsConsolidatedEInvoice.DefaultValue = CType("N",String)
+            Me.columnIsConsolidatedEInvoice.MaxLength = 1
+            Me.columnEInvoiceDocumentNumber_Consolidated.Caption = "Document Number (Consolidated) (E-Invoice)"
+            Me.columnEInvoiceDocumentNumber_Consolidated.MaxLength = 50
+            ' The supplier registration name sets no MaxLength, unlike the buyer registration name
+            ' below, which is capped at 300 characters.
+            Me.columnEInvoiceRegName_Supplier.Caption = "Supplier Registration Name (F1) (E-Invoice)"
+            Me.columnEInvoiceRegName_Buyer.Caption = "Buyer Registration Name (F2) (E-Invoice)"
+            Me.columnEInvoiceRegName_Buyer.MaxLength = 300
+            Me.columnEInvoiceRegTIN_Supplier.Caption = "Supplier TIN (F3) (E-Invoice)"
+            Me.columnEInvoiceRegTIN_Supplier.MaxLength = 40
+            Me.columnEInvoiceRegNumber_Supplier.Caption = "Supplier Registration Number (F4) (E-Invoice)"
+            Me.columnEInvoiceRegNumber_Supplier.MaxLength = 40
+            Me.columnEInvoiceSupplierRegType.Caption = "Supplier Registration Number Type (F4) (E-Invoice)"
+            ' The default "BRN" fits within the 20-character cap. The buyer and shipping-recipient
+            ' registration types use the same default.
+            Me.columnEInvoiceSupplierRegType.DefaultValue = CType("BRN",String)
+            Me.columnEInvoiceSupplierRegType.MaxLength = 20
+            Me.columnEInvoiceRegSSTNumber_Supplier.Caption = "Supplier SST Number (F5) (E-Invoice)"
+            Me.columnEInvoiceRegSSTNumber_Supplier.MaxLength = 40
+            Me.columnEInvoiceRegTourismTaxRegNumber_Supplier.Caption = "Supplier Tourism Tax Number (F6) (E-Invoice)"
+            Me.columnEInvoiceRegTourismTaxRegNumber_Supplier.MaxLength = 40
+            Me.columnEInvoiceRegEmail_Supplier.Caption = "Supplier Email (F7) (E-Invoice)"
+            ' The supplier email, like the buyer email, allows up to 320 characters.
+            Me.columnEInvoiceRegEmail_Supplier.MaxLength = 320
+            Me.columnAcEInvoiceSupplierMSICID_Supplier.Caption = "Supplier MSIC ID (F8) (E-Invoice)"
+            ' The MSIC ID is capped at 5 characters. A longer code is rejected when it is
+            ' assigned.
+            Me.columnAcEInvoiceSupplierMSICID_Supplier.MaxLength = 5
+            Me.columnEInvoiceRegBusinessActivityDescription_Supplier.Caption = "Supplier Business Activity Description (F9) (E-Invoice)"
+            Me.columnEInvoiceRegBusinessActivityDescription_Supplier.MaxLength = 320
+            Me.columnEInvoiceRegTIN_Buyer.Caption = "Buyer TIN (F10) (E-Invoice)"
+            Me.columnEInvoiceRegTIN_Buyer.MaxLength = 40
+            Me.columnEInvoiceRegNumber_Buyer.Caption = "Buyer Registration Number (F11) (E-Invoice)"
+            Me.columnEInvoiceRegNumber_Buyer.MaxLength = 40
+            Me.columnEInvoiceBuyerRegType.Caption = "Buyer Registration Number Type (F11) (E-Invoice)"
+            Me.columnEInvoiceBuyerRegType.DefaultValue = CType("BRN",String)
+            Me.columnEInvoiceBuyerRegType.MaxLength = 20
+            Me.columnEInvoiceRegSSTNumber_Buyer.Caption = "Buyer SST Number (F12) (E-Invoice)"
+            Me.columnEInvoiceRegSSTNumber_Buyer.MaxLength = 40
+            Me.columnEInvoiceRegEmail_Buyer.Caption = "Buyer Email (F13) (E-Invoice)"
+            Me.columnEInvoiceRegEmail_Buyer.MaxLength = 320
+            ' Supplier and buyer address lines are capped at 150 characters. Postal zone and city
+            ' are capped at 50, and the state and country IDs at 20.
+            Me.columnEInvoiceAddressLine0_Supplier.Caption = "Supplier Address Line 0 (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressLine0_Supplier.MaxLength = 150
+            Me.columnEInvoiceAddressLine1_Supplier.Caption = "Supplier Address Line 1 (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressLine1_Supplier.MaxLength = 150
+            Me.columnEInvoiceAddressLine2_Supplier.Caption = "Supplier Address Line 2 (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressLine2_Supplier.MaxLength = 150
+            Me.columnEInvoiceAddressPostalZone_Supplier.Caption = "Supplier Address Postal Zone (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressPostalZone_Supplier.MaxLength = 50
+            Me.columnEInvoiceAddressCityName_Supplier.Caption = "Supplier Address City Name (F14) (E-Invoice)"
+            Me.columnEInvoiceAddressCityName_Supplier.MaxLength = 50
+            Me.columnAcEInvoiceAddressStateID_Supplier.Caption = "Supplier Address State ID (F14) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateID_Supplier.MaxLength = 20
+            Me.columnAcEInvoiceAddressCountryID_Supplier.Caption = "Supplier Address Country ID (F14) (E-Invoice)"
+            Me.columnAcEInvoiceAddressCountryID_Supplier.MaxLength = 20
+            Me.columnEInvoiceAddressLine0_Buyer.Caption = "Buyer Address Line 0 (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressLine0_Buyer.MaxLength = 150
+            Me.columnEInvoiceAddressLine1_Buyer.Caption = "Buyer Address Line 1 (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressLine1_Buyer.MaxLength = 150
+            Me.columnEInvoiceAddressLine2_Buyer.Caption = "Buyer Address Line 2 (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressLine2_Buyer.MaxLength = 150
+            Me.columnEInvoiceAddressPostalZone_Buyer.Caption = "Buyer Address Postal Zone (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressPostalZone_Buyer.MaxLength = 50
+            Me.columnEInvoiceAddressCityName_Buyer.Caption = "Buyer Address City Name (F15) (E-Invoice)"
+            Me.columnEInvoiceAddressCityName_Buyer.MaxLength = 50
+            Me.columnAcEInvoiceAddressStateID_Buyer.Caption = "Buyer Address State ID (F15) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateID_Buyer.MaxLength = 20
+            Me.columnAcEInvoiceAddressCountryID_Buyer.Caption = "Buyer Address Country ID (F15) (E-Invoice)"
+            Me.columnAcEInvoiceAddressCountryID_Buyer.MaxLength = 20
+            Me.columnEInvoiceRegContactNumber_Supplier.Caption = "Supplier Contact Number (F16) (E-Invoice)"
+            ' Contact numbers are capped at 15 characters. A longer value is rejected, not cut.
+            Me.columnEInvoiceRegContactNumber_Supplier.MaxLength = 15
+            Me.columnEInvoiceRegContactNumber_Buyer.Caption = "Buyer Contact Number (F17) (E-Invoice)"
+            Me.columnEInvoiceRegContactNumber_Buyer.MaxLength = 15
+            Me.columnEInvoiceVersion.Caption = "E-Invoice Version (F18) (E-Invoice)"
+            Me.columnEInvoiceVersion.MaxLength = 20
+            Me.columnAcEInvoiceDocumentTypeID.Caption = "E-Invoice Type ID (F19) (E-Invoice)"
+            Me.columnAcEInvoiceDocumentTypeID.MaxLength = 20
+            Me.columnEInvoiceDocumentNumber.Caption = "E-Invoice Code / Number (F20) (E-Invoice)"
+            Me.columnEInvoiceDocumentNumber.MaxLength = 50
+            ' The original validated UUID is capped at 40 characters, the same cap as the
+            ' submission and validation UUIDs further down.
+            Me.columnEInvoiceValidationUUID_Original.Caption = "Original E-Invoice Validated UUID (F21) (E-Invoice)"
+            Me.columnEInvoiceValidationUUID_Original.MaxLength = 40
+            Me.columnEInvoiceCancelReason.Caption = "Cancel Reason (F21) (E-Invoice)"
+            Me.columnEInvoiceCancelReason.MaxLength = 300
+            ' EInvoiceDate and EInvoiceDateTime are both Date typed, and Date keeps the time of
+            ' day. Nothing here stops a time part from being stored in EInvoiceDate. Any date-only
+            ' rule must be kept by the code that writes it.
+            Me.columnEInvoiceDate.Caption = "E-Invoice Date (F22) (E-Invoice)"
+            ' The caption stores the doubled ampersand literally. A control that treats & as a
+            ' mnemonic prefix displays it as a single &.
+            Me.columnEInvoiceDateTime.Caption = "E-Invoice Date && Time (F22) (E-Invoice)"
+            ' The issuer digital signature sets no MaxLength, so its length is unlimited here.
+            Me.columnEInvoiceIssuerDigitalSignature.Caption = "Issuer Digital Signature (F23) (E-Invoice)"
+            Me.columnAcEInvoiceCurrencyID.Caption = "Currency ID (F24) (E-Invoice)"
+            Me.columnAcEInvoiceCurrencyID.MaxLength = 5
+            ' This rate is required and defaults to 0, so a row whose rate was never set reads 0.
+            ' It does not read DBNull. Multiplying an amount by it gives 0, for example 100 × 0 =
+            ' 0, and a Decimal division by it throws DivideByZeroException.
+            Me.columnEInvoiceCurrencyRate.AllowDBNull = false
+            Me.columnEInvoiceCurrencyRate.Caption = "Currency Rate (F25) (E-Invoice)"
+            Me.columnEInvoiceCurrencyRate.DefaultValue = CType(0,Decimal)
+            Me.columnAcEInvoiceBillingFrequencyID.Caption = "Billing Frequency ID (F26) (E-Invoice)"
+            Me.columnAcEInvoiceBillingFrequencyID.MaxLength = 20
+            ' The billing period start and end dates are nullable and independent. No rule here
+            ' keeps the start date before the end date.
+            Me.columnEInvoiceBillingPeriodStartDate.Caption = "Billing Period Start Date (F27) (E-Invoice)"
+            Me.columnEInvoiceBillingPeriodEndDate.Caption = "Billing Period End Date (F27) (E-Invoice)"
+            Me.columnAcEInvoiceItemTaxTypeID_Document.Caption = "Tax Type ID (Invoice Level) (F31) (E-Invoice)"
+            Me.columnAcEInvoiceItemTaxTypeID_Document.MaxLength = 20
+            ' These invoice-level tax and total columns are required but default to 0. A new row
+            ' can therefore be added before they are computed, and it reads 0 rather than DBNull.
+            ' A 0 here does not prove the value was ever calculated.
+            Me.columnEInvoiceDocumentTaxAmountPerTaxType.AllowDBNull = false
+            Me.columnEInvoiceDocumentTaxAmountPerTaxType.Caption = "Tax Amount of Tax Type (Invoice Level) (F33) (E-Invoice)"
+            Me.columnEInvoiceDocumentTaxAmountPerTaxType.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType.AllowDBNull = false
+            Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType.Caption = "Taxable Amount of Tax Type (Invoice Level) (F42) (E-Invoice)"
+            Me.columnEInvoiceDocumentTotalTaxableAmountPerTaxType.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceDocumentTaxExemptionDetails.Caption = "Tax Exemption Details (Invoice Level) (F34) (E-Invoice)"
+            Me.columnEInvoiceDocumentTaxExemptionDetails.MaxLength = 300
+            Me.columnEInvoiceDocumentAmountExemptedFromTax.AllowDBNull = false
+            Me.columnEInvoiceDocumentAmountExemptedFromTax.Caption = "Amount Exemption from Tax (Invoice Level) (F35) (E-Invoice)"
+            Me.columnEInvoiceDocumentAmountExemptedFromTax.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalExcludingTax.AllowDBNull = false
+            Me.columnEInvoiceTotalExcludingTax.Caption = "Total Excluding Tax (F37) (E-Invoice)"
+            Me.columnEInvoiceTotalExcludingTax.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalIncludingTax.AllowDBNull = false
+            Me.columnEInvoiceTotalIncludingTax.Caption = "Total Including Tax (F38) (E-Invoice)"
+            Me.columnEInvoiceTotalIncludingTax.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalNetAmount.AllowDBNull = false
+            Me.columnEInvoiceTotalNetAmount.Caption = "Total Net Amount (F39) (E-Invoice)"
+            Me.columnEInvoiceTotalNetAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalDiscountValue.AllowDBNull = false
+            Me.columnEInvoiceTotalDiscountValue.Caption = "Total Discount Value (F46 Total of Item and Invoice Level) (E-Invoice)"
+            Me.columnEInvoiceTotalDiscountValue.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalFeeChargeAmount.AllowDBNull = false
+            Me.columnEInvoiceTotalFeeChargeAmount.Caption = "Total Fee Charge Amount (F48 Total of Item and Invoice Level) (E-Invoice)"
+            Me.columnEInvoiceTotalFeeChargeAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalTaxAmount.AllowDBNull = false
+            Me.columnEInvoiceTotalTaxAmount.Caption = "Total Tax Amount (F33 Total of Items and Invoice Level) (E-Invoice)"
+            Me.columnEInvoiceTotalTaxAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceTotalPayableAmount.AllowDBNull = false
+            Me.columnEInvoiceTotalPayableAmount.Caption = "Total Payable Amount (F40) (E-Invoice)"
+            Me.columnEInvoiceTotalPayableAmount.DefaultValue = CType(0,Decimal)
+            ' The rounding amount is required but, unlike the e-invoice totals above it, has no
+            ' default. A new row holds DBNull here, and adding the row fails until a value is
+            ' written, even if that value is 0.
+            Me.columnEInvoiceRoundingAmount.AllowDBNull = false
+            Me.columnEInvoiceRoundingAmount.Caption = "Rounding Amount (F41) (E-Invoice)"
+            Me.columnAcEInvoicePaymentModeID.Caption = "Payment Mode ID (F49) (E-Invoice)"
+            Me.columnAcEInvoicePaymentModeID.MaxLength = 20
+            Me.columnEInvoiceSupplierBankAccountNumber.Caption = "Supplier Bank Account Number (F50) (E-Invoice)"
+            Me.columnEInvoiceSupplierBankAccountNumber.MaxLength = 150
+            Me.columnEInvoicePaymentTerms.Caption = "Payment Terms (F51) (E-Invoice)"
+            Me.columnEInvoicePaymentTerms.MaxLength = 300
+            ' The prepayment amount is required with no default, while the prepayment date, time
+            ' and reference below are nullable. A row can therefore be added with an amount and no
+            ' date or reference.
+            Me.columnEInvoicePrePaymentAmount.AllowDBNull = false
+            Me.columnEInvoicePrePaymentAmount.Caption = "PrePayment Amount (F52) (E-Invoice)"
+            Me.columnEInvoicePrePaymentDate.Caption = "PrePayment Date (F53) (E-Invoice)"
+            Me.columnEInvoicePrePaymentDateTime.Caption = "PrePayment Date && Time (F53) (E-Invoice)"
+            Me.columnEInvoicePrePaymentReferenceNumber.Caption = "PrePayment Reference Number (F54) (E-Invoice)"
+            Me.columnEInvoicePrePaymentReferenceNumber.MaxLength = 150
+            Me.columnEInvoiceBillReferenceNumber.Caption = "Bill Reference Number (F55) (E-Invoice)"
+            Me.columnEInvoiceBillReferenceNumber.MaxLength = 150
+            ' This flag is required and defaults to "N", so a new row treats the shipping
+            ' recipient as not applicable.
+            Me.columnEInvoiceIsShippingRecipientApplicable.AllowDBNull = false
+            Me.columnEInvoiceIsShippingRecipientApplicable.Caption = "Shipping Recipient Applicable (E-Invoice)"
+            Me.columnEInvoiceIsShippingRecipientApplicable.DefaultValue = CType("N",String)
+            Me.columnEInvoiceIsShippingRecipientApplicable.MaxLength = 1
+            ' This flag defaults to "Y", the opposite of the "N" used by the neighbouring flags. A
+            ' new row assumes the billing address is the shipping address unless the caller says
+            ' otherwise.
+            Me.columnEInvoiceIsBillingSameAsShipping.AllowDBNull = false
+            Me.columnEInvoiceIsBillingSameAsShipping.Caption = "Billing Same as Shipping (E-Invoice)"
+            Me.columnEInvoiceIsBillingSameAsShipping.DefaultValue = CType("Y",String)
+            Me.columnEInvoiceIsBillingSameAsShipping.MaxLength = 1
+            ' The shipping recipient columns are nullable. They can stay empty while
+            ' EInvoiceIsShippingRecipientApplicable is "N".
+            Me.columnEInvoiceShippingRecipientName.Caption = "Shipping Recipient Name (Appx 2-A F1) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientName.MaxLength = 300
+            Me.columnEInvoiceShippingRecipientAddressLine0.Caption = "Shipping Recipient Address Line 0 (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressLine0.MaxLength = 150
+            Me.columnEInvoiceShippingRecipientAddressLine1.Caption = "Shipping Recipient Address Line 1 (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressLine1.MaxLength = 150
+            Me.columnEInvoiceShippingRecipientAddressLine2.Caption = "Shipping Recipient Address Line 2 (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressLine2.MaxLength = 150
+            Me.columnEInvoiceShippingRecipientAddressPostalZone.Caption = "Shipping Recipient Address Postal Zone (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressPostalZone.MaxLength = 50
+            Me.columnEInvoiceShippingRecipientAddressCityName.Caption = "Shipping Recipient Address City Name (Appx 2-A F2) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientAddressCityName.MaxLength = 50
+            Me.columnAcEInvoiceAddressStateID_ShippingRecipient.Caption = "Shipping Recipient Address State ID (Appx 2-A F2) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateID_ShippingRecipient.MaxLength = 20
+            Me.columnAcEInvoiceAddressCountryID_ShippingRecipient.Caption = "Shipping Recipient Address Country ID (Appx 2-A F2) (E-Invoice)"
+            Me.columnAcEInvoiceAddressCountryID_ShippingRecipient.MaxLength = 20
+            Me.columnEInvoiceShippingRecipientTIN.Caption = "Shipping Recipient TIN (Appx 2-A F3) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientTIN.MaxLength = 40
+            Me.columnEInvoiceShippingRecipientRegNumber.Caption = "Shipping Recipient Registration Number (Appx 2-A F4) (E-Invoice)"
+            Me.columnEInvoiceShippingRecipientRegNumber.MaxLength = 40
+            Me.columnEInvoiceShippingRecipientRegType.Caption = "Shipping Recipient Registration Number Type (Appx 2-A F4) (E-Invoice)"
+            ' The shipping recipient registration type defaults to "BRN", matching the supplier
+            ' and buyer types. It is filled in even on rows with no shipping recipient.
+            Me.columnEInvoiceShippingRecipientRegType.DefaultValue = CType("BRN",String)
+            Me.columnEInvoiceShippingRecipientRegType.MaxLength = 20
+            ' The customs form reference sets no MaxLength, so it accepts any length.
+            Me.columnEInvoiceCustomsFormReferenceNumber.Caption = "Reference Number of Custom (Appx 2-B F1) (E-Invoice)"
+            Me.columnEInvoiceIncoterms.Caption = "Reference Number of Custom (Appx 2-B F2) (E-Invoice)"
+            ' Incoterms are capped at 3 characters.
+            Me.columnEInvoiceIncoterms.MaxLength = 3
+            Me.columnEInvoiceFreeTradeAgreement.Caption = "Free Trade Agreement (FTA) (Appx 2-C F2)"
+            Me.columnEInvoiceFreeTradeAgreement.MaxLength = 300
+            Me.columnEInvoiceAuthorisationNumberForCertifiedExporter.Caption = "Authorisation Number (Appx 2-C F3) (E-Invoice)"
+            Me.columnEInvoiceAuthorisationNumberForCertifiedExporter.MaxLength = 300
+            Me.columnEInvoiceCustomsFormNo2ReferenceNumber.Caption = "Form No. 2 Ref Number (Appx 2-C F4) (E-Invoice)"
+            ' The Form No. 2 reference is capped at 12 characters.
+            Me.columnEInvoiceCustomsFormNo2ReferenceNumber.MaxLength = 12
+            ' The additional discount, additional fee and other-charges amounts default to 0 but
+            ' stay nullable. A row can hold either 0 or DBNull here, and readers must treat both
+            ' cases.
+            Me.columnEInvoiceAdditionalDiscountAmount.Caption = "Additional Discount Amount (Not in Guideline but in API) (E-Invoice)"
+            Me.columnEInvoiceAdditionalDiscountAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceAdditionalFeeAmount.Caption = "Additional Fee Amount (Not in Guideline but in API) (E-Invoice)"
+            Me.columnEInvoiceAdditionalFeeAmount.DefaultValue = CType(0,Decimal)
+            ' This flag is required and defaults to "N", so other charges start out disabled on a
+            ' new row.
+            Me.columnEInvoiceOtherChargesIsEnabled.AllowDBNull = false
+            Me.columnEInvoiceOtherChargesIsEnabled.Caption = "Other Charges Is Enabled (Appx 2-C F6) (E-Invoice)"
+            Me.columnEInvoiceOtherChargesIsEnabled.DefaultValue = CType("N",String)
+            Me.columnEInvoiceOtherChargesIsEnabled.MaxLength = 1
+            Me.columnEInvoiceOtherChargesAmount.Caption = "Other Charges Amount (Appx 2-C F6) (E-Invoice)"
+            Me.columnEInvoiceOtherChargesAmount.DefaultValue = CType(0,Decimal)
+            Me.columnEInvoiceOtherChargesReason.Caption = "Other Charges Reason (Appx 2-C F6) (E-Invoice)"
+            Me.columnEInvoiceOtherChargesReason.MaxLength = 300
+            ' The submission and validation UUIDs are nullable and capped at 40 characters. They
+            ' stay DBNull until values are written.
+            Me.columnEInvoiceSubmissionUUID.Caption = "Submission UUID (E-Invoice)"
+            Me.columnEInvoiceSubmissionUUID.MaxLength = 40
+            Me.columnEInvoiceValidationUUID.Caption = "Validation UUID (E-Invoice)"
+            Me.columnEInvoiceValidationUUID.MaxLength = 40
+            Me.columnEInvoiceValidationDateTime.Caption = "Validation Date && Time (E-Invoice)"
+            ' The validation date and the validation date-and-time are separate nullable Date
+            ' columns. Nothing here keeps them in step.
+            Me.columnEInvoiceValidationDate.Caption = "Validation Date (E-Invoice)"
+            ' The validation link and the self-service URL set no MaxLength, so their length is
+            ' unlimited.
+            Me.columnEInvoiceValidationLink.Caption = "Validation Link (E-Invoice)"
+            ' The process stamp is a required Integer that defaults to 0, so a new row starts at
+            ' stamp 0 without the caller setting it.
+            Me.columnEInvoiceProcessStamp.AllowDBNull = false
+            Me.columnEInvoiceProcessStamp.Caption = "Process Stamp (E-Invoice)"
+            Me.columnEInvoiceProcessStamp.DefaultValue = CType(0,Integer)
+            Me.columnEInvoiceProcessName.Caption = "Process Name (E-Invoice)"
+            Me.columnEInvoiceProcessName.MaxLength = 100
+            Me.columnEInvoiceProcessBy.Caption = "Process By (E-Invoice)"
+            Me.columnEInvoiceProcessBy.MaxLength = 40
+            ' The process start and end times are separate nullable dates. A row can record a
+            ' start time with no end time.
+            Me.columnEInvoiceProcessStartDate.Caption = "Process Start Time (E-Invoice)"
+            Me.columnEInvoiceProcessEndDate.Caption = "Process End Time (E-Invoice)"
+            ' The process log sets no MaxLength, so an entry of any length is accepted here.
+            Me.columnEInvoiceProcessLog.Caption = "Process Log (E-Invoice)"
+            Me.columnEInvoiceTELBEBEXSelfServiceUrl.Caption = "Smart E-Invoice Platform Self Service Url (E-Invoice)"
+            ' The overall flow ID is required and defaults to "Open", the same starting value as
+            ' AcEInvoiceDocumentFlowID. Both flows therefore begin in the same state on a new row.
+            Me.columnAcEInvoiceDocumentOverallFlowID.AllowDBNull = false
+            Me.columnAcEInvoiceDocumentOverallFlowID.Caption = "Document Overall Flow ID (E-Invoice)"
+            Me.columnAcEInvoiceDocumentOverallFlowID.DefaultValue = CType("Open",String)
+            Me.columnAcEInvoiceDocumentOverallFlowID.MaxLength = 100
+            ' The state descriptions for supplier, buyer and shipping recipient are nullable and
+            ' capped at 100 characters.
+            Me.columnAcEInvoiceAddressStateDesc_Supplier.Caption = "Supplier Address State Description (F14) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateDesc_Supplier.MaxLength = 100
+            Me.columnAcEInvoiceAddressStateDesc_Buyer.Caption = "Buyer Address State Description (F15) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateDesc_Buyer.MaxLength = 100
+            Me.columnAcEInvoiceAddressStateDesc_ShippingRecipient.Caption = "Shipping Recipient Address State Description (Appx 2-A F2) (E-Invoice)"
+            Me.columnAcEInvoiceAddressStateDesc_ShippingRecipient.MaxLength = 100
+            Me.columnAcEInvoiceDocumentTypeDesc.Caption = "Document Type Description (F19) (E-Invoice)"
+            Me.columnAcEInvoiceDocumentTypeDesc.MaxLength = 100
+            Me.columnAcEInvoicePaymentModeDesc.Caption = "Payment Mode Description (F49) (E-Invoice)"
+            Me.columnAcEInvoicePaymentModeDesc.MaxLength = 100
+            Me.columnAcEInvoiceItemTaxTypeDesc_Document.Caption = "Tax Type Description (Invoice Level) (F31) (E-Invoice)"
+            Me.columnAcEInvoiceItemTaxTypeDesc_Document.MaxLength = 100
+            ' The match type, match document number and match reference number are nullable and
+            ' capped at 20 characters each.
+            Me.columnEInvoiceMatchType.Caption = "E-Invoice Match Type"
+            Me.columnEInvoiceMatchType.MaxLength = 20
+            Me.columnEInvoiceMatchDocumentNo.Caption = "E-Invoice Match Document No"
+            Me.columnEInvoiceMatchDocumentNo.MaxLength = 20
+            Me.columnEInvoiceMatchReferenceNumber.Caption = "E-Invoice Match Reference Number"
+            Me.columnEInvoiceMatchReferenceNumber.MaxLength = 20
+            ' IsSVDP is created after the key constraint and after every other column has its
+            ' settings. Its ordinal is therefore the last one, after EInvoiceMatchReferenceNumber.
+            ' Any code that fills or reads rows by position, such as an ItemArray, must put this
+            ' value at the end.
+            Me.columnIsSVDP = New Global.System.Data.DataColumn("IsSVDP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsSVDP)
+            ' IsSVDP defaults to "N" and sets no null rule, so it stays nullable. A new row reads
+            ' "N" until it is changed.
+            Me.columnIsSVDP.Caption = "Is SVDP"
+            Me.columnIsSVDP.DefaultValue = CType("N",String)
+            Me.columnIsSVDP.MaxLength = 1
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,224 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims25410AcEInvoiceConsolidateSelfBilledInvoiceMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcEInvoiceConsolidateSelfBilledInvoiceFileDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcEInvoiceConsolidateSelfBilledInvoiceFileRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcEInvoiceConsolidateSelfBilledInvoiceFileRow(ByVal AcEInvoiceConsolidateSelfBilledInvoiceFileID As String, ByVal AcEInvoiceConsolidateSelfBilledInvoiceMID As String, ByVal FileDisplaySeq As Decimal, ByVal FileName As String, ByVal FileDescription As String, ByVal FileAttachment() As Byte, ByVal CreateBy As String, ByVal CreateDate As Date, ByVal EditBy As String, ByVal EditDate As Date, ByVal Stamp As Integer) As AcEInvoiceConsolidateSelfBilledInvoiceFileRow
+            Dim rowAcEInvoiceConsolidateSelfBilledInvoiceFileRow As AcEInvoiceConsolidateSelfBilledInvoiceFileRow = CType(Me.NewRow,AcEInvoiceConsolidateSelfBilledInvoiceFileRow)
+            Dim columnValuesArray() As Object = New Object() {AcEInvoiceConsolidateSelfBilledInvoiceFileID, AcEInvoiceConsolidateSelfBilledInvoiceMID, FileDisplaySeq, FileName, FileDescription, FileAttachment, CreateBy, CreateDate, EditBy, EditDate, Stamp}
+            rowAcEInvoiceConsolidateSelfBilledInvoiceFileRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcEInvoiceConsolidateSelfBilledInvoiceFileRow)
+            Return rowAcEInvoiceConsolidateSelfBilledInvoiceFileRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcEInvoiceConsolidateSelfBilledInvoiceFileID(ByVal AcEInvoiceConsolidateSelfBilledInvoiceFileID As String) As AcEInvoiceConsolidateSelfBilledInvoiceFileRow
+            Return CType(Me.Rows.Find(New Object() {AcEInvoiceConsolidateSelfBilledInvoiceFileID}),AcEInvoiceConsolidateSelfBilledInvoiceFileRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcEInvoiceConsolidateSelfBilledInvoiceFileDataTable = CType(MyBase.Clone,AcEInvoiceConsolidateSelfBilledInvoiceFileDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcEInvoiceConsolidateSelfBilledInvoiceFileDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnAcEInvoiceConsolidateSelfBilledInvoiceFileID = MyBase.Columns("AcEInvoiceConsolidateSelfBilledInvoiceFileID")
+            Me.columnAcEInvoiceConsolidateSelfBilledInvoiceMID = MyBase.Columns("AcEInvoiceConsolidateSelfBilledInvoiceMID")
+            Me.columnFileDisplaySeq = MyBase.Columns("FileDisplaySeq")
+            Me.columnFileName = MyBase.Columns("FileName")
+            Me.columnFileDescription = MyBase.Columns("FileDescription")
+            Me.columnFileAttachment = MyBase.Columns("FileAttachment")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnAcEInvoiceConsolidateSelfBilledInvoiceFileID = New Global.System.Data.DataColumn("AcEInvoiceConsolidateSelfBilledInvoiceFileID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceConsolidateSelfBilledInvoiceFileID)
+            Me.columnAcEInvoiceConsolidateSelfBilledInvoiceMID = New Global.System.Data.DataColumn("AcEInvoiceConsolidateSelfBilledInvoiceMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcEInvoiceConsolidateSelfBilledInvoiceMID)
+            Me.columnFileDisplaySeq = New Global.System.Data.DataColumn("FileDisplaySeq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFileDisplaySeq)
+            Me.columnFileName = New Global.System.Data.DataColumn("FileName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFileName)
+            Me.columnFileDescription = New Global.System.Data.DataColumn("FileDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFileDescription)
+            Me.columnFileAttachment = New Global.System.Data.DataColumn("FileAttachment", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFileAttachment)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcEInvoiceConsolidateSelfBilledInvoiceFile", New Global.System.Data.DataColumn() {Me.columnAcEInvoiceConsolidateSelfBilledInvoiceFileID}, true))
+            Me.columnAcEInvoiceConsolidateSelfBilledInvoiceFileID.AllowDBNull = false
+            Me.columnAcEInvoiceConsolidateSelfBilledInvoiceFileID.Unique = true
+            Me.columnAcEInvoiceConsolidateSelfBilledInvoiceFileID.MaxLength = 40
+            Me.columnAcEInvoiceConsolidateSelfBilledInvoiceMID.AllowDBNull = false
+            Me.columnAcEInvoiceConsolidateSelfBilledInvoiceMID.MaxLength = 20
+            Me.columnFileDisplaySeq.AllowDBNull = false
+            Me.columnFileName.AllowDBNull = false
+            Me.columnFileName.MaxLength = 100
+            Me.columnFileDescription.AllowDBNull = false
+            Me.columnFileDescription.MaxLength = 100
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            Me.columnStamp.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewAcEInvoiceConsolidateSelfBilledInvoiceFileRow() As AcEInvoiceConsolidateSelfBilledInvoiceFileRow
+            Return CType(Me.NewRow,AcEInvoiceConsolidateSelfBilledInvoiceFileRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New AcEInvoiceConsolidateSelfBilledInvoiceFileRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(AcEInvoiceConsolidateSelfBilledInvoiceFileRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.AcEInvoiceConsolidateSelfBilledInvoiceFileRowChangedEvent) Is Nothing) Then
+                RaiseEvent AcEInvoiceConsolidateSelfBilledInvoiceFileRowChanged(Me, New AcEInvoiceConsolidateSelfBilledInvoiceFileRowChangeEvent(CType(e.Row,AcEInvoiceConsolidateSelfBilledInvoiceFileRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.AcEInvoiceConsolidateSelfBilledInvoiceFileRowChangingEvent) Is Nothing) Then
+                RaiseEvent AcEInvoiceConsolidateSelfBilledInvoiceFileRowChanging(Me, New AcEInvoiceConsolidateSelfBilledInvoiceFileRowChangeEvent(CType(e.Row,AcEInvoiceConsolidateSelfBilledInvoiceFileRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.AcEInvoiceConsolidateSelfBilledInvoiceFileRowDeletedEvent) Is Nothing) Then
+                RaiseEvent AcEInvoiceConsolidateSelfBilledInvoiceFileRowDeleted(Me, New AcEInvoiceConsolidateSelfBilledInvoiceFileRowChangeEvent(CType(e.Row,AcEInvoiceConsolidateSelfBilledInvoiceFileRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.AcEInvoiceConsolidateSelfBilledInvoiceFileRowDeletingEvent) Is Nothing) Then
+                RaiseEvent AcEInvoiceConsolidateSelfBilledInvoiceFileRowDeleting(Me, New AcEInvoiceConsolidateSelfBilledInvoiceFileRowChangeEvent(CType(e.Row,AcEInvoiceConsolidateSelfBilledInvoiceFileRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveAcEInvoiceConsolidateSelfBilledInvoiceFileRow(ByVal row As AcEInvoiceConsolidateSelfBilledInvoiceFileRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ims25410AcEInvoiceConsolidateSelfBilledInvoiceMDM = New ims25410AcEInvoiceConsolidateSelfBilledInvoiceMDM()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "AcEInvoiceConsolidateSelfBilledInvoiceFileDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+End Class

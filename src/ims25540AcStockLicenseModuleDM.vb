@@ -1,0 +1,2 @@
+Partial Class ims25540AcStockLicenseModuleDM
+End Class

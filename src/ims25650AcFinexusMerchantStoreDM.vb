@@ -1,0 +1,2 @@
+Partial Public Class ims25650AcFinexusMerchantStoreDM
+End Class

@@ -1,0 +1,681 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("ims25660AcApprovalSupGoodsReceiveNoteMDM"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class ims25660AcApprovalSupGoodsReceiveNoteMDM
+    Inherits Global.System.Data.DataSet
+    
+    Private tableAcApprovalSupGoodsReceiveNoteD As AcApprovalSupGoodsReceiveNoteDDataTable
+    
+    Private tableAcApprovalSupGoodsReceiveNoteFile As AcApprovalSupGoodsReceiveNoteFileDataTable
+    
+    Private tableAcApprovalSupGoodsReceiveNoteM As AcApprovalSupGoodsReceiveNoteMDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("AcApprovalSupGoodsReceiveNoteD")) Is Nothing) Then
+                MyBase.Tables.Add(New AcApprovalSupGoodsReceiveNoteDDataTable(ds.Tables("AcApprovalSupGoodsReceiveNoteD")))
+            End If
+            If (Not (ds.Tables("AcApprovalSupGoodsReceiveNoteFile")) Is Nothing) Then
+                MyBase.Tables.Add(New AcApprovalSupGoodsReceiveNoteFileDataTable(ds.Tables("AcApprovalSupGoodsReceiveNoteFile")))
+            End If
+            If (Not (ds.Tables("AcApprovalSupGoodsReceiveNoteM")) Is Nothing) Then
+                MyBase.Tables.Add(New AcApprovalSupGoodsReceiveNoteMDataTable(ds.Tables("AcApprovalSupGoodsReceiveNoteM")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcApprovalSupGoodsReceiveNoteD() As AcApprovalSupGoodsReceiveNoteDDataTable
+        Get
+            Return Me.tableAcApprovalSupGoodsReceiveNoteD
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcApprovalSupGoodsReceiveNoteFile() As AcApprovalSupGoodsReceiveNoteFileDataTable
+        Get
+            Return Me.tableAcApprovalSupGoodsReceiveNoteFile
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcApprovalSupGoodsReceiveNoteM() As AcApprovalSupGoodsReceiveNoteMDataTable
+        Get
+            Return Me.tableAcApprovalSupGoodsReceiveNoteM
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As ims25660AcApprovalSupGoodsReceiveNoteMDM = CType(MyBase.Clone,ims25660AcApprovalSupGoodsReceiveNoteMDM)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("AcApprovalSupGoodsReceiveNoteD")) Is Nothing) Then
+                MyBase.Tables.Add(New AcApprovalSupGoodsReceiveNoteDDataTable(ds.Tables("AcApprovalSupGoodsReceiveNoteD")))
+            End If
+            If (Not (ds.Tables("AcApprovalSupGoodsReceiveNoteFile")) Is Nothing) Then
+                MyBase.Tables.Add(New AcApprovalSupGoodsReceiveNoteFileDataTable(ds.Tables("AcApprovalSupGoodsReceiveNoteFile")))
+            End If
+            If (Not (ds.Tables("AcApprovalSupGoodsReceiveNoteM")) Is Nothing) Then
+                MyBase.Tables.Add(New AcApprovalSupGoodsReceiveNoteMDataTable(ds.Tables("AcApprovalSupGoodsReceiveNoteM")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableAcApprovalSupGoodsReceiveNoteD = CType(MyBase.Tables("AcApprovalSupGoodsReceiveNoteD"),AcApprovalSupGoodsReceiveNoteDDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcApprovalSupGoodsReceiveNoteD) Is Nothing) Then
+                Me.tableAcApprovalSupGoodsReceiveNoteD.InitVars
+            End If
+        End If
+        Me.tableAcApprovalSupGoodsReceiveNoteFile = CType(MyBase.Tables("AcApprovalSupGoodsReceiveNoteFile"),AcApprovalSupGoodsReceiveNoteFileDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcApprovalSupGoodsReceiveNoteFile) Is Nothing) Then
+                Me.tableAcApprovalSupGoodsReceiveNoteFile.InitVars
+            End If
+        End If
+        Me.tableAcApprovalSupGoodsReceiveNoteM = CType(MyBase.Tables("AcApprovalSupGoodsReceiveNoteM"),AcApprovalSupGoodsReceiveNoteMDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcApprovalSupGoodsReceiveNoteM) Is Nothing) Then
+                Me.tableAcApprovalSupGoodsReceiveNoteM.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "ims25660AcApprovalSupGoodsReceiveNoteMDM"
+        Me.Prefix = ""
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableAcApprovalSupGoodsReceiveNoteD = New AcApprovalSupGoodsReceiveNoteDDataTable()
+        MyBase.Tables.Add(Me.tableAcApprovalSupGoodsReceiveNoteD)
+        Me.tableAcApprovalSupGoodsReceiveNoteFile = New AcApprovalSupGoodsReceiveNoteFileDataTable()
+        MyBase.Tables.Add(Me.tableAcApprovalSupGoodsReceiveNoteFile)
+        Me.tableAcApprovalSupGoodsReceiveNoteM = New AcApprovalSupGoodsReceiveNoteMDataTable()
+        MyBase.Tables.Add(Me.tableAcApprovalSupGoodsReceiveNoteM)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcApprovalSupGoodsReceiveNoteD() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcApprovalSupGoodsReceiveNoteFile() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcApprovalSupGoodsReceiveNoteM() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As ims25660AcApprovalSupGoodsReceiveNoteMDM = New ims25660AcApprovalSupGoodsReceiveNoteMDM()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcApprovalSupGoodsReceiveNoteDDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcApprovalSupGoodsReceiveNoteDRow)
+        
+        Private columnAcApprovalSupGoodsReceiveNoteDID As Global.System.Data.DataColumn
+        
+        Private columnAcApprovalSupGoodsReceiveNoteMID As Global.System.Data.DataColumn
+        
+        Private columnItemNo As Global.System.Data.DataColumn
+        
+        Private columnItemDisplaySeq As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnAcStockID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMID As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPrice As Global.System.Data.DataColumn
+        
+        Private columnItemQuantity As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountType As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnItemTaxInput As Global.System.Data.DataColumn
+        
+        Private columnItemTaxAmount As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnItemCurrencyRate As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTaxAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnItemRemark1 As Global.System.Data.DataColumn
+        
+        Private columnItemRemark2 As Global.System.Data.DataColumn
+        
+        Private columnMatchIsActive As Global.System.Data.DataColumn
+        
+        Private columnMatchType As Global.System.Data.DataColumn
+        
+        Private columnMatchDocumentNo As Global.System.Data.DataColumn
+        
+        Private columnMatchItemNo As Global.System.Data.DataColumn
+        
+        Private columnSupplierSKU As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnAcLocationID As Global.System.Data.DataColumn
+        
+        Private columnAcTaxID As Global.System.Data.DataColumn
+        
+        Private columnItemIsGSTInclusive As Global.System.Data.DataColumn
+        
+        Private columnItemIsCapitalGoods As Global.System.Data.DataColumn
+        
+        Private columnItemGSTPercent As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPriceInput As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotalWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotalWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmountWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotalWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotalWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmountWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnAccountNoItem As Global.System.Data.DataColumn
+        
+        Private columnAccountNoGST As Global.System.Data.DataColumn
+        
+        Private columnAcAccountDepartmentID As Global.System.Data.DataColumn
+        
+        Private columnAcAccountJobID As Global.System.Data.DataColumn
+        
+        Private columnAcTariffID As Global.System.Data.DataColumn
+        
+        Private columnStockBarcode As Global.System.Data.DataColumn
+        
+        Private columnItemRemark3 As Global.System.Data.DataColumn
+        
+        Private columnRequestItemUnitPrice As Global.System.Data.DataColumn
+        
+        Private columnRequestItemQuantity As Global.System.Data.DataColumn
+        
+        Private columnRequestItemGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnRequestItemDiscountType As Global.System.Data.DataColumn
+        
+        Private columnRequestItemDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnRequestItemTaxInput As Global.System.Data.DataColumn
+        
+        Private columnRequestItemTaxAmount As Global.System.Data.DataColumn
+        
+        Private columnRequestItemTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalTaxAmount As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnRequestItemIsGSTInclusive As Global.System.Data.DataColumn
+        
+        Private columnRequestItemGSTPercent As Global.System.Data.DataColumn
+        
+        Private columnRequestItemUnitPriceInput As Global.System.Data.DataColumn
+        
+        Private columnRequestItemUnitPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemUnitPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemGrossTotalWithGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemGrossTotalWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemDiscountAmountWithGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalGSTAmount As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalGrossTotalWithGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalGrossTotalWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalDiscountAmountWithGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalDiscountAmountWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalTotalPriceWithGST As Global.System.Data.DataColumn
+        
+        Private columnRequestItemLocalTotalPriceWithoutGST As Global.System.Data.DataColumn
+        
+        Private columnItemApprovalStatus As Global.System.Data.DataColumn
+        
+        Private columnItemApprovalPerformedBy As Global.System.Data.DataColumn
+        
+        Private columnItemApprovalPerformedDate As Global.System.Data.DataColumn
+        
+        Private columnItemApprovalRemark As Global.System.Data.DataColumn
+        
+        Private columnStockDescription1 As Global.System.Data.DataColumn
+        
+        Private columnStockDescription2 As Global.System.Data.DataColumn
+        
+        Private columnStockUOMRate As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandID As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryID As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupID As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorID As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3ID As Global.System.Data.DataColumn
+        
+        Private columnStockArticleNo As Global.System.Data.DataColumn
+        
+        Private columnStockISBN As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMIDBaseID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDescBase As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3Desc As Global.System.Data.DataColumn
+        
+        Private columnStockIsSerialNumber As Global.System.Data.DataColumn
+        
+        Private columnAccountDescItem As Global.System.Data.DataColumn
+        
+        Private columnAccountDescGST As Global.System.Data.DataColumn
+        
+        Private columnAcLocationDesc As Global.System.Data.DataColumn
+        
+        Private columnAcAccountJobDesc As Global.System.Data.DataColumn
+        
+        Private columnAcAccountDepartmentDesc As Global.System.Data.DataColumn
+        
+        Private columnTaxType As Global.System.Data.DataColumn
+        
+        Private columnSupplierSKURemark As Global.System.Data.DataColumn
+        
+        Private columnStockIsBatchControl As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMID_Sell As Global.System.Data.DataColumn
+        
+        Private columnStockUOMRate_Sell As Global.System.Data.DataColumn
+        
+        Private columnStockUOMRate_Cost_To_Sell As Global.System.Data.DataColumn
+        
+        Private columnItemQuantity_Cost As Global.System.Data.DataColumn
+        
+        Private columnItemQuantity_Sell As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPrice_Sell As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotal_Cost As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotal_Sell As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithoutGST_Cost As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPriceWithoutGST_Sell As Global.System.Data.DataColumn
+        
+        Private columnItemGrossProfitAmount As Global.System.Data.DataColumn
+        
+        Private columnItemGrossProfitPercent As Global.System.Data.DataColumn
+        
+        Private columnItemSalesTrend_Quantity_1Month As Global.System.Data.DataColumn
+        
+        Private columnItemSalesTrend_Quantity_3Month As Global.System.Data.DataColumn
+        
+        Private columnItemSalesTrend_Quantity_6Month As Global.System.Data.DataColumn
+        
+        Private columnItemSalesTrend_Quantity_12Month As Global.System.Data.DataColumn
+        
+        Private columnItemSalesTrend_Quantity_1Month_Avg As Global.System.Data.DataColumn
+        
+        Private columnItemSalesTrend_Quantity_3Month_Avg As Global.System.Data.DataColumn
+        
+        Private columnItemSalesTrend_Quantity_6Month_Avg As Global.System.Data.DataColumn
+        
+        Private columnItemSalesTrend_Quantity_12Month_Avg As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcApprovalSupGoodsReceiveNoteD"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcApprovalSupGoodsReceiveNoteDRowChanging As AcApprovalSupGoodsReceiveNoteDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcApprovalSupGoodsReceiveNoteDRowChanged As AcApprovalSupGoodsReceiveNoteDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcApprovalSupGoodsReceiveNoteDRowDeleting As AcApprovalSupGoodsReceiveNoteDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcApprovalSupGoodsReceiveNoteDRowDeleted As AcApprovalSupGoodsReceiveNoteDRowChangeEventHandler
+        
+    End Class
+    
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class ims25710AcEmailOAuthClientDM
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class ims25730AcPOSOrderStatusDM
+    Partial Class AcPOSOrderStatusDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,2 @@
+Partial Public Class ims25740AcUserEmailSettingDM
+End Class

@@ -1,0 +1,571 @@
+Partial Public Class ims25750AcSemiAutoReplenish
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class AcSupPurchaseOrderMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of AcSupPurchaseOrderMRow)
+        
+        ''' <summary>
+        ''' Builds the schema of the purchase order header table: every column and its type, the
+        ''' primary key, and per-column null, length, caption and default rules. DebuggerNonUserCode
+        ''' makes the debugger step over this method. The GeneratedCode attribute marks it as typed
+        ''' DataSet generator output, so schema edits made only here can be lost when the DataSet is
+        ''' regenerated from its schema.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            ' Columns are added in this exact order, and each column's ordinal follows it.
+            ' ItemArray values line up with that order, so add new columns at the end rather than
+            ' in between. Data adapter fills and XML reads match on the column name string, so
+            ' renaming a column breaks them even if the field name stays. MappingType.Element
+            ' writes each column as an XML child element when the DataSet is saved or loaded as
+            ' XML.
+            Me.columnAcSupPurchaseOrderMID = New Global.System.Data.DataColumn("AcSupPurchaseOrderMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSupPurchaseOrderMID)
+            Me.columnAcSupplierID = New Global.System.Data.DataColumn("AcSupplierID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSupplierID)
+            Me.columnAcLocationID = New Global.System.Data.DataColumn("AcLocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationID)
+            Me.columnDocumentDate = New Global.System.Data.DataColumn("DocumentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDate)
+            Me.columnDeliveryDate = New Global.System.Data.DataColumn("DeliveryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDeliveryDate)
+            Me.columnAcTermID = New Global.System.Data.DataColumn("AcTermID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTermID)
+            ' Money columns use Decimal, so totals keep exact decimal cents with no binary
+            ' rounding.
+            Me.columnDocumentItemGrossTotal = New Global.System.Data.DataColumn("DocumentItemGrossTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemGrossTotal)
+            Me.columnDocumentItemDiscountTotal = New Global.System.Data.DataColumn("DocumentItemDiscountTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemDiscountTotal)
+            Me.columnDocumentItemTaxTotal = New Global.System.Data.DataColumn("DocumentItemTaxTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTaxTotal)
+            Me.columnDocumentItemTotalPrice = New Global.System.Data.DataColumn("DocumentItemTotalPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTotalPrice)
+            Me.columnDocumentDiscountType = New Global.System.Data.DataColumn("DocumentDiscountType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDiscountType)
+            Me.columnDocumentDiscountAmount = New Global.System.Data.DataColumn("DocumentDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDiscountAmount)
+            Me.columnDocumentNetAmount = New Global.System.Data.DataColumn("DocumentNetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentNetAmount)
+            Me.columnDocumentCentBalance = New Global.System.Data.DataColumn("DocumentCentBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentCentBalance)
+            Me.columnDocumentFinalAmount = New Global.System.Data.DataColumn("DocumentFinalAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentFinalAmount)
+            Me.columnAcCurrencyID = New Global.System.Data.DataColumn("AcCurrencyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCurrencyID)
+            Me.columnCurrencyRate = New Global.System.Data.DataColumn("CurrencyRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrencyRate)
+            Me.columnDocumentLocalItemTaxTotal = New Global.System.Data.DataColumn("DocumentLocalItemTaxTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemTaxTotal)
+            Me.columnDocumentLocalItemTotalPrice = New Global.System.Data.DataColumn("DocumentLocalItemTotalPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemTotalPrice)
+            Me.columnDocumentLocalDiscountAmount = New Global.System.Data.DataColumn("DocumentLocalDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalDiscountAmount)
+            Me.columnDocumentLocalNetAmount = New Global.System.Data.DataColumn("DocumentLocalNetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalNetAmount)
+            Me.columnDocumentLocalCentBalance = New Global.System.Data.DataColumn("DocumentLocalCentBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalCentBalance)
+            Me.columnDocumentLocalFinalAmount = New Global.System.Data.DataColumn("DocumentLocalFinalAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalFinalAmount)
+            Me.columnRefDocumentNo = New Global.System.Data.DataColumn("RefDocumentNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefDocumentNo)
+            Me.columnDocumentRemark = New Global.System.Data.DataColumn("DocumentRemark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentRemark)
+            Me.columnExtraRemark1 = New Global.System.Data.DataColumn("ExtraRemark1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark1)
+            Me.columnExtraRemark2 = New Global.System.Data.DataColumn("ExtraRemark2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark2)
+            Me.columnExtraRemark3 = New Global.System.Data.DataColumn("ExtraRemark3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark3)
+            Me.columnExtraRemark4 = New Global.System.Data.DataColumn("ExtraRemark4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark4)
+            Me.columnDocumentNote = New Global.System.Data.DataColumn("DocumentNote", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentNote)
+            Me.columnIsCancel = New Global.System.Data.DataColumn("IsCancel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsCancel)
+            Me.columnShipToShipVia = New Global.System.Data.DataColumn("ShipToShipVia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToShipVia)
+            Me.columnShipToAddress1 = New Global.System.Data.DataColumn("ShipToAddress1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress1)
+            Me.columnShipToAddress2 = New Global.System.Data.DataColumn("ShipToAddress2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress2)
+            Me.columnShipToAddress3 = New Global.System.Data.DataColumn("ShipToAddress3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress3)
+            Me.columnShipToAddress4 = New Global.System.Data.DataColumn("ShipToAddress4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAddress4)
+            Me.columnShipToPhone1 = New Global.System.Data.DataColumn("ShipToPhone1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToPhone1)
+            Me.columnShipToPhone2 = New Global.System.Data.DataColumn("ShipToPhone2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToPhone2)
+            Me.columnShipToFax = New Global.System.Data.DataColumn("ShipToFax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToFax)
+            Me.columnShipToContact1 = New Global.System.Data.DataColumn("ShipToContact1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToContact1)
+            Me.columnShipToContact2 = New Global.System.Data.DataColumn("ShipToContact2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToContact2)
+            Me.columnShipToAttention = New Global.System.Data.DataColumn("ShipToAttention", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShipToAttention)
+            Me.columnImportDeclarationNumber = New Global.System.Data.DataColumn("ImportDeclarationNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImportDeclarationNumber)
+            Me.columnCreateBy = New Global.System.Data.DataColumn("CreateBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateBy)
+            Me.columnCreateDate = New Global.System.Data.DataColumn("CreateDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCreateDate)
+            Me.columnEditBy = New Global.System.Data.DataColumn("EditBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditBy)
+            Me.columnEditDate = New Global.System.Data.DataColumn("EditDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEditDate)
+            Me.columnStamp = New Global.System.Data.DataColumn("Stamp", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStamp)
+            Me.columnAcSupplierName = New Global.System.Data.DataColumn("AcSupplierName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSupplierName)
+            Me.columnAcTermDesc = New Global.System.Data.DataColumn("AcTermDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTermDesc)
+            Me.columnAcLocationDesc = New Global.System.Data.DataColumn("AcLocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationDesc)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcCompanyName = New Global.System.Data.DataColumn("AcCompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyName)
+            Me.columnIsOutstanding = New Global.System.Data.DataColumn("IsOutstanding", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsOutstanding)
+            Me.columnIsEnableGST = New Global.System.Data.DataColumn("IsEnableGST", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableGST)
+            Me.columnDocumentItemGrossTotalWithGST = New Global.System.Data.DataColumn("DocumentItemGrossTotalWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemGrossTotalWithGST)
+            Me.columnDocumentItemGrossTotalWithoutGST = New Global.System.Data.DataColumn("DocumentItemGrossTotalWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemGrossTotalWithoutGST)
+            Me.columnDocumentItemDiscountAmountWithGST = New Global.System.Data.DataColumn("DocumentItemDiscountAmountWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemDiscountAmountWithGST)
+            Me.columnDocumentItemDiscountAmountWithoutGST = New Global.System.Data.DataColumn("DocumentItemDiscountAmountWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemDiscountAmountWithoutGST)
+            Me.columnDocumentItemTotalPriceWithGST = New Global.System.Data.DataColumn("DocumentItemTotalPriceWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTotalPriceWithGST)
+            Me.columnDocumentItemTotalPriceWithoutGST = New Global.System.Data.DataColumn("DocumentItemTotalPriceWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTotalPriceWithoutGST)
+            Me.columnDocumentItemGSTAmount = New Global.System.Data.DataColumn("DocumentItemGSTAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemGSTAmount)
+            Me.columnDocumentItemLocalGSTAmount = New Global.System.Data.DataColumn("DocumentItemLocalGSTAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemLocalGSTAmount)
+            Me.columnDocumentLocalItemGrossTotal = New Global.System.Data.DataColumn("DocumentLocalItemGrossTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemGrossTotal)
+            Me.columnDocumentLocalItemGrossTotalWithGST = New Global.System.Data.DataColumn("DocumentLocalItemGrossTotalWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemGrossTotalWithGST)
+            Me.columnDocumentLocalItemGrossTotalWithoutGST = New Global.System.Data.DataColumn("DocumentLocalItemGrossTotalWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemGrossTotalWithoutGST)
+            Me.columnDocumentLocalItemDiscountTotalWithGST = New Global.System.Data.DataColumn("DocumentLocalItemDiscountTotalWithGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemDiscountTotalWithGST)
+            Me.columnDocumentLocalItemDiscountTotalWithoutGST = New Global.System.Data.DataColumn("DocumentLocalItemDiscountTotalWithoutGST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemDiscountTotalWithoutGST)
+            Me.columnAccountNoTrade = New Global.System.Data.DataColumn("AccountNoTrade", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoTrade)
+            Me.columnAccountNoDiscount = New Global.System.Data.DataColumn("AccountNoDiscount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoDiscount)
+            Me.columnAccountNoTax = New Global.System.Data.DataColumn("AccountNoTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNoTax)
+            Me.columnAccountDescTrade = New Global.System.Data.DataColumn("AccountDescTrade", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescTrade)
+            Me.columnAccountDescTax = New Global.System.Data.DataColumn("AccountDescTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescTax)
+            Me.columnAccountDescDiscount = New Global.System.Data.DataColumn("AccountDescDiscount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountDescDiscount)
+            Me.columnAcAccountJobID = New Global.System.Data.DataColumn("AcAccountJobID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountJobID)
+            Me.columnAcAccountDepartmentID = New Global.System.Data.DataColumn("AcAccountDepartmentID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountDepartmentID)
+            Me.columnAcAccountJobDesc = New Global.System.Data.DataColumn("AcAccountJobDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountJobDesc)
+            Me.columnAcAccountDepartmentDesc = New Global.System.Data.DataColumn("AcAccountDepartmentDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcAccountDepartmentDesc)
+            Me.columnAcPurchaseGroupMID = New Global.System.Data.DataColumn("AcPurchaseGroupMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcPurchaseGroupMID)
+            Me.columnIsConsignmentINStockOnly = New Global.System.Data.DataColumn("IsConsignmentINStockOnly", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsConsignmentINStockOnly)
+            Me.columnSSTExemptionCertNumber = New Global.System.Data.DataColumn("SSTExemptionCertNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSSTExemptionCertNumber)
+            Me.columnIsEnableSLT = New Global.System.Data.DataColumn("IsEnableSLT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableSLT)
+            Me.columnIsEnableSVT = New Global.System.Data.DataColumn("IsEnableSVT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsEnableSVT)
+            Me.columnIsAllowExceedCreditLimit = New Global.System.Data.DataColumn("IsAllowExceedCreditLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsAllowExceedCreditLimit)
+            Me.columnIsAllowExceedCreditTerm = New Global.System.Data.DataColumn("IsAllowExceedCreditTerm", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsAllowExceedCreditTerm)
+            Me.columnLocalCreditLimit = New Global.System.Data.DataColumn("LocalCreditLimit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocalCreditLimit)
+            Me.columnLocalBalanceAmount = New Global.System.Data.DataColumn("LocalBalanceAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLocalBalanceAmount)
+            Me.columnLongestOutstandingDate = New Global.System.Data.DataColumn("LongestOutstandingDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLongestOutstandingDate)
+            ' Lookups and fills must use this column name exactly as written. Its stem differs
+            ' from the LongestOutstandingDate column above, so a source column spelled like that
+            ' one needs an explicit mapping to land here.
+            Me.columnLongestOustandingDays = New Global.System.Data.DataColumn("LongestOustandingDays", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLongestOustandingDays)
+            Me.columnIsExceedCreditTerm = New Global.System.Data.DataColumn("IsExceedCreditTerm", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsExceedCreditTerm)
+            Me.columnIsExceedCreditLimit = New Global.System.Data.DataColumn("IsExceedCreditLimit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsExceedCreditLimit)
+            Me.columnTermDays = New Global.System.Data.DataColumn("TermDays", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTermDays)
+            Me.columnApprovalStatus = New Global.System.Data.DataColumn("ApprovalStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnApprovalStatus)
+            Me.columnApprovalAcUserID = New Global.System.Data.DataColumn("ApprovalAcUserID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnApprovalAcUserID)
+            Me.columnApprovalAcUserName = New Global.System.Data.DataColumn("ApprovalAcUserName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnApprovalAcUserName)
+            Me.columnApprovalRemark = New Global.System.Data.DataColumn("ApprovalRemark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnApprovalRemark)
+            ' ApprovalDate and ApprovalDateTime are both Date columns. Any split between a
+            ' date-only value and one with a time of day comes from whoever fills them, not from
+            ' the column type.
+            Me.columnApprovalDate = New Global.System.Data.DataColumn("ApprovalDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnApprovalDate)
+            Me.columnApprovalDateTime = New Global.System.Data.DataColumn("ApprovalDateTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnApprovalDateTime)
+            Me.columnAcSupApprovalID = New Global.System.Data.DataColumn("AcSupApprovalID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSupApprovalID)
+            Me.columnAcShippingMethodID = New Global.System.Data.DataColumn("AcShippingMethodID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShippingMethodID)
+            Me.columnAcShippingMethodDesc = New Global.System.Data.DataColumn("AcShippingMethodDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcShippingMethodDesc)
+            Me.columnDocumentImportFileName = New Global.System.Data.DataColumn("DocumentImportFileName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentImportFileName)
+            Me.columnAcStockDepartmentID = New Global.System.Data.DataColumn("AcStockDepartmentID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcStockDepartmentID)
+            Me.columnIsOutstandingGoodsReceiveRecord = New Global.System.Data.DataColumn("IsOutstandingGoodsReceiveRecord", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsOutstandingGoodsReceiveRecord)
+            Me.columnPurchaseOrderExpiryDate = New Global.System.Data.DataColumn("PurchaseOrderExpiryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseOrderExpiryDate)
+            Me.columnDocumentItemTotalPriceWithoutGST_Cost = New Global.System.Data.DataColumn("DocumentItemTotalPriceWithoutGST_Cost", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTotalPriceWithoutGST_Cost)
+            Me.columnDocumentItemTotalPriceWithoutGST_Sell = New Global.System.Data.DataColumn("DocumentItemTotalPriceWithoutGST_Sell", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTotalPriceWithoutGST_Sell)
+            Me.columnDocumentGrossProfitAmount = New Global.System.Data.DataColumn("DocumentGrossProfitAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentGrossProfitAmount)
+            Me.columnDocumentGrossProfitPercent = New Global.System.Data.DataColumn("DocumentGrossProfitPercent", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentGrossProfitPercent)
+            ' This constraint is added only after the ID column is in Columns, because a
+            ' UniqueConstraint over a column not yet in this table is rejected. Passing True makes
+            ' it the table's primary key. That is what lets Rows.Find look up a purchase order by
+            ' document number. It also means a second row with the same number raises
+            ' ConstraintException while constraints are enforced.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_AcSupPurchaseOrderM", New Global.System.Data.DataColumn() {Me.columnAcSupPurchaseOrderMID}, true))
+            ' This restates at column level what the primary key already requires: the document
+            ' number can be neither DBNull nor duplicated.
+            Me.columnAcSupPurchaseOrderMID.AllowDBNull = false
+            Me.columnAcSupPurchaseOrderMID.Unique = true
+            ' Document numbers are at most 20 characters long.
+            Me.columnAcSupPurchaseOrderMID.Caption = "Document Number"
+            Me.columnAcSupPurchaseOrderMID.MaxLength = 20
+            ' From here on, a column with AllowDBNull false and no DefaultValue holds DBNull in a
+            ' row from NewRow. Rows.Add rejects that row with NoNullAllowedException until a value
+            ' is assigned. An empty string satisfies this rule for string columns, but DBNull does
+            ' not.
+            Me.columnAcSupplierID.AllowDBNull = false
+            Me.columnAcSupplierID.Caption = "Supplier ID"
+            ' MaxLength counts characters and is only allowed on String columns. Assigning a
+            ' longer string throws ArgumentException. For example, a 20-character supplier ID is
+            ' accepted and a 21-character one is refused.
+            Me.columnAcSupplierID.MaxLength = 20
+            Me.columnAcLocationID.AllowDBNull = false
+            Me.columnAcLocationID.Caption = "Location ID"
+            Me.columnAcLocationID.MaxLength = 20
+            ' The document and delivery dates are both required with no default. A row needs both
+            ' dates before it can be added.
+            Me.columnDocumentDate.AllowDBNull = false
+            Me.columnDocumentDate.Caption = "Document Date"
+            Me.columnDeliveryDate.AllowDBNull = false
+            Me.columnDeliveryDate.Caption = "Delivery Date"
+            Me.columnAcTermID.AllowDBNull = false
+            Me.columnAcTermID.Caption = "Term ID"
+            Me.columnAcTermID.MaxLength = 20
+            Me.columnDocumentItemGrossTotal.AllowDBNull = false
+            Me.columnDocumentItemGrossTotal.Caption = "Item Gross Total"
+            Me.columnDocumentItemDiscountTotal.AllowDBNull = false
+            Me.columnDocumentItemDiscountTotal.Caption = "Item Discount Total"
+            Me.columnDocumentItemTaxTotal.AllowDBNull = false
+            Me.columnDocumentItemTaxTotal.Caption = "Item Tax Total"
+            Me.columnDocumentItemTotalPrice.AllowDBNull = false
+            Me.columnDocumentItemTotalPrice.Caption = "Item Total Price"
+            ' The discount type is nullable and has no default. The discount amount below is
+            ' required.
+            Me.columnDocumentDiscountType.Caption = "Discount"
+            Me.columnDocumentDiscountType.MaxLength = 20
+            Me.columnDocumentDiscountAmount.AllowDBNull = false
+            Me.columnDocumentDiscountAmount.Caption = "Discount Amount"
+            Me.columnDocumentNetAmount.AllowDBNull = false
+            Me.columnDocumentNetAmount.Caption = "Net Amount"
+            ' The cent balance is required with no default, so zero has to be written explicitly
+            ' when there is no balance.
+            Me.columnDocumentCentBalance.AllowDBNull = false
+            Me.columnDocumentCentBalance.Caption = "Cent Balance"
+            Me.columnDocumentFinalAmount.AllowDBNull = false
+            Me.columnDocumentFinalAmount.Caption = "Final Amount"
+            Me.columnAcCurrencyID.AllowDBNull = false
+            Me.columnAcCurrencyID.Caption = "Currency ID"
+            ' Currency IDs are capped at 5 characters, well below the 20 used by the other IDs. A
+            ' 6-character code is rejected on assignment.
+            Me.columnAcCurrencyID.MaxLength = 5
+            ' The rate is required and has no default, so a new row can't be added until a rate is
+            ' given.
+            Me.columnCurrencyRate.AllowDBNull = false
+            Me.columnCurrencyRate.Caption = "Currency Rate"
+            ' This local tax total accepts DBNull while the neighbouring local totals are
+            ' required. Sums that include it have to treat DBNull separately.
+            Me.columnDocumentLocalItemTaxTotal.Caption = "Loca Item Total Tax"
+            Me.columnDocumentLocalItemTotalPrice.AllowDBNull = false
+            Me.columnDocumentLocalItemTotalPrice.Caption = "Local Item Total Price"
+            Me.columnDocumentLocalDiscountAmount.AllowDBNull = false
+            Me.columnDocumentLocalDiscountAmount.Caption = "Local Discount Amount"
+            Me.columnDocumentLocalNetAmount.AllowDBNull = false
+            Me.columnDocumentLocalNetAmount.Caption = "Local Net Amount"
+            Me.columnDocumentLocalCentBalance.AllowDBNull = false
+            Me.columnDocumentLocalCentBalance.Caption = "Local Cent Balance"
+            Me.columnDocumentLocalFinalAmount.AllowDBNull = false
+            Me.columnDocumentLocalFinalAmount.Caption = "Local Final Amount"
+            Me.columnRefDocumentNo.Caption = "Reference"
+            Me.columnRefDocumentNo.MaxLength = 20
+            Me.columnDocumentRemark.Caption = "Remark"
+            Me.columnDocumentRemark.MaxLength = 100
+            Me.columnExtraRemark1.Caption = "Extra Remark 1"
+            Me.columnExtraRemark1.MaxLength = 100
+            Me.columnExtraRemark2.Caption = "Extra Remark 2"
+            Me.columnExtraRemark2.MaxLength = 100
+            Me.columnExtraRemark3.Caption = "Extra Remark 3"
+            Me.columnExtraRemark3.MaxLength = 100
+            Me.columnExtraRemark4.Caption = "Extra Remark 4"
+            Me.columnExtraRemark4.MaxLength = 100
+            ' DocumentNote has no MaxLength, so this column accepts text of any length.
+            Me.columnDocumentNote.Caption = "Note"
+            ' IsCancel is a required one-character flag with no default, so each new row must set
+            ' it explicitly.
+            Me.columnIsCancel.AllowDBNull = false
+            Me.columnIsCancel.Caption = "Is Cancelled"
+            Me.columnIsCancel.MaxLength = 1
+            Me.columnShipToShipVia.Caption = "Ship To Ship Via"
+            Me.columnShipToShipVia.MaxLength = 20
+            Me.columnShipToAddress1.Caption = "Ship To Address 1"
+            Me.columnShipToAddress1.MaxLength = 100
+            Me.columnShipToAddress2.Caption = "Ship To Address 2"
+            Me.columnShipToAddress2.MaxLength = 100
+            Me.columnShipToAddress3.Caption = "Ship To Address 3"
+            Me.columnShipToAddress3.MaxLength = 100
+            Me.columnShipToAddress4.Caption = "Ship To Address 4"
+            Me.columnShipToAddress4.MaxLength = 100
+            Me.columnShipToPhone1.Caption = "Ship To Phone 1"
+            Me.columnShipToPhone1.MaxLength = 100
+            Me.columnShipToPhone2.Caption = "Ship To Phone 2"
+            Me.columnShipToPhone2.MaxLength = 100
+            Me.columnShipToFax.Caption = "Ship To Fax"
+            Me.columnShipToFax.MaxLength = 100
+            Me.columnShipToContact1.Caption = "Ship To Contact 1"
+            Me.columnShipToContact1.MaxLength = 100
+            Me.columnShipToContact2.Caption = "Ship To Contact 2"
+            Me.columnShipToContact2.MaxLength = 100
+            Me.columnShipToAttention.Caption = "Ship To Attention"
+            Me.columnShipToAttention.MaxLength = 100
+            Me.columnImportDeclarationNumber.Caption = "Import Declaration Number"
+            Me.columnImportDeclarationNumber.MaxLength = 30
+            ' The audit columns CreateBy, EditBy, CreateDate and EditDate get no Caption, so their
+            ' captions read as their column names. All four accept DBNull.
+            Me.columnCreateBy.MaxLength = 20
+            Me.columnEditBy.MaxLength = 20
+            ' Stamp is a required Integer with no default, so every new row must be given a value
+            ' here or Rows.Add fails. It has no Caption, so its caption reads as its column name.
+            Me.columnStamp.AllowDBNull = false
+            ' The supplier, term and location descriptions are required alongside their IDs. A row
+            ' needs the descriptive text as well as the key before Rows.Add succeeds.
+            Me.columnAcSupplierName.AllowDBNull = false
+            Me.columnAcSupplierName.Caption = "Supplier Name"
+            Me.columnAcSupplierName.MaxLength = 100
+            Me.columnAcTermDesc.AllowDBNull = false
+            Me.columnAcTermDesc.Caption = "Term Description"
+            Me.columnAcTermDesc.MaxLength = 100
+            Me.columnAcLocationDesc.AllowDBNull = false
+            Me.columnAcLocationDesc.Caption = "Location Description"
+            Me.columnAcLocationDesc.MaxLength = 100
+            ' Company ID and company name are required on every row.
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.Caption = "Company ID"
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcCompanyName.AllowDBNull = false
+            Me.columnAcCompanyName.Caption = "Company Name"
+            Me.columnAcCompanyName.MaxLength = 100
+            Me.columnIsOutstanding.Caption = "Is Outstanding"
+            Me.columnIsOutstanding.MaxLength = 1
+            ' Each Is… flag is one character wide. IsEnableGST, IsEnableSLT and IsEnableSVT are
+            ' required with no default, so each one must be set on every new row.
+            Me.columnIsEnableGST.AllowDBNull = false
+            Me.columnIsEnableGST.Caption = "Is Enable GST"
+            Me.columnIsEnableGST.MaxLength = 1
+            ' The item totals with and without tax, foreign and local, are all required and have
+            ' no default. Zero must be written explicitly wherever there is no amount.
+            Me.columnDocumentItemGrossTotalWithGST.AllowDBNull = false
+            Me.columnDocumentItemGrossTotalWithGST.Caption = "Item Gross Total (With Tax)"
+            Me.columnDocumentItemGrossTotalWithoutGST.AllowDBNull = false
+            Me.columnDocumentItemGrossTotalWithoutGST.Caption = "Item Gross Total (Without Tax)"
+            Me.columnDocumentItemDiscountAmountWithGST.AllowDBNull = false
+            Me.columnDocumentItemDiscountAmountWithGST.Caption = "Item Discount Total (With Tax)"
+            Me.columnDocumentItemDiscountAmountWithoutGST.AllowDBNull = false
+            Me.columnDocumentItemDiscountAmountWithoutGST.Caption = "Item Discount Total (Without Tax)"
+            Me.columnDocumentItemTotalPriceWithGST.AllowDBNull = false
+            Me.columnDocumentItemTotalPriceWithGST.Caption = "Item Total Price (With Tax)"
+            Me.columnDocumentItemTotalPriceWithoutGST.AllowDBNull = false
+            Me.columnDocumentItemTotalPriceWithoutGST.Caption = "Item Total Price (Without Tax)"
+            Me.columnDocumentItemGSTAmount.AllowDBNull = false
+            Me.columnDocumentItemGSTAmount.Caption = "Total Tax Amount"
+            Me.columnDocumentItemLocalGSTAmount.AllowDBNull = false
+            Me.columnDocumentItemLocalGSTAmount.Caption = "Total Tax Amount (Local)"
+            Me.columnDocumentLocalItemGrossTotal.AllowDBNull = false
+            Me.columnDocumentLocalItemGrossTotal.Caption = "Local Item Gross Total"
+            Me.columnDocumentLocalItemGrossTotalWithGST.AllowDBNull = false
+            Me.columnDocumentLocalItemGrossTotalWithGST.Caption = "Local Item Gross Total (With Tax)"
+            Me.columnDocumentLocalItemGrossTotalWithoutGST.AllowDBNull = false
+            Me.columnDocumentLocalItemGrossTotalWithoutGST.Caption = "Local Item Gross Total (Without Tax)"
+            Me.columnDocumentLocalItemDiscountTotalWithGST.AllowDBNull = false
+            Me.columnDocumentLocalItemDiscountTotalWithGST.Caption = "Local Item Discount Total (With Tax)"
+            Me.columnDocumentLocalItemDiscountTotalWithoutGST.AllowDBNull = false
+            Me.columnDocumentLocalItemDiscountTotalWithoutGST.Caption = "Local Item Discount Total (Without Tax)"
+            ' The three account numbers and their descriptions are all required. Each number is
+            ' capped at 20 characters and each description at 100.
+            Me.columnAccountNoTrade.AllowDBNull = false
+            Me.columnAccountNoTrade.Caption = "Account Number (Trade Creditor Control)"
+            Me.columnAccountNoTrade.MaxLength = 20
+            Me.columnAccountNoDiscount.AllowDBNull = false
+            Me.columnAccountNoDiscount.Caption = "Account Number (Purchase Discount)"
+            Me.columnAccountNoDiscount.MaxLength = 20
+            Me.columnAccountNoTax.AllowDBNull = false
+            Me.columnAccountNoTax.Caption = "Account Number (Purchase Tax)"
+            Me.columnAccountNoTax.MaxLength = 20
+            Me.columnAccountDescTrade.AllowDBNull = false
+            Me.columnAccountDescTrade.Caption = "Account Description (Trade Creditor Control)"
+            Me.columnAccountDescTrade.MaxLength = 100
+            Me.columnAccountDescTax.AllowDBNull = false
+            Me.columnAccountDescTax.Caption = "Account Description (Purchase Tax)"
+            Me.columnAccountDescTax.MaxLength = 100
+            Me.columnAccountDescDiscount.AllowDBNull = false
+            Me.columnAccountDescDiscount.Caption = "Account Description (Purchase Discount)"
+            Me.columnAccountDescDiscount.MaxLength = 100
+            ' The job and department IDs and descriptions are required. An empty string meets this
+            ' rule, while DBNull does not.
+            Me.columnAcAccountJobID.AllowDBNull = false
+            Me.columnAcAccountJobID.Caption = "Account Job ID"
+            Me.columnAcAccountJobID.MaxLength = 20
+            Me.columnAcAccountDepartmentID.AllowDBNull = false
+            Me.columnAcAccountDepartmentID.Caption = "Account Department ID"
+            Me.columnAcAccountDepartmentID.MaxLength = 20
+            Me.columnAcAccountJobDesc.AllowDBNull = false
+            Me.columnAcAccountJobDesc.Caption = "Account Job Description"
+            Me.columnAcAccountJobDesc.MaxLength = 100
+            Me.columnAcAccountDepartmentDesc.AllowDBNull = false
+            Me.columnAcAccountDepartmentDesc.Caption = "Account Department Description"
+            Me.columnAcAccountDepartmentDesc.MaxLength = 100
+            ' This ID is required but has no MaxLength. Unlike the other ID columns it is not
+            ' capped at 20 characters.
+            Me.columnAcPurchaseGroupMID.AllowDBNull = false
+            Me.columnAcPurchaseGroupMID.Caption = "Purchase Group ID"
+            Me.columnIsConsignmentINStockOnly.AllowDBNull = false
+            Me.columnIsConsignmentINStockOnly.Caption = "Is Consignment IN Stock Only"
+            Me.columnIsConsignmentINStockOnly.MaxLength = 1
+            Me.columnSSTExemptionCertNumber.Caption = "SST Exemption Cert Number"
+            Me.columnSSTExemptionCertNumber.MaxLength = 30
+            Me.columnIsEnableSLT.AllowDBNull = false
+            Me.columnIsEnableSLT.Caption = "Is Enable SLT"
+            Me.columnIsEnableSLT.MaxLength = 1
+            Me.columnIsEnableSVT.AllowDBNull = false
+            Me.columnIsEnableSVT.Caption = "Is Enable SVT"
+            Me.columnIsEnableSVT.MaxLength = 1
+            Me.columnIsAllowExceedCreditLimit.Caption = "Allowed Exceed Credit Limit"
+            ' NewRow copies "Y" into this column, but the column still allows DBNull. Code reading
+            ' it must handle a null even though new rows start with "Y".
+            Me.columnIsAllowExceedCreditLimit.DefaultValue = CType("Y",String)
+            Me.columnIsAllowExceedCreditLimit.MaxLength = 1
+            Me.columnIsAllowExceedCreditTerm.Caption = "Allowed Exceed Credit Term"
+            ' This column follows the same rule as the credit limit flag: it starts at "Y" in new
+            ' rows and can still hold DBNull.
+            Me.columnIsAllowExceedCreditTerm.DefaultValue = CType("Y",String)
+            Me.columnIsAllowExceedCreditTerm.MaxLength = 1
+            Me.columnLocalCreditLimit.Caption = "Local Credit Limit"
+            ' The credit limit starts at 0 in new rows but still accepts DBNull. CType keeps each
+            ' default typed to match the column's DataType.
+            Me.columnLocalCreditLimit.DefaultValue = CType(0,Decimal)
+            Me.columnLocalBalanceAmount.Caption = "Local Outstanding Amount"
+            Me.columnLocalBalanceAmount.DefaultValue = CType(0,Decimal)
+            Me.columnLongestOutstandingDate.Caption = "Longest Outstanding Date"
+            Me.columnLongestOustandingDays.Caption = "Longest Oustanding Days"
+            ' The day count defaults to 0 while LongestOutstandingDate has no default. A new row
+            ' therefore carries 0 days next to a DBNull date.
+            Me.columnLongestOustandingDays.DefaultValue = CType(0,Integer)
+            Me.columnIsExceedCreditTerm.Caption = "Exceed Credit Term"
+            ' New rows start as not exceeding the credit term. The flag is one character wide and
+            ' may be DBNull.
+            Me.columnIsExceedCreditTerm.DefaultValue = CType("N",String)
+            Me.columnIsExceedCreditTerm.MaxLength = 1
+            Me.columnIsExceedCreditLimit.Caption = "Exceed Credit Limit"
+            Me.columnIsExceedCreditLimit.DefaultValue = CType("N",String)
+            Me.columnIsExceedCreditLimit.MaxLength = 1
+            Me.columnTermDays.Caption = "Term Days"
+            ' TermDays starts at 0 in new rows and accepts DBNull.
+            Me.columnTermDays.DefaultValue = CType(0,Integer)
+            ' ApprovalStatus is required with no default, while every other approval column may
+            ' stay DBNull. A row needs a status string even while the approver, remark and dates
+            ' are empty.
+            Me.columnApprovalStatus.AllowDBNull = false
+            Me.columnApprovalStatus.Caption = "Approval Status"
+            Me.columnApprovalStatus.MaxLength = 20
+            Me.columnApprovalAcUserID.Caption = "Approval User ID"
+            Me.columnApprovalAcUserID.MaxLength = 20
+            Me.columnApprovalAcUserName.Caption = "Approval User Name"
+            Me.columnApprovalAcUserName.MaxLength = 100
+            Me.columnApprovalRemark.Caption = "Approval Remark"
+            Me.columnApprovalRemark.MaxLength = 100
+            Me.columnApprovalDate.Caption = "Approval Date"
+            Me.columnApprovalDateTime.Caption = "Approval Date Time"
+            Me.columnAcSupApprovalID.Caption = "Approval Record ID"
+            ' The approval record ID allows 40 characters, twice the width of the other IDs.
+            Me.columnAcSupApprovalID.MaxLength = 40
+            Me.columnAcShippingMethodID.Caption = "Shipping Method ID"
+            Me.columnAcShippingMethodID.MaxLength = 20
+            Me.columnAcShippingMethodDesc.Caption = "Shipping Method Description"
+            Me.columnAcShippingMethodDesc.MaxLength = 100
+            Me.columnDocumentImportFileName.Caption = "Document Import File Name"
+            ' Up to 256 characters are allowed for the import file name. A longer value is refused
+            ' on assignment.
+            Me.columnDocumentImportFileName.MaxLength = 256
+            ' Stock department IDs allow 100 characters, not the 20 used by the account department
+            ' ID above.
+            Me.columnAcStockDepartmentID.AllowDBNull = false
+            Me.columnAcStockDepartmentID.Caption = "Stock Department ID"
+            Me.columnAcStockDepartmentID.MaxLength = 100
+            ' This flag is required but defaults to "Y", so rows from NewRow already meet the
+            ' non-null rule without the caller setting it. Only a later DBNull assignment is
+            ' rejected.
+            Me.columnIsOutstandingGoodsReceiveRecord.AllowDBNull = false
+            Me.columnIsOutstandingGoodsReceiveRecord.Caption = "Is Outstanding (Goods Receive Record)"
+            Me.columnIsOutstandingGoodsReceiveRecord.DefaultValue = CType("Y",String)
+            Me.columnIsOutstandingGoodsReceiveRecord.MaxLength = 1
+            ' The PO expiry date is nullable with no default, so a row can be added without one.
+            Me.columnPurchaseOrderExpiryDate.Caption = "PO Expiry Date"
+            ' The cost, selling and gross profit columns are required yet default to 0. New rows
+            ' therefore pass the non-null check before any profit figure has been worked out.
+            Me.columnDocumentItemTotalPriceWithoutGST_Cost.AllowDBNull = false
+            Me.columnDocumentItemTotalPriceWithoutGST_Cost.Caption = "Total Cost"
+            Me.columnDocumentItemTotalPriceWithoutGST_Cost.DefaultValue = CType(0,Decimal)
+            Me.columnDocumentItemTotalPriceWithoutGST_Sell.AllowDBNull = false
+            Me.columnDocumentItemTotalPriceWithoutGST_Sell.Caption = "Total Selling"
+            Me.columnDocumentItemTotalPriceWithoutGST_Sell.DefaultValue = CType(0,Decimal)
+            Me.columnDocumentGrossProfitAmount.AllowDBNull = false
+            Me.columnDocumentGrossProfitAmount.Caption = "Gross Profit"
+            Me.columnDocumentGrossProfitAmount.DefaultValue = CType(0,Decimal)
+            ' Nothing here limits the range of the percentage. Any Decimal, including a negative
+            ' one, is accepted by the column.
+            Me.columnDocumentGrossProfitPercent.AllowDBNull = false
+            Me.columnDocumentGrossProfitPercent.Caption = "Gross Profit (%)"
+            Me.columnDocumentGrossProfitPercent.DefaultValue = CType(0,Decimal)
+        End Sub
+        
+    End Class
+    
+End Class

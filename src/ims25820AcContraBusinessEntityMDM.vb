@@ -1,0 +1,7 @@
+Partial Class ims25820AcContraBusinessEntityMDM
+
+
+    Partial Public Class AcContraBusinessEntityMDataTable
+    End Class
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class ims26020AcGrabFoodItemBalanceLocationBufferMDM
+    Partial Class AcGrabFoodItemBalanceLocationDataTable
+
+    End Class
+
+End Class

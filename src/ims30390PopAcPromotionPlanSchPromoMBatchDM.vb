@@ -1,0 +1,2 @@
+Partial Class ims30390PopAcPromotionPlanSchPromoMBatchDM
+End Class

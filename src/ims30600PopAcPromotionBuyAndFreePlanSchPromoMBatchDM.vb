@@ -1,0 +1,2 @@
+Partial Public Class ims30600PopAcPromotionBuyAndFreePlanSchPromoMBatchDM
+End Class

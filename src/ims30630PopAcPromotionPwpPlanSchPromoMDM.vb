@@ -1,0 +1,2 @@
+Partial Class ims30630PopAcPromotionPwpPlanSchPromoMDM
+End Class

@@ -1,0 +1,3 @@
+Partial Class ims30670PopAcPromotionMemberGroupPlanAdhPromoMBatchDM
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims30701PopAcCustomerMultiSelectDM
+End Class

@@ -1,0 +1,543 @@
+Partial Public Class ims30920PopAcCusQuotationMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class Acvw_popAcCusQuotationDDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Acvw_popAcCusQuotationDRow)
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnAcStockID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMID As Global.System.Data.DataColumn
+        
+        Private columnItemUnitPrice As Global.System.Data.DataColumn
+        
+        Private columnItemQuantity As Global.System.Data.DataColumn
+        
+        Private columnItemGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountType As Global.System.Data.DataColumn
+        
+        Private columnItemDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnItemTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnItemCurrencyRate As Global.System.Data.DataColumn
+        
+        Private columnItemLocalGrossTotal As Global.System.Data.DataColumn
+        
+        Private columnItemLocalDiscountAmount As Global.System.Data.DataColumn
+        
+        Private columnItemLocalTotalPrice As Global.System.Data.DataColumn
+        
+        Private columnItemRemark1 As Global.System.Data.DataColumn
+        
+        Private columnItemRemark2 As Global.System.Data.DataColumn
+        
+        Private columnStockDescription1 As Global.System.Data.DataColumn
+        
+        Private columnStockDescription2 As Global.System.Data.DataColumn
+        
+        Private columnStockUOMRate As Global.System.Data.DataColumn
+        
+        Private columnStockBarcode As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandID As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryID As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupID As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorID As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2ID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3ID As Global.System.Data.DataColumn
+        
+        Private columnStockArticleNo As Global.System.Data.DataColumn
+        
+        Private columnStockISBN As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMIDBaseID As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUOMDescBase As Global.System.Data.DataColumn
+        
+        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockColorDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockSizeDesc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup1Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup2Desc As Global.System.Data.DataColumn
+        
+        Private columnAcStockUDGroup3Desc As Global.System.Data.DataColumn
+        
+        Private columnStockIsSerialNumber As Global.System.Data.DataColumn
+        
+        Private columnStockIsBatchControl As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCompanyIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCompanyID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemUnitPriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemUnitPrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemQuantityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemQuantity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemGrossTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemGrossTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemDiscountTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemDiscountType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemDiscountAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemDiscountAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemTotalPriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemTotalPrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemCurrencyRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemCurrencyRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalGrossTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalGrossTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalDiscountAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalDiscountAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemLocalTotalPriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemLocalTotalPrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemRemark1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemRemark1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ItemRemark2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnItemRemark2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockDescription1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockDescription1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockDescription2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockDescription2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockUOMRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockUOMRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockBarcodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockBarcode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockBrandIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockBrandID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockCategoryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockCategoryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockGroupIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockGroupID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockColorIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockColorID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockSizeIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockSizeID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup1IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup1ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup2IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup2ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup3IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup3ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockArticleNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockArticleNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockISBNColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockISBN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMIDBaseIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMIDBaseID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUOMDescBaseColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUOMDescBase
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockBrandDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockBrandDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockCategoryDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockCategoryDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockGroupDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockGroupDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockColorDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockColorDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockSizeDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockSizeDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup1DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup1Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup2DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup2Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcStockUDGroup3DescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcStockUDGroup3Desc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockIsSerialNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockIsSerialNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockIsBatchControlColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockIsBatchControl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(False)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Acvw_popAcCusQuotationDRow
+            Get
+                Return CType(Me.Rows(index),Acvw_popAcCusQuotationDRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Acvw_popAcCusQuotationDRowChanging As Acvw_popAcCusQuotationDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Acvw_popAcCusQuotationDRowChanged As Acvw_popAcCusQuotationDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Acvw_popAcCusQuotationDRowDeleting As Acvw_popAcCusQuotationDRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event Acvw_popAcCusQuotationDRowDeleted As Acvw_popAcCusQuotationDRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcvw_popAcCusQuotationDRow(ByVal row As Acvw_popAcCusQuotationDRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcvw_popAcCusQuotationDRow( _
+                    ByVal Selected As String,  _
+                    ByVal MatchQuantity As Decimal,  _
+                    ByVal ItemBalanceQuantity As Decimal,  _
+                    ByVal AcCusQuotationDID As String,  _
+                    ByVal AcCusQuotationMID As String,  _
+                    ByVal ItemNo As Integer,  _
+                    ByVal ItemDisplaySeq As Decimal,  _
+                    ByVal AcCompanyID As String,  _
+                    ByVal AcStockID As String,  _
+                    ByVal AcStockUOMID As String,  _
+                    ByVal ItemUnitPrice As Decimal,  _
+                    ByVal ItemQuantity As Decimal,  _
+                    ByVal ItemGrossTotal As Decimal,  _
+                    ByVal ItemDiscountType As String,  _
+                    ByVal ItemDiscountAmount As Decimal,  _
+                    ByVal ItemTotalPrice As Decimal,  _
+                    ByVal ItemCurrencyRate As Decimal,  _
+                    ByVal ItemLocalGrossTotal As Decimal,  _
+                    ByVal ItemLocalDiscountAmount As Decimal,  _
+                    ByVal ItemLocalTotalPrice As Decimal,  _
+                    ByVal ItemRemark1 As String,  _
+                    ByVal ItemRemark2 As String,  _
+                    ByVal StockDescription1 As String,  _
+                    ByVal StockDescription2 As String,  _
+                    ByVal StockUOMRate As Decimal,  _
+                    ByVal StockBarcode As String,  _
+                    ByVal AcStockBrandID As String,  _
+                    ByVal AcStockCategoryID As String,  _
+                    ByVal AcStockGroupID As String,  _
+                    ByVal AcStockColorID As String,  _
+                    ByVal AcStockSizeID As String,  _
+                    ByVal AcStockUDGroup1ID As String,  _
+                    ByVal AcStockUDGroup2ID As String,  _
+                    ByVal AcStockUDGroup3ID As String,  _
+                    ByVal StockArticleNo As String,  _
+                    ByVal StockISBN As String,  _
+                    ByVal AcStockUOMIDBaseID As String,  _
+                    ByVal AcStockUOMDesc As String,  _
+                    ByVal AcStockUOMDescBase As String,  _
+                    ByVal AcStockBrandDesc As String,  _
+                    ByVal AcStockCategoryDesc As String,  _
+                    ByVal AcStockGroupDesc As String,  _
+                    ByVal AcStockColorDesc As String,  _
+                    ByVal AcStockSizeDesc As String,  _
+                    ByVal AcStockUDGroup1Desc As String,  _
+                    ByVal AcStockUDGroup2Desc As String,  _
+                    ByVal AcStockUDGroup3Desc As String,  _
+                    ByVal StockIsSerialNumber As String,  _
+                    ByVal StockIsBatchControl As String) As Acvw_popAcCusQuotationDRow
+            Dim rowAcvw_popAcCusQuotationDRow As Acvw_popAcCusQuotationDRow = CType(Me.NewRow,Acvw_popAcCusQuotationDRow)
+            Dim columnValuesArray() As Object = New Object() {Selected, MatchQuantity, ItemBalanceQuantity, AcCusQuotationDID, AcCusQuotationMID, ItemNo, ItemDisplaySeq, AcCompanyID, AcStockID, AcStockUOMID, ItemUnitPrice, ItemQuantity, ItemGrossTotal, ItemDiscountType, ItemDiscountAmount, ItemTotalPrice, ItemCurrencyRate, ItemLocalGrossTotal, ItemLocalDiscountAmount, ItemLocalTotalPrice, ItemRemark1, ItemRemark2, StockDescription1, StockDescription2, StockUOMRate, StockBarcode, AcStockBrandID, AcStockCategoryID, AcStockGroupID, AcStockColorID, AcStockSizeID, AcStockUDGroup1ID, AcStockUDGroup2ID, AcStockUDGroup3ID, StockArticleNo, StockISBN, AcStockUOMIDBaseID, AcStockUOMDesc, AcStockUOMDescBase, AcStockBrandDesc, AcStockCategoryDesc, AcStockGroupDesc, AcStockColorDesc, AcStockSizeDesc, AcStockUDGroup1Desc, AcStockUDGroup2Desc, AcStockUDGroup3Desc, StockIsSerialNumber, StockIsBatchControl}
+            rowAcvw_popAcCusQuotationDRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcvw_popAcCusQuotationDRow)
+            Return rowAcvw_popAcCusQuotationDRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcCusQuotationDID(ByVal AcCusQuotationDID As String) As Acvw_popAcCusQuotationDRow
+            Return CType(Me.Rows.Find(New Object() {AcCusQuotationDID}),Acvw_popAcCusQuotationDRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Acvw_popAcCusQuotationDDataTable = CType(MyBase.Clone,Acvw_popAcCusQuotationDDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Acvw_popAcCusQuotationDDataTable
+        End Function
+        
+    End Class
+    
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims31120PopAcAccountChartDM
+End Class

@@ -1,0 +1,292 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ims31400PopAcSupGoodsReturnNoteMDM
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class Acvw_popAcSupGoodsReturnNoteMDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Acvw_popAcSupGoodsReturnNoteMRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcLocationDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcLocationDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCompanyIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCompanyID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCompanyNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCompanyName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Acvw_popAcSupGoodsReturnNoteMRow
+            Get
+                Return CType(Me.Rows(index),Acvw_popAcSupGoodsReturnNoteMRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcvw_popAcSupGoodsReturnNoteMRow(ByVal row As Acvw_popAcSupGoodsReturnNoteMRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcvw_popAcSupGoodsReturnNoteMRow( _
+                    ByVal Selected As String,  _
+                    ByVal AcSupGoodsReturnNoteMID As String,  _
+                    ByVal AcSupplierID As String,  _
+                    ByVal AcLocationID As String,  _
+                    ByVal DocumentDate As Date,  _
+                    ByVal AcTermID As String,  _
+                    ByVal SupplierDONumber As String,  _
+                    ByVal IsConsignmentINStockOnly As String,  _
+                    ByVal DocumentItemGrossTotal As Decimal,  _
+                    ByVal DocumentItemDiscountTotal As Decimal,  _
+                    ByVal DocumentItemTotalPrice As Decimal,  _
+                    ByVal DocumentDiscountType As String,  _
+                    ByVal DocumentDiscountAmount As Decimal,  _
+                    ByVal DocumentNetAmount As Decimal,  _
+                    ByVal DocumentCentBalance As Decimal,  _
+                    ByVal DocumentFinalAmount As Decimal,  _
+                    ByVal AcCurrencyID As String,  _
+                    ByVal CurrencyRate As Decimal,  _
+                    ByVal DocumentLocalItemTotalPrice As Decimal,  _
+                    ByVal DocumentLocalDiscountAmount As Decimal,  _
+                    ByVal DocumentLocalNetAmount As Decimal,  _
+                    ByVal DocumentLocalCentBalance As Decimal,  _
+                    ByVal DocumentLocalFinalAmount As Decimal,  _
+                    ByVal RefDocumentNo As String,  _
+                    ByVal DocumentRemark As String,  _
+                    ByVal ExtraRemark1 As String,  _
+                    ByVal ExtraRemark2 As String,  _
+                    ByVal ExtraRemark3 As String,  _
+                    ByVal ExtraRemark4 As String,  _
+                    ByVal DocumentNote As String,  _
+                    ByVal IsCancel As String,  _
+                    ByVal AcSupplierName As String,  _
+                    ByVal AcTermDesc As String,  _
+                    ByVal AcLocationDesc As String,  _
+                    ByVal AcCompanyID As String,  _
+                    ByVal AcCompanyName As String) As Acvw_popAcSupGoodsReturnNoteMRow
+            Dim rowAcvw_popAcSupGoodsReturnNoteMRow As Acvw_popAcSupGoodsReturnNoteMRow = CType(Me.NewRow,Acvw_popAcSupGoodsReturnNoteMRow)
+            Dim columnValuesArray() As Object = New Object() {Selected, AcSupGoodsReturnNoteMID, AcSupplierID, AcLocationID, DocumentDate, AcTermID, SupplierDONumber, IsConsignmentINStockOnly, DocumentItemGrossTotal, DocumentItemDiscountTotal, DocumentItemTotalPrice, DocumentDiscountType, DocumentDiscountAmount, DocumentNetAmount, DocumentCentBalance, DocumentFinalAmount, AcCurrencyID, CurrencyRate, DocumentLocalItemTotalPrice, DocumentLocalDiscountAmount, DocumentLocalNetAmount, DocumentLocalCentBalance, DocumentLocalFinalAmount, RefDocumentNo, DocumentRemark, ExtraRemark1, ExtraRemark2, ExtraRemark3, ExtraRemark4, DocumentNote, IsCancel, AcSupplierName, AcTermDesc, AcLocationDesc, AcCompanyID, AcCompanyName}
+            rowAcvw_popAcSupGoodsReturnNoteMRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcvw_popAcSupGoodsReturnNoteMRow)
+            Return rowAcvw_popAcSupGoodsReturnNoteMRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcSupGoodsReturnNoteMIDAcSupplierIDAcLocationIDAcTermIDAcCompanyID(ByVal AcSupGoodsReturnNoteMID As String, ByVal AcSupplierID As String, ByVal AcLocationID As String, ByVal AcTermID As String, ByVal AcCompanyID As String) As Acvw_popAcSupGoodsReturnNoteMRow
+            Return CType(Me.Rows.Find(New Object() {AcSupGoodsReturnNoteMID, AcSupplierID, AcLocationID, AcTermID, AcCompanyID}),Acvw_popAcSupGoodsReturnNoteMRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Acvw_popAcSupGoodsReturnNoteMDataTable = CType(MyBase.Clone,Acvw_popAcSupGoodsReturnNoteMDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Acvw_popAcSupGoodsReturnNoteMDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnSelected = MyBase.Columns("Selected")
+            Me.columnAcSupGoodsReturnNoteMID = MyBase.Columns("AcSupGoodsReturnNoteMID")
+            Me.columnAcSupplierID = MyBase.Columns("AcSupplierID")
+            Me.columnAcLocationID = MyBase.Columns("AcLocationID")
+            Me.columnDocumentDate = MyBase.Columns("DocumentDate")
+            Me.columnAcTermID = MyBase.Columns("AcTermID")
+            Me.columnSupplierDONumber = MyBase.Columns("SupplierDONumber")
+            Me.columnIsConsignmentINStockOnly = MyBase.Columns("IsConsignmentINStockOnly")
+            Me.columnDocumentItemGrossTotal = MyBase.Columns("DocumentItemGrossTotal")
+            Me.columnDocumentItemDiscountTotal = MyBase.Columns("DocumentItemDiscountTotal")
+            Me.columnDocumentItemTotalPrice = MyBase.Columns("DocumentItemTotalPrice")
+            Me.columnDocumentDiscountType = MyBase.Columns("DocumentDiscountType")
+            Me.columnDocumentDiscountAmount = MyBase.Columns("DocumentDiscountAmount")
+            Me.columnDocumentNetAmount = MyBase.Columns("DocumentNetAmount")
+            Me.columnDocumentCentBalance = MyBase.Columns("DocumentCentBalance")
+            Me.columnDocumentFinalAmount = MyBase.Columns("DocumentFinalAmount")
+            Me.columnAcCurrencyID = MyBase.Columns("AcCurrencyID")
+            Me.columnCurrencyRate = MyBase.Columns("CurrencyRate")
+            Me.columnDocumentLocalItemTotalPrice = MyBase.Columns("DocumentLocalItemTotalPrice")
+            Me.columnDocumentLocalDiscountAmount = MyBase.Columns("DocumentLocalDiscountAmount")
+            Me.columnDocumentLocalNetAmount = MyBase.Columns("DocumentLocalNetAmount")
+            Me.columnDocumentLocalCentBalance = MyBase.Columns("DocumentLocalCentBalance")
+            Me.columnDocumentLocalFinalAmount = MyBase.Columns("DocumentLocalFinalAmount")
+            Me.columnRefDocumentNo = MyBase.Columns("RefDocumentNo")
+            Me.columnDocumentRemark = MyBase.Columns("DocumentRemark")
+            Me.columnExtraRemark1 = MyBase.Columns("ExtraRemark1")
+            Me.columnExtraRemark2 = MyBase.Columns("ExtraRemark2")
+            Me.columnExtraRemark3 = MyBase.Columns("ExtraRemark3")
+            Me.columnExtraRemark4 = MyBase.Columns("ExtraRemark4")
+            Me.columnDocumentNote = MyBase.Columns("DocumentNote")
+            Me.columnIsCancel = MyBase.Columns("IsCancel")
+            Me.columnAcSupplierName = MyBase.Columns("AcSupplierName")
+            Me.columnAcTermDesc = MyBase.Columns("AcTermDesc")
+            Me.columnAcLocationDesc = MyBase.Columns("AcLocationDesc")
+            Me.columnAcCompanyID = MyBase.Columns("AcCompanyID")
+            Me.columnAcCompanyName = MyBase.Columns("AcCompanyName")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnSelected = New Global.System.Data.DataColumn("Selected", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSelected)
+            Me.columnAcSupGoodsReturnNoteMID = New Global.System.Data.DataColumn("AcSupGoodsReturnNoteMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSupGoodsReturnNoteMID)
+            Me.columnAcSupplierID = New Global.System.Data.DataColumn("AcSupplierID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSupplierID)
+            Me.columnAcLocationID = New Global.System.Data.DataColumn("AcLocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationID)
+            Me.columnDocumentDate = New Global.System.Data.DataColumn("DocumentDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDate)
+            Me.columnAcTermID = New Global.System.Data.DataColumn("AcTermID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTermID)
+            Me.columnSupplierDONumber = New Global.System.Data.DataColumn("SupplierDONumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSupplierDONumber)
+            Me.columnIsConsignmentINStockOnly = New Global.System.Data.DataColumn("IsConsignmentINStockOnly", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsConsignmentINStockOnly)
+            Me.columnDocumentItemGrossTotal = New Global.System.Data.DataColumn("DocumentItemGrossTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemGrossTotal)
+            Me.columnDocumentItemDiscountTotal = New Global.System.Data.DataColumn("DocumentItemDiscountTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemDiscountTotal)
+            Me.columnDocumentItemTotalPrice = New Global.System.Data.DataColumn("DocumentItemTotalPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentItemTotalPrice)
+            Me.columnDocumentDiscountType = New Global.System.Data.DataColumn("DocumentDiscountType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDiscountType)
+            Me.columnDocumentDiscountAmount = New Global.System.Data.DataColumn("DocumentDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDiscountAmount)
+            Me.columnDocumentNetAmount = New Global.System.Data.DataColumn("DocumentNetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentNetAmount)
+            Me.columnDocumentCentBalance = New Global.System.Data.DataColumn("DocumentCentBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentCentBalance)
+            Me.columnDocumentFinalAmount = New Global.System.Data.DataColumn("DocumentFinalAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentFinalAmount)
+            Me.columnAcCurrencyID = New Global.System.Data.DataColumn("AcCurrencyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCurrencyID)
+            Me.columnCurrencyRate = New Global.System.Data.DataColumn("CurrencyRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrencyRate)
+            Me.columnDocumentLocalItemTotalPrice = New Global.System.Data.DataColumn("DocumentLocalItemTotalPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalItemTotalPrice)
+            Me.columnDocumentLocalDiscountAmount = New Global.System.Data.DataColumn("DocumentLocalDiscountAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalDiscountAmount)
+            Me.columnDocumentLocalNetAmount = New Global.System.Data.DataColumn("DocumentLocalNetAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalNetAmount)
+            Me.columnDocumentLocalCentBalance = New Global.System.Data.DataColumn("DocumentLocalCentBalance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalCentBalance)
+            Me.columnDocumentLocalFinalAmount = New Global.System.Data.DataColumn("DocumentLocalFinalAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentLocalFinalAmount)
+            Me.columnRefDocumentNo = New Global.System.Data.DataColumn("RefDocumentNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefDocumentNo)
+            Me.columnDocumentRemark = New Global.System.Data.DataColumn("DocumentRemark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentRemark)
+            Me.columnExtraRemark1 = New Global.System.Data.DataColumn("ExtraRemark1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark1)
+            Me.columnExtraRemark2 = New Global.System.Data.DataColumn("ExtraRemark2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark2)
+            Me.columnExtraRemark3 = New Global.System.Data.DataColumn("ExtraRemark3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark3)
+            Me.columnExtraRemark4 = New Global.System.Data.DataColumn("ExtraRemark4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtraRemark4)
+            Me.columnDocumentNote = New Global.System.Data.DataColumn("DocumentNote", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentNote)
+            Me.columnIsCancel = New Global.System.Data.DataColumn("IsCancel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsCancel)
+            Me.columnAcSupplierName = New Global.System.Data.DataColumn("AcSupplierName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcSupplierName)
+            Me.columnAcTermDesc = New Global.System.Data.DataColumn("AcTermDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcTermDesc)
+            Me.columnAcLocationDesc = New Global.System.Data.DataColumn("AcLocationDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcLocationDesc)
+            Me.columnAcCompanyID = New Global.System.Data.DataColumn("AcCompanyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyID)
+            Me.columnAcCompanyName = New Global.System.Data.DataColumn("AcCompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAcCompanyName)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("PK_Acvw_popAcSupGoodsReturnNoteM", New Global.System.Data.DataColumn() {Me.columnAcSupGoodsReturnNoteMID, Me.columnAcSupplierID, Me.columnAcLocationID, Me.columnAcTermID, Me.columnAcCompanyID}, true))
+            Me.columnSelected.AllowDBNull = false
+            Me.columnSelected.MaxLength = 1
+            Me.columnAcSupGoodsReturnNoteMID.AllowDBNull = false
+            Me.columnAcSupGoodsReturnNoteMID.MaxLength = 20
+            Me.columnAcSupplierID.AllowDBNull = false
+            Me.columnAcSupplierID.MaxLength = 20
+            Me.columnAcLocationID.AllowDBNull = false
+            Me.columnAcLocationID.MaxLength = 20
+            Me.columnDocumentDate.AllowDBNull = false
+            Me.columnAcTermID.AllowDBNull = false
+            Me.columnAcTermID.MaxLength = 20
+            Me.columnSupplierDONumber.MaxLength = 20
+            Me.columnIsConsignmentINStockOnly.AllowDBNull = false
+            Me.columnIsConsignmentINStockOnly.MaxLength = 1
+            Me.columnDocumentItemGrossTotal.AllowDBNull = false
+            Me.columnDocumentItemDiscountTotal.AllowDBNull = false
+            Me.columnDocumentItemTotalPrice.AllowDBNull = false
+            Me.columnDocumentDiscountType.MaxLength = 20
+            Me.columnDocumentDiscountAmount.AllowDBNull = false
+            Me.columnDocumentNetAmount.AllowDBNull = false
+            Me.columnDocumentCentBalance.AllowDBNull = false
+            Me.columnDocumentFinalAmount.AllowDBNull = false
+            Me.columnAcCurrencyID.AllowDBNull = false
+            Me.columnAcCurrencyID.MaxLength = 5
+            Me.columnCurrencyRate.AllowDBNull = false
+            Me.columnDocumentLocalItemTotalPrice.AllowDBNull = false
+            Me.columnDocumentLocalDiscountAmount.AllowDBNull = false
+            Me.columnDocumentLocalNetAmount.AllowDBNull = false
+            Me.columnDocumentLocalCentBalance.AllowDBNull = false
+            Me.columnDocumentLocalFinalAmount.AllowDBNull = false
+            Me.columnRefDocumentNo.MaxLength = 50
+            Me.columnDocumentRemark.MaxLength = 100
+            Me.columnExtraRemark1.MaxLength = 100
+            Me.columnExtraRemark2.MaxLength = 100
+            Me.columnExtraRemark3.MaxLength = 100
+            Me.columnExtraRemark4.MaxLength = 100
+            Me.columnIsCancel.AllowDBNull = false
+            Me.columnIsCancel.MaxLength = 1
+            Me.columnAcSupplierName.AllowDBNull = false
+            Me.columnAcSupplierName.MaxLength = 100
+            Me.columnAcTermDesc.AllowDBNull = false
+            Me.columnAcTermDesc.MaxLength = 100
+            Me.columnAcLocationDesc.AllowDBNull = false
+            Me.columnAcLocationDesc.MaxLength = 100
+            Me.columnAcCompanyID.AllowDBNull = false
+            Me.columnAcCompanyID.MaxLength = 20
+            Me.columnAcCompanyName.AllowDBNull = false
+            Me.columnAcCompanyName.MaxLength = 100
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims31500PopAcReportFormatCompressedDM
+End Class

@@ -1,0 +1,3 @@
+Partial Class ims31920PopAcBIReportETLTaskDM
+
+End Class

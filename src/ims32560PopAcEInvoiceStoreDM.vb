@@ -1,0 +1,3 @@
+Partial Class ims32560PopAcEInvoiceStoreDM
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims32570PopAcEInvoiceTaskMDM
+End Class

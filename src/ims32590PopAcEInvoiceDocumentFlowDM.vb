@@ -1,0 +1,2 @@
+Partial Class ims32590PopAcEInvoiceDocumentFlowDM
+End Class

@@ -1,0 +1,2 @@
+Partial Class ims32790PopAcStockDepartmentDM
+End Class

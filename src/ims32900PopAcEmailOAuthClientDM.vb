@@ -1,0 +1,7 @@
+Partial Class ims32900PopAcEmailOAuthClientDM
+
+    Partial Class Acvw_popAcEmailOAuthClientDataTable
+
+    End Class
+
+End Class
