@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims20630AcPromotionPlanDM
     Inherits Global.System.Data.DataSet
     
@@ -324,4 +322,3 @@ Partial Public Class ims20630AcPromotionPlanDM
     End Class
     
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims20641AcPromotionAdhStockWizardDM
     Inherits Global.System.Data.DataSet
     
@@ -584,4 +582,3 @@ Partial Public Class ims20641AcPromotionAdhStockWizardDM
     End Class
     
 End Class
-End Namespace

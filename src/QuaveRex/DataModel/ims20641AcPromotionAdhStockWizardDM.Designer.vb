@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims20641AcPromotionAdhStockWizardDM
     Inherits Global.System.Data.DataSet
     
@@ -400,4 +398,3 @@ Partial Public Class ims20641AcPromotionAdhStockWizardDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims20731AcPromotionMemberGroupSchStockWizardDM
     Inherits Global.System.Data.DataSet
     
@@ -193,4 +191,3 @@ Partial Public Class ims20731AcPromotionMemberGroupSchStockWizardDM
     End Class
     
 End Class
-End Namespace

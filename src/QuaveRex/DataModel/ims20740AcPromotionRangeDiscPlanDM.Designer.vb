@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims20740AcPromotionRangeDiscPlanDM
     Inherits Global.System.Data.DataSet
     
@@ -303,4 +301,3 @@ Partial Public Class ims20740AcPromotionRangeDiscPlanDM
     End Class
     
 End Class
-End Namespace

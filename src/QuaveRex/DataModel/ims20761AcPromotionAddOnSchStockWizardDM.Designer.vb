@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims20761AcPromotionAddOnSchStockWizardDM
     Inherits Global.System.Data.DataSet
     
@@ -619,4 +617,3 @@ Partial Public Class ims20761AcPromotionAddOnSchStockWizardDM
     End Class
     
 End Class
-End Namespace

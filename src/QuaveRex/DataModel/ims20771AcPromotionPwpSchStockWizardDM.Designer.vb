@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims20771AcPromotionPwpSchStockWizardDM
     Inherits Global.System.Data.DataSet
     
@@ -539,4 +537,3 @@ Partial Public Class ims20771AcPromotionPwpSchStockWizardDM
     End Class
     
 End Class
-End Namespace

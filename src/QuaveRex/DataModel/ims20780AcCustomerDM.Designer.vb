@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims20780AcCustomerDM
     Inherits Global.System.Data.DataSet
     
@@ -788,4 +786,3 @@ Partial Public Class ims20780AcCustomerDM
     End Class
     
 End Class
-End Namespace

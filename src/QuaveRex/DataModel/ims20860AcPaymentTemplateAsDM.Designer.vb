@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -941,4 +939,3 @@ Public Class ims20860AcPaymentTemplateAsDM
         End Property
     End Class
 End Class
-End Namespace

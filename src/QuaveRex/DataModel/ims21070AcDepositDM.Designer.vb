@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -615,4 +613,3 @@ Partial Public Class ims21070AcDepositDM
     End Class
     
 End Class
-End Namespace

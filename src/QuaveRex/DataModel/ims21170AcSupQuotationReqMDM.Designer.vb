@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21170AcSupQuotationReqMDM
     Inherits Global.System.Data.DataSet
     
@@ -617,4 +615,3 @@ Partial Public Class ims21170AcSupQuotationReqMDM
     End Class
     
 End Class
-End Namespace

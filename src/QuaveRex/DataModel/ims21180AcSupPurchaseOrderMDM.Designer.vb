@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21180AcSupPurchaseOrderMDM
     Inherits Global.System.Data.DataSet
     
@@ -365,4 +363,3 @@ Partial Public Class ims21180AcSupPurchaseOrderMDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21210AcSupInvoiceMDM
     Inherits Global.System.Data.DataSet
     
@@ -542,4 +540,3 @@ Partial Public Class ims21210AcSupInvoiceMDM
     End Class
     
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21220AcSupCreditNoteMDM
     Inherits Global.System.Data.DataSet
     
@@ -479,4 +477,3 @@ Partial Public Class ims21220AcSupCreditNoteMDM
     End Class
     
 End Class
-End Namespace

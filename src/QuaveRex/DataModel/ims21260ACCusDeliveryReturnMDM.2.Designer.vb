@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21260AcCusDeliveryReturnMDM
     Inherits Global.System.Data.DataSet
     
@@ -548,4 +546,3 @@ Partial Public Class ims21260AcCusDeliveryReturnMDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21270AcCusInvoiceMDM
     Inherits Global.System.Data.DataSet
     
@@ -842,4 +840,3 @@ Partial Public Class ims21270AcCusInvoiceMDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21280AcCusCreditNoteMDM
     Inherits Global.System.Data.DataSet
     
@@ -742,4 +740,3 @@ Partial Public Class ims21280AcCusCreditNoteMDM
     End Class
     
 End Class
-End Namespace

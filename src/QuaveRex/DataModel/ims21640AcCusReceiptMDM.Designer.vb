@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21640AcCusReceiptMDM
     Inherits Global.System.Data.DataSet
     
@@ -756,4 +754,3 @@ Partial Public Class ims21640AcCusReceiptMDM
     End Class
     
 End Class
-End Namespace

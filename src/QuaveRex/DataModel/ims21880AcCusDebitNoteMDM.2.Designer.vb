@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21880AcCusDebitNoteMDM
     Inherits Global.System.Data.DataSet
     
@@ -513,4 +511,3 @@ Partial Public Class ims21880AcCusDebitNoteMDM
     End Class
     
 End Class
-End Namespace

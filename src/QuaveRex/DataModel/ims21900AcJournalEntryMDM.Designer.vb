@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21900AcJournalEntryMDM
     Inherits Global.System.Data.DataSet
     
@@ -712,4 +710,3 @@ Partial Public Class ims21900AcJournalEntryMDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21960AcCusQuickInvoiceMDM
     Inherits Global.System.Data.DataSet
     
@@ -519,4 +517,3 @@ Partial Public Class ims21960AcCusQuickInvoiceMDM
     End Class
     
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21970AcSupQuickInvoiceMDM
     Inherits Global.System.Data.DataSet
     
@@ -569,4 +567,3 @@ Partial Public Class ims21970AcSupQuickInvoiceMDM
     End Class
     
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims21990AcCusAdjustmentMDM
     Inherits Global.System.Data.DataSet
     
@@ -610,4 +608,3 @@ Partial Public Class ims21990AcCusAdjustmentMDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims22110AcSupPaymentPDCMDM
     Inherits Global.System.Data.DataSet
     
@@ -537,4 +535,3 @@ Partial Public Class ims22110AcSupPaymentPDCMDM
     End Class
     
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -2934,4 +2932,3 @@ Public Class ims22160AcMemberPointAdjustmentMDM
         End Property
     End Class
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims22290AcGSTFillingSGPMDM
     Inherits Global.System.Data.DataSet
     
@@ -402,4 +400,3 @@ Partial Public Class ims22290AcGSTFillingSGPMDM
     End Class
     
 End Class
-End Namespace

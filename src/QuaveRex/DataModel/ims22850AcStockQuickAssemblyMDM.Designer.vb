@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims22850AcStockQuickAssemblyMDM
     Inherits Global.System.Data.DataSet
     
@@ -512,4 +510,3 @@ Partial Public Class ims22850AcStockQuickAssemblyMDM
     
     
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -2372,4 +2370,3 @@ Public Class ims22980AcEmailGroupCusStatementMDM
         End Property
     End Class
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims23320AcINCardVoucherPlanMDM
     Inherits Global.System.Data.DataSet
     
@@ -504,4 +502,3 @@ Partial Public Class ims23320AcINCardVoucherPlanMDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1789,4 +1787,3 @@ Public Class ims24270AcNotice2GoStoresDM
         End Property
     End Class
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims24550AcWhatsAppScheduleMDM
     Inherits Global.System.Data.DataSet
     
@@ -593,4 +591,3 @@ Partial Public Class ims24550AcWhatsAppScheduleMDM
     End Class
     
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims25260AcEInvoiceConsolidateMDM
     Inherits Global.System.Data.DataSet
     
@@ -503,4 +501,3 @@ Partial Public Class ims25260AcEInvoiceConsolidateMDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims25280AcSupRefundNoteMDM
     Inherits Global.System.Data.DataSet
     
@@ -764,4 +762,3 @@ Partial Public Class ims25280AcSupRefundNoteMDM
     End Class
     
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -2749,4 +2747,3 @@ Public Class ims25300AcCostTypeAdvanceDM
         End Property
     End Class
 End Class
-End Namespace

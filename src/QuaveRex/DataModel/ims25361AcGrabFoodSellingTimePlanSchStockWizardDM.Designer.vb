@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims25361AcGrabFoodSellingTimePlanSchStockWizardDM
     Inherits Global.System.Data.DataSet
     
@@ -356,4 +354,3 @@ Partial Public Class ims25361AcGrabFoodSellingTimePlanSchStockWizardDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims25400AcEInvoiceConsolidateInvoiceMDM
     Inherits Global.System.Data.DataSet
     
@@ -407,4 +405,3 @@ Partial Public Class ims25400AcEInvoiceConsolidateInvoiceMDM
     End Class
     
 End Class
-End Namespace

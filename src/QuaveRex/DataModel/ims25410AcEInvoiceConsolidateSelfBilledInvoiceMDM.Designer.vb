@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims25410AcEInvoiceConsolidateSelfBilledInvoiceMDM
     Inherits Global.System.Data.DataSet
     
@@ -550,4 +548,3 @@ Partial Public Class ims25410AcEInvoiceConsolidateSelfBilledInvoiceMDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1612,4 +1610,3 @@ Partial Public Class ims25612AcApprovalFlowTierLevelDM
         End Property
     End Class
 End Class
-End Namespace

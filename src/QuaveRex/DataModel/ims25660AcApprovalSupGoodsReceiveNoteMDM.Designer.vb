@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims25660AcApprovalSupGoodsReceiveNoteMDM
     Inherits Global.System.Data.DataSet
     
@@ -342,4 +340,3 @@ Partial Public Class ims25660AcApprovalSupGoodsReceiveNoteMDM
     End Class
     
 End Class
-End Namespace

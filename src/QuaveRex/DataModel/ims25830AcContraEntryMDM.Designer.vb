@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims25830AcContraEntryMDM
     Inherits Global.System.Data.DataSet
     
@@ -432,4 +430,3 @@ Partial Public Class ims25830AcContraEntryMDM
     End Class
     
 End Class
-End Namespace

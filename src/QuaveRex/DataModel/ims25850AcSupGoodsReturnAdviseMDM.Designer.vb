@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims25850AcSupGoodsReturnAdviseMDM
     Inherits Global.System.Data.DataSet
     
@@ -376,4 +374,3 @@ Partial Public Class ims25850AcSupGoodsReturnAdviseMDM
     End Class
     
 End Class
-End Namespace

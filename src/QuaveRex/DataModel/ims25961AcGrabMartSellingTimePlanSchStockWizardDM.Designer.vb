@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -556,4 +554,3 @@ Partial Public Class ims25961AcGrabMartSellingTimePlanSchStockWizardDM
     End Class
     
 End Class
-End Namespace

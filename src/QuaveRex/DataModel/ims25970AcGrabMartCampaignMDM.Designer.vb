@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims25970AcGrabMartCampaignMDM
     Inherits Global.System.Data.DataSet
     
@@ -554,4 +552,3 @@ Partial Public Class ims25970AcGrabMartCampaignMDM
     End Class
     
 End Class
-End Namespace

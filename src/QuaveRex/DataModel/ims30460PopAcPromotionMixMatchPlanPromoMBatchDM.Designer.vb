@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1177,4 +1175,3 @@ Public Class ims30460PopAcPromotionMixMatchPlanPromoMBatchDM
         End Property
     End Class
 End Class
-End Namespace

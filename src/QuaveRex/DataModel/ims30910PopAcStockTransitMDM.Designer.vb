@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims30910PopAcStockTransitMDM
     Inherits Global.System.Data.DataSet
     
@@ -459,4 +457,3 @@ Partial Public Class ims30910PopAcStockTransitMDM
     End Class
     
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims30920PopAcCusQuotationMDM
     Inherits Global.System.Data.DataSet
     
@@ -555,4 +553,3 @@ Partial Public Class ims30920PopAcCusQuotationMDM
     End Class
     
 End Class
-End Namespace

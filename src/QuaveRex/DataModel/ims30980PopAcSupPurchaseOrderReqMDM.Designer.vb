@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims30980PopAcSupPurchaseOrderReqMDM
     Inherits Global.System.Data.DataSet
     
@@ -541,4 +539,3 @@ Partial Public Class ims30980PopAcSupPurchaseOrderReqMDM
     End Class
     
 End Class
-End Namespace

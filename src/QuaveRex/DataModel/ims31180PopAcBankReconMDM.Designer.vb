@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1125,4 +1123,3 @@ Partial Public Class ims31180PopAcBankReconMDM
         End Property
     End Class
 End Class
-End Namespace

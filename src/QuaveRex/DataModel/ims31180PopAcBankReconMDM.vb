@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims31180PopAcBankReconMDM
 
     Partial Public Class Acvw_popAcBankReconMDataTable
@@ -7,4 +5,3 @@ Partial Public Class ims31180PopAcBankReconMDM
     End Class
 
 End Class
-End Namespace

@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -3172,4 +3170,3 @@ Public Class ims31190PopAcCusReceiptPDCMDM
         End Property
     End Class
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -2246,4 +2244,3 @@ Partial Public Class ims31200PopAcSupPaymentPDCMDM
         End Property
     End Class
 End Class
-End Namespace

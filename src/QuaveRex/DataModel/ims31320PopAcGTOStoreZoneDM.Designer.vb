@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -604,4 +602,3 @@ Public Class ims31320PopAcGTOStoreZoneDM
         End Property
     End Class
 End Class
-End Namespace

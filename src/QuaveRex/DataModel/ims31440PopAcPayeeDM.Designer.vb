@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -1066,4 +1064,3 @@ Public Class ims31440PopAcPayeeDM
         End Property
     End Class
 End Class
-End Namespace

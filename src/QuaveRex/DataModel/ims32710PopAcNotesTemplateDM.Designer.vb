@@ -1,5 +1,3 @@
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -695,4 +693,3 @@ Public Class ims32710PopAcNotesTemplateDM
         End Property
     End Class
 End Class
-End Namespace

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports SmartIMSClient.DataModel
-Namespace Global.QuaveRex.DataModel
 Partial Public Class ims32950PopAcSupGoodsReturnAdviseMDM
     Inherits Global.System.Data.DataSet
     
@@ -566,4 +564,3 @@ Partial Public Class ims32950PopAcSupGoodsReturnAdviseMDM
     End Class
     
 End Class
-End Namespace
