@@ -1,0 +1,5 @@
+Public Class JobTests
+    <Fact>
+    Public Sub Placeholder()
+    End Sub
+End Class
