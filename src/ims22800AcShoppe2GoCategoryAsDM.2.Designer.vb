@@ -1,0 +1,2746 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("ims22800AcShoppe2GoCategoryAsDM"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class ims22800AcShoppe2GoCategoryAsDM
+    Inherits Global.System.Data.DataSet
+    
+    Private tableAcShoppe2GoCategoryAs As AcShoppe2GoCategoryAsDataTable
+    
+    Private tableAcShoppe2GoStore As AcShoppe2GoStoreDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("AcShoppe2GoCategoryAs")) Is Nothing) Then
+                MyBase.Tables.Add(New AcShoppe2GoCategoryAsDataTable(ds.Tables("AcShoppe2GoCategoryAs")))
+            End If
+            If (Not (ds.Tables("AcShoppe2GoStore")) Is Nothing) Then
+                MyBase.Tables.Add(New AcShoppe2GoStoreDataTable(ds.Tables("AcShoppe2GoStore")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcShoppe2GoCategoryAs() As AcShoppe2GoCategoryAsDataTable
+        Get
+            Return Me.tableAcShoppe2GoCategoryAs
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AcShoppe2GoStore() As AcShoppe2GoStoreDataTable
+        Get
+            Return Me.tableAcShoppe2GoStore
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As ims22800AcShoppe2GoCategoryAsDM = CType(MyBase.Clone,ims22800AcShoppe2GoCategoryAsDM)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("AcShoppe2GoCategoryAs")) Is Nothing) Then
+                MyBase.Tables.Add(New AcShoppe2GoCategoryAsDataTable(ds.Tables("AcShoppe2GoCategoryAs")))
+            End If
+            If (Not (ds.Tables("AcShoppe2GoStore")) Is Nothing) Then
+                MyBase.Tables.Add(New AcShoppe2GoStoreDataTable(ds.Tables("AcShoppe2GoStore")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableAcShoppe2GoCategoryAs = CType(MyBase.Tables("AcShoppe2GoCategoryAs"),AcShoppe2GoCategoryAsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcShoppe2GoCategoryAs) Is Nothing) Then
+                Me.tableAcShoppe2GoCategoryAs.InitVars
+            End If
+        End If
+        Me.tableAcShoppe2GoStore = CType(MyBase.Tables("AcShoppe2GoStore"),AcShoppe2GoStoreDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAcShoppe2GoStore) Is Nothing) Then
+                Me.tableAcShoppe2GoStore.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        Me.Prefix = ""
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableAcShoppe2GoCategoryAs = New AcShoppe2GoCategoryAsDataTable()
+        MyBase.Tables.Add(Me.tableAcShoppe2GoCategoryAs)
+        Me.tableAcShoppe2GoStore = New AcShoppe2GoStoreDataTable()
+        MyBase.Tables.Add(Me.tableAcShoppe2GoStore)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcShoppe2GoCategoryAs() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeAcShoppe2GoStore() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As ims22800AcShoppe2GoCategoryAsDM = New ims22800AcShoppe2GoCategoryAsDM()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
+    
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcShoppe2GoCategoryAsRowChangeEventHandler(ByVal sender As Object, ByVal e As AcShoppe2GoCategoryAsRowChangeEvent)
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Class AcShoppe2GoCategoryAsRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As AcShoppe2GoCategoryAsRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New(ByVal row As AcShoppe2GoCategoryAsRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Row() As AcShoppe2GoCategoryAsRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcShoppe2GoStoreRowChangeEventHandler(ByVal sender As Object, ByVal e As AcShoppe2GoStoreRowChangeEvent)
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Class AcShoppe2GoStoreRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As AcShoppe2GoStoreRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New(ByVal row As AcShoppe2GoStoreRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Row() As AcShoppe2GoStoreRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Partial Public Class AcShoppe2GoCategoryAsRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableAcShoppe2GoCategoryAs As AcShoppe2GoCategoryAsDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableAcShoppe2GoCategoryAs = CType(Me.Table,AcShoppe2GoCategoryAsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoCategoryAsID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoCategoryAsIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoCategoryAsIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoStoreID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoStoreIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoStoreIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoCategoryID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoCategoryIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoCategoryIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup1ID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup1IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcStockUDGroup1ID' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup1IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup2ID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup2IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcStockUDGroup2ID' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup2IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup3ID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup3IDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcStockUDGroup3ID' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup3IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IsMappingComplete() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoCategoryAs.IsMappingCompleteColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.IsMappingCompleteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParentCategoryID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.ParentCategoryIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ParentCategoryID' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.ParentCategoryIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CreateBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.CreateByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CreateBy' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.CreateByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CreateDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.CreateDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CreateDate' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.CreateDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property EditBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.EditByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EditBy' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.EditByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property EditDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.EditDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EditDate' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.EditDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Stamp() As Integer
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoCategoryAs.StampColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.StampColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoCategoryName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoCategoryNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcShoppe2GoCategoryName' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoCategoryNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup1Desc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup1DescColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcStockUDGroup1Desc' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup1DescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup2Desc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup2DescColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcStockUDGroup2Desc' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup2DescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcStockUDGroup3Desc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup3DescColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AcStockUDGroup3Desc' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup3DescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParentCategoryName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoCategoryAs.ParentCategoryNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ParentCategoryName' in table 'AcShoppe2GoCategoryAs' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoCategoryAs.ParentCategoryNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcStockUDGroup1IDNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup1IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcStockUDGroup1IDNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup1IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcStockUDGroup2IDNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup2IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcStockUDGroup2IDNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup2IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcStockUDGroup3IDNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup3IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcStockUDGroup3IDNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup3IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsParentCategoryIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.ParentCategoryIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetParentCategoryIDNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.ParentCategoryIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCreateByNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.CreateByColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCreateByNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.CreateByColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCreateDateNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.CreateDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCreateDateNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.CreateDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsEditByNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.EditByColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetEditByNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.EditByColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsEditDateNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.EditDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetEditDateNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.EditDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcShoppe2GoCategoryNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoCategoryNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcShoppe2GoCategoryNameNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.AcShoppe2GoCategoryNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcStockUDGroup1DescNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup1DescColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcStockUDGroup1DescNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup1DescColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcStockUDGroup2DescNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup2DescColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcStockUDGroup2DescNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup2DescColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAcStockUDGroup3DescNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup3DescColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAcStockUDGroup3DescNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.AcStockUDGroup3DescColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsParentCategoryNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoCategoryAs.ParentCategoryNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetParentCategoryNameNull()
+            Me(Me.tableAcShoppe2GoCategoryAs.ParentCategoryNameColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class AcShoppe2GoStoreDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AcShoppe2GoStore"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        Private columnAcShoppe2GoStoreID As Global.System.Data.DataColumn
+        
+        Private columnAcShoppe2GoStoreDesc As Global.System.Data.DataColumn
+        
+        Private columnAcCompanyID As Global.System.Data.DataColumn
+        
+        Private columnAcLocationID As Global.System.Data.DataColumn
+        
+        Private columnIsActive As Global.System.Data.DataColumn
+        
+        Private columnShoppe2GoLicenseID As Global.System.Data.DataColumn
+        
+        Private columnShoppe2GoIdentity As Global.System.Data.DataColumn
+        
+        Private columnShoppe2GoUserID As Global.System.Data.DataColumn
+        
+        Private columnShoppe2GoPassword As Global.System.Data.DataColumn
+        
+        Private columnShopName As Global.System.Data.DataColumn
+        
+        Private columnCompanyName As Global.System.Data.DataColumn
+        
+        Private columnCompanyIsEnableGst As Global.System.Data.DataColumn
+        
+        Private columnCompanyRegNumber As Global.System.Data.DataColumn
+        
+        Private columnCompanyGstEffectiveDate As Global.System.Data.DataColumn
+        
+        Private columnShoppe2GoHostName As Global.System.Data.DataColumn
+        
+        Private columnShoppe2GoAPIUrl As Global.System.Data.DataColumn
+        
+        Private columnShopLogo As Global.System.Data.DataColumn
+        
+        Private columnShopGSTNumber As Global.System.Data.DataColumn
+        
+        Private columnShopAddress1 As Global.System.Data.DataColumn
+        
+        Private columnShopAddress2 As Global.System.Data.DataColumn
+        
+        Private columnShopCity As Global.System.Data.DataColumn
+        
+        Private columnShopPostCode As Global.System.Data.DataColumn
+        
+        Private columnShopState As Global.System.Data.DataColumn
+        
+        Private columnShopStateName As Global.System.Data.DataColumn
+        
+        Private columnShopArea As Global.System.Data.DataColumn
+        
+        Private columnShopCountry As Global.System.Data.DataColumn
+        
+        Private columnShopPhoneNumber As Global.System.Data.DataColumn
+        
+        Private columnShopFaxNumber As Global.System.Data.DataColumn
+        
+        Private columnShopContactName As Global.System.Data.DataColumn
+        
+        Private columnShopMobileNumber As Global.System.Data.DataColumn
+        
+        Private columnShopEmail As Global.System.Data.DataColumn
+        
+        Private columnShopLongitude As Global.System.Data.DataColumn
+        
+        Private columnShopLatitude As Global.System.Data.DataColumn
+        
+        Private columnShopPosURL As Global.System.Data.DataColumn
+        
+        Private columnShopBrandType As Global.System.Data.DataColumn
+        
+        Private columnShopKeyword As Global.System.Data.DataColumn
+        
+        Private columnShopDealerEmail As Global.System.Data.DataColumn
+        
+        Private columnShopDealerName As Global.System.Data.DataColumn
+        
+        Private columnShopDelivery As Global.System.Data.DataColumn
+        
+        Private columnShopDeliveryArea As Global.System.Data.DataColumn
+        
+        Private columnShopSector As Global.System.Data.DataColumn
+        
+        Private columnShopBusinessType As Global.System.Data.DataColumn
+        
+        Private columnShopIndustry As Global.System.Data.DataColumn
+        
+        Private columnCreateBy As Global.System.Data.DataColumn
+        
+        Private columnCreateDate As Global.System.Data.DataColumn
+        
+        Private columnEditBy As Global.System.Data.DataColumn
+        
+        Private columnEditDate As Global.System.Data.DataColumn
+        
+        Private columnStamp As Global.System.Data.DataColumn
+        
+        Private columnIsProcessError As Global.System.Data.DataColumn
+        
+        Private columnProcessLog As Global.System.Data.DataColumn
+        
+        Private columnShopOpenTime As Global.System.Data.DataColumn
+        
+        Private columnShopCloseTime As Global.System.Data.DataColumn
+        
+        Private columnAcLocationDesc As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoStoreIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoStoreID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcShoppe2GoStoreDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcShoppe2GoStoreDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcCompanyIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcCompanyID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcLocationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcLocationID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsActive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Shoppe2GoLicenseIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShoppe2GoLicenseID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Shoppe2GoIdentityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShoppe2GoIdentity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Shoppe2GoUserIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShoppe2GoUserID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Shoppe2GoPasswordColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShoppe2GoPassword
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CompanyNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompanyName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CompanyIsEnableGstColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompanyIsEnableGst
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CompanyRegNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompanyRegNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CompanyGstEffectiveDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompanyGstEffectiveDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Shoppe2GoHostNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShoppe2GoHostName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Shoppe2GoAPIUrlColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShoppe2GoAPIUrl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopLogoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopLogo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopGSTNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopGSTNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopAddress1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopAddress1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopAddress2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopAddress2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopCityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopPostCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopPostCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopStateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopStateNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopStateName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopAreaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopArea
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopCountryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopCountry
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopPhoneNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopPhoneNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopFaxNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopFaxNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopContactNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopContactName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopMobileNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopMobileNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopEmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopLongitudeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopLongitude
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopLatitudeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopLatitude
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopPosURLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopPosURL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopBrandTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopBrandType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopKeywordColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopKeyword
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopDealerEmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopDealerEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopDealerNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopDealerName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopDeliveryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopDelivery
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopDeliveryAreaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopDeliveryArea
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopSectorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopSector
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopBusinessTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopBusinessType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopIndustryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopIndustry
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreateDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreateDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property EditDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEditDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IsProcessErrorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIsProcessError
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ProcessLogColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProcessLog
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopOpenTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopOpenTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShopCloseTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShopCloseTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AcLocationDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAcLocationDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AcShoppe2GoStoreRow
+            Get
+                Return CType(Me.Rows(index),AcShoppe2GoStoreRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcShoppe2GoStoreRowChanging As AcShoppe2GoStoreRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcShoppe2GoStoreRowChanged As AcShoppe2GoStoreRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcShoppe2GoStoreRowDeleting As AcShoppe2GoStoreRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event AcShoppe2GoStoreRowDeleted As AcShoppe2GoStoreRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddAcShoppe2GoStoreRow(ByVal row As AcShoppe2GoStoreRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddAcShoppe2GoStoreRow(ByVal AcShoppe2GoStoreID As String, ByVal AcShoppe2GoStoreDesc As String, ByVal AcCompanyID As String, ByVal AcLocationID As String, ByVal IsActive As String, ByVal Shoppe2GoLicenseID As String, ByVal Shoppe2GoIdentity As String, ByVal Shoppe2GoUserID As String, ByVal Shoppe2GoPassword As String, ByVal ShopName As String, ByVal CompanyName As String, ByVal CompanyIsEnableGst As String, ByVal CompanyRegNumber As String, ByVal CompanyGstEffectiveDate As Date, ByVal Shoppe2GoHostName As String, ByVal Shoppe2GoAPIUrl As String, ByVal ShopLogo As Byte(), ByVal ShopGSTNumber As String, ByVal ShopAddress1 As String, ByVal ShopAddress2 As String, ByVal ShopCity As String, ByVal ShopPostCode As String, ByVal ShopState As String, ByVal ShopStateName As String, ByVal ShopArea As String, ByVal ShopCountry As String, ByVal ShopPhoneNumber As String, ByVal ShopFaxNumber As String, ByVal ShopContactName As String, ByVal ShopMobileNumber As String, ByVal ShopEmail As String, ByVal ShopLongitude As String, ByVal ShopLatitude As String, ByVal ShopPosURL As String, ByVal ShopBrandType As String, ByVal ShopKeyword As String, ByVal ShopDealerEmail As String, ByVal ShopDealerName As String, ByVal ShopDelivery As String, ByVal ShopDeliveryArea As String, ByVal ShopSector As String, ByVal ShopBusinessType As String, ByVal ShopIndustry As String, ByVal CreateBy As String, ByVal CreateDate As Date, ByVal EditBy As String, ByVal EditDate As Date, ByVal Stamp As Integer, ByVal IsProcessError As String, ByVal ProcessLog As String, ByVal ShopOpenTime As Date, ByVal ShopCloseTime As Date, ByVal AcLocationDesc As String) As AcShoppe2GoStoreRow
+            Dim rowAcShoppe2GoStoreRow As AcShoppe2GoStoreRow = CType(Me.NewRow,AcShoppe2GoStoreRow)
+            Dim columnValuesArray() As Object = New Object() {AcShoppe2GoStoreID, AcShoppe2GoStoreDesc, AcCompanyID, AcLocationID, IsActive, Shoppe2GoLicenseID, Shoppe2GoIdentity, Shoppe2GoUserID, Shoppe2GoPassword, ShopName, CompanyName, CompanyIsEnableGst, CompanyRegNumber, CompanyGstEffectiveDate, Shoppe2GoHostName, Shoppe2GoAPIUrl, ShopLogo, ShopGSTNumber, ShopAddress1, ShopAddress2, ShopCity, ShopPostCode, ShopState, ShopStateName, ShopArea, ShopCountry, ShopPhoneNumber, ShopFaxNumber, ShopContactName, ShopMobileNumber, ShopEmail, ShopLongitude, ShopLatitude, ShopPosURL, ShopBrandType, ShopKeyword, ShopDealerEmail, ShopDealerName, ShopDelivery, ShopDeliveryArea, ShopSector, ShopBusinessType, ShopIndustry, CreateBy, CreateDate, EditBy, EditDate, Stamp, IsProcessError, ProcessLog, ShopOpenTime, ShopCloseTime, AcLocationDesc}
+            rowAcShoppe2GoStoreRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcShoppe2GoStoreRow)
+            Return rowAcShoppe2GoStoreRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByAcShoppe2GoStoreID(ByVal AcShoppe2GoStoreID As String) As AcShoppe2GoStoreRow
+            Return CType(Me.Rows.Find(New Object() {AcShoppe2GoStoreID}),AcShoppe2GoStoreRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As AcShoppe2GoStoreDataTable = CType(MyBase.Clone,AcShoppe2GoStoreDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New AcShoppe2GoStoreDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnAcShoppe2GoStoreID = MyBase.Columns("AcShoppe2GoStoreID")
+            Me.columnAcShoppe2GoStoreDesc = MyBase.Columns("AcShoppe2GoStoreDesc")
+            Me.columnAcCompanyID = MyBase.Columns("AcCompanyID")
+            Me.columnAcLocationID = MyBase.Columns("AcLocationID")
+            Me.columnIsActive = MyBase.Columns("IsActive")
+            Me.columnShoppe2GoLicenseID = MyBase.Columns("Shoppe2GoLicenseID")
+            Me.columnShoppe2GoIdentity = MyBase.Columns("Shoppe2GoIdentity")
+            Me.columnShoppe2GoUserID = MyBase.Columns("Shoppe2GoUserID")
+            Me.columnShoppe2GoPassword = MyBase.Columns("Shoppe2GoPassword")
+            Me.columnShopName = MyBase.Columns("ShopName")
+            Me.columnCompanyName = MyBase.Columns("CompanyName")
+            Me.columnCompanyIsEnableGst = MyBase.Columns("CompanyIsEnableGst")
+            Me.columnCompanyRegNumber = MyBase.Columns("CompanyRegNumber")
+            Me.columnCompanyGstEffectiveDate = MyBase.Columns("CompanyGstEffectiveDate")
+            Me.columnShoppe2GoHostName = MyBase.Columns("Shoppe2GoHostName")
+            Me.columnShoppe2GoAPIUrl = MyBase.Columns("Shoppe2GoAPIUrl")
+            Me.columnShopLogo = MyBase.Columns("ShopLogo")
+            Me.columnShopGSTNumber = MyBase.Columns("ShopGSTNumber")
+            Me.columnShopAddress1 = MyBase.Columns("ShopAddress1")
+            Me.columnShopAddress2 = MyBase.Columns("ShopAddress2")
+            Me.columnShopCity = MyBase.Columns("ShopCity")
+            Me.columnShopPostCode = MyBase.Columns("ShopPostCode")
+            Me.columnShopState = MyBase.Columns("ShopState")
+            Me.columnShopStateName = MyBase.Columns("ShopStateName")
+            Me.columnShopArea = MyBase.Columns("ShopArea")
+            Me.columnShopCountry = MyBase.Columns("ShopCountry")
+            Me.columnShopPhoneNumber = MyBase.Columns("ShopPhoneNumber")
+            Me.columnShopFaxNumber = MyBase.Columns("ShopFaxNumber")
+            Me.columnShopContactName = MyBase.Columns("ShopContactName")
+            Me.columnShopMobileNumber = MyBase.Columns("ShopMobileNumber")
+            Me.columnShopEmail = MyBase.Columns("ShopEmail")
+            Me.columnShopLongitude = MyBase.Columns("ShopLongitude")
+            Me.columnShopLatitude = MyBase.Columns("ShopLatitude")
+            Me.columnShopPosURL = MyBase.Columns("ShopPosURL")
+            Me.columnShopBrandType = MyBase.Columns("ShopBrandType")
+            Me.columnShopKeyword = MyBase.Columns("ShopKeyword")
+            Me.columnShopDealerEmail = MyBase.Columns("ShopDealerEmail")
+            Me.columnShopDealerName = MyBase.Columns("ShopDealerName")
+            Me.columnShopDelivery = MyBase.Columns("ShopDelivery")
+            Me.columnShopDeliveryArea = MyBase.Columns("ShopDeliveryArea")
+            Me.columnShopSector = MyBase.Columns("ShopSector")
+            Me.columnShopBusinessType = MyBase.Columns("ShopBusinessType")
+            Me.columnShopIndustry = MyBase.Columns("ShopIndustry")
+            Me.columnCreateBy = MyBase.Columns("CreateBy")
+            Me.columnCreateDate = MyBase.Columns("CreateDate")
+            Me.columnEditBy = MyBase.Columns("EditBy")
+            Me.columnEditDate = MyBase.Columns("EditDate")
+            Me.columnStamp = MyBase.Columns("Stamp")
+            Me.columnIsProcessError = MyBase.Columns("IsProcessError")
+            Me.columnProcessLog = MyBase.Columns("ProcessLog")
+            Me.columnShopOpenTime = MyBase.Columns("ShopOpenTime")
+            Me.columnShopCloseTime = MyBase.Columns("ShopCloseTime")
+            Me.columnAcLocationDesc = MyBase.Columns("AcLocationDesc")
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Partial Public Class AcShoppe2GoStoreRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableAcShoppe2GoStore As AcShoppe2GoStoreDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableAcShoppe2GoStore = CType(Me.Table,AcShoppe2GoStoreDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoStoreID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.AcShoppe2GoStoreIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.AcShoppe2GoStoreIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcShoppe2GoStoreDesc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.AcShoppe2GoStoreDescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.AcShoppe2GoStoreDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcCompanyID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.AcCompanyIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.AcCompanyIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcLocationID() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.AcLocationIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.AcLocationIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IsActive() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.IsActiveColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.IsActiveColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Shoppe2GoLicenseID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.Shoppe2GoLicenseIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Shoppe2GoLicenseID' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.Shoppe2GoLicenseIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Shoppe2GoIdentity() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.Shoppe2GoIdentityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Shoppe2GoIdentity' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.Shoppe2GoIdentityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Shoppe2GoUserID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.Shoppe2GoUserIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Shoppe2GoUserID' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.Shoppe2GoUserIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Shoppe2GoPassword() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.Shoppe2GoPasswordColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Shoppe2GoPassword' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.Shoppe2GoPasswordColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopName' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CompanyName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.CompanyNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyName' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.CompanyNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CompanyIsEnableGst() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.CompanyIsEnableGstColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.CompanyIsEnableGstColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CompanyRegNumber() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.CompanyRegNumberColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CompanyRegNumber' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.CompanyRegNumberColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CompanyGstEffectiveDate() As Date
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.CompanyGstEffectiveDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.CompanyGstEffectiveDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Shoppe2GoHostName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.Shoppe2GoHostNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Shoppe2GoHostName' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.Shoppe2GoHostNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Shoppe2GoAPIUrl() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.Shoppe2GoAPIUrlColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Shoppe2GoAPIUrl' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.Shoppe2GoAPIUrlColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopLogo() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopLogoColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopLogo' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopLogoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopGSTNumber() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopGSTNumberColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopGSTNumber' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopGSTNumberColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopAddress1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopAddress1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopAddress1' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopAddress1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopAddress2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopAddress2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopAddress2' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopAddress2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopCity() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopCityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopCity' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopCityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopPostCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopPostCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopPostCode' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopPostCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopState() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopStateColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopState' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopStateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopStateName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopStateNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopStateName' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopStateNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopArea() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopAreaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopArea' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopAreaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopCountry() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopCountryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopCountry' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopCountryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopPhoneNumber() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopPhoneNumberColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopPhoneNumber' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopPhoneNumberColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopFaxNumber() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopFaxNumberColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopFaxNumber' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopFaxNumberColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopContactName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopContactNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopContactName' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopContactNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopMobileNumber() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopMobileNumberColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopMobileNumber' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopMobileNumberColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopEmail() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopEmailColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopEmail' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopEmailColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopLongitude() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopLongitudeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopLongitude' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopLongitudeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopLatitude() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopLatitudeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopLatitude' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopLatitudeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopPosURL() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopPosURLColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopPosURL' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopPosURLColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopBrandType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopBrandTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopBrandType' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopBrandTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopKeyword() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopKeywordColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopKeyword' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopKeywordColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopDealerEmail() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopDealerEmailColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopDealerEmail' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopDealerEmailColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopDealerName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopDealerNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopDealerName' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopDealerNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopDelivery() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopDeliveryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopDelivery' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopDeliveryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopDeliveryArea() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopDeliveryAreaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopDeliveryArea' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopDeliveryAreaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopSector() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopSectorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopSector' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopSectorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopBusinessType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopBusinessTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopBusinessType' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopBusinessTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopIndustry() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ShopIndustryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShopIndustry' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopIndustryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CreateBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.CreateByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CreateBy' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.CreateByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CreateDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.CreateDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CreateDate' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.CreateDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property EditBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.EditByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EditBy' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.EditByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property EditDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.EditDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EditDate' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.EditDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Stamp() As Integer
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.StampColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.StampColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IsProcessError() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.IsProcessErrorColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.IsProcessErrorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ProcessLog() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAcShoppe2GoStore.ProcessLogColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProcessLog' in table 'AcShoppe2GoStore' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ProcessLogColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopOpenTime() As Date
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.ShopOpenTimeColumn),Date)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopOpenTimeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShopCloseTime() As Date
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.ShopCloseTimeColumn),Date)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.ShopCloseTimeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AcLocationDesc() As String
+            Get
+                Return CType(Me(Me.tableAcShoppe2GoStore.AcLocationDescColumn),String)
+            End Get
+            Set
+                Me(Me.tableAcShoppe2GoStore.AcLocationDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShoppe2GoLicenseIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.Shoppe2GoLicenseIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShoppe2GoLicenseIDNull()
+            Me(Me.tableAcShoppe2GoStore.Shoppe2GoLicenseIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShoppe2GoIdentityNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.Shoppe2GoIdentityColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShoppe2GoIdentityNull()
+            Me(Me.tableAcShoppe2GoStore.Shoppe2GoIdentityColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShoppe2GoUserIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.Shoppe2GoUserIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShoppe2GoUserIDNull()
+            Me(Me.tableAcShoppe2GoStore.Shoppe2GoUserIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShoppe2GoPasswordNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.Shoppe2GoPasswordColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShoppe2GoPasswordNull()
+            Me(Me.tableAcShoppe2GoStore.Shoppe2GoPasswordColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopNameNull()
+            Me(Me.tableAcShoppe2GoStore.ShopNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCompanyNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.CompanyNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCompanyNameNull()
+            Me(Me.tableAcShoppe2GoStore.CompanyNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCompanyRegNumberNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.CompanyRegNumberColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCompanyRegNumberNull()
+            Me(Me.tableAcShoppe2GoStore.CompanyRegNumberColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShoppe2GoHostNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.Shoppe2GoHostNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShoppe2GoHostNameNull()
+            Me(Me.tableAcShoppe2GoStore.Shoppe2GoHostNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShoppe2GoAPIUrlNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.Shoppe2GoAPIUrlColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShoppe2GoAPIUrlNull()
+            Me(Me.tableAcShoppe2GoStore.Shoppe2GoAPIUrlColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopLogoNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopLogoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopLogoNull()
+            Me(Me.tableAcShoppe2GoStore.ShopLogoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopGSTNumberNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopGSTNumberColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopGSTNumberNull()
+            Me(Me.tableAcShoppe2GoStore.ShopGSTNumberColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopAddress1Null() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopAddress1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopAddress1Null()
+            Me(Me.tableAcShoppe2GoStore.ShopAddress1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopAddress2Null() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopAddress2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopAddress2Null()
+            Me(Me.tableAcShoppe2GoStore.ShopAddress2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopCityNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopCityColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopCityNull()
+            Me(Me.tableAcShoppe2GoStore.ShopCityColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopPostCodeNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopPostCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopPostCodeNull()
+            Me(Me.tableAcShoppe2GoStore.ShopPostCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopStateNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopStateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopStateNull()
+            Me(Me.tableAcShoppe2GoStore.ShopStateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopStateNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopStateNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopStateNameNull()
+            Me(Me.tableAcShoppe2GoStore.ShopStateNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopAreaNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopAreaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopAreaNull()
+            Me(Me.tableAcShoppe2GoStore.ShopAreaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopCountryNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopCountryColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopCountryNull()
+            Me(Me.tableAcShoppe2GoStore.ShopCountryColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopPhoneNumberNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopPhoneNumberColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopPhoneNumberNull()
+            Me(Me.tableAcShoppe2GoStore.ShopPhoneNumberColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopFaxNumberNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopFaxNumberColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopFaxNumberNull()
+            Me(Me.tableAcShoppe2GoStore.ShopFaxNumberColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopContactNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopContactNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopContactNameNull()
+            Me(Me.tableAcShoppe2GoStore.ShopContactNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopMobileNumberNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopMobileNumberColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopMobileNumberNull()
+            Me(Me.tableAcShoppe2GoStore.ShopMobileNumberColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopEmailNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopEmailColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopEmailNull()
+            Me(Me.tableAcShoppe2GoStore.ShopEmailColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopLongitudeNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopLongitudeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopLongitudeNull()
+            Me(Me.tableAcShoppe2GoStore.ShopLongitudeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopLatitudeNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopLatitudeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopLatitudeNull()
+            Me(Me.tableAcShoppe2GoStore.ShopLatitudeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopPosURLNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopPosURLColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopPosURLNull()
+            Me(Me.tableAcShoppe2GoStore.ShopPosURLColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopBrandTypeNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopBrandTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopBrandTypeNull()
+            Me(Me.tableAcShoppe2GoStore.ShopBrandTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopKeywordNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopKeywordColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopKeywordNull()
+            Me(Me.tableAcShoppe2GoStore.ShopKeywordColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopDealerEmailNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopDealerEmailColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopDealerEmailNull()
+            Me(Me.tableAcShoppe2GoStore.ShopDealerEmailColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopDealerNameNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopDealerNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopDealerNameNull()
+            Me(Me.tableAcShoppe2GoStore.ShopDealerNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopDeliveryNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopDeliveryColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopDeliveryNull()
+            Me(Me.tableAcShoppe2GoStore.ShopDeliveryColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopDeliveryAreaNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopDeliveryAreaColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopDeliveryAreaNull()
+            Me(Me.tableAcShoppe2GoStore.ShopDeliveryAreaColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopSectorNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopSectorColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopSectorNull()
+            Me(Me.tableAcShoppe2GoStore.ShopSectorColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopBusinessTypeNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopBusinessTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopBusinessTypeNull()
+            Me(Me.tableAcShoppe2GoStore.ShopBusinessTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsShopIndustryNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ShopIndustryColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetShopIndustryNull()
+            Me(Me.tableAcShoppe2GoStore.ShopIndustryColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCreateByNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.CreateByColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCreateByNull()
+            Me(Me.tableAcShoppe2GoStore.CreateByColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCreateDateNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.CreateDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCreateDateNull()
+            Me(Me.tableAcShoppe2GoStore.CreateDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsEditByNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.EditByColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetEditByNull()
+            Me(Me.tableAcShoppe2GoStore.EditByColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsEditDateNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.EditDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetEditDateNull()
+            Me(Me.tableAcShoppe2GoStore.EditDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsProcessLogNull() As Boolean
+            Return Me.IsNull(Me.tableAcShoppe2GoStore.ProcessLogColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetProcessLogNull()
+            Me(Me.tableAcShoppe2GoStore.ProcessLogColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+End Class
