@@ -5,20 +5,6 @@ Partial Public Class ims25970AcGrabMartCampaignMDM
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnGrabMartDiscountTypeID As Global.System.Data.DataColumn
-        
-        Private columnDiscountTypeDesc As Global.System.Data.DataColumn
-        
-        Private columnIsActive As Global.System.Data.DataColumn
-        
-        Public Event AcGrabMartCampaignDiscountTypeRowChanging As AcGrabMartCampaignDiscountTypeRowChangeEventHandler
-        
-        Public Event AcGrabMartCampaignDiscountTypeRowChanged As AcGrabMartCampaignDiscountTypeRowChangeEventHandler
-        
-        Public Event AcGrabMartCampaignDiscountTypeRowDeleting As AcGrabMartCampaignDiscountTypeRowChangeEventHandler
-        
-        Public Event AcGrabMartCampaignDiscountTypeRowDeleted As AcGrabMartCampaignDiscountTypeRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function AddAcGrabMartCampaignDiscountTypeRow(ByVal GrabMartDiscountTypeID As String, ByVal DiscountTypeDesc As String, ByVal IsActive As String) As AcGrabMartCampaignDiscountTypeRow
