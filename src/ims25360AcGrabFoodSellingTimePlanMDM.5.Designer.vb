@@ -9,7 +9,7 @@ Partial Public Class ims25360AcGrabFoodSellingTimePlanMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcvw_AcGrabFoodSellingTimePlanCategoryItemAsExRow( _
+        Public Overloads Function AddAcvw_AcGrabFoodSellingTimePlanCategoryItemAsExRow( _
                     ByVal AcGrabFoodSellingTimePlanMID As String,  _
                     ByVal AcGrabFoodSellingTimePlanMDesc As String,  _
                     ByVal AcGrabFoodSellingTimePlanSchMID As String,  _
