@@ -7,32 +7,6 @@ Partial Public Class ims25361AcGrabFoodSellingTimePlanSchStockWizardDM
     Partial Public Class AcGrabFoodSellingTimePlanCategoryItemModiferGroupAsDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcGrabFoodSellingTimePlanCategoryItemModiferGroupAsRow)
         
-        Private columnAcGrabFoodSellingTimePlanCategoryItemModiferGroupAsID As Global.System.Data.DataColumn
-        
-        Private columnAcGrabFoodSellingTimePlanCategoryItemAsID As Global.System.Data.DataColumn
-        
-        Private columnAcGrabFoodModifierGroupID As Global.System.Data.DataColumn
-        
-        Private columnModiferPrice As Global.System.Data.DataColumn
-        
-        Private columnIsActive As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnAcGrabFoodModifierGroupName As Global.System.Data.DataColumn
-        
-        Private columnMinSelection As Global.System.Data.DataColumn
-        
-        Private columnMaxSelection As Global.System.Data.DataColumn
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event AcGrabFoodSellingTimePlanCategoryItemModiferGroupAsRowDeleting As AcGrabFoodSellingTimePlanCategoryItemModiferGroupAsRowChangeEventHandler
         
@@ -267,30 +241,6 @@ Partial Public Class ims25361AcGrabFoodSellingTimePlanSchStockWizardDM
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class AcGrabFoodSellingTimePlanSchMDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcGrabFoodSellingTimePlanSchMRow)
-        
-        Private columnAcGrabFoodSellingTimePlanSchMID As Global.System.Data.DataColumn
-        
-        Private columnAcGrabFoodSellingTimePlanSchMDesc As Global.System.Data.DataColumn
-        
-        Private columnAcGrabFoodSellingTimePlanMID As Global.System.Data.DataColumn
-        
-        Private columnEffectiveFrom As Global.System.Data.DataColumn
-        
-        Private columnInvalidFrom As Global.System.Data.DataColumn
-        
-        Private columnIsAllDayEvent As Global.System.Data.DataColumn
-        
-        Private columnIsActive As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
