@@ -395,26 +395,6 @@ Partial Public Class ims25961AcGrabMartSellingTimePlanSchStockWizardDM
     Partial Public Class AcGrabMartSellingTimePlanCategoryAsDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcGrabMartSellingTimePlanCategoryAsRow)
         
-        Private columnAcGrabMartSellingTimePlanCategoryAsID As Global.System.Data.DataColumn
-        
-        Private columnAcGrabMartSellingTimePlanSchMID As Global.System.Data.DataColumn
-        
-        Private columnAcGrabMartCategoryID As Global.System.Data.DataColumn
-        
-        Private columnIsActive As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnAcGrabMartCategoryName As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
@@ -538,18 +518,6 @@ Partial Public Class ims25961AcGrabMartSellingTimePlanSchStockWizardDM
                 Return Me.Rows.Count
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcGrabMartSellingTimePlanCategoryAsRowChanging As AcGrabMartSellingTimePlanCategoryAsRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcGrabMartSellingTimePlanCategoryAsRowChanged As AcGrabMartSellingTimePlanCategoryAsRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcGrabMartSellingTimePlanCategoryAsRowDeleting As AcGrabMartSellingTimePlanCategoryAsRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcGrabMartSellingTimePlanCategoryAsRowDeleted As AcGrabMartSellingTimePlanCategoryAsRowChangeEventHandler
         
     End Class
     
