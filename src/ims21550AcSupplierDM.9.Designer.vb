@@ -571,6 +571,12 @@ Partial Public Class ims21550AcSupplierDM
     '''Represents the method that handles the RowChanging events.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupplierRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupplierRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the method that handles the RowChanging events.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub AcSupplierFileRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupplierFileRowChangeEvent)
     
 End Class
