@@ -603,15 +603,6 @@ Partial Public Class ims21170AcSupQuotationReqMDM
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcSupQuotationReqDRowChanging As AcSupQuotationReqDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcSupQuotationReqDRowChanged As AcSupQuotationReqDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcSupQuotationReqDRowDeleting As AcSupQuotationReqDRowChangeEventHandler
-        
     End Class
     
 End Class
