@@ -4,44 +4,6 @@ Partial Public Class ims21180AcSupPurchaseOrderMDM
     Partial Public Class AcSupPurchaseOrderFileDataTable
         Inherits TypedTableBase(Of AcSupPurchaseOrderFileRow)
 
-        ''' <summary>
-        ''' These fields hold the columns created in InitClass, and the column properties hand them
-        ''' out.
-        ''' </summary>
-        Private columnAcSupPurchaseOrderFileID As DataColumn
-
-        Private columnAcSupPurchaseOrderMID As DataColumn
-
-        Private columnFileDisplaySeq As DataColumn
-
-        Private columnFileName As DataColumn
-
-        Private columnFileDescription As DataColumn
-
-        Private columnFileAttachment As DataColumn
-
-        Private columnCreateBy As DataColumn
-
-        Private columnCreateDate As DataColumn
-
-        Private columnEditBy As DataColumn
-
-        Private columnEditDate As DataColumn
-
-        Private columnStamp As DataColumn
-
-        ''' <summary>
-        ''' Each typed event carries the changed row already cast to AcSupPurchaseOrderFileRow,
-        ''' together with the action that was applied.
-        ''' </summary>
-        Public Event AcSupPurchaseOrderFileRowChanging As AcSupPurchaseOrderFileRowChangeEventHandler
-
-        Public Event AcSupPurchaseOrderFileRowChanged As AcSupPurchaseOrderFileRowChangeEventHandler
-
-        Public Event AcSupPurchaseOrderFileRowDeleting As AcSupPurchaseOrderFileRowChangeEventHandler
-
-        Public Event AcSupPurchaseOrderFileRowDeleted As AcSupPurchaseOrderFileRowChangeEventHandler
-
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Sub InitClass()
