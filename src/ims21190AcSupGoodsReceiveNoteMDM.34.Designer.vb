@@ -596,4 +596,10 @@ Partial Public Class ims21190AcSupGoodsReceiveNoteMDM
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub AcSupGoodsReceiveNoteDSerialRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReceiveNoteDSerialRowChangeEvent)
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupGoodsReceiveNoteFileRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReceiveNoteFileRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupGoodsReceiveNoteMRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReceiveNoteMRowChangeEvent)
+    
 End Class
