@@ -743,4 +743,28 @@ Partial Public Class ims21210AcSupInvoiceMDM
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub AcSupInvoiceAdvanceCostDRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupInvoiceAdvanceCostDRowChangeEvent)
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupInvoiceAdvanceCostMRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupInvoiceAdvanceCostMRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupInvoiceDBatchRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupInvoiceDBatchRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupInvoiceDOpticalContactLensRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupInvoiceDOpticalContactLensRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupInvoiceDOpticalLensRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupInvoiceDOpticalLensRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupInvoiceDRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupInvoiceDRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupInvoiceDSerialRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupInvoiceDSerialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupInvoiceFileRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupInvoiceFileRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupInvoiceMRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupInvoiceMRowChangeEvent)
+    
 End Class

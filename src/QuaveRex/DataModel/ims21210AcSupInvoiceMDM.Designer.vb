@@ -7,8 +7,6 @@ Partial Public Class ims21210AcSupInvoiceMDM
     Partial Public Class AcSupInvoiceDOpticalContactLensRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcSupInvoiceDOpticalContactLens As AcSupInvoiceDOpticalContactLensDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property LeftAXISCL() As Integer
