@@ -810,10 +810,6 @@ Partial Public Class ims21220AcSupCreditNoteMDM
             End Get
         End Property
 
-        Public Event AcSupCreditNoteDRowChanging As AcSupCreditNoteDRowChangeEventHandler
-
-        Public Event AcSupCreditNoteDRowChanged As AcSupCreditNoteDRowChangeEventHandler
-
     End Class
 
 End Class

@@ -4,8 +4,6 @@ Partial Public Class ims21220AcSupCreditNoteMDM
     Partial Public Class AcSupCreditNoteMRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcSupCreditNoteM As AcSupCreditNoteMDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub SetDocumentLocalItemTaxTotalNull()
