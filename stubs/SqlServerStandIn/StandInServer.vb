@@ -94,6 +94,8 @@ Public Class StandInServer
             ' the client went away
         Catch ex As ObjectDisposedException
             ' the server stopped
+        Catch ex As Exception
+            Console.Error.WriteLine($"SQL Server stand-in: closed a connection after {ex}")
         Finally
             client.Close()
             SyncLock _clients
