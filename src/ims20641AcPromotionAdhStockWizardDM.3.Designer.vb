@@ -7,100 +7,6 @@ Partial Public Class ims20641AcPromotionAdhStockWizardDM
     Partial Public Class AcPromotionPlanAdhStockDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcPromotionPlanAdhStockRow)
         
-        Private columnAcPromotionPlanAdhStockID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionPlanID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionPlanAdhPromoMBatchID As Global.System.Data.DataColumn
-        
-        Private columnAcCompanyID As Global.System.Data.DataColumn
-        
-        Private columnStockBarcode As Global.System.Data.DataColumn
-        
-        Private columnPOSPrice As Global.System.Data.DataColumn
-        
-        Private columnDiscountType As Global.System.Data.DataColumn
-        
-        Private columnDiscountValue As Global.System.Data.DataColumn
-        
-        Private columnDiscountRoundingMethod As Global.System.Data.DataColumn
-        
-        Private columnDiscountAmount As Global.System.Data.DataColumn
-        
-        Private columnPOSPromoPrice As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnDiscountTypeForMember As Global.System.Data.DataColumn
-        
-        Private columnDiscountValueForMember As Global.System.Data.DataColumn
-        
-        Private columnDiscountAmountForMember As Global.System.Data.DataColumn
-        
-        Private columnDiscountRoundingMethodForMember As Global.System.Data.DataColumn
-        
-        Private columnPosPromoMemberPrice As Global.System.Data.DataColumn
-        
-        Private columnAcStockID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMID As Global.System.Data.DataColumn
-        
-        Private columnStockDescription1 As Global.System.Data.DataColumn
-        
-        Private columnStockDescription2 As Global.System.Data.DataColumn
-        
-        Private columnStockUOMRate As Global.System.Data.DataColumn
-        
-        Private columnAcStockBrandID As Global.System.Data.DataColumn
-        
-        Private columnAcStockCategoryID As Global.System.Data.DataColumn
-        
-        Private columnAcStockGroupID As Global.System.Data.DataColumn
-        
-        Private columnAcStockColorID As Global.System.Data.DataColumn
-        
-        Private columnAcStockSizeID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup1ID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup2ID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup3ID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockColorDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockSizeDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup1Desc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup2Desc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup3Desc As Global.System.Data.DataColumn
-        
-        Private columnStockArticleNo As Global.System.Data.DataColumn
-        
-        Private columnStockCost As Global.System.Data.DataColumn
-        
-        Private columnSupplierPrice As Global.System.Data.DataColumn
-        
-        Private columnSupplierRemark As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public ReadOnly Property StockDescription1Column() As Global.System.Data.DataColumn
@@ -309,18 +215,6 @@ Partial Public Class ims20641AcPromotionAdhStockWizardDM
                 Return CType(Me.Rows(index),AcPromotionPlanAdhStockRow)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionPlanAdhStockRowChanging As AcPromotionPlanAdhStockRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionPlanAdhStockRowChanged As AcPromotionPlanAdhStockRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionPlanAdhStockRowDeleting As AcPromotionPlanAdhStockRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionPlanAdhStockRowDeleted As AcPromotionPlanAdhStockRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
