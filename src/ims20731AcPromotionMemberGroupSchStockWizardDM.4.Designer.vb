@@ -7,52 +7,6 @@ Partial Public Class ims20731AcPromotionMemberGroupSchStockWizardDM
     Partial Public Class AcPromotionMemberGroupPlanSchPromoMDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcPromotionMemberGroupPlanSchPromoMRow)
         
-        Private columnAcPromotionMemberGroupPlanSchPromoMID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionMemberGroupPlanSchPromoMDesc As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionMemberGroupPlanID As Global.System.Data.DataColumn
-        
-        Private columnSchPromoStartDate As Global.System.Data.DataColumn
-        
-        Private columnSchPromoEndDate As Global.System.Data.DataColumn
-        
-        Private columnSchPromoIsAllDayEvent As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnSchIsConfirmed As Global.System.Data.DataColumn
-        
-        Private columnSchConfirmDate As Global.System.Data.DataColumn
-        
-        Private columnSchConfirmBy As Global.System.Data.DataColumn
-        
-        Private columnSchIsCanceled As Global.System.Data.DataColumn
-        
-        Private columnSchCancelDate As Global.System.Data.DataColumn
-        
-        Private columnSchCancelBy As Global.System.Data.DataColumn
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionMemberGroupPlanSchPromoMRowChanging As AcPromotionMemberGroupPlanSchPromoMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionMemberGroupPlanSchPromoMRowChanged As AcPromotionMemberGroupPlanSchPromoMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionMemberGroupPlanSchPromoMRowDeleting As AcPromotionMemberGroupPlanSchPromoMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionMemberGroupPlanSchPromoMRowDeleted As AcPromotionMemberGroupPlanSchPromoMRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -283,64 +237,6 @@ Partial Public Class ims20731AcPromotionMemberGroupSchStockWizardDM
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class AcPromotionMemberGroupPlanSchPromoMBatchDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcPromotionMemberGroupPlanSchPromoMBatchRow)
-        
-        Private columnAcPromotionMemberGroupPlanSchPromoMBatchID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionMemberGroupPlanSchPromoMBatchRefNo As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionMemberGroupPlanSchPromoMBatchDesc As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionMemberGroupPlanID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionMemberGroupPlanSchPromoMID As Global.System.Data.DataColumn
-        
-        Private columnIsApplyToAllMemberGroup As Global.System.Data.DataColumn
-        
-        Private columnIsApplyToAllItem As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupDiscountType As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupDiscountValueLevel1 As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupDiscountValueLevel2 As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupDiscountValueLevel3 As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupDiscountValueLevel4 As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnBatchIsConfirmed As Global.System.Data.DataColumn
-        
-        Private columnBatchConfirmDate As Global.System.Data.DataColumn
-        
-        Private columnBatchConfirmBy As Global.System.Data.DataColumn
-        
-        Private columnBatchIsCanceled As Global.System.Data.DataColumn
-        
-        Private columnBatchCancelDate As Global.System.Data.DataColumn
-        
-        Private columnBatchCancelBy As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupLimitedQtyByLocation As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupStockPromoType As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupLimitedQtyByMember As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupResetQtyByLocation As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupResetQtyByMember As Global.System.Data.DataColumn
-        
-        Private columnMemberGroupIsEnableLimitedQty As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -584,18 +480,6 @@ Partial Public Class ims20731AcPromotionMemberGroupSchStockWizardDM
                 Return Me.columnMemberGroupLimitedQtyByMember
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionMemberGroupPlanSchPromoMBatchRowChanging As AcPromotionMemberGroupPlanSchPromoMBatchRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionMemberGroupPlanSchPromoMBatchRowChanged As AcPromotionMemberGroupPlanSchPromoMBatchRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionMemberGroupPlanSchPromoMBatchRowDeleting As AcPromotionMemberGroupPlanSchPromoMBatchRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcPromotionMemberGroupPlanSchPromoMBatchRowDeleted As AcPromotionMemberGroupPlanSchPromoMBatchRowChangeEventHandler
         
     End Class
     
