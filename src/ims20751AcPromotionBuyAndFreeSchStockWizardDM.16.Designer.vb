@@ -7,8 +7,6 @@ Partial Public Class ims20751AcPromotionBuyAndFreeSchStockWizardDM
     Partial Public Class AcPromotionBuyAndFreePlanStockBuyRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcPromotionBuyAndFreePlanStockBuy As AcPromotionBuyAndFreePlanStockBuyDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcStockCategoryDesc() As String

@@ -7,8 +7,6 @@ Partial Public Class ims20751AcPromotionBuyAndFreeSchStockWizardDM
     Partial Public Class AcPromotionBuyAndFreePlanSchMemGrpRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcPromotionBuyAndFreePlanSchMemGrp As AcPromotionBuyAndFreePlanSchMemGrpDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property CreateDate() As Date
