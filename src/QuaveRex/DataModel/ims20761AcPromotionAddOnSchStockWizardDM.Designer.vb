@@ -7,38 +7,6 @@ Partial Public Class ims20761AcPromotionAddOnSchStockWizardDM
     Partial Public Class AcPromotionAddOnPlanSchPromoMBatchDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcPromotionAddOnPlanSchPromoMBatchRow)
         
-        Private columnAcPromotionAddOnPlanSchPromoMBatchID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionAddOnPlanSchPromoMBatchRefNo As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionAddOnPlanSchPromoMBatchDesc As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionAddOnPlanID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionAddOnPlanSchPromoMID As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnBatchIsConfirmed As Global.System.Data.DataColumn
-        
-        Private columnBatchConfirmDate As Global.System.Data.DataColumn
-        
-        Private columnBatchConfirmBy As Global.System.Data.DataColumn
-        
-        Private columnBatchIsCanceled As Global.System.Data.DataColumn
-        
-        Private columnBatchCancelDate As Global.System.Data.DataColumn
-        
-        Private columnBatchCancelBy As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub InitVars()
@@ -252,92 +220,6 @@ Partial Public Class ims20761AcPromotionAddOnSchStockWizardDM
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class AcPromotionAddOnPlanSchStockDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcPromotionAddOnPlanSchStockRow)
-        
-        Private columnAcPromotionAddOnPlanSchStockID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionAddOnPlanID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionAddOnPlanSchPromoMBatchID As Global.System.Data.DataColumn
-        
-        Private columnAcCompanyID As Global.System.Data.DataColumn
-        
-        Private columnStockBarcode As Global.System.Data.DataColumn
-        
-        Private columnStockBarcodeAddOn As Global.System.Data.DataColumn
-        
-        Private columnPOSPrice As Global.System.Data.DataColumn
-        
-        Private columnDiscountType As Global.System.Data.DataColumn
-        
-        Private columnDiscountValue As Global.System.Data.DataColumn
-        
-        Private columnDiscountAmount As Global.System.Data.DataColumn
-        
-        Private columnDiscountRoundingMethod As Global.System.Data.DataColumn
-        
-        Private columnPOSPromoPrice As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnAcStockID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMID As Global.System.Data.DataColumn
-        
-        Private columnStockDescription1 As Global.System.Data.DataColumn
-        
-        Private columnStockDescription2 As Global.System.Data.DataColumn
-        
-        Private columnStockUOMRate As Global.System.Data.DataColumn
-        
-        Private columnAcStockBrandID As Global.System.Data.DataColumn
-        
-        Private columnAcStockCategoryID As Global.System.Data.DataColumn
-        
-        Private columnAcStockGroupID As Global.System.Data.DataColumn
-        
-        Private columnAcStockColorID As Global.System.Data.DataColumn
-        
-        Private columnAcStockSizeID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup1ID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup2ID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup3ID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockColorDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockSizeDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup1Desc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup2Desc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup3Desc As Global.System.Data.DataColumn
-        
-        Private columnStockArticleNo As Global.System.Data.DataColumn
-        
-        Private columnStockCost As Global.System.Data.DataColumn
-        
-        Private columnSupplierPrice As Global.System.Data.DataColumn
-        
-        Private columnSupplierRemark As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -605,14 +487,6 @@ Partial Public Class ims20761AcPromotionAddOnSchStockWizardDM
                 Return Me.columnAcStockUDGroup2ID
             End Get
         End Property
-        
-        Public Event AcPromotionAddOnPlanSchStockRowChanging As AcPromotionAddOnPlanSchStockRowChangeEventHandler
-        
-        Public Event AcPromotionAddOnPlanSchStockRowChanged As AcPromotionAddOnPlanSchStockRowChangeEventHandler
-        
-        Public Event AcPromotionAddOnPlanSchStockRowDeleting As AcPromotionAddOnPlanSchStockRowChangeEventHandler
-        
-        Public Event AcPromotionAddOnPlanSchStockRowDeleted As AcPromotionAddOnPlanSchStockRowChangeEventHandler
         
     End Class
     
