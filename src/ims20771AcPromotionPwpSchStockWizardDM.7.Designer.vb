@@ -6,7 +6,7 @@ Partial Public Class ims20771AcPromotionPwpSchStockWizardDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcPromotionPwpPlanSchStockRow( _
+        Public Overloads Function AddAcPromotionPwpPlanSchStockRow( _
                     ByVal AcPromotionPwpPlanSchStockID As String,  _
                     ByVal AcPromotionPwpPlanID As String,  _
                     ByVal AcPromotionPwpPlanSchPromoMBatchID As String,  _

@@ -7,60 +7,6 @@ Partial Public Class ims20771AcPromotionPwpSchStockWizardDM
     Partial Public Class AcPromotionPwpPlanSchPromoMDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcPromotionPwpPlanSchPromoMRow)
         
-        Private columnAcPromotionPwpPlanSchPromoMID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionPwpPlanSchPromoMDesc As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionPwpPlanID As Global.System.Data.DataColumn
-        
-        Private columnSchPromoStartDate As Global.System.Data.DataColumn
-        
-        Private columnSchPromoEndDate As Global.System.Data.DataColumn
-        
-        Private columnSchPromoDiscountType As Global.System.Data.DataColumn
-        
-        Private columnSchPromoDiscountValue As Global.System.Data.DataColumn
-        
-        Private columnSchPromoIsAllDayEvent As Global.System.Data.DataColumn
-        
-        Private columnSchPromoDiscountRoundingMethod As Global.System.Data.DataColumn
-        
-        Private columnSchPromoPwpValidAmount As Global.System.Data.DataColumn
-        
-        Private columnSchPromoPwpQtyForDifferentItem As Global.System.Data.DataColumn
-        
-        Private columnSchPromoPwpQtyForSameItem As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnSchIsConfirmed As Global.System.Data.DataColumn
-        
-        Private columnSchConfirmDate As Global.System.Data.DataColumn
-        
-        Private columnSchConfirmBy As Global.System.Data.DataColumn
-        
-        Private columnSchIsCanceled As Global.System.Data.DataColumn
-        
-        Private columnSchCancelDate As Global.System.Data.DataColumn
-        
-        Private columnSchCancelBy As Global.System.Data.DataColumn
-        
-        Public Event AcPromotionPwpPlanSchPromoMRowChanging As AcPromotionPwpPlanSchPromoMRowChangeEventHandler
-        
-        Public Event AcPromotionPwpPlanSchPromoMRowChanged As AcPromotionPwpPlanSchPromoMRowChangeEventHandler
-        
-        Public Event AcPromotionPwpPlanSchPromoMRowDeleting As AcPromotionPwpPlanSchPromoMRowChangeEventHandler
-        
-        Public Event AcPromotionPwpPlanSchPromoMRowDeleted As AcPromotionPwpPlanSchPromoMRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Overloads Sub InitVars()
@@ -304,40 +250,6 @@ Partial Public Class ims20771AcPromotionPwpSchStockWizardDM
     Partial Public Class AcPromotionPwpPlanSchPromoMBatchDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcPromotionPwpPlanSchPromoMBatchRow)
         
-        Private columnAcPromotionPwpPlanSchPromoMBatchID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionPwpPlanSchPromoMBatchRefNo As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionPwpPlanSchPromoMBatchDesc As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionPwpPlanID As Global.System.Data.DataColumn
-        
-        Private columnAcPromotionPwpPlanSchPromoMID As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnBatchIsConfirmed As Global.System.Data.DataColumn
-        
-        Private columnBatchConfirmDate As Global.System.Data.DataColumn
-        
-        Private columnBatchConfirmBy As Global.System.Data.DataColumn
-        
-        Private columnBatchIsCanceled As Global.System.Data.DataColumn
-        
-        Private columnBatchCancelDate As Global.System.Data.DataColumn
-        
-        Private columnBatchCancelBy As Global.System.Data.DataColumn
-        
-        Private columnIsApplyToAllMemberGroup As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
@@ -525,14 +437,6 @@ Partial Public Class ims20771AcPromotionPwpSchStockWizardDM
                 Return CType(Me.Rows(index),AcPromotionPwpPlanSchPromoMBatchRow)
             End Get
         End Property
-        
-        Public Event AcPromotionPwpPlanSchPromoMBatchRowChanging As AcPromotionPwpPlanSchPromoMBatchRowChangeEventHandler
-        
-        Public Event AcPromotionPwpPlanSchPromoMBatchRowChanged As AcPromotionPwpPlanSchPromoMBatchRowChangeEventHandler
-        
-        Public Event AcPromotionPwpPlanSchPromoMBatchRowDeleting As AcPromotionPwpPlanSchPromoMBatchRowChangeEventHandler
-        
-        Public Event AcPromotionPwpPlanSchPromoMBatchRowDeleted As AcPromotionPwpPlanSchPromoMBatchRowChangeEventHandler
         
     End Class
     
