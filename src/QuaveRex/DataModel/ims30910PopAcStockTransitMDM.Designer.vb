@@ -4,92 +4,6 @@ Partial Public Class ims30910PopAcStockTransitMDM
     Partial Public Class Acvw_popAcStockTransitDDataTable
         Inherits Global.System.Data.TypedTableBase(Of Acvw_popAcStockTransitDRow)
         
-        Private columnSelected As Global.System.Data.DataColumn
-        
-        Private columnMatchQuantity As Global.System.Data.DataColumn
-        
-        Private columnAcStockTransitDID As Global.System.Data.DataColumn
-        
-        Private columnAcStockTransitMID As Global.System.Data.DataColumn
-        
-        Private columnItemNo As Global.System.Data.DataColumn
-        
-        Private columnItemDisplaySeq As Global.System.Data.DataColumn
-        
-        Private columnAcCompanyID As Global.System.Data.DataColumn
-        
-        Private columnAcStockID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMID As Global.System.Data.DataColumn
-        
-        Private columnItemUnitCost As Global.System.Data.DataColumn
-        
-        Private columnItemUnitPrice As Global.System.Data.DataColumn
-        
-        Private columnItemQuantity As Global.System.Data.DataColumn
-        
-        Private columnItemTotalCost As Global.System.Data.DataColumn
-        
-        Private columnItemTotalPrice As Global.System.Data.DataColumn
-        
-        Private columnItemRemark1 As Global.System.Data.DataColumn
-        
-        Private columnItemRemark2 As Global.System.Data.DataColumn
-        
-        Private columnStockDescription1 As Global.System.Data.DataColumn
-        
-        Private columnStockDescription2 As Global.System.Data.DataColumn
-        
-        Private columnStockUOMRate As Global.System.Data.DataColumn
-        
-        Private columnStockBarcode As Global.System.Data.DataColumn
-        
-        Private columnAcStockBrandID As Global.System.Data.DataColumn
-        
-        Private columnAcStockCategoryID As Global.System.Data.DataColumn
-        
-        Private columnAcStockGroupID As Global.System.Data.DataColumn
-        
-        Private columnAcStockColorID As Global.System.Data.DataColumn
-        
-        Private columnAcStockSizeID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup1ID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup2ID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup3ID As Global.System.Data.DataColumn
-        
-        Private columnStockArticleNo As Global.System.Data.DataColumn
-        
-        Private columnStockISBN As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMIDBaseID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMDescBase As Global.System.Data.DataColumn
-        
-        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockColorDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockSizeDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup1Desc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup2Desc As Global.System.Data.DataColumn
-        
-        Private columnAcStockUDGroup3Desc As Global.System.Data.DataColumn
-        
-        Private columnStockIsSerialNumber As Global.System.Data.DataColumn
-        
-        Private columnStockIsBatchControl As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public ReadOnly Property StockDescription2Column() As Global.System.Data.DataColumn
@@ -314,18 +228,6 @@ Partial Public Class ims30910PopAcStockTransitMDM
                 Return CType(Me.Rows(index),Acvw_popAcStockTransitDRow)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event Acvw_popAcStockTransitDRowChanging As Acvw_popAcStockTransitDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event Acvw_popAcStockTransitDRowChanged As Acvw_popAcStockTransitDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event Acvw_popAcStockTransitDRowDeleting As Acvw_popAcStockTransitDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event Acvw_popAcStockTransitDRowDeleted As Acvw_popAcStockTransitDRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
