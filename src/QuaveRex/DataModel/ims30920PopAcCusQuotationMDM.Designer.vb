@@ -7,8 +7,6 @@ Partial Public Class ims30920PopAcCusQuotationMDM
     Partial Public Class Acvw_popAcCusQuotationDRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcvw_popAcCusQuotationD As Acvw_popAcCusQuotationDDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property ItemCurrencyRate() As Decimal
