@@ -9,7 +9,7 @@ Partial Public Class ims30930PopAcCusSalesOrderMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcvw_popAcCusSalesOrderDRow( _
+        Public Overloads Function AddAcvw_popAcCusSalesOrderDRow( _
                     ByVal Selected As String,  _
                     ByVal MatchQuantity As Decimal,  _
                     ByVal ItemBalanceQuantity As Decimal,  _
