@@ -7,8 +7,6 @@ Partial Public Class ims30980PopAcSupPurchaseOrderReqMDM
     Partial Public Class Acvw_popAcSupPurchaseOrderReqDRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcvw_popAcSupPurchaseOrderReqD As Acvw_popAcSupPurchaseOrderReqDDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcStockCategoryID() As String

@@ -7,8 +7,6 @@ Partial Public Class ims32950PopAcSupGoodsReturnAdviseMDM
     Partial Public Class Acvw_popAcSupGoodsReturnAdviseDRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcvw_popAcSupGoodsReturnAdviseD As Acvw_popAcSupGoodsReturnAdviseDDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcSupGoodsReturnAdviseDID() As String
