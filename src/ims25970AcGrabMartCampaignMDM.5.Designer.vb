@@ -1032,6 +1032,15 @@ Partial Public Class ims25970AcGrabMartCampaignMDM
             xs.Add(dsSchema)
             Return type
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.AcGrabMartCampaignMDayRowDeletingEvent) Is Nothing) Then
+                RaiseEvent AcGrabMartCampaignMDayRowDeleting(Me, New AcGrabMartCampaignMDayRowChangeEvent(CType(e.Row,AcGrabMartCampaignMDayRow), e.Action))
+            End If
+        End Sub
     End Class
     
     '''<summary>

@@ -1039,6 +1039,33 @@ Partial Public Class ims26010AcGrabFoodCampaignMDM
             xs.Add(dsSchema)
             Return type
         End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.AcGrabFoodCampaignMDayRowChangingEvent) Is Nothing) Then
+                RaiseEvent AcGrabFoodCampaignMDayRowChanging(Me, New AcGrabFoodCampaignMDayRowChangeEvent(CType(e.Row,AcGrabFoodCampaignMDayRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.AcGrabFoodCampaignMDayRowDeletedEvent) Is Nothing) Then
+                RaiseEvent AcGrabFoodCampaignMDayRowDeleted(Me, New AcGrabFoodCampaignMDayRowChangeEvent(CType(e.Row,AcGrabFoodCampaignMDayRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.AcGrabFoodCampaignMDayRowDeletingEvent) Is Nothing) Then
+                RaiseEvent AcGrabFoodCampaignMDayRowDeleting(Me, New AcGrabFoodCampaignMDayRowChangeEvent(CType(e.Row,AcGrabFoodCampaignMDayRow), e.Action))
+            End If
+        End Sub
     End Class
     
     '''<summary>
