@@ -211,6 +211,7 @@ Partial Public Class ims22800AcShoppe2GoCategoryAsDM
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Private Sub InitClass()
+        Me.DataSetName = "ims22800AcShoppe2GoCategoryAsDM"
         Me.Prefix = ""
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
