@@ -621,15 +621,6 @@ Partial Public Class ims21960AcCusQuickInvoiceMDM
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcCusQuickInvoiceDRowChanging As AcCusQuickInvoiceDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcCusQuickInvoiceDRowChanged As AcCusQuickInvoiceDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcCusQuickInvoiceDRowDeleting As AcCusQuickInvoiceDRowChangeEventHandler
-        
     End Class
     
 End Class
