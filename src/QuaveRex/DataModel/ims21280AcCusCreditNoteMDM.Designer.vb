@@ -644,18 +644,6 @@ Partial Public Class ims21280AcCusCreditNoteMDM
         
         Private columnEInvoiceItemTotalIncludingTax As Global.System.Data.DataColumn
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcCusCreditNoteMRowChanging As AcCusCreditNoteMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcCusCreditNoteMRowChanged As AcCusCreditNoteMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcCusCreditNoteMRowDeleting As AcCusCreditNoteMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcCusCreditNoteMRowDeleted As AcCusCreditNoteMRowChangeEventHandler
-        
         Public ReadOnly Property IsSVDPColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnIsSVDP
