@@ -4,8 +4,6 @@ Partial Public Class ims21260AcCusDeliveryReturnMDM
     Partial Public Class AcCusDeliveryReturnMRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcCusDeliveryReturnM As AcCusDeliveryReturnMDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AcCustomerID() As String

@@ -7,8 +7,6 @@ Partial Public Class ims21260AcCusDeliveryReturnMDM
     Partial Public Class AcCusDeliveryReturnDRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcCusDeliveryReturnD As AcCusDeliveryReturnDDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Function IsAcStockColorDescNull() As Boolean
