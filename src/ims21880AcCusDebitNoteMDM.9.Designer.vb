@@ -9,7 +9,7 @@ Partial Public Class ims21880AcCusDebitNoteMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcCusDebitNoteMRow( _
+        Public Overloads Function AddAcCusDebitNoteMRow( _
                     ByVal AcCusDebitNoteMID As String,  _
                     ByVal AcCustomerID As String,  _
                     ByVal AcLocationID As String,  _
