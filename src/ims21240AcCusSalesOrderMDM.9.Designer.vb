@@ -9,7 +9,7 @@ Partial Public Class ims21240AcCusSalesOrderMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcCusSalesOrderMRow( _
+        Public Overloads Function AddAcCusSalesOrderMRow( _
                     ByVal AcCusSalesOrderMID As String,  _
                     ByVal AcCustomerID As String,  _
                     ByVal AcLocationID As String,  _

@@ -384,6 +384,21 @@ Partial Public Class ims21240AcCusSalesOrderMDM
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcCusSalesOrderDRowChangeEventHandler(ByVal sender As Object, ByVal e As AcCusSalesOrderDRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcCusSalesOrderFileRowChangeEventHandler(ByVal sender As Object, ByVal e As AcCusSalesOrderFileRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcCusSalesOrderMRowChangeEventHandler(ByVal sender As Object, ByVal e As AcCusSalesOrderMRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcCusSalesOrderDOpticalLensRowChangeEventHandler(ByVal sender As Object, ByVal e As AcCusSalesOrderDOpticalLensRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcCusSalesOrderDOpticalContactLensRowChangeEventHandler(ByVal sender As Object, ByVal e As AcCusSalesOrderDOpticalContactLensRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
