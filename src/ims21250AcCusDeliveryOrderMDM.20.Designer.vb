@@ -6,7 +6,7 @@ Partial Public Class ims21250AcCusDeliveryOrderMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcCusDeliveryOrderDOpticalContactLensRow( _
+        Public Overloads Function AddAcCusDeliveryOrderDOpticalContactLensRow( _
                     ByVal AcCusDeliveryOrderDOpticalContactLensID As String,  _
                     ByVal AcCusDeliveryOrderMID As String,  _
                     ByVal ItemNo As Integer,  _
