@@ -4,8 +4,6 @@ Partial Public Class ims21990AcCusAdjustmentMDM
     Partial Public Class AcCusAdjustmentDRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcCusAdjustmentD As AcCusAdjustmentDDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property EditDate() As Date
