@@ -9,7 +9,7 @@ Partial Public Class ims25270AcCusRefundNoteMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcCusRefundNoteMRow( _
+        Public Overloads Function AddAcCusRefundNoteMRow( _
                     ByVal AcCusRefundNoteMID As String,  _
                     ByVal AcCustomerID As String,  _
                     ByVal AcLocationID As String,  _
