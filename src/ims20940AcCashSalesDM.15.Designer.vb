@@ -409,7 +409,7 @@ Partial Public Class ims20940AcCashSalesDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddAcPostingCusCashSalesRow(ByVal row As AcPostingCusCashSalesRow)
+        Public Overloads Sub AddAcPostingCusCashSalesRow(ByVal row As AcPostingCusCashSalesRow)
             Me.Rows.Add(row)
         End Sub
         

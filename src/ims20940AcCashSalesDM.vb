@@ -16,7 +16,7 @@ Partial Public Class ims20940AcCashSalesDM
         ''' </summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcCSMRow( _
+        Public Overloads Function AddAcCSMRow( _
                     ByVal DocumentNo As String,  _
                     ByVal AcCompanyID As String,  _
                     ByVal AcLocationID As String,  _
