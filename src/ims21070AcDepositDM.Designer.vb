@@ -7,38 +7,6 @@ Partial Public Class ims21070AcDepositDM
     Partial Public Class AcCSMPaymentDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcCSMPaymentRow)
         
-        Private columnDocumentNo As Global.System.Data.DataColumn
-        
-        Private columnItemNo As Global.System.Data.DataColumn
-        
-        Private columnAcPaymentCode As Global.System.Data.DataColumn
-        
-        Private columnAmount As Global.System.Data.DataColumn
-        
-        Private columnCardNo As Global.System.Data.DataColumn
-        
-        Private columnApprovalCode As Global.System.Data.DataColumn
-        
-        Private columnBankCharges As Global.System.Data.DataColumn
-        
-        Private columnBankName As Global.System.Data.DataColumn
-        
-        Private columnCardName As Global.System.Data.DataColumn
-        
-        Private columnPaymentType As Global.System.Data.DataColumn
-        
-        Private columnAcPaymentDesc As Global.System.Data.DataColumn
-        
-        Private columnDepositNo As Global.System.Data.DataColumn
-        
-        Private columnDepositDate As Global.System.Data.DataColumn
-        
-        Private columnDepositTime As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnEwalletPaymentType As Global.System.Data.DataColumn
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event AcCSMPaymentRowChanged As AcCSMPaymentRowChangeEventHandler
         
