@@ -9,7 +9,7 @@ Partial Public Class ims20540AcStockCompanyDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcvw_AcStockCompanyRow( _
+        Public Overloads Function AddAcvw_AcStockCompanyRow( _
                     ByVal AcStockCompanyID As String,  _
                     ByVal AcCompanyID As String,  _
                     ByVal AcStockID As String,  _

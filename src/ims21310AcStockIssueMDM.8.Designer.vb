@@ -485,7 +485,7 @@ Partial Public Class ims21310AcStockIssueMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddAcStockIssueDBatchRow(ByVal row As AcStockIssueDBatchRow)
+        Public Overloads Sub AddAcStockIssueDBatchRow(ByVal row As AcStockIssueDBatchRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -9,7 +9,7 @@ Partial Public Class ims22640AcClientSocketPOSUpdateMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "18.0.0.0")>  _
-        Public Function AddAcClientSocketPOSUpdateDRow( _
+        Public Overloads Function AddAcClientSocketPOSUpdateDRow( _
                     ByVal AcClientSocketPOSUpdateDID As String,  _
                     ByVal AcClientSocketPOSUpdateMID As String,  _
                     ByVal ItemNo As Integer,  _
