@@ -128,16 +128,16 @@ Partial Public Class ims21140AcStockTransitMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property ZALRETIA_PurchaseOrderID() As Long
+        Public Property SGE_PurchaseOrderID() As Long
             Get
                 Try 
-                    Return CType(Me(Me.tableAcStockTransitM.ZALRETIA_PurchaseOrderIDColumn),Long)
+                    Return CType(Me(Me.tableAcStockTransitM.SGE_PurchaseOrderIDColumn),Long)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ZALRETIA_PurchaseOrderID' in table 'AcStockTransitM' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SGE_PurchaseOrderID' in table 'AcStockTransitM' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableAcStockTransitM.ZALRETIA_PurchaseOrderIDColumn) = value
+                Me(Me.tableAcStockTransitM.SGE_PurchaseOrderIDColumn) = value
             End Set
         End Property
         
@@ -539,14 +539,14 @@ Partial Public Class ims21140AcStockTransitMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function IsZALRETIA_PurchaseOrderIDNull() As Boolean
-            Return Me.IsNull(Me.tableAcStockTransitM.ZALRETIA_PurchaseOrderIDColumn)
+        Public Function IsSGE_PurchaseOrderIDNull() As Boolean
+            Return Me.IsNull(Me.tableAcStockTransitM.SGE_PurchaseOrderIDColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub SetZALRETIA_PurchaseOrderIDNull()
-            Me(Me.tableAcStockTransitM.ZALRETIA_PurchaseOrderIDColumn) = Global.System.Convert.DBNull
+        Public Sub SetSGE_PurchaseOrderIDNull()
+            Me(Me.tableAcStockTransitM.SGE_PurchaseOrderIDColumn) = Global.System.Convert.DBNull
         End Sub
         
     End Class

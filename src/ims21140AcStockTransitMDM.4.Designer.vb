@@ -352,7 +352,7 @@ Partial Public Class ims21140AcStockTransitMDM
         
         Private columnAcStockDepartmentID As Global.System.Data.DataColumn
         
-        Private columnZALRETIA_PurchaseOrderID As Global.System.Data.DataColumn
+        Private columnSGE_PurchaseOrderID As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
