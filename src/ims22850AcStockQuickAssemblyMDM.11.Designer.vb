@@ -589,6 +589,15 @@ Partial Public Class ims22850AcStockQuickAssemblyMDM
     Public Delegate Sub AcStockQuickAssemblyDRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockQuickAssemblyDRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcStockQuickAssemblyMRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockQuickAssemblyMRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcStockQuickAssemblyFileRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockQuickAssemblyFileRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcStockQuickAssemblyDSerialRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockQuickAssemblyDSerialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub AcStockQuickAssemblyDBatchRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockQuickAssemblyDBatchRowChangeEvent)
     
 End Class

@@ -333,44 +333,6 @@ Partial Public Class ims22850AcStockQuickAssemblyMDM
     Partial Public Class AcStockQuickAssemblyMDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcStockQuickAssemblyMRow)
         
-        Private columnAcStockQuickAssemblyMID As Global.System.Data.DataColumn
-        
-        Private columnDocumentDate As Global.System.Data.DataColumn
-        
-        Private columnRefDocumentNo As Global.System.Data.DataColumn
-        
-        Private columnDocumentRemark As Global.System.Data.DataColumn
-        
-        Private columnExtraRemark1 As Global.System.Data.DataColumn
-        
-        Private columnExtraRemark2 As Global.System.Data.DataColumn
-        
-        Private columnExtraRemark3 As Global.System.Data.DataColumn
-        
-        Private columnExtraRemark4 As Global.System.Data.DataColumn
-        
-        Private columnDocumentNote As Global.System.Data.DataColumn
-        
-        Private columnIsCancel As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnAcLocationID As Global.System.Data.DataColumn
-        
-        Private columnAcLocationDesc As Global.System.Data.DataColumn
-        
-        Private columnAcCompanyID As Global.System.Data.DataColumn
-        
-        Private columnAcCompanyName As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
@@ -493,18 +455,6 @@ Partial Public Class ims22850AcStockQuickAssemblyMDM
                 Return Me.columnCreateBy
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcStockQuickAssemblyMRowChanging As AcStockQuickAssemblyMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcStockQuickAssemblyMRowChanged As AcStockQuickAssemblyMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcStockQuickAssemblyMRowDeleting As AcStockQuickAssemblyMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcStockQuickAssemblyMRowDeleted As AcStockQuickAssemblyMRowChangeEventHandler
         
     End Class
     
