@@ -616,6 +616,30 @@ Partial Public Class ims22990AcStockPriceBookMDM
     '''Delegate type for handling OnRowChanging/OnRowChanged/OnRowDeleting/OnRowDeleted events
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcStockPriceBookDRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockPriceBookDRowChangeEvent)
+    
+    '''<summary>
+    '''Delegate type for handling OnRowChanging/OnRowChanged/OnRowDeleting/OnRowDeleted events
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcStockPriceBookMRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockPriceBookMRowChangeEvent)
+    
+    '''<summary>
+    '''Delegate type for handling OnRowChanging/OnRowChanged/OnRowDeleting/OnRowDeleted events
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcStockPriceBookFileRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockPriceBookFileRowChangeEvent)
+    
+    '''<summary>
+    '''Delegate type for handling OnRowChanging/OnRowChanged/OnRowDeleting/OnRowDeleted events
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcStockPriceBookLocationAsRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockPriceBookLocationAsRowChangeEvent)
+    
+    '''<summary>
+    '''Delegate type for handling OnRowChanging/OnRowChanged/OnRowDeleting/OnRowDeleted events
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub AcStockPriceBookCustomerAsRowChangeEventHandler(ByVal sender As Object, ByVal e As AcStockPriceBookCustomerAsRowChangeEvent)
     
 End Class
