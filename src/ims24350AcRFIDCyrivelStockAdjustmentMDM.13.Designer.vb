@@ -609,6 +609,15 @@ Partial Public Class ims24350AcRFIDCyrivelStockAdjustmentMDM
     Public Delegate Sub AcRFIDCyrivelStockAdjustmentDRowChangeEventHandler(ByVal sender As Object, ByVal e As AcRFIDCyrivelStockAdjustmentDRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcRFIDCyrivelStockAdjustmentFileRowChangeEventHandler(ByVal sender As Object, ByVal e As AcRFIDCyrivelStockAdjustmentFileRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcRFIDCyrivelStockAdjustmentMRowChangeEventHandler(ByVal sender As Object, ByVal e As AcRFIDCyrivelStockAdjustmentMRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcRFIDCyrivelStockAdjustmentDSerialRowChangeEventHandler(ByVal sender As Object, ByVal e As AcRFIDCyrivelStockAdjustmentDSerialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub AcPostingRFIDCyrivelStockAdjustmentRowChangeEventHandler(ByVal sender As Object, ByVal e As AcPostingRFIDCyrivelStockAdjustmentRowChangeEvent)
     
 End Class
