@@ -352,6 +352,18 @@ Partial Public Class ims23040AcEmailScheduleMDM
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcEmailScheduleMRowChangeEventHandler(ByVal sender As Object, ByVal e As AcEmailScheduleMRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcEmailScheduleDRowChangeEventHandler(ByVal sender As Object, ByVal e As AcEmailScheduleDRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcEmailScheduleDReportQueryRowChangeEventHandler(ByVal sender As Object, ByVal e As AcEmailScheduleDReportQueryRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcEmailScheduleRecipientRowChangeEventHandler(ByVal sender As Object, ByVal e As AcEmailScheduleRecipientRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
