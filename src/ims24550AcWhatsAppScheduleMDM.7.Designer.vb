@@ -7,8 +7,6 @@ Partial Public Class ims24550AcWhatsAppScheduleMDM
     Partial Public Class AcWhatsAppScheduleDRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcWhatsAppScheduleD As AcWhatsAppScheduleDDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property Report_DateTo() As Date
