@@ -695,18 +695,6 @@ Partial Public Class ims21900AcJournalEntryMDM
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcJournalEntryMRowChanging As AcJournalEntryMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcJournalEntryMRowChanged As AcJournalEntryMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcJournalEntryMRowDeleting As AcJournalEntryMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcJournalEntryMRowDeleted As AcJournalEntryMRowChangeEventHandler
-        
     End Class
     
 End Class
