@@ -7,44 +7,6 @@ Partial Public Class ims23320AcINCardVoucherPlanMDM
     Partial Public Class AcINCardVoucherPlanAwardStockAsDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcINCardVoucherPlanAwardStockAsRow)
         
-        Private columnAcINCardVoucherPlanAwardStockAsID As Global.System.Data.DataColumn
-        
-        Private columnAcINCardVoucherPlanMID As Global.System.Data.DataColumn
-        
-        Private columnItemNo As Global.System.Data.DataColumn
-        
-        Private columnItemDisplaySeq As Global.System.Data.DataColumn
-        
-        Private columnAcCompanyID As Global.System.Data.DataColumn
-        
-        Private columnAcStockID As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMID As Global.System.Data.DataColumn
-        
-        Private columnAcStockCategoryID As Global.System.Data.DataColumn
-        
-        Private columnAcStockBrandID As Global.System.Data.DataColumn
-        
-        Private columnAcStockGroupID As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnStockDescription1 As Global.System.Data.DataColumn
-        
-        Private columnAcStockBrandDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockCategoryDesc As Global.System.Data.DataColumn
-        
-        Private columnAcStockGroupDesc As Global.System.Data.DataColumn
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event AcINCardVoucherPlanAwardStockAsRowChanged As AcINCardVoucherPlanAwardStockAsRowChangeEventHandler
         

@@ -7,36 +7,6 @@ Partial Public Class ims23320AcINCardVoucherPlanMDM
     Partial Public Class AcINCardVoucherPlanLocationRedeemAsDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcINCardVoucherPlanLocationRedeemAsRow)
         
-        Private columnAcINCardVoucherPlanLocationRedeemAsID As Global.System.Data.DataColumn
-        
-        Private columnAcINCardVoucherPlanMID As Global.System.Data.DataColumn
-        
-        Private columnAcLocationID As Global.System.Data.DataColumn
-        
-        Private columnAcINCardMerchantID As Global.System.Data.DataColumn
-        
-        Private columnIsActive As Global.System.Data.DataColumn
-        
-        Private columnCreateBy As Global.System.Data.DataColumn
-        
-        Private columnCreateDate As Global.System.Data.DataColumn
-        
-        Private columnEditBy As Global.System.Data.DataColumn
-        
-        Private columnEditDate As Global.System.Data.DataColumn
-        
-        Private columnStamp As Global.System.Data.DataColumn
-        
-        Private columnIsMapped As Global.System.Data.DataColumn
-        
-        Private columnAcLocationDesc As Global.System.Data.DataColumn
-        
-        Private columnAcINCardMerchantDesc As Global.System.Data.DataColumn
-        
-        Private columnAcSubsidiaryCompanyMID As Global.System.Data.DataColumn
-        
-        Private columnLocationDBCompanyName As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub InitVars()
