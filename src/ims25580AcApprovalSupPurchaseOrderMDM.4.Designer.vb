@@ -6,7 +6,7 @@ Partial Public Class ims25580AcApprovalSupPurchaseOrderMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcApprovalSupPurchaseOrderDRow(ByVal AcApprovalSupPurchaseOrderDID As String, ByVal AcApprovalSupPurchaseOrderMID As String, ByVal ItemNo As Integer, _
+        Public Overloads Function AddAcApprovalSupPurchaseOrderDRow(ByVal AcApprovalSupPurchaseOrderDID As String, ByVal AcApprovalSupPurchaseOrderMID As String, ByVal ItemNo As Integer, _
                 ByVal ItemDisplaySeq As Decimal, ByVal AcCompanyID As String, ByVal AcStockID As String, ByVal AcStockUOMID As String, ByVal ItemUnitPrice As Decimal, _
                 ByVal ItemQuantity As Decimal, ByVal ItemGrossTotal As Decimal, ByVal ItemDiscountType As String, ByVal ItemDiscountAmount As Decimal, ByVal ItemTaxInput As String, _
                 ByVal ItemTaxAmount As Decimal, ByVal ItemTotalPrice As Decimal, ByVal ItemCurrencyRate As Decimal, ByVal ItemLocalGrossTotal As Decimal, ByVal ItemLocalDiscountAmount As Decimal, _
