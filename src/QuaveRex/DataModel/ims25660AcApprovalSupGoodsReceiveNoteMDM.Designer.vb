@@ -6,7 +6,7 @@ Partial Public Class ims25660AcApprovalSupGoodsReceiveNoteMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcApprovalSupGoodsReceiveNoteDRow( _
+        Public Overloads Function AddAcApprovalSupGoodsReceiveNoteDRow( _
                     ByVal AcApprovalSupGoodsReceiveNoteDID As String,  _
                     ByVal AcApprovalSupGoodsReceiveNoteMID As String,  _
                     ByVal ItemNo As Integer,  _
