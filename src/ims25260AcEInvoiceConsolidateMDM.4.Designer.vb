@@ -6,7 +6,7 @@ Partial Public Class ims25260AcEInvoiceConsolidateMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcEInvoiceConsolidateMRow( _
+        Public Overloads Function AddAcEInvoiceConsolidateMRow( _
                     ByVal AcEInvoiceConsolidateMID As String,  _
                     ByVal YearMonthID As Integer,  _
                     ByVal AcCompanyID As String,  _

@@ -7,8 +7,6 @@ Partial Public Class ims25260AcEInvoiceConsolidateMDM
     Partial Public Class AcEInvoiceConsolidateMRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcEInvoiceConsolidateM As AcEInvoiceConsolidateMDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property CreateBy() As String
