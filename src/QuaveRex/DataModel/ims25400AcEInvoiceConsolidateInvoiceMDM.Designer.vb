@@ -7,78 +7,6 @@ Partial Public Class ims25400AcEInvoiceConsolidateInvoiceMDM
     Partial Public Class AcEInvoiceConsolidateInvoiceDDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcEInvoiceConsolidateInvoiceDRow)
         
-        Private columnSalesmanCommissionAmount02 As Global.System.Data.DataColumn
-        
-        Private columnAcSalesmanName As Global.System.Data.DataColumn
-        
-        Private columnAcSalesmanName02 As Global.System.Data.DataColumn
-        
-        Private columnTaxType As Global.System.Data.DataColumn
-        
-        Private columnAcTariffID As Global.System.Data.DataColumn
-        
-        Private columnStockDimensionHeight As Global.System.Data.DataColumn
-        
-        Private columnStockDimensionWidth As Global.System.Data.DataColumn
-        
-        Private columnStockDimensionLength As Global.System.Data.DataColumn
-        
-        Private columnStockWeight As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMIDDimension As Global.System.Data.DataColumn
-        
-        Private columnAcStockUOMIDWeight As Global.System.Data.DataColumn
-        
-        Private columnStockExtraRemark1 As Global.System.Data.DataColumn
-        
-        Private columnStockExtraRemark2 As Global.System.Data.DataColumn
-        
-        Private columnStockExtraRemark3 As Global.System.Data.DataColumn
-        
-        Private columnStockExtraRemark4 As Global.System.Data.DataColumn
-        
-        Private columnAcEInvoiceItemClassificationID As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemDescription As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemUnitPrice As Global.System.Data.DataColumn
-        
-        Private columnAcEInvoiceItemTaxTypeID As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemTaxRate As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemTaxAmount As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemTaxExemptionDetails As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemAmountExemptedFromTax As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemSubTotal As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemTotalExcludingTax As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemQuantity As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemMeasurement As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemDiscountRate As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemDiscountAmount As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemFeeChargeRate As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemFeeChargeAmount As Global.System.Data.DataColumn
-        
-        Private columnEInvoiceItemProductTariffCode As Global.System.Data.DataColumn
-        
-        Private columnAcEInvoiceItemOriginCountryID As Global.System.Data.DataColumn
-        
-        Private columnAcEInvoiceItemClassificationDesc As Global.System.Data.DataColumn
-        
-        Private columnAcEInvoiceItemTaxTypeDesc As Global.System.Data.DataColumn
-        
-        Private columnAcINCardPointExemptID As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public ReadOnly Property SalesmanCommissionAmount02Column() As Global.System.Data.DataColumn
@@ -383,18 +311,6 @@ Partial Public Class ims25400AcEInvoiceConsolidateInvoiceMDM
                 Return CType(Me.Rows(index),AcEInvoiceConsolidateInvoiceDRow)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcEInvoiceConsolidateInvoiceDRowChanging As AcEInvoiceConsolidateInvoiceDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcEInvoiceConsolidateInvoiceDRowChanged As AcEInvoiceConsolidateInvoiceDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcEInvoiceConsolidateInvoiceDRowDeleting As AcEInvoiceConsolidateInvoiceDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcEInvoiceConsolidateInvoiceDRowDeleted As AcEInvoiceConsolidateInvoiceDRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
