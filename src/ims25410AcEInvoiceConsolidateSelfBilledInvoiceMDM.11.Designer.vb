@@ -9,7 +9,7 @@ Partial Public Class ims25410AcEInvoiceConsolidateSelfBilledInvoiceMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcEInvoiceConsolidateSelfBilledInvoiceMRow( _
+        Public Overloads Function AddAcEInvoiceConsolidateSelfBilledInvoiceMRow( _
                     ByVal AcEInvoiceConsolidateSelfBilledInvoiceMID As String,  _
                     ByVal AcSupplierID As String,  _
                     ByVal AcLocationID As String,  _

@@ -7,8 +7,6 @@ Partial Public Class ims25410AcEInvoiceConsolidateSelfBilledInvoiceMDM
     Partial Public Class AcEInvoiceConsolidateSelfBilledInvoiceDRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcEInvoiceConsolidateSelfBilledInvoiceD As AcEInvoiceConsolidateSelfBilledInvoiceDDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property MatchType() As String
