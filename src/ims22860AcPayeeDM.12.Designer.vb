@@ -634,6 +634,9 @@ Partial Public Class ims22860AcPayeeDM
     End Class
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcPayeeRowChangeEventHandler(ByVal sender As Object, ByVal e As AcPayeeRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub AcPayeeFileRowChangeEventHandler(ByVal sender As Object, ByVal e As AcPayeeFileRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -641,6 +644,9 @@ Partial Public Class ims22860AcPayeeDM
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub AcPayeeDuitNowAccountRowChangeEventHandler(ByVal sender As Object, ByVal e As AcPayeeDuitNowAccountRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcPayeeSupplierAsRowChangeEventHandler(ByVal sender As Object, ByVal e As AcPayeeSupplierAsRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub AcPayeeJomPayAccountRowChangeEventHandler(ByVal sender As Object, ByVal e As AcPayeeJomPayAccountRowChangeEvent)
