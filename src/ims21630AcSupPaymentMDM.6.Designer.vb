@@ -9,7 +9,7 @@ Partial Public Class ims21630AcSupPaymentMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcSupPaymentMRow( _
+        Public Overloads Function AddAcSupPaymentMRow( _
                     ByVal AcSupPaymentMID As String,  _
                     ByVal AcSupplierID As String,  _
                     ByVal AcLocationID As String,  _
