@@ -10,8 +10,6 @@ Partial Public Class ims21970AcSupQuickInvoiceMDM
     Partial Public Class AcSupQuickInvoiceFileRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcSupQuickInvoiceFile As AcSupQuickInvoiceFileDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property EditBy() As String

@@ -4,8 +4,6 @@ Partial Public Class ims21970AcSupQuickInvoiceMDM
     Partial Public Class AcSupQuickInvoiceDRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcSupQuickInvoiceD As AcSupQuickInvoiceDDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property AccountNoTrade() As String
