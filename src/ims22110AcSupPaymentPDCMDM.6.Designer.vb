@@ -9,7 +9,7 @@ Partial Public Class ims22110AcSupPaymentPDCMDM
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddAcSupPaymentPDCDRow( _
+        Public Overloads Function AddAcSupPaymentPDCDRow( _
                     ByVal AcSupPaymentPDCDID As String,  _
                     ByVal AcSupPaymentPDCMID As String,  _
                     ByVal ItemNo As Integer,  _

@@ -7,104 +7,6 @@ Partial Public Class ims22110AcSupPaymentPDCMDM
     Partial Public Class AcSupPaymentPDCDDataTable
         Inherits Global.System.Data.TypedTableBase(Of AcSupPaymentPDCDRow)
         
-        Private columnItemDiscountAmountWithoutGST As Global.System.Data.DataColumn
-        
-        Private columnItemTotalPriceWithGST As Global.System.Data.DataColumn
-        
-        Private columnItemTotalPriceWithoutGST As Global.System.Data.DataColumn
-        
-        Private columnItemGSTAmount As Global.System.Data.DataColumn
-        
-        Private columnItemLocalGSTAmount As Global.System.Data.DataColumn
-        
-        Private columnItemLocalGrossTotalWithGST As Global.System.Data.DataColumn
-        
-        Private columnItemLocalGrossTotalWithoutGST As Global.System.Data.DataColumn
-        
-        Private columnItemLocalDiscountAmountWithGST As Global.System.Data.DataColumn
-        
-        Private columnItemLocalDiscountAmountWithoutGST As Global.System.Data.DataColumn
-        
-        Private columnItemLocalTotalPriceWithGST As Global.System.Data.DataColumn
-        
-        Private columnItemLocalTotalPriceWithoutGST As Global.System.Data.DataColumn
-        
-        Private columnAccountNoItem As Global.System.Data.DataColumn
-        
-        Private columnAccountNoGST As Global.System.Data.DataColumn
-        
-        Private columnAccountDescItem As Global.System.Data.DataColumn
-        
-        Private columnAccountDescGST As Global.System.Data.DataColumn
-        
-        Private columnAcLocationID As Global.System.Data.DataColumn
-        
-        Private columnAcLocationDesc As Global.System.Data.DataColumn
-        
-        Private columnAcAccountJobID As Global.System.Data.DataColumn
-        
-        Private columnAcAccountDepartmentID As Global.System.Data.DataColumn
-        
-        Private columnAcAccountJobDesc As Global.System.Data.DataColumn
-        
-        Private columnAcAccountDepartmentDesc As Global.System.Data.DataColumn
-        
-        Private columnAcCompanyName As Global.System.Data.DataColumn
-        
-        Private columnIsBadDebtRelief As Global.System.Data.DataColumn
-        
-        Private columnIsSelfRecipient As Global.System.Data.DataColumn
-        
-        Private columnAcTaxIDSelfRecipient As Global.System.Data.DataColumn
-        
-        Private columnAccountNoSelfRecipientGST As Global.System.Data.DataColumn
-        
-        Private columnAccountDescSelfRecipientGST As Global.System.Data.DataColumn
-        
-        Private columnPDCAmount As Global.System.Data.DataColumn
-        
-        Private columnMatchReferenceNumber As Global.System.Data.DataColumn
-        
-        Private columnGSTBusinessName As Global.System.Data.DataColumn
-        
-        Private columnGSTBusinessRegistrationNo As Global.System.Data.DataColumn
-        
-        Private columnGSTBussinessGSTRegistrationNo As Global.System.Data.DataColumn
-        
-        Private columnGSTImportDeclarationNo As Global.System.Data.DataColumn
-        
-        Private columnGSTCountry As Global.System.Data.DataColumn
-        
-        Private columnGSTBillNumber As Global.System.Data.DataColumn
-        
-        Private columnGSTBillDate As Global.System.Data.DataColumn
-        
-        Private columnItemCurrencyAmount As Global.System.Data.DataColumn
-        
-        Private columnItemCurrencyAppliedDiscountAmount As Global.System.Data.DataColumn
-        
-        Private columnItemCurrencyAppliedAmount As Global.System.Data.DataColumn
-        
-        Private columnItemCurrencyBalanceAmount As Global.System.Data.DataColumn
-        
-        Private columnItemExchangeGainAmount As Global.System.Data.DataColumn
-        
-        Private columnItemExchangeLossAmount As Global.System.Data.DataColumn
-        
-        Private columnItemExchangeGainLossAmount As Global.System.Data.DataColumn
-        
-        Private columnPDCCurrencyAmount As Global.System.Data.DataColumn
-        
-        Private columnMatchDocumentCurrencyRate As Global.System.Data.DataColumn
-        
-        Private columnAcTariffID As Global.System.Data.DataColumn
-        
-        Private columnTaxType As Global.System.Data.DataColumn
-        
-        Private columnMatchDocumentAcLocationID As Global.System.Data.DataColumn
-        
-        Private columnOverdue As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public ReadOnly Property ItemDiscountAmountWithoutGSTColumn() As Global.System.Data.DataColumn
@@ -513,18 +415,6 @@ Partial Public Class ims22110AcSupPaymentPDCMDM
                 Return CType(Me.Rows(index),AcSupPaymentPDCDRow)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcSupPaymentPDCDRowChanging As AcSupPaymentPDCDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcSupPaymentPDCDRowChanged As AcSupPaymentPDCDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcSupPaymentPDCDRowDeleting As AcSupPaymentPDCDRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event AcSupPaymentPDCDRowDeleted As AcSupPaymentPDCDRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
