@@ -7,8 +7,6 @@ Partial Public Class ims25280AcSupRefundNoteMDM
     Partial Public Class AcSupRefundNoteMRow
         Inherits Global.System.Data.DataRow
         
-        Private tableAcSupRefundNoteM As AcSupRefundNoteMDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property PeppolStatus() As String
