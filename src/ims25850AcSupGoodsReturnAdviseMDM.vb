@@ -578,4 +578,28 @@ Partial Public Class ims25850AcSupGoodsReturnAdviseMDM
         xs.Add(dsSchema)
         Return type
     End Function
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupGoodsReturnAdviseDRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReturnAdviseDRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupGoodsReturnAdviseFileRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReturnAdviseFileRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupGoodsReturnAdviseMRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReturnAdviseMRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupGoodsReturnAdviseDSerialRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReturnAdviseDSerialRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcPostingSupGoodsReturnAdviseRowChangeEventHandler(ByVal sender As Object, ByVal e As AcPostingSupGoodsReturnAdviseRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupGoodsReturnAdviseDBatchRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReturnAdviseDBatchRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupGoodsReturnAdviseDOpticalLensRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReturnAdviseDOpticalLensRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Delegate Sub AcSupGoodsReturnAdviseDOpticalContactLensRowChangeEventHandler(ByVal sender As Object, ByVal e As AcSupGoodsReturnAdviseDOpticalContactLensRowChangeEvent)
 End Class
