@@ -36,6 +36,15 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub AFileTakesAnyMasterDocumentIDTheMasterTakes()
+        Dim ds As New ims22160AcMemberPointAdjustmentMDM()
+        Dim id As New String("M"c, 40)
+        ds.AcMemberPointAdjustmentM.AddAcMemberPointAdjustmentMRow(id, "DOC-1", Date.Today, "HQ", "", "u", Date.Today, "u", Date.Today, 1, "", "", "", "", "", "", "C1", "", "")
+        ds.AcMemberPointAdjustmentFile.AddAcMemberPointAdjustmentFileRow("F1", id, 1, "scan.pdf", "Scan", New Byte() {1}, "u", Date.Today, "u", Date.Today, 1)
+        Assert.Equal(id, ds.AcMemberPointAdjustmentFile.FindByAcMemberPointAdjustmentFileID("F1").AcMemberPointAdjustmentMID)
+    End Sub
+
+    <Fact>
     Public Sub ARequiredColumnRefusesARowWithoutAValue()
         Dim ds As New ims20090AcStockBrandDM()
         Dim row = ds.AcStockBrand.NewAcStockBrandRow()

@@ -1134,7 +1134,7 @@ Public Class ims22160AcMemberPointAdjustmentMDM
             Me.columnAcMemberPointAdjustmentFileID.Unique = true
             Me.columnAcMemberPointAdjustmentFileID.MaxLength = 40
             Me.columnAcMemberPointAdjustmentMID.AllowDBNull = false
-            Me.columnAcMemberPointAdjustmentMID.MaxLength = 20
+            Me.columnAcMemberPointAdjustmentMID.MaxLength = 40
             Me.columnFileDisplaySeq.AllowDBNull = false
             Me.columnFileName.AllowDBNull = false
             Me.columnFileName.MaxLength = 100
