@@ -991,7 +991,7 @@ Partial Public Class ims25400AcEInvoiceConsolidateInvoiceMDM
             Me.columnEInvoiceShippingRecipientRegType.MaxLength = 20
             ' The customs form reference sets no MaxLength, so it accepts any length.
             Me.columnEInvoiceCustomsFormReferenceNumber.Caption = "Reference Number of Custom (Appx 2-B F1) (E-Invoice)"
-            Me.columnEInvoiceIncoterms.Caption = "Reference Number of Custom (Appx 2-B F2) (E-Invoice)"
+            Me.columnEInvoiceIncoterms.Caption = "Incoterms (Appx 2-B F2) (E-Invoice)"
             ' Incoterms are capped at 3 characters.
             Me.columnEInvoiceIncoterms.MaxLength = 3
             Me.columnEInvoiceFreeTradeAgreement.Caption = "Free Trade Agreement (FTA) (Appx 2-C F2)"
