@@ -109,7 +109,7 @@ Partial Public Class ims22170AcMemberPointRedemptionMDM
             Me.columnAcMemberPointRedemptionFileID.Unique = true
             Me.columnAcMemberPointRedemptionFileID.MaxLength = 40
             Me.columnAcMemberPointRedemptionMID.AllowDBNull = false
-            Me.columnAcMemberPointRedemptionMID.MaxLength = 20
+            Me.columnAcMemberPointRedemptionMID.MaxLength = 40
             Me.columnFileDisplaySeq.AllowDBNull = false
             Me.columnFileName.AllowDBNull = false
             Me.columnFileName.MaxLength = 100

@@ -82,7 +82,7 @@ Partial Public Class ims22170AcMemberPointRedemptionMDM
             Me.columnAcMemberPointRedemptionDSerialID.MaxLength = 40
             Me.columnAcMemberPointRedemptionMID.AllowDBNull = false
             Me.columnAcMemberPointRedemptionMID.Caption = "Document Number"
-            Me.columnAcMemberPointRedemptionMID.MaxLength = 20
+            Me.columnAcMemberPointRedemptionMID.MaxLength = 40
             Me.columnItemNo.AllowDBNull = false
             Me.columnItemNo.Caption = "Item Number"
             Me.columnItemDisplaySeq.AllowDBNull = false

@@ -89,7 +89,7 @@ Partial Public Class ims22950AcMemberPointOpeningMDM
             Me.columnAcMemberPointAdjustmentFileID.Unique = true
             Me.columnAcMemberPointAdjustmentFileID.MaxLength = 40
             Me.columnAcMemberPointAdjustmentMID.AllowDBNull = false
-            Me.columnAcMemberPointAdjustmentMID.MaxLength = 20
+            Me.columnAcMemberPointAdjustmentMID.MaxLength = 40
             Me.columnFileDisplaySeq.AllowDBNull = false
             Me.columnFileName.AllowDBNull = false
             Me.columnFileName.MaxLength = 100

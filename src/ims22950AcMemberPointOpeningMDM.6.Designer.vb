@@ -100,7 +100,7 @@ Partial Public Class ims22950AcMemberPointOpeningMDM
             Me.columnAcMemberPointOpeningFileID.Unique = true
             Me.columnAcMemberPointOpeningFileID.MaxLength = 40
             Me.columnAcMemberPointOpeningMID.AllowDBNull = false
-            Me.columnAcMemberPointOpeningMID.MaxLength = 20
+            Me.columnAcMemberPointOpeningMID.MaxLength = 40
             Me.columnFileDisplaySeq.AllowDBNull = false
             Me.columnFileName.AllowDBNull = false
             Me.columnFileName.MaxLength = 100
