@@ -1192,7 +1192,7 @@ Partial Public Class ims21210AcSupInvoiceMDM
             Me.columnEInvoiceShippingRecipientRegType.MaxLength = 20
             ' The customs form reference has no MaxLength, so the table does not limit its length.
             Me.columnEInvoiceCustomsFormReferenceNumber.Caption = "Reference Number of Custom (Appx 2-B F1) (E-Invoice)"
-            Me.columnEInvoiceIncoterms.Caption = "Reference Number of Custom (Appx 2-B F2) (E-Invoice)"
+            Me.columnEInvoiceIncoterms.Caption = "Incoterms (Appx 2-B F2) (E-Invoice)"
             ' Incoterms values are limited to 3 characters.
             Me.columnEInvoiceIncoterms.MaxLength = 3
             ' The free trade agreement, certified exporter authorisation and Form No. 2 reference

@@ -905,7 +905,7 @@ Partial Public Class ims25270AcCusRefundNoteMDM
             Me.columnEInvoiceShippingRecipientRegType.DefaultValue = CType("BRN",String)
             Me.columnEInvoiceShippingRecipientRegType.MaxLength = 20
             Me.columnEInvoiceCustomsFormReferenceNumber.Caption = "Reference Number of Custom (Appx 2-B F1) (E-Invoice)"
-            Me.columnEInvoiceIncoterms.Caption = "Reference Number of Custom (Appx 2-B F2) (E-Invoice)"
+            Me.columnEInvoiceIncoterms.Caption = "Incoterms (Appx 2-B F2) (E-Invoice)"
             Me.columnEInvoiceIncoterms.MaxLength = 3
             Me.columnEInvoiceFreeTradeAgreement.Caption = "Free Trade Agreement (FTA) (Appx 2-C F2)"
             Me.columnEInvoiceFreeTradeAgreement.MaxLength = 300
