@@ -248,11 +248,11 @@ Partial Public Class ims20640AcPromotionSchStockWizardDM
                     ByVal StockCost As Decimal,  _
                     ByVal SupplierPrice As String,  _
                     ByVal SupplierRemark As String) As AcPromotionPlanSchStockRow
-            Dim row As AcPromotionPlanSchStockRow = CType(Me.NewRow,AcPromotionPlanSchStockRow)
+            Dim rowAcPromotionPlanSchStockRow As AcPromotionPlanSchStockRow = CType(Me.NewRow,AcPromotionPlanSchStockRow)
             Dim columnValuesArray() As Object = New Object() {AcPromotionPlanSchStockID, AcPromotionPlanID, AcPromotionPlanSchPromoMBatchID, AcCompanyID, StockBarcode, POSPrice, DiscountType, DiscountValue, DiscountRoundingMethod, DiscountAmount, POSPromoPrice, CreateBy, CreateDate, EditBy, EditDate, Stamp, DiscountTypeForMember, DiscountValueForMember, DiscountAmountForMember, DiscountRoundingMethodForMember, PosPromoMemberPrice, AcStockID, AcStockUOMID, StockDescription1, StockDescription2, StockUOMRate, AcStockBrandID, AcStockCategoryID, AcStockGroupID, AcStockColorID, AcStockSizeID, AcStockUDGroup1ID, AcStockUDGroup2ID, AcStockUDGroup3ID, AcStockUOMDesc, AcStockBrandDesc, AcStockCategoryDesc, AcStockGroupDesc, AcStockColorDesc, AcStockSizeDesc, AcStockUDGroup1Desc, AcStockUDGroup2Desc, AcStockUDGroup3Desc, StockArticleNo, StockCost, SupplierPrice, SupplierRemark}
-            row.ItemArray = columnValuesArray
-            Me.Rows.Add(row)
-            Return row
+            rowAcPromotionPlanSchStockRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAcPromotionPlanSchStockRow)
+            Return rowAcPromotionPlanSchStockRow
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -214,33 +214,33 @@ Partial Public Class ims22860AcPayeeDM
     Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
         If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Me.Reset
-            Dim FullDs As Global.System.Data.DataSet = New Global.System.Data.DataSet
-            FullDs.ReadXml(reader)
-            If (Not (FullDs.Tables("AcPayee")) Is Nothing) Then
-                MyBase.Tables.Add(New AcPayeeDataTable(FullDs.Tables("AcPayee")))
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("AcPayee")) Is Nothing) Then
+                MyBase.Tables.Add(New AcPayeeDataTable(ds.Tables("AcPayee")))
             End If
-            If (Not (FullDs.Tables("AcPayeeFile")) Is Nothing) Then
-                MyBase.Tables.Add(New AcPayeeFileDataTable(FullDs.Tables("AcPayeeFile")))
+            If (Not (ds.Tables("AcPayeeFile")) Is Nothing) Then
+                MyBase.Tables.Add(New AcPayeeFileDataTable(ds.Tables("AcPayeeFile")))
             End If
-            If (Not (FullDs.Tables("AcPayeeBankAccount")) Is Nothing) Then
-                MyBase.Tables.Add(New AcPayeeBankAccountDataTable(FullDs.Tables("AcPayeeBankAccount")))
+            If (Not (ds.Tables("AcPayeeBankAccount")) Is Nothing) Then
+                MyBase.Tables.Add(New AcPayeeBankAccountDataTable(ds.Tables("AcPayeeBankAccount")))
             End If
-            If (Not (FullDs.Tables("AcPayeeDuitNowAccount")) Is Nothing) Then
-                MyBase.Tables.Add(New AcPayeeDuitNowAccountDataTable(FullDs.Tables("AcPayeeDuitNowAccount")))
+            If (Not (ds.Tables("AcPayeeDuitNowAccount")) Is Nothing) Then
+                MyBase.Tables.Add(New AcPayeeDuitNowAccountDataTable(ds.Tables("AcPayeeDuitNowAccount")))
             End If
-            If (Not (FullDs.Tables("AcPayeeSupplierAs")) Is Nothing) Then
-                MyBase.Tables.Add(New AcPayeeSupplierAsDataTable(FullDs.Tables("AcPayeeSupplierAs")))
+            If (Not (ds.Tables("AcPayeeSupplierAs")) Is Nothing) Then
+                MyBase.Tables.Add(New AcPayeeSupplierAsDataTable(ds.Tables("AcPayeeSupplierAs")))
             End If
-            If (Not (FullDs.Tables("AcPayeeJomPayAccount")) Is Nothing) Then
-                MyBase.Tables.Add(New AcPayeeJomPayAccountDataTable(FullDs.Tables("AcPayeeJomPayAccount")))
+            If (Not (ds.Tables("AcPayeeJomPayAccount")) Is Nothing) Then
+                MyBase.Tables.Add(New AcPayeeJomPayAccountDataTable(ds.Tables("AcPayeeJomPayAccount")))
             End If
-            Me.DataSetName = FullDs.DataSetName
-            Me.Prefix = FullDs.Prefix
-            Me.Namespace = FullDs.Namespace
-            Me.Locale = FullDs.Locale
-            Me.CaseSensitive = FullDs.CaseSensitive
-            Me.EnforceConstraints = FullDs.EnforceConstraints
-            Me.Merge(FullDs, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
             Me.InitVars
         Else
             Me.ReadXml(reader)

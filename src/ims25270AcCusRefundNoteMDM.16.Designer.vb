@@ -38,9 +38,9 @@ Partial Public Class ims25270AcCusRefundNoteMDM
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim dt As AcPostingCusRefundNoteDataTable = CType(MyBase.Clone,AcPostingCusRefundNoteDataTable)
-            dt.InitVars
-            Return dt
+            Dim cln As AcPostingCusRefundNoteDataTable = CType(MyBase.Clone,AcPostingCusRefundNoteDataTable)
+            cln.InitVars
+            Return cln
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
